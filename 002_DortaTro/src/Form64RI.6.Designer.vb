@@ -1,0 +1,55 @@
+Partial Class Form64RI
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label24m As System.Windows.Forms.Label
+    Friend WithEvents Label23m As System.Windows.Forms.Label
+    Friend WithEvents Label22m As System.Windows.Forms.Label
+    Friend WithEvents Label21m As System.Windows.Forms.Label
+    Friend WithEvents Label20m As System.Windows.Forms.Label
+    Friend WithEvents Label19m As System.Windows.Forms.Label
+    Friend WithEvents Label18m As System.Windows.Forms.Label
+    Friend WithEvents Label16m As System.Windows.Forms.Label
+    Friend WithEvents Label15m As System.Windows.Forms.Label
+    Friend WithEvents Label14m As System.Windows.Forms.Label
+    Friend WithEvents Label13m As System.Windows.Forms.Label
+    Friend WithEvents Label12m As System.Windows.Forms.Label
+    Friend WithEvents Label11m As System.Windows.Forms.Label
+    Friend WithEvents Label10m As System.Windows.Forms.Label
+    Friend WithEvents Label9m As System.Windows.Forms.Label
+    Friend WithEvents Label8m As System.Windows.Forms.Label
+    Friend WithEvents Label7m As System.Windows.Forms.Label
+    Friend WithEvents Label6m As System.Windows.Forms.Label
+    Friend WithEvents Label5m As System.Windows.Forms.Label
+    Friend WithEvents Label4m As System.Windows.Forms.Label
+    Friend WithEvents Label3m As System.Windows.Forms.Label
+    Friend WithEvents Label2m As System.Windows.Forms.Label
+    Friend WithEvents Label1m As System.Windows.Forms.Label
+    Friend WithEvents TextBox190 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox176 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox126 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox125 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox124 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox123 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox122 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox121 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox120 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox119 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox118 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox117 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox116 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox115 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox114 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox113 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox112 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox111 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox110 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox109 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox108 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox107 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox106 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox105 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox104 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox103 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox102 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class Ecran
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents LabCat1 As System.Windows.Forms.Label
+    Friend WithEvents LabCat2 As System.Windows.Forms.Label
+    Friend WithEvents LabCat3 As System.Windows.Forms.Label
+    Friend WithEvents LabCat4 As System.Windows.Forms.Label
+    Friend WithEvents LabCat5 As System.Windows.Forms.Label
+    Friend WithEvents LabCat6 As System.Windows.Forms.Label
+    Friend WithEvents LabCat7 As System.Windows.Forms.Label
+    Friend WithEvents LabCat8 As System.Windows.Forms.Label
+    Friend WithEvents LabCalled1 As System.Windows.Forms.Label
+    Friend WithEvents LabCalled2 As System.Windows.Forms.Label
+    Friend WithEvents LabCalled3 As System.Windows.Forms.Label
+    Friend WithEvents LabCalled4 As System.Windows.Forms.Label
+    Friend WithEvents LabCalled5 As System.Windows.Forms.Label
+    Friend WithEvents LabCalled6 As System.Windows.Forms.Label
+    Friend WithEvents LabCalled7 As System.Windows.Forms.Label
+    Friend WithEvents LabCalled8 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNR8 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNR7 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNR6 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNR5 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNR4 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNR3 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNR2 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNR1 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNB1 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNB2 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNB3 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNB4 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNB5 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNB6 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNB7 As System.Windows.Forms.Label
+    Friend WithEvents LabCalledNB8 As System.Windows.Forms.Label
+    Friend WithEvents LabReady1 As System.Windows.Forms.Label
+    Friend WithEvents LabReady2 As System.Windows.Forms.Label
+    Friend WithEvents LabReady3 As System.Windows.Forms.Label
+    Friend WithEvents LabReady4 As System.Windows.Forms.Label
+    Friend WithEvents LabReady5 As System.Windows.Forms.Label
+    Friend WithEvents LabReady6 As System.Windows.Forms.Label
+    Friend WithEvents LabReady7 As System.Windows.Forms.Label
+    Friend WithEvents LabReady8 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,164 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormRepart3
+    Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ListeTapis1 = New System.Windows.Forms.ListBox()
+        Me.ListeTapis2 = New System.Windows.Forms.ListBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.ButtonOK = New System.Windows.Forms.Button()
+        Me.ButtonRéinit = New System.Windows.Forms.Button()
+        Me.ButtonRet = New System.Windows.Forms.Button()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.ListeTapis3 = New System.Windows.Forms.ListBox()
+        Me.ButtonHelp = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'ListeTapis1
+        '
+        Me.ListeTapis1.AllowDrop = True
+        Me.ListeTapis1.BackColor = System.Drawing.Color.White
+        Me.ListeTapis1.FormattingEnabled = True
+        Me.ListeTapis1.Location = New System.Drawing.Point(22, 41)
+        Me.ListeTapis1.Name = "ListeTapis1"
+        Me.ListeTapis1.Size = New System.Drawing.Size(203, 160)
+        Me.ListeTapis1.TabIndex = 0
+        '
+        'ListeTapis2
+        '
+        Me.ListeTapis2.AllowDrop = True
+        Me.ListeTapis2.FormattingEnabled = True
+        Me.ListeTapis2.Location = New System.Drawing.Point(247, 41)
+        Me.ListeTapis2.Name = "ListeTapis2"
+        Me.ListeTapis2.Size = New System.Drawing.Size(203, 160)
+        Me.ListeTapis2.TabIndex = 1
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label1.Location = New System.Drawing.Point(21, 16)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(204, 21)
+        Me.Label1.TabIndex = 2
+        Me.Label1.Text = "Tapis 1"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label2.Location = New System.Drawing.Point(247, 16)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(204, 21)
+        Me.Label2.TabIndex = 3
+        Me.Label2.Text = "Tapis 2"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ButtonOK
+        '
+        Me.ButtonOK.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonOK.Location = New System.Drawing.Point(132, 231)
+        Me.ButtonOK.Name = "ButtonOK"
+        Me.ButtonOK.Size = New System.Drawing.Size(116, 24)
+        Me.ButtonOK.TabIndex = 4
+        Me.ButtonOK.Text = "OK"
+        Me.ButtonOK.UseVisualStyleBackColor = True
+        '
+        'ButtonRéinit
+        '
+        Me.ButtonRéinit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonRéinit.Location = New System.Drawing.Point(289, 231)
+        Me.ButtonRéinit.Name = "ButtonRéinit"
+        Me.ButtonRéinit.Size = New System.Drawing.Size(116, 24)
+        Me.ButtonRéinit.TabIndex = 5
+        Me.ButtonRéinit.Text = "Réinitialiser"
+        Me.ButtonRéinit.UseVisualStyleBackColor = True
+        '
+        'ButtonRet
+        '
+        Me.ButtonRet.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonRet.Location = New System.Drawing.Point(446, 231)
+        Me.ButtonRet.Name = "ButtonRet"
+        Me.ButtonRet.Size = New System.Drawing.Size(116, 24)
+        Me.ButtonRet.TabIndex = 5
+        Me.ButtonRet.Text = "Retour"
+        Me.ButtonRet.UseVisualStyleBackColor = True
+        '
+        'Label3
+        '
+        Me.Label3.BackColor = System.Drawing.Color.PaleGoldenrod
+        Me.Label3.Location = New System.Drawing.Point(471, 16)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(204, 21)
+        Me.Label3.TabIndex = 8
+        Me.Label3.Text = "Tapis 3"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ListeTapis3
+        '
+        Me.ListeTapis3.AllowDrop = True
+        Me.ListeTapis3.BackColor = System.Drawing.Color.White
+        Me.ListeTapis3.FormattingEnabled = True
+        Me.ListeTapis3.Location = New System.Drawing.Point(472, 41)
+        Me.ListeTapis3.Name = "ListeTapis3"
+        Me.ListeTapis3.Size = New System.Drawing.Size(203, 160)
+        Me.ListeTapis3.TabIndex = 6
+        '
+        'ButtonHelp
+        '
+        Me.ButtonHelp.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonHelp.Location = New System.Drawing.Point(331, 259)
+        Me.ButtonHelp.Name = "ButtonHelp"
+        Me.ButtonHelp.Size = New System.Drawing.Size(38, 23)
+        Me.ButtonHelp.TabIndex = 9
+        Me.ButtonHelp.Text = "Help"
+        Me.ButtonHelp.UseVisualStyleBackColor = True
+        '
+        'FormRepart3
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(698, 288)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.ButtonHelp)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.ListeTapis3)
+        Me.Controls.Add(Me.ButtonRet)
+        Me.Controls.Add(Me.ButtonRéinit)
+        Me.Controls.Add(Me.ButtonOK)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.ListeTapis2)
+        Me.Controls.Add(Me.ListeTapis1)
+        Me.Name = "FormRepart3"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ListeTapis1 As System.Windows.Forms.ListBox
+    Friend WithEvents ListeTapis2 As System.Windows.Forms.ListBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ButtonOK As System.Windows.Forms.Button
+    Friend WithEvents ButtonRéinit As System.Windows.Forms.Button
+    Friend WithEvents ButtonRet As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ListeTapis3 As System.Windows.Forms.ListBox
+    Friend WithEvents ButtonHelp As System.Windows.Forms.Button
+End Class
