@@ -2,12 +2,15 @@
 ' (a ReportClass) names its layout resource; the layout is plain text embedded beside the report
 ' class, one line per section or object, in index order:
 '     Section <Name>
-'     Text <Name> <width in twips> <color name or #RRGGBB> [design-time text]
+'     Text <Name> <width in twips> <color name or #RRGGBB> [@<line>[.<column>]] [design-time text]
 '     Line <Name>          (any other word: a non-text object, e.g. Line, Box, Picture)
 ' Blank lines and lines starting with ' or # are skipped. Objects before the first Section line go
-' into a section named Section1.
+' into a section named Section1. The optional @line.column places a text for the view, the print
+' and the export: texts of one section that share a line number come out on one line, by column;
+' texts without a place follow, one a line.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
+Imports System.Linq
 Imports System.Reflection
 Imports System.Text
 Imports CrystalDecisions.[Shared]
@@ -24,6 +27,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Public Property Color As Color = Color.Black
         ''' <summary>Width in twips, as in the layout.</summary>
         Public Property Width As Integer
+        Friend Place As Integer = -1
     End Class
 
     ''' <summary>Report objects in index order; Item takes an index or an object name.</summary>
@@ -114,7 +118,14 @@ Namespace CrystalDecisions.CrystalReports.Engine
                             If p.Length > 2 Then txt.Width = CInt(p(2))
                             If p.Length > 3 Then txt.Color = If(p(3).StartsWith("#"), ColorTranslator.FromHtml(p(3)), Color.FromName(p(3)))
                             ' The design-time text keeps its own inner spaces.
-                            If p.Length > 4 Then txt.Text = p(4)
+                            If p.Length > 4 AndAlso p(4).StartsWith("@") Then
+                                Dim rest = p(4).Split(New Char() {" "c}, 2)
+                                Dim lc = rest(0).Substring(1).Split("."c)
+                                txt.Place = CInt(lc(0)) * 1000 + If(lc.Length > 1, CInt(lc(1)), 0)
+                                If rest.Length > 1 Then txt.Text = rest(1)
+                            ElseIf p.Length > 4 Then
+                                txt.Text = p(4)
+                            End If
                             o = txt
                         Else
                             o = New ReportObject With {.Name = If(p.Length > 1, p(1), p(0))}
@@ -182,15 +193,17 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Using
         End Function
 
-        ''' <summary>The report's non-empty texts, section by section, a blank line between sections.</summary>
+        ''' <summary>The report's lines of text, section by section, a blank line between sections.</summary>
         Friend Function Lines() As List(Of String)
             Dim res As New List(Of String)
             For Each s In ReportDefinition.Sections.All()
                 Dim n = res.Count
-                For Each o In s.ReportObjects.All()
-                    Dim t = TryCast(o, TextObject)
-                    If t IsNot Nothing AndAlso t.Text IsNot Nothing AndAlso t.Text.Trim() <> "" Then res.Add(t.Text)
+                Dim txts = s.ReportObjects.All().OfType(Of TextObject)().Where(Function(t) t.Text IsNot Nothing AndAlso t.Text.Trim() <> "").ToList()
+                ' OrderBy keeps the index order of texts on the same place.
+                For Each grp In txts.Where(Function(t) t.Place >= 0).OrderBy(Function(t) t.Place).GroupBy(Function(t) t.Place \ 1000)
+                    res.Add(String.Join("   ", grp.Select(Function(t) t.Text)))
                 Next
+                res.AddRange(txts.Where(Function(t) t.Place < 0).Select(Function(t) t.Text))
                 If res.Count > n Then res.Add("")
             Next
             Return res
