@@ -320,10 +320,64 @@ namespace IxtaZo
         public static bool TypTabDePoules;
 
         /// <summary>
-        /// Empty entry point.
+        /// Opens the category file named on the command line, or chosen in an open dialog, on its
+        /// bracket; the program ends when the bracket closes, or at once for a code with no
+        /// bracket here.
         /// </summary>
+        [STAThread]
         public static void Main()
         {
+            Application.EnableVisualStyles();
+            gPthFichCat = Strings.Replace(Strings.Trim(Interaction.Command()), "\"", "");
+            if (Operators.CompareString(gPthFichCat, "", false) == 0)
+            {
+                OpenFileDialog openFileDialog = new OpenFileDialog
+                {
+                    InitialDirectory = gMainDir,
+                    Filter = "Chp Files(*.chp)|*.chp|All files (*.*)|*.*"
+                };
+                if (openFileDialog.ShowDialog() != DialogResult.OK)
+                {
+                    return;
+                }
+                gPthFichCat = openFileDialog.FileName;
+            }
+            Form tableau = OuvreTableau(gPthFichCat);
+            if (tableau != null)
+            {
+                Application.Run(tableau);
+            }
+        }
+
+        /// <summary>
+        /// Reads the category file into gTab and gives the bracket of its table code (gTab[3]):
+        /// Form64DRF for 643, Form64SRF for 644, none for another code.
+        /// </summary>
+        public static Form OuvreTableau(string nmF)
+        {
+            gLangueCur = 2;
+            ModLang.TabLangCur0 = ModLangDortaTro.TabLangEnglish;
+            MetFichDansgTab(nmF);
+            TypTab = Strings.Trim(gTab[3]);
+            Title = gTab[0];
+            NomCat = Title + " - " + gTab[2];
+            nConcurrents = 0;
+            for (int i = ENREGdeb; i <= ENREGfin; i++)
+            {
+                if (Strings.Len(Strings.Trim(gTab[i])) > 0)
+                {
+                    nConcurrents++;
+                }
+            }
+            switch (TypTab)
+            {
+                case "643":
+                    return new Form64DRF();
+                case "644":
+                    return new Form64SRF();
+                default:
+                    return null;
+            }
         }
 
         /// <summary>
@@ -468,12 +522,16 @@ namespace IxtaZo
         }
 
         /// <summary>
-        /// Replaces gTab with a new array whose length is the file's line count, not the 1903 slots
-        /// allocated below.
+        /// Replaces gTab with the file's lines, padded up to the 1903 slots when the file is
+        /// shorter.
         /// </summary>
         public static void MetFichDansgTab(string nmF)
         {
             ModuleInit.gTab = System.IO.File.ReadAllLines(nmF);
+            if (Information.UBound(ModuleInit.gTab) < gTabfin)
+            {
+                Array.Resize(ref ModuleInit.gTab, gTabfin + 1);
+            }
         }
 
         /// <summary>
