@@ -69,8 +69,12 @@ Handles ListeTapis1.MouseUp
                     If dropEffect = Windows.Forms.DragDropEffects.Move Then
                         ' DoDragDrop only returns after the DragDrop handler has already inserted
                         ' the dropped copy, so the list holds both the copy and the original at
-                        ' this point.
-                        ListeTapis1.Items.RemoveAt(indexOfItemUnderMouseToDrag + 1)
+                        ' this point. A copy inserted above the original pushes it down one place.
+                        If indexOfItemUnderMouseToDrop <> ListBox.NoMatches AndAlso indexOfItemUnderMouseToDrop < indexOfItemUnderMouseToDrag Then
+                            ListeTapis1.Items.RemoveAt(indexOfItemUnderMouseToDrag + 1)
+                        Else
+                            ListeTapis1.Items.RemoveAt(indexOfItemUnderMouseToDrag)
+                        End If
                         If indexOfItemUnderMouseToDrag > 0 Then
                             ListeTapis1.SelectedIndex = indexOfItemUnderMouseToDrag - 1
                         ElseIf ListeTapis1.Items.Count > 0 Then
@@ -321,4 +325,17 @@ Handles ListeTapis1.MouseUp
         Me.Show()
         FormAide1.Dispose()
     End Sub
+    ''' <summary>
+    ''' MouseDown du tapis : retient l'entrée sous la souris et la "drag box" autour du point, que
+    ''' MouseMove doit quitter pour lancer le glisser-déposer.
+    ''' </summary>
+    Private Sub ListeTapis1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        indexOfItemUnderMouseToDrag = ListeTapis1.IndexFromPoint(e.X, e.Y)
+        dragBoxFromMouseDown = Rectangle.Empty
+        If e.Button = MouseButtons.Left AndAlso indexOfItemUnderMouseToDrag <> ListBox.NoMatches Then
+            Dim dragSize As Size = SystemInformation.DragSize
+            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+        End If
+    End Sub
+
 End Class

@@ -155,6 +155,7 @@ Public Class FormRepart3
         ' DragOver gives screen coordinates, hence PointToClient. Below the last item
         ' IndexFromPoint returns NoMatches, which DragDrop treats as append.
         indexOfItemUnderMouseToDrop = ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 1
     End Sub
 
     Private Sub ListeTapis1_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis1.DragDrop
@@ -254,6 +255,7 @@ Public Class FormRepart3
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 2
     End Sub
 
     Private Sub ListeTapis2_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis2.DragDrop
@@ -345,6 +347,7 @@ Public Class FormRepart3
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 3
     End Sub
 
     Private Sub ListeTapis3_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis3.DragDrop
@@ -640,4 +643,49 @@ Public Class FormRepart3
         Me.Show()
         FormAideF5.Dispose()
     End Sub
+    Private Sub ListeTapis1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis1, e, 1)
+    End Sub
+
+    Private Sub ListeTapis2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis2, e, 2)
+    End Sub
+
+    Private Sub ListeTapis3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis3, e, 3)
+    End Sub
+
+    ''' <summary>
+    ''' MouseDown d'un tapis. Bouton gauche : retient l'entrée sous la souris et la "drag box" autour
+    ''' du point, que MouseMove doit quitter pour lancer le glisser-déposer. Bouton droit : le premier
+    ''' tapis cliqué passe en Aqua, un clic droit sur un second tapis échange leurs contenus.
+    ''' </summary>
+    Private Sub ListeTapisX_MouseDown(ByVal Liste As ListBox, ByVal e As System.Windows.Forms.MouseEventArgs, ByVal NoTapis As Integer)
+        intNOtapisEnCoursPendantDrag = NoTapis
+        indexOfItemUnderMouseToDrag = Liste.IndexFromPoint(e.X, e.Y)
+        dragBoxFromMouseDown = Rectangle.Empty
+        If e.Button = MouseButtons.Right Then
+            If Not TransfertDroitEnCours Then
+                CtrlSourceDeClicDroitOrigine = Liste
+                Liste.BackColor = Color.Aqua
+                TransfertDroitEnCours = True
+            Else
+                Tab1 = New String(CtrlSourceDeClicDroitOrigine.Items.Count - 1) {}
+                CtrlSourceDeClicDroitOrigine.Items.CopyTo(Tab1, 0)
+                Tab2 = New String(Liste.Items.Count - 1) {}
+                Liste.Items.CopyTo(Tab2, 0)
+                CtrlSourceDeClicDroitOrigine.Items.Clear()
+                CtrlSourceDeClicDroitOrigine.Items.AddRange(Tab2)
+                Liste.Items.Clear()
+                Liste.Items.AddRange(Tab1)
+                CtrlSourceDeClicDroitOrigine.BackColor = Color.White
+                TransfertDroitEnCours = False
+                RecalcTapisXint()
+            End If
+        ElseIf e.Button = MouseButtons.Left AndAlso indexOfItemUnderMouseToDrag <> ListBox.NoMatches Then
+            Dim dragSize As Size = SystemInformation.DragSize
+            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+        End If
+    End Sub
+
 End Class

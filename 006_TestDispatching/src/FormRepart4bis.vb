@@ -190,6 +190,7 @@ Public Class FormRepart4bis
             End If
             ' gives feedback on where the drop will occur for user benefit
             indexOfItemUnderMouseToDrop = ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
+            intNOtapisEnCoursPendantDrag = 1
         End If
     End Sub
 
@@ -288,6 +289,7 @@ Public Class FormRepart4bis
             End If
             ' gives feedback on where the drop will occur for user benefit
             indexOfItemUnderMouseToDrop = ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
+            intNOtapisEnCoursPendantDrag = 2
         End If
     End Sub
 
@@ -380,6 +382,7 @@ Public Class FormRepart4bis
             End If
             ' gives feedback on where the drop will occur for user benefit
             indexOfItemUnderMouseToDrop = ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
+            intNOtapisEnCoursPendantDrag = 3
         End If
     End Sub
 
@@ -472,6 +475,7 @@ Public Class FormRepart4bis
             End If
             ' gives feedback on where the drop will occur for user benefit
             indexOfItemUnderMouseToDrop = ListeTapis4.IndexFromPoint(ListeTapis4.PointToClient(New Point(e.X, e.Y)))
+            intNOtapisEnCoursPendantDrag = 4
         End If
     End Sub
 
@@ -825,6 +829,55 @@ Public Class FormRepart4bis
         FormHelp.ShowDialog()
         Me.Show()
         FormHelp.Dispose()
+    End Sub
+
+    Private Sub ListeTapis1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListeTapis1.MouseDown
+        ListeTapisX_MouseDown(ListeTapis1, e, 1)
+    End Sub
+
+    Private Sub ListeTapis2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListeTapis2.MouseDown
+        ListeTapisX_MouseDown(ListeTapis2, e, 2)
+    End Sub
+
+    Private Sub ListeTapis3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListeTapis3.MouseDown
+        ListeTapisX_MouseDown(ListeTapis3, e, 3)
+    End Sub
+
+    Private Sub ListeTapis4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListeTapis4.MouseDown
+        ListeTapisX_MouseDown(ListeTapis4, e, 4)
+    End Sub
+
+    ''' <summary>
+    ''' MouseDown d'un tapis. Bouton gauche : retient l'entrée sous la souris et la "drag box" autour
+    ''' du point, que MouseMove doit quitter pour lancer le glisser-déposer. Bouton droit : le premier
+    ''' tapis cliqué passe en Aqua, un clic droit sur un second tapis échange leurs contenus.
+    ''' </summary>
+    Private Sub ListeTapisX_MouseDown(ByVal Liste As ListBox, ByVal e As System.Windows.Forms.MouseEventArgs, ByVal NoTapis As Integer)
+        intNOtapisEnCoursPendantDrag = NoTapis
+        indexOfItemUnderMouseToDrag = Liste.IndexFromPoint(e.X, e.Y)
+        dragBoxFromMouseDown = Rectangle.Empty
+        If e.Button = MouseButtons.Right Then
+            If Not TransfertDroitEnCours Then
+                CtrlSourceDeClicDroitOrigine = Liste
+                Liste.BackColor = Color.Aqua
+                TransfertDroitEnCours = True
+            Else
+                Tab1 = New String(CtrlSourceDeClicDroitOrigine.Items.Count - 1) {}
+                CtrlSourceDeClicDroitOrigine.Items.CopyTo(Tab1, 0)
+                Tab2 = New String(Liste.Items.Count - 1) {}
+                Liste.Items.CopyTo(Tab2, 0)
+                CtrlSourceDeClicDroitOrigine.Items.Clear()
+                CtrlSourceDeClicDroitOrigine.Items.AddRange(Tab2)
+                Liste.Items.Clear()
+                Liste.Items.AddRange(Tab1)
+                CtrlSourceDeClicDroitOrigine.BackColor = Color.White
+                TransfertDroitEnCours = False
+                RecalcTapisXint()
+            End If
+        ElseIf e.Button = MouseButtons.Left AndAlso indexOfItemUnderMouseToDrag <> ListBox.NoMatches Then
+            Dim dragSize As Size = SystemInformation.DragSize
+            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+        End If
     End Sub
 
 End Class

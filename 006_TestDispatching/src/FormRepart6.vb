@@ -250,6 +250,7 @@ Public Class FormRepart6
         ' recently dragged over.
         indexOfItemUnderMouseToDrop = _
     ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 1
     End Sub
     Private Sub ListeTapis1_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis1.DragDrop
@@ -358,6 +359,7 @@ Public Class FormRepart6
         ' Screen-to-client conversion and the shared drop index work as in ListeTapis1_DragOver.
         indexOfItemUnderMouseToDrop = _
     ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 2
     End Sub
     Private Sub ListeTapis2_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis2.DragDrop
@@ -457,6 +459,7 @@ Public Class FormRepart6
         End If
         indexOfItemUnderMouseToDrop = _
     ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 3
     End Sub
     Private Sub ListeTapis3_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis3.DragDrop
@@ -555,6 +558,7 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis4.DragOver
         End If
         indexOfItemUnderMouseToDrop = _
     ListeTapis4.IndexFromPoint(ListeTapis4.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 4
     End Sub
     Private Sub ListeTapis4_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis4.DragDrop
@@ -653,6 +657,7 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis5.DragOver
         End If
         indexOfItemUnderMouseToDrop = _
     ListeTapis5.IndexFromPoint(ListeTapis5.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 5
     End Sub
     Private Sub ListeTapis5_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis5.DragDrop
@@ -750,6 +755,7 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis6.DragOver
         End If
         indexOfItemUnderMouseToDrop = _
     ListeTapis6.IndexFromPoint(ListeTapis6.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 6
     End Sub
     Private Sub ListeTapis6_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis6.DragDrop
@@ -1217,4 +1223,61 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis6.DragOver
         Me.Show()
         F.Dispose()
     End Sub
+    Private Sub ListeTapis1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis1, e, 1)
+    End Sub
+
+    Private Sub ListeTapis2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis2, e, 2)
+    End Sub
+
+    Private Sub ListeTapis3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis3, e, 3)
+    End Sub
+
+    Private Sub ListeTapis4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis4, e, 4)
+    End Sub
+
+    Private Sub ListeTapis5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis5, e, 5)
+    End Sub
+
+    Private Sub ListeTapis6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis6, e, 6)
+    End Sub
+
+    ''' <summary>
+    ''' MouseDown d'un tapis. Bouton gauche : retient l'entrée sous la souris et la "drag box" autour
+    ''' du point, que MouseMove doit quitter pour lancer le glisser-déposer. Bouton droit : le premier
+    ''' tapis cliqué passe en Aqua, un clic droit sur un second tapis échange leurs contenus.
+    ''' </summary>
+    Private Sub ListeTapisX_MouseDown(ByVal Liste As ListBox, ByVal e As System.Windows.Forms.MouseEventArgs, ByVal NoTapis As Integer)
+        intNOtapisEnCoursPendantDrag = NoTapis
+        indexOfItemUnderMouseToDrag = Liste.IndexFromPoint(e.X, e.Y)
+        dragBoxFromMouseDown = Rectangle.Empty
+        If e.Button = MouseButtons.Right Then
+            If Not TransfertDroitEnCours Then
+                CtrlSourceDeClicDroitOrigine = Liste
+                Liste.BackColor = Color.Aqua
+                TransfertDroitEnCours = True
+            Else
+                Tab1 = New String(CtrlSourceDeClicDroitOrigine.Items.Count - 1) {}
+                CtrlSourceDeClicDroitOrigine.Items.CopyTo(Tab1, 0)
+                Tab2 = New String(Liste.Items.Count - 1) {}
+                Liste.Items.CopyTo(Tab2, 0)
+                CtrlSourceDeClicDroitOrigine.Items.Clear()
+                CtrlSourceDeClicDroitOrigine.Items.AddRange(Tab2)
+                Liste.Items.Clear()
+                Liste.Items.AddRange(Tab1)
+                CtrlSourceDeClicDroitOrigine.BackColor = Color.White
+                TransfertDroitEnCours = False
+                RecalcTapisXint()
+            End If
+        ElseIf e.Button = MouseButtons.Left AndAlso indexOfItemUnderMouseToDrag <> ListBox.NoMatches Then
+            Dim dragSize As Size = SystemInformation.DragSize
+            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+        End If
+    End Sub
+
 End Class

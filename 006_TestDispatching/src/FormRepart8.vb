@@ -329,6 +329,7 @@ Public Class FormRepart8
         ' below the last item, which DragDrop treats as an append. The field is shared by all
         ' eight lists and holds the index from whichever list was dragged over last.
         indexOfItemUnderMouseToDrop = ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 1
     End Sub
 
     ''' <summary>
@@ -455,6 +456,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 2
     End Sub
 
     ''' <summary>
@@ -575,6 +577,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 3
     End Sub
 
     ''' <summary>
@@ -692,6 +695,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis4.IndexFromPoint(ListeTapis4.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 4
     End Sub
 
     ''' <summary>
@@ -810,6 +814,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis5.IndexFromPoint(ListeTapis5.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 5
     End Sub
 
     ''' <summary>
@@ -929,6 +934,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis6.IndexFromPoint(ListeTapis6.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 6
     End Sub
 
     ''' <summary>
@@ -1046,6 +1052,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis7.IndexFromPoint(ListeTapis7.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 7
     End Sub
 
     ''' <summary>
@@ -1164,6 +1171,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis8.IndexFromPoint(ListeTapis8.PointToClient(New Point(e.X, e.Y)))
+        intNOtapisEnCoursPendantDrag = 8
     End Sub
 
     ''' <summary>
@@ -1751,6 +1759,71 @@ Public Class FormRepart8
         fiche.ShowDialog()
         Me.Show()
         fiche.Dispose()
+    End Sub
+
+    Private Sub ListeTapis1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis1, e, 1)
+    End Sub
+
+    Private Sub ListeTapis2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis2, e, 2)
+    End Sub
+
+    Private Sub ListeTapis3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis3, e, 3)
+    End Sub
+
+    Private Sub ListeTapis4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis4, e, 4)
+    End Sub
+
+    Private Sub ListeTapis5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis5, e, 5)
+    End Sub
+
+    Private Sub ListeTapis6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis6, e, 6)
+    End Sub
+
+    Private Sub ListeTapis7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis7, e, 7)
+    End Sub
+
+    Private Sub ListeTapis8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ListeTapisX_MouseDown(ListeTapis8, e, 8)
+    End Sub
+
+    ''' <summary>
+    ''' MouseDown d'un tapis. Bouton gauche : retient l'entrée sous la souris et la "drag box" autour
+    ''' du point, que MouseMove doit quitter pour lancer le glisser-déposer. Bouton droit : le premier
+    ''' tapis cliqué passe en Aqua, un clic droit sur un second tapis échange leurs contenus.
+    ''' </summary>
+    Private Sub ListeTapisX_MouseDown(ByVal Liste As ListBox, ByVal e As System.Windows.Forms.MouseEventArgs, ByVal NoTapis As Integer)
+        intNOtapisEnCoursPendantDrag = NoTapis
+        indexOfItemUnderMouseToDrag = Liste.IndexFromPoint(e.X, e.Y)
+        dragBoxFromMouseDown = Rectangle.Empty
+        If e.Button = MouseButtons.Right Then
+            If Not TransfertDroitEnCours Then
+                CtrlSourceDeClicDroitOrigine = Liste
+                Liste.BackColor = Color.Aqua
+                TransfertDroitEnCours = True
+            Else
+                Tab1 = New String(CtrlSourceDeClicDroitOrigine.Items.Count - 1) {}
+                CtrlSourceDeClicDroitOrigine.Items.CopyTo(Tab1, 0)
+                Tab2 = New String(Liste.Items.Count - 1) {}
+                Liste.Items.CopyTo(Tab2, 0)
+                CtrlSourceDeClicDroitOrigine.Items.Clear()
+                CtrlSourceDeClicDroitOrigine.Items.AddRange(Tab2)
+                Liste.Items.Clear()
+                Liste.Items.AddRange(Tab1)
+                CtrlSourceDeClicDroitOrigine.BackColor = Color.White
+                TransfertDroitEnCours = False
+                RecalcTapisXint()
+            End If
+        ElseIf e.Button = MouseButtons.Left AndAlso indexOfItemUnderMouseToDrag <> ListBox.NoMatches Then
+            Dim dragSize As Size = SystemInformation.DragSize
+            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+        End If
     End Sub
 
 End Class
