@@ -8,7 +8,7 @@ Partial Public Class Form64DRF
     ''' Load handler for the 64-entrant bracket. The order below matters: register the boxes, clear
     ''' them, load saved results, refresh frmRep, then fill the first-round names and show the form.
     ''' </summary>
-    Private Sub Form64DRF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form64DRF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim I As Integer
 

@@ -7,7 +7,7 @@ Partial Public Class Form64SRF
     ''' results load next, then the first round is filled, and focus is set only once the form is
     ''' shown.
     ''' </summary>
-    Sub Form64SRF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub Form64SRF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' Both forms stay hidden while they are resized and filled. This form becomes visible only

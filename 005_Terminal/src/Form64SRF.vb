@@ -342,7 +342,7 @@ Partial Public Class Form64SRF
     ''' Hides this screen and pauses its refresh while the recovery dialog is open, then brings both
     ''' back in reverse order once the dialog returns.
     ''' </summary>
-    Public Sub ButtonRepêchage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ButtonRepêchage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRepêchage.Click
         Me.Hide()
         ' A Windows Forms timer keeps ticking inside the dialog's modal message loop. It is
         ' switched off here so the hidden screen does not go on refreshing behind the recovery

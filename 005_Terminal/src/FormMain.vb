@@ -679,7 +679,7 @@ Public Class FormMain
         Terminal = CInt(TabEnClair(1))
 
         'Joue le son Iphone 4S dans Resources
-        PlaySound(My.Resources.IphoneSon.ToString, 1, 0)
+        PlaySound(My.Resources.IphoneSon, 1, 0)
 
         Catégorie = CStr(TabEnClair(0))
         NomSkieurRougeDeclare = CStr(TabFich(2))

@@ -51,4 +51,24 @@ Module ModFensatia
         End If
     End Function
 
+    ''' <summary>
+    ''' Joue un son WAV (le flux d'une ressource, ou le chemin d'un fichier), comme PlaySound de
+    ''' winmm : fdwSound 0 (SND_SYNC) attend la fin du son, 1 (SND_ASYNC) rend la main aussitôt.
+    ''' </summary>
+    Public Function PlaySound(ByVal Son As Object, ByVal hmod As Integer, ByVal fdwSound As Integer) As Boolean
+        Dim Lecteur As System.Media.SoundPlayer
+        If TypeOf Son Is Stream Then
+            CType(Son, Stream).Position = 0
+            Lecteur = New System.Media.SoundPlayer(CType(Son, Stream))
+        Else
+            Lecteur = New System.Media.SoundPlayer(CStr(Son))
+        End If
+        If (fdwSound And 1) = 1 Then
+            Lecteur.Play()
+        Else
+            Lecteur.PlaySync()
+        End If
+        Return True
+    End Function
+
 End Module
