@@ -223,7 +223,7 @@ Module ModRepart
             Next
         Next
         System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(System.IO.Path.GetFullPath(NomFich)))
-        System.IO.File.WriteAllLines(NomFich, Lignes, System.Text.Encoding.UTF8)
+        System.IO.File.WriteAllLines(NomFich, Lignes, New System.Text.UTF8Encoding(False))
     End Sub
 
 End Module
