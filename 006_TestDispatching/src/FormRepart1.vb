@@ -325,6 +325,7 @@ Handles ListeTapis1.MouseUp
         Me.Show()
         FormAide1.Dispose()
     End Sub
+
     ''' <summary>
     ''' MouseDown du tapis : retient l'entrée sous la souris et la "drag box" autour du point, que
     ''' MouseMove doit quitter pour lancer le glisser-déposer.

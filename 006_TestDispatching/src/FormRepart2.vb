@@ -154,7 +154,7 @@ Public Class FormRepart2
             End If
             ' Get the index of the item the mouse is below.
             indexOfItemUnderMouseToDrop = Me.ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
-            intNOtapisEnCoursPendantDrag = 1
+            intNOtapisEnCoursPendantDrag = 1 ' tapis sous la souris, qui recevra le dépôt
         End If
     End Sub
 
@@ -256,7 +256,7 @@ Public Class FormRepart2
             End If
             ' Get the index of the item the mouse is below.
             indexOfItemUnderMouseToDrop = Me.ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
-            intNOtapisEnCoursPendantDrag = 2
+            intNOtapisEnCoursPendantDrag = 2 ' tapis sous la souris, qui recevra le dépôt
         End If
     End Sub
 

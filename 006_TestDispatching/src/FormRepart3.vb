@@ -155,7 +155,7 @@ Public Class FormRepart3
         ' DragOver gives screen coordinates, hence PointToClient. Below the last item
         ' IndexFromPoint returns NoMatches, which DragDrop treats as append.
         indexOfItemUnderMouseToDrop = ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 1
+        intNOtapisEnCoursPendantDrag = 1 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     Private Sub ListeTapis1_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis1.DragDrop
@@ -255,7 +255,7 @@ Public Class FormRepart3
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 2
+        intNOtapisEnCoursPendantDrag = 2 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     Private Sub ListeTapis2_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis2.DragDrop
@@ -347,7 +347,7 @@ Public Class FormRepart3
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 3
+        intNOtapisEnCoursPendantDrag = 3 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     Private Sub ListeTapis3_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis3.DragDrop
@@ -643,6 +643,7 @@ Public Class FormRepart3
         Me.Show()
         FormAideF5.Dispose()
     End Sub
+
     Private Sub ListeTapis1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ListeTapisX_MouseDown(ListeTapis1, e, 1)
     End Sub

@@ -248,7 +248,7 @@ Public Class FormRepart4
         indexOfItemUnderMouseToDrop = _
           ListeTapis1.IndexFromPoint( _
                ListeTapis1.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 1
+        intNOtapisEnCoursPendantDrag = 1 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     ''' <summary>
     ''' This only inserts the dragged text. The source's MouseMove removes the original once
@@ -405,7 +405,7 @@ Public Class FormRepart4
         indexOfItemUnderMouseToDrop = _
           ListeTapis2.IndexFromPoint( _
                ListeTapis2.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 2
+        intNOtapisEnCoursPendantDrag = 2 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     ''' <summary>
     ''' This only inserts; the source's MouseMove removes the original.
@@ -557,7 +557,7 @@ Public Class FormRepart4
         indexOfItemUnderMouseToDrop = _
           ListeTapis3.IndexFromPoint( _
                ListeTapis3.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 3
+        intNOtapisEnCoursPendantDrag = 3 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     ''' <summary>
     ''' This only inserts; the source's MouseMove removes the original.
@@ -708,7 +708,7 @@ Public Class FormRepart4
         indexOfItemUnderMouseToDrop = _
           ListeTapis4.IndexFromPoint( _
                ListeTapis4.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 4
+        intNOtapisEnCoursPendantDrag = 4 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     ''' <summary>
     ''' This only inserts; the source's MouseMove removes the original.

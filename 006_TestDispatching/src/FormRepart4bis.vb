@@ -190,7 +190,7 @@ Public Class FormRepart4bis
             End If
             ' gives feedback on where the drop will occur for user benefit
             indexOfItemUnderMouseToDrop = ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
-            intNOtapisEnCoursPendantDrag = 1
+            intNOtapisEnCoursPendantDrag = 1 ' tapis sous la souris, qui recevra le dépôt
         End If
     End Sub
 
@@ -289,7 +289,7 @@ Public Class FormRepart4bis
             End If
             ' gives feedback on where the drop will occur for user benefit
             indexOfItemUnderMouseToDrop = ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
-            intNOtapisEnCoursPendantDrag = 2
+            intNOtapisEnCoursPendantDrag = 2 ' tapis sous la souris, qui recevra le dépôt
         End If
     End Sub
 
@@ -382,7 +382,7 @@ Public Class FormRepart4bis
             End If
             ' gives feedback on where the drop will occur for user benefit
             indexOfItemUnderMouseToDrop = ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
-            intNOtapisEnCoursPendantDrag = 3
+            intNOtapisEnCoursPendantDrag = 3 ' tapis sous la souris, qui recevra le dépôt
         End If
     End Sub
 
@@ -475,7 +475,7 @@ Public Class FormRepart4bis
             End If
             ' gives feedback on where the drop will occur for user benefit
             indexOfItemUnderMouseToDrop = ListeTapis4.IndexFromPoint(ListeTapis4.PointToClient(New Point(e.X, e.Y)))
-            intNOtapisEnCoursPendantDrag = 4
+            intNOtapisEnCoursPendantDrag = 4 ' tapis sous la souris, qui recevra le dépôt
         End If
     End Sub
 

@@ -275,7 +275,7 @@ Public Class FormRepart5
         ' into an append. This is a single form-wide field: the list last hovered writes it, and
         ' the source list's MouseMove reads it after DoDragDrop returns.
         Me.indexOfItemUnderMouseToDrop = Me.ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 1
+        intNOtapisEnCoursPendantDrag = 1 ' tapis sous la souris, qui recevra le dépôt
 
     End Sub
 
@@ -437,7 +437,7 @@ Public Class FormRepart5
         End If
 
         Me.indexOfItemUnderMouseToDrop = Me.ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 2
+        intNOtapisEnCoursPendantDrag = 2 ' tapis sous la souris, qui recevra le dépôt
 
     End Sub
 
@@ -585,7 +585,7 @@ Public Class FormRepart5
         End If
 
         Me.indexOfItemUnderMouseToDrop = Me.ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 3
+        intNOtapisEnCoursPendantDrag = 3 ' tapis sous la souris, qui recevra le dépôt
 
     End Sub
 
@@ -735,7 +735,7 @@ Public Class FormRepart5
         End If
 
         Me.indexOfItemUnderMouseToDrop = Me.ListeTapis4.IndexFromPoint(ListeTapis4.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 4
+        intNOtapisEnCoursPendantDrag = 4 ' tapis sous la souris, qui recevra le dépôt
 
     End Sub
 
@@ -884,7 +884,7 @@ Public Class FormRepart5
         End If
 
         Me.indexOfItemUnderMouseToDrop = Me.ListeTapis5.IndexFromPoint(ListeTapis5.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 5
+        intNOtapisEnCoursPendantDrag = 5 ' tapis sous la souris, qui recevra le dépôt
 
     End Sub
 
@@ -1383,6 +1383,7 @@ Public Class FormRepart5
         FormA.Dispose()
 
     End Sub
+
     Private Sub ListeTapis1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ListeTapisX_MouseDown(ListeTapis1, e, 1)
     End Sub

@@ -253,7 +253,7 @@ Public Class FormRepart5bis
         ' hovered position. IndexFromPoint gives NoMatches (-1) below the last item, which makes
         ' DragDrop append.
         indexOfItemUnderMouseToDrop = ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 1
+        intNOtapisEnCoursPendantDrag = 1 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 #End Region
 
@@ -399,7 +399,7 @@ Public Class FormRepart5bis
 
         ' Written into the shared drop index, like mat 1.
         indexOfItemUnderMouseToDrop = ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 2
+        intNOtapisEnCoursPendantDrag = 2 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 #End Region
 
@@ -538,7 +538,7 @@ Public Class FormRepart5bis
 
         ' Written into the shared drop index, like mat 1.
         indexOfItemUnderMouseToDrop = ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 3
+        intNOtapisEnCoursPendantDrag = 3 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 #End Region
 
@@ -677,7 +677,7 @@ Public Class FormRepart5bis
 
         ' Written into the shared drop index, like mat 1.
         indexOfItemUnderMouseToDrop = ListeTapis4.IndexFromPoint(ListeTapis4.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 4
+        intNOtapisEnCoursPendantDrag = 4 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 #End Region
 
@@ -815,7 +815,7 @@ Public Class FormRepart5bis
 
         ' Written into the shared drop index, like mat 1.
         indexOfItemUnderMouseToDrop = ListeTapis5.IndexFromPoint(ListeTapis5.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 5
+        intNOtapisEnCoursPendantDrag = 5 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 #End Region
 

@@ -250,7 +250,7 @@ Public Class FormRepart6
         ' recently dragged over.
         indexOfItemUnderMouseToDrop = _
     ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 1
+        intNOtapisEnCoursPendantDrag = 1 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     Private Sub ListeTapis1_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis1.DragDrop
@@ -359,7 +359,7 @@ Public Class FormRepart6
         ' Screen-to-client conversion and the shared drop index work as in ListeTapis1_DragOver.
         indexOfItemUnderMouseToDrop = _
     ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 2
+        intNOtapisEnCoursPendantDrag = 2 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     Private Sub ListeTapis2_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis2.DragDrop
@@ -459,7 +459,7 @@ Public Class FormRepart6
         End If
         indexOfItemUnderMouseToDrop = _
     ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 3
+        intNOtapisEnCoursPendantDrag = 3 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     Private Sub ListeTapis3_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis3.DragDrop
@@ -558,7 +558,7 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis4.DragOver
         End If
         indexOfItemUnderMouseToDrop = _
     ListeTapis4.IndexFromPoint(ListeTapis4.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 4
+        intNOtapisEnCoursPendantDrag = 4 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     Private Sub ListeTapis4_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis4.DragDrop
@@ -657,7 +657,7 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis5.DragOver
         End If
         indexOfItemUnderMouseToDrop = _
     ListeTapis5.IndexFromPoint(ListeTapis5.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 5
+        intNOtapisEnCoursPendantDrag = 5 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     Private Sub ListeTapis5_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis5.DragDrop
@@ -755,7 +755,7 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis6.DragOver
         End If
         indexOfItemUnderMouseToDrop = _
     ListeTapis6.IndexFromPoint(ListeTapis6.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 6
+        intNOtapisEnCoursPendantDrag = 6 ' tapis sous la souris, qui recevra le dépôt
     End Sub
     Private Sub ListeTapis6_DragDrop(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis6.DragDrop
@@ -1223,6 +1223,7 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis6.DragOver
         Me.Show()
         F.Dispose()
     End Sub
+
     Private Sub ListeTapis1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         ListeTapisX_MouseDown(ListeTapis1, e, 1)
     End Sub

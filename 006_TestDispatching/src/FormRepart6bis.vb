@@ -325,7 +325,7 @@ Partial Public Class FormRepart6bis
         ' pointer is over. e.X and e.Y are screen coordinates, hence PointToClient. IndexFromPoint
         ' gives ListBox.NoMatches (-1) below the last item, which DragDrop turns into an append.
         Me.indexOfItemUnderMouseToDrop = ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 1
+        intNOtapisEnCoursPendantDrag = 1 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     Private Sub ListeTapis1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis1.DragDrop
@@ -450,7 +450,7 @@ Partial Public Class FormRepart6bis
             e.Effect = DragDropEffects.None
         End If
         Me.indexOfItemUnderMouseToDrop = ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 2
+        intNOtapisEnCoursPendantDrag = 2 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     Private Sub ListeTapis2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis2.DragDrop
@@ -568,7 +568,7 @@ Partial Public Class FormRepart6bis
             e.Effect = DragDropEffects.None
         End If
         Me.indexOfItemUnderMouseToDrop = ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 3
+        intNOtapisEnCoursPendantDrag = 3 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     Private Sub ListeTapis3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis3.DragDrop
@@ -685,7 +685,7 @@ Partial Public Class FormRepart6bis
             e.Effect = DragDropEffects.None
         End If
         Me.indexOfItemUnderMouseToDrop = ListeTapis4.IndexFromPoint(ListeTapis4.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 4
+        intNOtapisEnCoursPendantDrag = 4 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     Private Sub ListeTapis4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis4.DragDrop
@@ -802,7 +802,7 @@ Partial Public Class FormRepart6bis
             e.Effect = DragDropEffects.None
         End If
         Me.indexOfItemUnderMouseToDrop = ListeTapis5.IndexFromPoint(ListeTapis5.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 5
+        intNOtapisEnCoursPendantDrag = 5 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     Private Sub ListeTapis5_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis5.DragDrop
@@ -917,7 +917,7 @@ Partial Public Class FormRepart6bis
             e.Effect = DragDropEffects.None
         End If
         Me.indexOfItemUnderMouseToDrop = ListeTapis6.IndexFromPoint(ListeTapis6.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 6
+        intNOtapisEnCoursPendantDrag = 6 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     Private Sub ListeTapis6_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis6.DragDrop

@@ -329,7 +329,7 @@ Public Class FormRepart8
         ' below the last item, which DragDrop treats as an append. The field is shared by all
         ' eight lists and holds the index from whichever list was dragged over last.
         indexOfItemUnderMouseToDrop = ListeTapis1.IndexFromPoint(ListeTapis1.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 1
+        intNOtapisEnCoursPendantDrag = 1 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     ''' <summary>
@@ -456,7 +456,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis2.IndexFromPoint(ListeTapis2.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 2
+        intNOtapisEnCoursPendantDrag = 2 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     ''' <summary>
@@ -577,7 +577,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis3.IndexFromPoint(ListeTapis3.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 3
+        intNOtapisEnCoursPendantDrag = 3 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     ''' <summary>
@@ -695,7 +695,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis4.IndexFromPoint(ListeTapis4.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 4
+        intNOtapisEnCoursPendantDrag = 4 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     ''' <summary>
@@ -814,7 +814,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis5.IndexFromPoint(ListeTapis5.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 5
+        intNOtapisEnCoursPendantDrag = 5 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     ''' <summary>
@@ -934,7 +934,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis6.IndexFromPoint(ListeTapis6.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 6
+        intNOtapisEnCoursPendantDrag = 6 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     ''' <summary>
@@ -1052,7 +1052,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis7.IndexFromPoint(ListeTapis7.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 7
+        intNOtapisEnCoursPendantDrag = 7 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     ''' <summary>
@@ -1171,7 +1171,7 @@ Public Class FormRepart8
             e.Effect = DragDropEffects.None
         End If
         indexOfItemUnderMouseToDrop = ListeTapis8.IndexFromPoint(ListeTapis8.PointToClient(New Point(e.X, e.Y)))
-        intNOtapisEnCoursPendantDrag = 8
+        intNOtapisEnCoursPendantDrag = 8 ' tapis sous la souris, qui recevra le dépôt
     End Sub
 
     ''' <summary>
