@@ -17,8 +17,8 @@ Partial Public Class Form1
         BigTabPodiums(PointBigTabPodiums) = chItem
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
     End Sub
 
 
