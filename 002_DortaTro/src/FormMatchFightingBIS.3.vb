@@ -4,7 +4,6 @@ Imports ADODB.ConnectionStringProperties
 Imports ADODB
 Imports System.IO
 Imports System.Runtime.InteropServices.Marshal
-Imports System.String
 Imports CrystalDecisions
 Imports CrystalDecisions.CrystalReports
 Imports CrystalDecisions.ReportSource

@@ -174,22 +174,6 @@ Public Class FormTicketFight
 
 
     ''' <summary>
-    ''' Joins the first two parts around the colon; text without a colon is returned unchanged.
-    ''' </summary>
-    Private Function strSansDeuxPoints(ByVal ch As String) As String
-
-        Dim tbTps() As String
-
-        tbTps = Split(ch, ":")
-        If UBound(tbTps) = 0 Then
-            Return ch
-        Else
-            Return tbTps(0) + tbTps(1)
-        End If
-
-
-    End Function
-    ''' <summary>
     ''' Expects either no slash or at least two, since three parts are joined.
     ''' </summary>
     Private Function strSansSlash(ByVal ch As String) As String
