@@ -8,11 +8,12 @@ Namespace CrystalDecisions.Windows.Forms
     Public Class CrystalReportViewer
         Inherits UserControl
 
-        Private ReadOnly box As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both,
-                                                   .WordWrap = False, .Dock = DockStyle.Fill, .BackColor = Color.White}
+        Private ReadOnly box As New Label With {.AutoSize = True, .UseMnemonic = False, .Location = New Point(8, 8), .BackColor = Color.White}
         Private src As Object
 
         Public Sub New()
+            AutoScroll = True
+            BackColor = Color.White
             Controls.Add(box)
         End Sub
 
@@ -25,7 +26,7 @@ Namespace CrystalDecisions.Windows.Forms
                 src = value
                 Dim rep = TryCast(value, ReportDocument)
                 If rep IsNot Nothing Then
-                    box.Lines = rep.Lines().ToArray()
+                    box.Text = String.Join(Environment.NewLine, rep.Lines())
                 Else
                     box.Text = ""
                 End If
