@@ -9,8 +9,9 @@ Public Class Form1
     Private Modifié As Boolean = False
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Language chosen in ChoixLangue: "1" French, "2" English, else a language file name.
-        Dim FichLang As String = My.Computer.Registry.GetValue(MonRegistre, "DortaTroLang1fr2enOuCulture", "1")
+        ' Language chosen in ChoixLangue: "1" French, "2" English, else a language file name (none
+        ' saved: English, as in ChoixLangue).
+        Dim FichLang As String = My.Computer.Registry.GetValue(MonRegistre, "DortaTroLang1fr2enOuCulture", "NoFich")
         Select Case FichLang
             Case "1" : SetLang(eLang.Fr)
             Case "2" : SetLang(eLang.En)
@@ -158,8 +159,8 @@ Public Class Form1
         gTab(1) = Fichier
         gTab(4) = DateSysVersAAAAMMJJHHMMSS(Now.ToString)
         If Trim(gTab(5)) = "" Then gTab(5) = "1"
-        gTab(8) = "1"
         RemplitTab2()
+        gTab(8) = "1"
         For i = 0 To gTabfin
             If gTab(i) Is Nothing Then gTab(i) = ""
         Next
@@ -191,7 +192,7 @@ Public Class Form1
         gPthFichCat = Fich
         gNomFichCat = SansPath(Fich)
         Title = gTab(0) : NomCat = gTab(2) : CompetitionType = gTab(5)
-        strCodeDuTableauDePoulesEnCours = Trim(gTab(9))
+        strCodeDuTableauDePoulesEnCours = If(EstTableauDePoules(), Trim(gTab(9)), "")
         gTabAvant = Nothing : gTabAnnulé = Nothing
         Modifié = False
         AfficheCatégorie()
@@ -370,9 +371,17 @@ Public Class Form1
 
     ' ---------------------------------------------------------------- Types of table
 
+    ''' <summary>
+    ''' A table of pools holds its signature (a code CodeOK knows) in gTab(9); the other files
+    ''' hold the "Header réservé" that RemplitTab2 writes there.
+    ''' </summary>
+    Public Function EstTableauDePoules() As Boolean
+        Return CodeOK(Trim(gTab(9)))
+    End Function
+
     ' Label of the type of table in gTab(3) / gTab(9).
     Private Function LibelléDuType() As String
-        If Len(Trim(gTab(9))) > 0 Then Return TabLangCur(271) & " " & Trim(gTab(9))
+        If EstTableauDePoules() Then Return TabLangCur(271) & " " & Trim(gTab(9))
         For Each T In TypesPossibles(nConcurrents)
             If T.Key = Trim(gTab(3)) Then Return T.Value & " (" & T.Key & ")"
         Next
@@ -420,7 +429,7 @@ Public Class Form1
         For Each T In TypesPossibles(nConcurrents)
             Dim It As New ToolStripMenuItem(T.Value)
             It.Tag = T.Key
-            It.Checked = (Trim(gTab(3)) = T.Key And Len(Trim(gTab(9))) = 0)
+            It.Checked = (Trim(gTab(3)) = T.Key And Not EstTableauDePoules())
             AddHandler It.Click, Sub(s As Object, ev As EventArgs) ChoisitType(CStr(CType(s, ToolStripMenuItem).Tag))
             MenuTypes.DropDownItems.Add(It)
         Next
@@ -443,7 +452,7 @@ Public Class Form1
             MsgBox(TabLangCur(161)) : Return False
         End If
         AvantChangement()
-        gTab(3) = Code : gTab(9) = "" : gTab(MATCHESfin) = ""
+        gTab(3) = Code : gTab(9) = "Header réservé" : gTab(MATCHESfin) = ""
         TabDePoulesAvecTabFinalDes1ersEt2èmes = False
         EraseTypTabDefault()
         Select Case Code
@@ -528,14 +537,14 @@ Public Class Form1
     ''' </summary>
     Public Function FaitLeTirage() As Boolean
         If nConcurrents = 0 Then MsgBox(TabLangCur(227)) : Return False
-        If Trim(gTab(3)) = "" And Len(Trim(gTab(9))) = 0 Then MsgBox(TabLangCur(161)) : Return False
+        If Trim(gTab(3)) = "" And Not EstTableauDePoules() Then MsgBox(TabLangCur(161)) : Return False
         AvantChangement()
         Select Case True
             Case RadioAléatoire.Checked : TriAléatoireLot(gTab)
             Case RadioInchangé.Checked : TirageInchangé(gTab)
             Case Else : TirageRépartition(gTab)
         End Select
-        If Len(Trim(gTab(9))) > 0 Then RangeEnPoules()
+        If EstTableauDePoules() Then RangeEnPoules()
         EffacePanel()
         AfficheCatégorie()
         Return True
@@ -592,10 +601,10 @@ Public Class Form1
     ''' </summary>
     Private Sub MenuVoir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuVoir.Click
         ChargeTabTri64()
-        If Len(Trim(gTab(9))) = 2 Then
+        If EstTableauDePoules() And Len(Trim(gTab(9))) = 2 Then
             Dim F As New FormTriTabPoules2
             F.ShowDialog() : F.Dispose()
-        ElseIf ModTirage.TailleDuTableau(nConcurrents) = 8 And Len(Trim(gTab(9))) = 0 Then
+        ElseIf ModTirage.TailleDuTableau(nConcurrents) = 8 And Not EstTableauDePoules() Then
             Dim F As New FormTri8
             F.ShowDialog() : F.Dispose()
         Else
@@ -643,7 +652,7 @@ Public Class Form1
     ''' by the code in gTab(3). Empty when no sheet fits.
     ''' </summary>
     Public Function NomDeLaFeuille() As String
-        Select Case Len(Trim(gTab(9)))
+        Select Case If(EstTableauDePoules(), Len(Trim(gTab(9))), 0)
             Case 0
             Case 2 : Return If(TabDePoulesAvecTabFinalDes1ersEt2èmes, "Form2PoulesBIS", "Form2Poules")
             Case 8 : Return "Form8Poules"
@@ -682,7 +691,7 @@ Public Class Form1
         If T Is Nothing Then MsgBox(Nom & " : Non disponible/Not available") : Exit Sub
         SavegTabDnsFich()
         Modifié = False
-        strCodeDuTableauDePoulesEnCours = Trim(gTab(9))
+        strCodeDuTableauDePoulesEnCours = If(EstTableauDePoules(), Trim(gTab(9)), "")
         Dim F As Form = CType(Activator.CreateInstance(T), Form)
         Me.Hide()
         F.ShowDialog()
@@ -720,19 +729,24 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The language screen: it opens a new main window in the chosen language, and this one
-    ''' closes with it.
+    ''' The language screen. It saves the choice under MonRegistre and opens a main window in that
+    ''' language; this window, which the program's start holds, takes the language instead and
+    ''' that second window is closed.
     ''' </summary>
     Private Sub MenuLangue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuLangue.Click
         If Not DemandeEnregistrement() Then Exit Sub
         Dim Fich As String = gPthFichCat
-        Me.Hide()
         Dim C As New ChoixLangue
         C.ShowDialog()
-        Dim Nouvelle As Form1 = Application.OpenForms.OfType(Of Form1).FirstOrDefault(Function(f) f IsNot Me)
-        If Nouvelle Is Nothing Then Me.Show() : Exit Sub
-        If Fich <> "" Then Nouvelle.OuvreCatégorie(Fich)
-        Modifié = False
-        AddHandler Nouvelle.FormClosed, Sub() Me.Close()
+        C.Dispose()
+        For Each Nouvelle In Application.OpenForms.OfType(Of Form1).Where(Function(f) f IsNot Me).ToList
+            Nouvelle.Close()
+        Next
+        ' Mono leaves this window disabled after the language screen, hidden rather than closed.
+        Me.Enabled = True
+        Me.Activate()
+        intLgTabLangCur = UBound(TabLangCur)
+        Textes()
+        If Fich <> "" Then OuvreCatégorie(Fich) Else VideCatégorie()
     End Sub
 End Class
