@@ -1,0 +1,43 @@
+' Stand-in for Word's Application and ApplicationClass (Microsoft.Office.Interop.Word): no Word
+' runs here; its documents are the text shapes of their templates (see Documents), and showing
+' Word (Visible = True) writes each document's shapes to a text file beside its template.
+Imports System.Runtime.InteropServices
+
+Namespace Microsoft.Office.Interop.Word
+
+    <ProgId("Word.Application")>
+    Public Class Application
+        Private ReadOnly _documents As Documents
+        Private _visible As Boolean
+
+        Public Sub New()
+            _documents = New Documents(Me)
+        End Sub
+
+        Public ReadOnly Property Documents As Documents
+            Get
+                Return _documents
+            End Get
+        End Property
+
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(ByVal value As Boolean)
+                _visible = value
+                If value Then _documents.Ecrire()
+            End Set
+        End Property
+
+        ''' <summary>Closes the documents without saving them, as Word does on Quit with no prompt.</summary>
+        Public Sub Quit()
+            _documents.Fermer()
+        End Sub
+    End Class
+
+    Public Class ApplicationClass
+        Inherits Application
+    End Class
+
+End Namespace
