@@ -81,8 +81,8 @@ namespace IxtaZo
             components = new System.ComponentModel.Container();
             Timer1 = new Timer(components);
             PanelHaut = new Panel { Dock = DockStyle.Top, Height = 70 };
-            PanelTableau = new Panel { Dock = DockStyle.Fill, AutoScroll = true };
-            PanelRepêchage = new Panel { Dock = DockStyle.Fill, AutoScroll = true, Visible = false };
+            PanelTableau = new Panel { Name = "PanelTableau", Dock = DockStyle.Fill, AutoScroll = true };
+            PanelRepêchage = new Panel { Name = "PanelRepêchage", Dock = DockStyle.Fill, AutoScroll = true, Visible = false };
             LabelTableau = ModDisposition.NouveauLibellé(PanelHaut, "LabelTableau", 8, 4, 300);
             LabRepechage = ModDisposition.NouveauLibellé(PanelHaut, "LabRepechage", 8, 24, 420);
             ButtonRepêchage = new Button { Name = "ButtonRepêchage", Location = new Point(8, 44), Size = new Size(160, 22) };

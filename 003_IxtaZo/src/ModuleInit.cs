@@ -342,7 +342,7 @@ namespace IxtaZo
                 }
                 gPthFichCat = openFileDialog.FileName;
             }
-            Form tableau = OuvreTableau(gPthFichCat);
+            Form tableau = OuvreTableau();
             if (tableau != null)
             {
                 Application.Run(tableau);
@@ -350,14 +350,14 @@ namespace IxtaZo
         }
 
         /// <summary>
-        /// Reads the category file into gTab and gives the bracket of its table code (gTab[3]):
-        /// Form64DRF for 643, Form64SRF for 644, none for another code.
+        /// Reads the category file gPthFichCat into gTab and gives the bracket of its table code
+        /// (gTab[3]): Form64DRF for 643, Form64SRF for 644, none for another code.
         /// </summary>
-        public static Form OuvreTableau(string nmF)
+        public static Form OuvreTableau()
         {
             gLangueCur = 2;
             ModLang.TabLangCur0 = ModLangDortaTro.TabLangEnglish;
-            MetFichDansgTab(nmF);
+            MetFichDansgTab(gPthFichCat);
             TypTab = Strings.Trim(gTab[3]);
             Title = gTab[0];
             NomCat = Title + " - " + gTab[2];
