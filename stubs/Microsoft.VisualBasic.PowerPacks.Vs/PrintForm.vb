@@ -62,8 +62,17 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                                 apercu.ShowDialog()
                             End Using
                         Case PrintAction.PrintToFile
+                            ' Without a file name the output file is asked for, as the printer's "print to file" does.
+                            Dim fichier As String = PrintFileName
+                            If String.IsNullOrEmpty(fichier) Then
+                                Using choix As New SaveFileDialog()
+                                    choix.FileName = DocumentName & ".ps"
+                                    If choix.ShowDialog() <> DialogResult.OK Then Exit Sub
+                                    fichier = choix.FileName
+                                End Using
+                            End If
                             document.PrinterSettings.PrintToFile = True
-                            document.PrinterSettings.PrintFileName = PrintFileName
+                            document.PrinterSettings.PrintFileName = fichier
                             document.Print()
                         Case Else
                             document.Print()
