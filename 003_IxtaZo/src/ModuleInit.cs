@@ -355,6 +355,7 @@ namespace IxtaZo
         /// </summary>
         public static Form OuvreTableau()
         {
+            // English texts, as Terminal's FormMain chooses them.
             gLangueCur = 2;
             ModLang.TabLangCur0 = ModLangDortaTro.TabLangEnglish;
             MetFichDansgTab(gPthFichCat);
