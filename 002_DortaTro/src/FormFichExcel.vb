@@ -409,7 +409,7 @@ Verif_excel:
     ''' This is a case-insensitive substring test, so a header only has to contain the word. It
     ''' returns False when ch1 is longer than ch0, and True for an empty ch1.
     ''' </summary>
-    Function ChercheCh(ByVal ch0, ByVal ch1) As Boolean
+    Shared Function ChercheCh(ByVal ch0, ByVal ch1) As Boolean
 
         Dim b As String
         Dim Testch_i, lon_within, lon_find As Integer
