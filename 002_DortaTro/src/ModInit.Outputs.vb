@@ -24,6 +24,12 @@ Partial Module ModInit
     Public LotTirage As Integer = 1
     Public LotRepêchage As Integer = 3
 
+    ' The Office applications whose presence isInstalled tests.
+    Public Enum MSApplications
+        WORD
+        EXCEL
+    End Enum
+
     ''' <summary>
     ''' Case-insensitive substring test of the header searches (FormFichExcel holds it).
     ''' </summary>
