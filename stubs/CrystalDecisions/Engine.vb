@@ -73,16 +73,9 @@ Namespace CrystalDecisions.CrystalReports.Engine
             lst.Add(s)
         End Sub
 
-        Public ReadOnly Property Count As Integer
+        Default Public ReadOnly Property Item(ByVal index As Integer) As Section
             Get
-                Return lst.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Object) As Section
-            Get
-                If TypeOf index Is String Then Return lst.Find(Function(s) String.Equals(s.Name, CStr(index), StringComparison.OrdinalIgnoreCase))
-                Return lst(CInt(index))
+                Return lst(index)
             End Get
         End Property
 
@@ -105,7 +98,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 If t <> "" AndAlso Not t.StartsWith("'") AndAlso Not t.StartsWith("#") Then
                     Dim p = t.Split(New Char() {" "c, ControlChars.Tab}, 5, StringSplitOptions.RemoveEmptyEntries)
                     If p(0).Equals("Section", StringComparison.OrdinalIgnoreCase) Then
-                        sec = New Section With {.Name = If(p.Length > 1, p(1), "Section" & (def.Sections.Count + 1))}
+                        sec = New Section With {.Name = If(p.Length > 1, p(1), "")}
                         def.Sections.Add(sec)
                     Else
                         If sec Is Nothing Then
@@ -210,14 +203,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
         End Function
 
         Public Sub ExportToDisk(ByVal formatType As ExportFormatType, ByVal fileName As String)
-            Select Case formatType
-                Case ExportFormatType.PortableDocFormat
-                    File.WriteAllBytes(fileName, PdfWriter.Write(Lines(), ResourceName))
-                Case ExportFormatType.Text
-                    File.WriteAllLines(fileName, Lines())
-                Case Else
-                    Throw New NotSupportedException("Export format " & formatType.ToString() & " is not supported")
-            End Select
+            If formatType <> ExportFormatType.PortableDocFormat Then Throw New NotSupportedException("Export format " & formatType.ToString() & " is not supported")
+            File.WriteAllBytes(fileName, PdfWriter.Write(Lines()))
         End Sub
 
         ''' <summary>Prints the texts; startPageN = endPageN = 0 prints every page.</summary>
@@ -262,7 +249,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Private Sub New()
         End Sub
 
-        Friend Shared Function Write(ByVal lines As List(Of String), ByVal title As String) As Byte()
+        Friend Shared Function Write(ByVal lines As List(Of String)) As Byte()
             Const PerPage As Integer = 60
             Dim pages As New List(Of List(Of String))
             For i = 0 To Math.Max(lines.Count - 1, 0) Step PerPage

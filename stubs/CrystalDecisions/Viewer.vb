@@ -32,16 +32,6 @@ Namespace CrystalDecisions.Windows.Forms
                 End If
             End Set
         End Property
-
-        ''' <summary>The texts on show.</summary>
-        Public Overrides Property Text As String
-            Get
-                Return box.Text
-            End Get
-            Set(ByVal value As String)
-                box.Text = value
-            End Set
-        End Property
     End Class
 
 End Namespace
