@@ -24,6 +24,10 @@ Partial Module ModInit
     Public LotTirage As Integer = 1
     Public LotRepêchage As Integer = 3
 
+    ' True: the bracket documents go through Word even where OpenOffice is installed (menu of
+    ' the main window, kept under MonRegistre "ForceWord").
+    Public boolForceWord As Boolean = False
+
     ' The Office applications whose presence isInstalled tests.
     Public Enum MSApplications
         WORD
