@@ -121,7 +121,6 @@ Verif_excel:
 
         '-Lit le nom de la feuille Excel que l'on va lire
         Dim NomDeFeuille As String = ListBox1.Items(ListBox1.SelectedIndex)  ' nom de la feuille sélectionnée
-        NomDeFeuille = Mid(NomDeFeuille, 1, Len(NomDeFeuille) - 4)     ' réduit le nom de la feuille en enlevant l'extension .xls
         Moduletestparam.FichChoisi = NomDeFeuille ' variable globale
         ' All the later ActiveSheet reads refer to the sheet activated here.
         xlApp.Worksheets(NomDeFeuille).Activate()   'Activation de la feuille sélectionnée dans la listBox

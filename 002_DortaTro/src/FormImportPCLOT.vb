@@ -87,9 +87,6 @@ Public Class FormImportPCLOT
         If ListBox1.SelectedItem = Nothing Then Exit Sub
 
         numChpLOT = CStr(ListBox1.Items(ListBox1.SelectedIndex))
-        ' The last four characters of the listed name are dropped, so a 10-character name keeps
-        ' its first 6. The shortened name both activates the sheet and becomes FichChoisi.
-        numChpLOT = VB.Mid(numChpLOT, 1, Len(numChpLOT) - 4)
         FichChoisi = numChpLOT
         xlApp.Worksheets(numChpLOT).Activate()
 

@@ -1,0 +1,197 @@
+Imports System.Reflection
+Imports System.Text
+Imports ClosedXML.Excel
+
+' DortaTro's outputs and imports: the PDFs of many categories, the Excel imports of one category
+' and of a batch of categories, and the rules they rest on.
+Public Class OutputTests
+
+    Private Shared ReadOnly Noms8() As String = {"DUPONT Jean-FRA-IDF-Club A", "MARTIN Paul-BEL-WAL-Club B", "SATO Ken-JPN-TOK-Club C",
+        "MULLER Hans-GER-BAY-Club D", "ROSSI Luca-ITA-LAZ-Club E", "SILVA Joao-BRA-SP-Club F", "SMITH John-USA-NY-Club G", "PETIT Luc-FRA-PACA-Club H"}
+
+    Private Shared Function NewDir() As String
+        Dim d = Path.Combine(Path.GetTempPath(), "dortatro_out_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    ' A category file made by hand: header, competitors in 10.., the draw in 74...
+    Private Shared Function Chp(Dossier As String, Nom As String, Code As String, Noms() As String) As String
+        Dim g(1902) As String
+        For i = 0 To 1902 : g(i) = "" : Next
+        Dim Fich = Path.Combine(Dossier, Nom & ".chp")
+        g(0) = "Open de Paris" : g(1) = Fich : g(2) = Nom : g(3) = Code : g(4) = "20261214100000" : g(5) = "1" : g(8) = "1"
+        For i = 0 To Noms.Length - 1
+            g(10 + i) = Noms(i) : g(74 + i) = Noms(i)
+        Next
+        File.WriteAllLines(Fich, g, Encoding.UTF8)
+        Return Fich
+    End Function
+
+    Private Shared Function PdfText(Fich As String) As String
+        Return Encoding.GetEncoding(28591).GetString(File.ReadAllBytes(Fich))
+    End Function
+
+    Private Shared Sub Invoke(f As Object, name As String)
+        f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Classeur(Feuille As String, ParamArray Lignes()() As Object) As String
+        Dim Fich = Path.Combine(NewDir(), "inscrits.xlsx")
+        Using wb As New XLWorkbook()
+            Dim ws = wb.Worksheets.Add(Feuille)
+            For r = 0 To Lignes.Length - 1
+                For c = 0 To Lignes(r).Length - 1
+                    ws.Cell(r + 1, c + 1).Value = XLCellValue.FromObject(Lignes(r)(c))
+                Next
+            Next
+            wb.SaveAs(Fich)
+        End Using
+        Return Fich
+    End Function
+
+    ' Job 2, start sheets: PrintCat, as FormChpForPrint calls it for each checked file, writes
+    ' one PDF named after the category file, with its names.
+    <Fact>
+    Public Sub Start_sheets_go_to_one_PDF_per_category_file()
+        SetLang(eLang.En)
+        Dim d = NewDir(), Pdf = NewDir()
+        For Each f In {Chp(d, "M-66", "84", Noms8), Chp(d, "F-52", "30", Noms8.Take(3).ToArray())}
+            Dim Tb = File.ReadAllLines(f)
+            ModSorties.int_Rep_IMP_0_Or_PDF_1 = 1
+            ModSorties.strPathForPDF = Pdf
+            ModReports.PrintCat(Tb, Tb(3), Tb(2), Tb(0), Tb(4))
+            Dim Txt = PdfText(ModSorties.PathSlash)
+            Assert.EndsWith(Path.GetFileNameWithoutExtension(f) & ".pdf", ModSorties.PathSlash)
+            For Each n In Tb.Skip(74).Take(3)
+                Assert.Contains(n, Txt)
+            Next
+            Assert.Contains("Open de Paris", Txt)
+        Next
+    End Sub
+
+    ' Job 2, finished sheets: SortiesCats, as FormSortiesPDF calls it, writes the PDF of the
+    ' finished table with its bouts and winners.
+    <Fact>
+    Public Sub Finished_sheet_goes_to_a_PDF_with_its_bouts()
+        SetLang(eLang.En)
+        Dim Fich = Chp(NewDir(), "M-66", "84", Noms8)
+        Dim Tb = File.ReadAllLines(Fich)
+        ' First round bouts (fighter, fighter, winner, score) from slot 801.
+        For k = 0 To 3
+            Tb(801 + 4 * k) = Noms8(2 * k) : Tb(802 + 4 * k) = Noms8(2 * k + 1) : Tb(803 + 4 * k) = Noms8(2 * k) : Tb(804 + 4 * k) = "10-0"
+        Next
+        ModSorties.int_Rep_IMP_0_Or_PDF_1 = 1
+        ModSorties.strPathForPDF = NewDir()
+        ModSorties.SortiesCats(Tb, Tb(3), Tb(2), Tb(0), Tb(4), Fich)
+        Dim Txt = PdfText(ModSorties.PathSlash)
+        Assert.EndsWith("M-66.pdf", ModSorties.PathSlash)
+        Assert.Contains(Noms8(7), Txt)
+        Assert.Contains("10-0", Txt)
+    End Sub
+
+    ' Job 5: the import through Excel (FormFichExcel) reads the names of the chosen sheet.
+    <Fact>
+    Public Sub Excel_import_reads_the_names_of_the_sheet()
+        SetLang(eLang.Fr)
+        Dim Fich = Classeur("Inscrits", {"Nom", "Prénom", "Pays", "Club"}, {"DUPONT", "Jean", "FRA", "Club A"}, {"SATO", "Ken", "JPN", "Club C"})
+        Using f As New FormFichExcel
+            xlApp = CreateObject("Excel.Application")
+            xlBook = xlApp.Workbooks.Open(Fich)
+            f.ListBox1.Items.Add("Inscrits")
+            f.ListBox1.SelectedIndex = 0
+            ImportRéussi = False
+            Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtOK_Click"))
+        End Using
+        Assert.True(ImportRéussi)
+        Assert.Equal({"DUPONT Jean-FRA-Club A", "SATO Ken-JPN-Club C", ""}, ListeChoisie.Take(3).ToArray())
+    End Sub
+
+    ' A sheet without a name column: the import says so and stops.
+    <Fact>
+    Public Sub Excel_import_of_a_sheet_without_name_column_is_refused()
+        SetLang(eLang.Fr)
+        Dim Fich = Classeur("Feuil1", {"Pays", "Club"}, {"FRA", "Club A"})
+        Dialogs.Shown.Clear()
+        Using f As New FormFichExcel
+            xlApp = CreateObject("Excel.Application")
+            xlBook = xlApp.Workbooks.Open(Fich)
+            f.ListBox1.Items.Add("Feuil1")
+            f.ListBox1.SelectedIndex = 0
+            ImportRéussi = False
+            Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtOK_Click"))
+        End Using
+        Assert.False(ImportRéussi)
+        Assert.Contains(Dialogs.Shown, Function(s) s.Contains(TabLangCur(103)))
+    End Sub
+
+    ' Job 6: the batch import through Excel (FormImportPCLOT) writes one category file per code,
+    ' with its header and the draw made.
+    <Fact>
+    Public Sub Batch_import_writes_one_category_file_per_code()
+        SetLang(eLang.Fr)
+        Dim Fich = Classeur("Lot", {"Nom", "Prénom", "Code", "Ligue", "Club"},
+                            {"DUPONT", "Jean", "M66", "IDF", "Club A"}, {"MARTIN", "Paul", "M66", "WAL", "Club B"},
+                            {"SATO", "Ken", "M66", "TOK", "Club C"}, {"ROSSI", "Luca", "M73", "LAZ", "Club E"},
+                            {"SILVA", "Joao", "M73", "SP", "Club F"})
+        NamF = Fich
+        LotDossier = NewDir() : LotTitre = "Open Lot" : LotDiscipline = "1" : LotTirage = 2 : LotRepêchage = 3
+        xlApp = CreateObject("Excel.Application")
+        Using f As New FormImportPCLOT
+            Invoke(f, "FormImportPCLOT_Load")
+            f.ListBox1.SelectedIndex = 0
+            Invoke(f, "ListBox1_DoubleClick")
+            Assert.Equal({"M66 Nb= 3", "M73 Nb= 2"}, f.CheckedListBox1.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
+            f.CheckedListBox1.SetItemChecked(0, True)
+            f.CheckedListBox1.SetItemChecked(1, True)
+            TabNomsFichiers_LOT = Nothing
+            Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtonOK_Click"))
+        End Using
+        Assert.Equal(2, TabNomsFichiers_LOT.Length)
+        Dim M66 = File.ReadAllLines(TabNomsFichiers_LOT(0))
+        ' Slot 2 is the file name without extension (Mono keeps what precedes a "\" in it).
+        Assert.Equal({"Open Lot", "30"}, {M66(0), M66(3)})
+        Assert.EndsWith("M66", M66(2))
+        Assert.Equal({"DUPONT Jean-IDF-Club A", "MARTIN Paul-WAL-Club B", "SATO Ken-TOK-Club C"}, M66.Skip(10).Take(3).ToArray())
+        ' Three competitors: no draw, the list is copied in order into the table.
+        Assert.Equal(M66.Skip(10).Take(3).ToArray(), M66.Skip(74).Take(3).ToArray())
+        Assert.EndsWith("M73", File.ReadAllLines(TabNomsFichiers_LOT(1))(2))
+    End Sub
+
+    ' The header of a batch file: the table for the number of competitors and the repechage chosen.
+    <Fact>
+    Public Sub Batch_header_takes_the_table_for_the_number_and_the_repechage()
+        Dim TH() As String = Nothing
+        LotRepêchage = 3 : LotTirage = 1
+        Assert.Equal(1, int_LOTS_StyleRepechage_EnfonctionDe_NB_RetourneHeaderDans_TH(12, TH))
+        Assert.Equal("163", TH(3))
+        LotRepêchage = 2
+        int_LOTS_StyleRepechage_EnfonctionDe_NB_RetourneHeaderDans_TH(40, TH)
+        Assert.Equal("641", TH(3))
+        int_LOTS_StyleRepechage_EnfonctionDe_NB_RetourneHeaderDans_TH(8, TH)
+        Assert.Equal("81", TH(3))
+        int_LOTS_StyleRepechage_EnfonctionDe_NB_RetourneHeaderDans_TH(5, TH)
+        Assert.Equal("50", TH(3))
+    End Sub
+
+    ' The spread draw of a batch places every competitor once, the seeded one first.
+    <Fact>
+    Public Sub Batch_draw_places_each_competitor_once_the_seeded_first()
+        ChargEntréesDsTab(6)
+        Dim Brin = {"A-X", "B-Y", "C-Z", "D-X", "E-Y", "F-Z"}
+        Dim Tb = Tirage_de_TB(Brin, {"C-Z"})
+        Assert.Equal(8, Tb.Length)
+        Assert.Equal(Brin.OrderBy(Function(s) s), Tb.Where(Function(s) s <> "").OrderBy(Function(s) s))
+        Assert.Equal("C-Z", Tb(Array.IndexOf(EntréesDansTab, 1)))
+    End Sub
+
+    ' The league column goes when all entries share it; with two leagues it stays.
+    <Fact>
+    Public Sub League_column_goes_only_when_all_share_it()
+        Dim Tb = {"M66$DUPONT$FRA$IDF$Club A", "M66$MARTIN$BEL$IDF$Club B"}
+        Dans_Tb_Enlève_la_colonne_ligue_si_tous_de_la_même_ligue(Tb)
+        Assert.Equal({"M66$DUPONT$FRA$Club A", "M66$MARTIN$BEL$Club B"}, Tb)
+        Dans_Tb_Enlève_la_colonne_ligue_si_tous_de_la_même_ligue(Tb)
+        Assert.Equal({"M66$DUPONT$FRA$Club A", "M66$MARTIN$BEL$Club B"}, Tb)
+    End Sub
+End Class
