@@ -75,4 +75,41 @@ Partial Class Form2x3
     Friend WithEvents TextBox107 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox181 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox180 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents LabelNbVict As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Lab3 As System.Windows.Forms.Label
+    Friend WithEvents Lab2 As System.Windows.Forms.Label
+    Friend WithEvents Lab1 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Labelc5d As System.Windows.Forms.Label
+    Friend WithEvents Labelc5g As System.Windows.Forms.Label
+    Friend WithEvents Labelc3g As System.Windows.Forms.Label
+    Friend WithEvents Labelc2 As System.Windows.Forms.Label
+    Friend WithEvents Labelc1 As System.Windows.Forms.Label
+    Friend WithEvents LabClasAide As System.Windows.Forms.Label
+    Friend WithEvents LabClasAide2 As System.Windows.Forms.Label
+    Friend WithEvents LabRGC As System.Windows.Forms.Label
 End Class

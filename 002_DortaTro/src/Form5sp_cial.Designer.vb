@@ -1,0 +1,613 @@
+' Plain layout of Form5spécial: the boxes and labels that its code uses.
+Partial Class Form5spécial
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox67 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox39 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox73 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox79 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox85 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox68 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox42 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox43 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox45 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox74 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox80 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox86 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox69 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox47 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox48 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox49 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox50 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox75 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox81 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox87 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox70 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox53 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox54 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox76 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox82 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox88 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox71 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox57 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox58 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox59 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox60 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox77 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox83 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox89 As System.Windows.Forms.TextBox
+    Friend WithEvents Lab1 As System.Windows.Forms.Label
+    Friend WithEvents Lab2 As System.Windows.Forms.Label
+    Friend WithEvents Lab3 As System.Windows.Forms.Label
+    Friend WithEvents Lab4 As System.Windows.Forms.Label
+    Friend WithEvents Lab5 As System.Windows.Forms.Label
+    Friend WithEvents Lab6 As System.Windows.Forms.Label
+    Friend WithEvents Lab7 As System.Windows.Forms.Label
+    Friend WithEvents Lab8 As System.Windows.Forms.Label
+    Friend WithEvents Lab9 As System.Windows.Forms.Label
+    Friend WithEvents Lab10 As System.Windows.Forms.Label
+    Friend WithEvents LabNom As System.Windows.Forms.Label
+    Friend WithEvents LabCalc As System.Windows.Forms.Label
+    Friend WithEvents LabClassement As System.Windows.Forms.Label
+    Friend WithEvents LabClasAide As System.Windows.Forms.Label
+    Friend WithEvents PictPrintIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents ButRéseau As System.Windows.Forms.Button
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.TextBox7 = New System.Windows.Forms.TextBox
+        Me.TextBox8 = New System.Windows.Forms.TextBox
+        Me.TextBox9 = New System.Windows.Forms.TextBox
+        Me.TextBox10 = New System.Windows.Forms.TextBox
+        Me.TextBox67 = New System.Windows.Forms.TextBox
+        Me.TextBox37 = New System.Windows.Forms.TextBox
+        Me.TextBox38 = New System.Windows.Forms.TextBox
+        Me.TextBox39 = New System.Windows.Forms.TextBox
+        Me.TextBox40 = New System.Windows.Forms.TextBox
+        Me.TextBox73 = New System.Windows.Forms.TextBox
+        Me.TextBox79 = New System.Windows.Forms.TextBox
+        Me.TextBox85 = New System.Windows.Forms.TextBox
+        Me.TextBox2 = New System.Windows.Forms.TextBox
+        Me.TextBox12 = New System.Windows.Forms.TextBox
+        Me.TextBox13 = New System.Windows.Forms.TextBox
+        Me.TextBox14 = New System.Windows.Forms.TextBox
+        Me.TextBox15 = New System.Windows.Forms.TextBox
+        Me.TextBox68 = New System.Windows.Forms.TextBox
+        Me.TextBox42 = New System.Windows.Forms.TextBox
+        Me.TextBox43 = New System.Windows.Forms.TextBox
+        Me.TextBox44 = New System.Windows.Forms.TextBox
+        Me.TextBox45 = New System.Windows.Forms.TextBox
+        Me.TextBox74 = New System.Windows.Forms.TextBox
+        Me.TextBox80 = New System.Windows.Forms.TextBox
+        Me.TextBox86 = New System.Windows.Forms.TextBox
+        Me.TextBox3 = New System.Windows.Forms.TextBox
+        Me.TextBox17 = New System.Windows.Forms.TextBox
+        Me.TextBox18 = New System.Windows.Forms.TextBox
+        Me.TextBox19 = New System.Windows.Forms.TextBox
+        Me.TextBox20 = New System.Windows.Forms.TextBox
+        Me.TextBox69 = New System.Windows.Forms.TextBox
+        Me.TextBox47 = New System.Windows.Forms.TextBox
+        Me.TextBox48 = New System.Windows.Forms.TextBox
+        Me.TextBox49 = New System.Windows.Forms.TextBox
+        Me.TextBox50 = New System.Windows.Forms.TextBox
+        Me.TextBox75 = New System.Windows.Forms.TextBox
+        Me.TextBox81 = New System.Windows.Forms.TextBox
+        Me.TextBox87 = New System.Windows.Forms.TextBox
+        Me.TextBox4 = New System.Windows.Forms.TextBox
+        Me.TextBox22 = New System.Windows.Forms.TextBox
+        Me.TextBox23 = New System.Windows.Forms.TextBox
+        Me.TextBox24 = New System.Windows.Forms.TextBox
+        Me.TextBox25 = New System.Windows.Forms.TextBox
+        Me.TextBox70 = New System.Windows.Forms.TextBox
+        Me.TextBox52 = New System.Windows.Forms.TextBox
+        Me.TextBox53 = New System.Windows.Forms.TextBox
+        Me.TextBox54 = New System.Windows.Forms.TextBox
+        Me.TextBox55 = New System.Windows.Forms.TextBox
+        Me.TextBox76 = New System.Windows.Forms.TextBox
+        Me.TextBox82 = New System.Windows.Forms.TextBox
+        Me.TextBox88 = New System.Windows.Forms.TextBox
+        Me.TextBox5 = New System.Windows.Forms.TextBox
+        Me.TextBox27 = New System.Windows.Forms.TextBox
+        Me.TextBox28 = New System.Windows.Forms.TextBox
+        Me.TextBox29 = New System.Windows.Forms.TextBox
+        Me.TextBox30 = New System.Windows.Forms.TextBox
+        Me.TextBox71 = New System.Windows.Forms.TextBox
+        Me.TextBox57 = New System.Windows.Forms.TextBox
+        Me.TextBox58 = New System.Windows.Forms.TextBox
+        Me.TextBox59 = New System.Windows.Forms.TextBox
+        Me.TextBox60 = New System.Windows.Forms.TextBox
+        Me.TextBox77 = New System.Windows.Forms.TextBox
+        Me.TextBox83 = New System.Windows.Forms.TextBox
+        Me.TextBox89 = New System.Windows.Forms.TextBox
+        Me.Lab1 = New System.Windows.Forms.Label
+        Me.Lab2 = New System.Windows.Forms.Label
+        Me.Lab3 = New System.Windows.Forms.Label
+        Me.Lab4 = New System.Windows.Forms.Label
+        Me.Lab5 = New System.Windows.Forms.Label
+        Me.Lab6 = New System.Windows.Forms.Label
+        Me.Lab7 = New System.Windows.Forms.Label
+        Me.Lab8 = New System.Windows.Forms.Label
+        Me.Lab9 = New System.Windows.Forms.Label
+        Me.Lab10 = New System.Windows.Forms.Label
+        Me.LabNom = New System.Windows.Forms.Label
+        Me.LabCalc = New System.Windows.Forms.Label
+        Me.LabClassement = New System.Windows.Forms.Label
+        Me.LabClasAide = New System.Windows.Forms.Label
+        Me.PictPrintIcon = New System.Windows.Forms.PictureBox
+        Me.ButRéseau = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        Me.TextBox1.Location = New System.Drawing.Point(10, 60)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(150, 16)
+        Me.TextBox1.TabIndex = 0
+        Me.Controls.Add(Me.TextBox1)
+        Me.TextBox7.Location = New System.Drawing.Point(170, 60)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox7.TabIndex = 1
+        Me.Controls.Add(Me.TextBox7)
+        Me.TextBox8.Location = New System.Drawing.Point(204, 60)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox8.TabIndex = 2
+        Me.Controls.Add(Me.TextBox8)
+        Me.TextBox9.Location = New System.Drawing.Point(238, 60)
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox9.TabIndex = 3
+        Me.Controls.Add(Me.TextBox9)
+        Me.TextBox10.Location = New System.Drawing.Point(272, 60)
+        Me.TextBox10.Name = "TextBox10"
+        Me.TextBox10.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox10.TabIndex = 4
+        Me.Controls.Add(Me.TextBox10)
+        Me.TextBox67.Location = New System.Drawing.Point(345, 60)
+        Me.TextBox67.Name = "TextBox67"
+        Me.TextBox67.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox67.TabIndex = 5
+        Me.Controls.Add(Me.TextBox67)
+        Me.TextBox37.Location = New System.Drawing.Point(385, 60)
+        Me.TextBox37.Name = "TextBox37"
+        Me.TextBox37.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox37.TabIndex = 6
+        Me.Controls.Add(Me.TextBox37)
+        Me.TextBox38.Location = New System.Drawing.Point(429, 60)
+        Me.TextBox38.Name = "TextBox38"
+        Me.TextBox38.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox38.TabIndex = 7
+        Me.Controls.Add(Me.TextBox38)
+        Me.TextBox39.Location = New System.Drawing.Point(473, 60)
+        Me.TextBox39.Name = "TextBox39"
+        Me.TextBox39.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox39.TabIndex = 8
+        Me.Controls.Add(Me.TextBox39)
+        Me.TextBox40.Location = New System.Drawing.Point(517, 60)
+        Me.TextBox40.Name = "TextBox40"
+        Me.TextBox40.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox40.TabIndex = 9
+        Me.Controls.Add(Me.TextBox40)
+        Me.TextBox73.Location = New System.Drawing.Point(610, 60)
+        Me.TextBox73.Name = "TextBox73"
+        Me.TextBox73.Size = New System.Drawing.Size(44, 16)
+        Me.TextBox73.TabIndex = 10
+        Me.Controls.Add(Me.TextBox73)
+        Me.TextBox79.Location = New System.Drawing.Point(664, 60)
+        Me.TextBox79.Name = "TextBox79"
+        Me.TextBox79.Size = New System.Drawing.Size(24, 16)
+        Me.TextBox79.TabIndex = 11
+        Me.Controls.Add(Me.TextBox79)
+        Me.TextBox85.Location = New System.Drawing.Point(120, 220)
+        Me.TextBox85.Name = "TextBox85"
+        Me.TextBox85.Size = New System.Drawing.Size(200, 16)
+        Me.TextBox85.TabIndex = 12
+        Me.Controls.Add(Me.TextBox85)
+        Me.TextBox2.Location = New System.Drawing.Point(10, 86)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(150, 16)
+        Me.TextBox2.TabIndex = 13
+        Me.Controls.Add(Me.TextBox2)
+        Me.TextBox12.Location = New System.Drawing.Point(170, 86)
+        Me.TextBox12.Name = "TextBox12"
+        Me.TextBox12.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox12.TabIndex = 14
+        Me.Controls.Add(Me.TextBox12)
+        Me.TextBox13.Location = New System.Drawing.Point(204, 86)
+        Me.TextBox13.Name = "TextBox13"
+        Me.TextBox13.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox13.TabIndex = 15
+        Me.Controls.Add(Me.TextBox13)
+        Me.TextBox14.Location = New System.Drawing.Point(238, 86)
+        Me.TextBox14.Name = "TextBox14"
+        Me.TextBox14.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox14.TabIndex = 16
+        Me.Controls.Add(Me.TextBox14)
+        Me.TextBox15.Location = New System.Drawing.Point(272, 86)
+        Me.TextBox15.Name = "TextBox15"
+        Me.TextBox15.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox15.TabIndex = 17
+        Me.Controls.Add(Me.TextBox15)
+        Me.TextBox68.Location = New System.Drawing.Point(345, 86)
+        Me.TextBox68.Name = "TextBox68"
+        Me.TextBox68.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox68.TabIndex = 18
+        Me.Controls.Add(Me.TextBox68)
+        Me.TextBox42.Location = New System.Drawing.Point(385, 86)
+        Me.TextBox42.Name = "TextBox42"
+        Me.TextBox42.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox42.TabIndex = 19
+        Me.Controls.Add(Me.TextBox42)
+        Me.TextBox43.Location = New System.Drawing.Point(429, 86)
+        Me.TextBox43.Name = "TextBox43"
+        Me.TextBox43.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox43.TabIndex = 20
+        Me.Controls.Add(Me.TextBox43)
+        Me.TextBox44.Location = New System.Drawing.Point(473, 86)
+        Me.TextBox44.Name = "TextBox44"
+        Me.TextBox44.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox44.TabIndex = 21
+        Me.Controls.Add(Me.TextBox44)
+        Me.TextBox45.Location = New System.Drawing.Point(517, 86)
+        Me.TextBox45.Name = "TextBox45"
+        Me.TextBox45.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox45.TabIndex = 22
+        Me.Controls.Add(Me.TextBox45)
+        Me.TextBox74.Location = New System.Drawing.Point(610, 86)
+        Me.TextBox74.Name = "TextBox74"
+        Me.TextBox74.Size = New System.Drawing.Size(44, 16)
+        Me.TextBox74.TabIndex = 23
+        Me.Controls.Add(Me.TextBox74)
+        Me.TextBox80.Location = New System.Drawing.Point(664, 86)
+        Me.TextBox80.Name = "TextBox80"
+        Me.TextBox80.Size = New System.Drawing.Size(24, 16)
+        Me.TextBox80.TabIndex = 24
+        Me.Controls.Add(Me.TextBox80)
+        Me.TextBox86.Location = New System.Drawing.Point(120, 240)
+        Me.TextBox86.Name = "TextBox86"
+        Me.TextBox86.Size = New System.Drawing.Size(200, 16)
+        Me.TextBox86.TabIndex = 25
+        Me.Controls.Add(Me.TextBox86)
+        Me.TextBox3.Location = New System.Drawing.Point(10, 112)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(150, 16)
+        Me.TextBox3.TabIndex = 26
+        Me.Controls.Add(Me.TextBox3)
+        Me.TextBox17.Location = New System.Drawing.Point(170, 112)
+        Me.TextBox17.Name = "TextBox17"
+        Me.TextBox17.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox17.TabIndex = 27
+        Me.Controls.Add(Me.TextBox17)
+        Me.TextBox18.Location = New System.Drawing.Point(204, 112)
+        Me.TextBox18.Name = "TextBox18"
+        Me.TextBox18.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox18.TabIndex = 28
+        Me.Controls.Add(Me.TextBox18)
+        Me.TextBox19.Location = New System.Drawing.Point(238, 112)
+        Me.TextBox19.Name = "TextBox19"
+        Me.TextBox19.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox19.TabIndex = 29
+        Me.Controls.Add(Me.TextBox19)
+        Me.TextBox20.Location = New System.Drawing.Point(272, 112)
+        Me.TextBox20.Name = "TextBox20"
+        Me.TextBox20.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox20.TabIndex = 30
+        Me.Controls.Add(Me.TextBox20)
+        Me.TextBox69.Location = New System.Drawing.Point(345, 112)
+        Me.TextBox69.Name = "TextBox69"
+        Me.TextBox69.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox69.TabIndex = 31
+        Me.Controls.Add(Me.TextBox69)
+        Me.TextBox47.Location = New System.Drawing.Point(385, 112)
+        Me.TextBox47.Name = "TextBox47"
+        Me.TextBox47.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox47.TabIndex = 32
+        Me.Controls.Add(Me.TextBox47)
+        Me.TextBox48.Location = New System.Drawing.Point(429, 112)
+        Me.TextBox48.Name = "TextBox48"
+        Me.TextBox48.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox48.TabIndex = 33
+        Me.Controls.Add(Me.TextBox48)
+        Me.TextBox49.Location = New System.Drawing.Point(473, 112)
+        Me.TextBox49.Name = "TextBox49"
+        Me.TextBox49.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox49.TabIndex = 34
+        Me.Controls.Add(Me.TextBox49)
+        Me.TextBox50.Location = New System.Drawing.Point(517, 112)
+        Me.TextBox50.Name = "TextBox50"
+        Me.TextBox50.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox50.TabIndex = 35
+        Me.Controls.Add(Me.TextBox50)
+        Me.TextBox75.Location = New System.Drawing.Point(610, 112)
+        Me.TextBox75.Name = "TextBox75"
+        Me.TextBox75.Size = New System.Drawing.Size(44, 16)
+        Me.TextBox75.TabIndex = 36
+        Me.Controls.Add(Me.TextBox75)
+        Me.TextBox81.Location = New System.Drawing.Point(664, 112)
+        Me.TextBox81.Name = "TextBox81"
+        Me.TextBox81.Size = New System.Drawing.Size(24, 16)
+        Me.TextBox81.TabIndex = 37
+        Me.Controls.Add(Me.TextBox81)
+        Me.TextBox87.Location = New System.Drawing.Point(120, 260)
+        Me.TextBox87.Name = "TextBox87"
+        Me.TextBox87.Size = New System.Drawing.Size(200, 16)
+        Me.TextBox87.TabIndex = 38
+        Me.Controls.Add(Me.TextBox87)
+        Me.TextBox4.Location = New System.Drawing.Point(10, 138)
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Size = New System.Drawing.Size(150, 16)
+        Me.TextBox4.TabIndex = 39
+        Me.Controls.Add(Me.TextBox4)
+        Me.TextBox22.Location = New System.Drawing.Point(170, 138)
+        Me.TextBox22.Name = "TextBox22"
+        Me.TextBox22.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox22.TabIndex = 40
+        Me.Controls.Add(Me.TextBox22)
+        Me.TextBox23.Location = New System.Drawing.Point(204, 138)
+        Me.TextBox23.Name = "TextBox23"
+        Me.TextBox23.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox23.TabIndex = 41
+        Me.Controls.Add(Me.TextBox23)
+        Me.TextBox24.Location = New System.Drawing.Point(238, 138)
+        Me.TextBox24.Name = "TextBox24"
+        Me.TextBox24.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox24.TabIndex = 42
+        Me.Controls.Add(Me.TextBox24)
+        Me.TextBox25.Location = New System.Drawing.Point(272, 138)
+        Me.TextBox25.Name = "TextBox25"
+        Me.TextBox25.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox25.TabIndex = 43
+        Me.Controls.Add(Me.TextBox25)
+        Me.TextBox70.Location = New System.Drawing.Point(345, 138)
+        Me.TextBox70.Name = "TextBox70"
+        Me.TextBox70.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox70.TabIndex = 44
+        Me.Controls.Add(Me.TextBox70)
+        Me.TextBox52.Location = New System.Drawing.Point(385, 138)
+        Me.TextBox52.Name = "TextBox52"
+        Me.TextBox52.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox52.TabIndex = 45
+        Me.Controls.Add(Me.TextBox52)
+        Me.TextBox53.Location = New System.Drawing.Point(429, 138)
+        Me.TextBox53.Name = "TextBox53"
+        Me.TextBox53.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox53.TabIndex = 46
+        Me.Controls.Add(Me.TextBox53)
+        Me.TextBox54.Location = New System.Drawing.Point(473, 138)
+        Me.TextBox54.Name = "TextBox54"
+        Me.TextBox54.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox54.TabIndex = 47
+        Me.Controls.Add(Me.TextBox54)
+        Me.TextBox55.Location = New System.Drawing.Point(517, 138)
+        Me.TextBox55.Name = "TextBox55"
+        Me.TextBox55.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox55.TabIndex = 48
+        Me.Controls.Add(Me.TextBox55)
+        Me.TextBox76.Location = New System.Drawing.Point(610, 138)
+        Me.TextBox76.Name = "TextBox76"
+        Me.TextBox76.Size = New System.Drawing.Size(44, 16)
+        Me.TextBox76.TabIndex = 49
+        Me.Controls.Add(Me.TextBox76)
+        Me.TextBox82.Location = New System.Drawing.Point(664, 138)
+        Me.TextBox82.Name = "TextBox82"
+        Me.TextBox82.Size = New System.Drawing.Size(24, 16)
+        Me.TextBox82.TabIndex = 50
+        Me.Controls.Add(Me.TextBox82)
+        Me.TextBox88.Location = New System.Drawing.Point(120, 280)
+        Me.TextBox88.Name = "TextBox88"
+        Me.TextBox88.Size = New System.Drawing.Size(200, 16)
+        Me.TextBox88.TabIndex = 51
+        Me.Controls.Add(Me.TextBox88)
+        Me.TextBox5.Location = New System.Drawing.Point(10, 164)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(150, 16)
+        Me.TextBox5.TabIndex = 52
+        Me.Controls.Add(Me.TextBox5)
+        Me.TextBox27.Location = New System.Drawing.Point(170, 164)
+        Me.TextBox27.Name = "TextBox27"
+        Me.TextBox27.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox27.TabIndex = 53
+        Me.Controls.Add(Me.TextBox27)
+        Me.TextBox28.Location = New System.Drawing.Point(204, 164)
+        Me.TextBox28.Name = "TextBox28"
+        Me.TextBox28.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox28.TabIndex = 54
+        Me.Controls.Add(Me.TextBox28)
+        Me.TextBox29.Location = New System.Drawing.Point(238, 164)
+        Me.TextBox29.Name = "TextBox29"
+        Me.TextBox29.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox29.TabIndex = 55
+        Me.Controls.Add(Me.TextBox29)
+        Me.TextBox30.Location = New System.Drawing.Point(272, 164)
+        Me.TextBox30.Name = "TextBox30"
+        Me.TextBox30.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox30.TabIndex = 56
+        Me.Controls.Add(Me.TextBox30)
+        Me.TextBox71.Location = New System.Drawing.Point(345, 164)
+        Me.TextBox71.Name = "TextBox71"
+        Me.TextBox71.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox71.TabIndex = 57
+        Me.Controls.Add(Me.TextBox71)
+        Me.TextBox57.Location = New System.Drawing.Point(385, 164)
+        Me.TextBox57.Name = "TextBox57"
+        Me.TextBox57.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox57.TabIndex = 58
+        Me.Controls.Add(Me.TextBox57)
+        Me.TextBox58.Location = New System.Drawing.Point(429, 164)
+        Me.TextBox58.Name = "TextBox58"
+        Me.TextBox58.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox58.TabIndex = 59
+        Me.Controls.Add(Me.TextBox58)
+        Me.TextBox59.Location = New System.Drawing.Point(473, 164)
+        Me.TextBox59.Name = "TextBox59"
+        Me.TextBox59.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox59.TabIndex = 60
+        Me.Controls.Add(Me.TextBox59)
+        Me.TextBox60.Location = New System.Drawing.Point(517, 164)
+        Me.TextBox60.Name = "TextBox60"
+        Me.TextBox60.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox60.TabIndex = 61
+        Me.Controls.Add(Me.TextBox60)
+        Me.TextBox77.Location = New System.Drawing.Point(610, 164)
+        Me.TextBox77.Name = "TextBox77"
+        Me.TextBox77.Size = New System.Drawing.Size(44, 16)
+        Me.TextBox77.TabIndex = 62
+        Me.Controls.Add(Me.TextBox77)
+        Me.TextBox83.Location = New System.Drawing.Point(664, 164)
+        Me.TextBox83.Name = "TextBox83"
+        Me.TextBox83.Size = New System.Drawing.Size(24, 16)
+        Me.TextBox83.TabIndex = 63
+        Me.Controls.Add(Me.TextBox83)
+        Me.TextBox89.Location = New System.Drawing.Point(120, 300)
+        Me.TextBox89.Name = "TextBox89"
+        Me.TextBox89.Size = New System.Drawing.Size(200, 16)
+        Me.TextBox89.TabIndex = 64
+        Me.Controls.Add(Me.TextBox89)
+        Me.Lab1.Location = New System.Drawing.Point(10, 30)
+        Me.Lab1.Name = "Lab1"
+        Me.Lab1.Size = New System.Drawing.Size(30, 18)
+        Me.Lab1.TabIndex = 65
+        Me.Lab1.Text = "1"
+        Me.Lab1.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab1)
+        Me.Lab2.Location = New System.Drawing.Point(44, 30)
+        Me.Lab2.Name = "Lab2"
+        Me.Lab2.Size = New System.Drawing.Size(30, 18)
+        Me.Lab2.TabIndex = 66
+        Me.Lab2.Text = "2"
+        Me.Lab2.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab2)
+        Me.Lab3.Location = New System.Drawing.Point(78, 30)
+        Me.Lab3.Name = "Lab3"
+        Me.Lab3.Size = New System.Drawing.Size(30, 18)
+        Me.Lab3.TabIndex = 67
+        Me.Lab3.Text = "3"
+        Me.Lab3.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab3)
+        Me.Lab4.Location = New System.Drawing.Point(112, 30)
+        Me.Lab4.Name = "Lab4"
+        Me.Lab4.Size = New System.Drawing.Size(30, 18)
+        Me.Lab4.TabIndex = 68
+        Me.Lab4.Text = "4"
+        Me.Lab4.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab4)
+        Me.Lab5.Location = New System.Drawing.Point(146, 30)
+        Me.Lab5.Name = "Lab5"
+        Me.Lab5.Size = New System.Drawing.Size(30, 18)
+        Me.Lab5.TabIndex = 69
+        Me.Lab5.Text = "5"
+        Me.Lab5.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab5)
+        Me.Lab6.Location = New System.Drawing.Point(180, 30)
+        Me.Lab6.Name = "Lab6"
+        Me.Lab6.Size = New System.Drawing.Size(30, 18)
+        Me.Lab6.TabIndex = 70
+        Me.Lab6.Text = "6"
+        Me.Lab6.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab6)
+        Me.Lab7.Location = New System.Drawing.Point(214, 30)
+        Me.Lab7.Name = "Lab7"
+        Me.Lab7.Size = New System.Drawing.Size(30, 18)
+        Me.Lab7.TabIndex = 71
+        Me.Lab7.Text = "7"
+        Me.Lab7.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab7)
+        Me.Lab8.Location = New System.Drawing.Point(248, 30)
+        Me.Lab8.Name = "Lab8"
+        Me.Lab8.Size = New System.Drawing.Size(30, 18)
+        Me.Lab8.TabIndex = 72
+        Me.Lab8.Text = "8"
+        Me.Lab8.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab8)
+        Me.Lab9.Location = New System.Drawing.Point(282, 30)
+        Me.Lab9.Name = "Lab9"
+        Me.Lab9.Size = New System.Drawing.Size(30, 18)
+        Me.Lab9.TabIndex = 73
+        Me.Lab9.Text = "9"
+        Me.Lab9.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab9)
+        Me.Lab10.Location = New System.Drawing.Point(316, 30)
+        Me.Lab10.Name = "Lab10"
+        Me.Lab10.Size = New System.Drawing.Size(30, 18)
+        Me.Lab10.TabIndex = 74
+        Me.Lab10.Text = "10"
+        Me.Lab10.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Lab10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Controls.Add(Me.Lab10)
+        Me.LabNom.Location = New System.Drawing.Point(10, 8)
+        Me.LabNom.Name = "LabNom"
+        Me.LabNom.Size = New System.Drawing.Size(150, 18)
+        Me.LabNom.TabIndex = 75
+        Me.Controls.Add(Me.LabNom)
+        Me.LabCalc.Location = New System.Drawing.Point(610, 30)
+        Me.LabCalc.Name = "LabCalc"
+        Me.LabCalc.Size = New System.Drawing.Size(78, 18)
+        Me.LabCalc.TabIndex = 76
+        Me.Controls.Add(Me.LabCalc)
+        Me.LabClassement.Location = New System.Drawing.Point(10, 198)
+        Me.LabClassement.Name = "LabClassement"
+        Me.LabClassement.Size = New System.Drawing.Size(200, 18)
+        Me.LabClassement.TabIndex = 77
+        Me.Controls.Add(Me.LabClassement)
+        Me.LabClasAide.Location = New System.Drawing.Point(700, 30)
+        Me.LabClasAide.Name = "LabClasAide"
+        Me.LabClasAide.Size = New System.Drawing.Size(20, 18)
+        Me.LabClasAide.TabIndex = 78
+        Me.LabClasAide.Text = "?"
+        Me.Controls.Add(Me.LabClasAide)
+        Me.PictPrintIcon.Location = New System.Drawing.Point(730, 8)
+        Me.PictPrintIcon.Name = "PictPrintIcon"
+        Me.PictPrintIcon.Size = New System.Drawing.Size(40, 40)
+        Me.PictPrintIcon.TabIndex = 79
+        Me.PictPrintIcon.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Controls.Add(Me.PictPrintIcon)
+        Me.ButRéseau.Location = New System.Drawing.Point(700, 60)
+        Me.ButRéseau.Name = "ButRéseau"
+        Me.ButRéseau.Size = New System.Drawing.Size(80, 24)
+        Me.ButRéseau.TabIndex = 80
+        Me.ButRéseau.Visible = False
+        Me.Controls.Add(Me.ButRéseau)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me.KeyPreview = True
+        Me.Name = "Form5spécial"
+        Me.Text = "Form5spécial"
+        Me.ResumeLayout(False)
+    End Sub
+End Class
