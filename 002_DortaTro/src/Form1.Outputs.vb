@@ -6,6 +6,7 @@
 Partial Public Class Form1
     Private WithEvents MenuSorties As ToolStripMenuItem
     Private WithEvents MenuImport As ToolStripMenuItem
+    Private WithEvents MenuImportFFJDA As ToolStripMenuItem
     Private WithEvents MenuImportLot As ToolStripMenuItem
     Private WithEvents MenuPrintPdf As ToolStripMenuItem
     Private WithEvents MenuRGC As ToolStripMenuItem
@@ -17,28 +18,34 @@ Partial Public Class Form1
         boolForceWord = (My.Computer.Registry.GetValue(MonRegistre, "ForceWord", "N") = "O")
         MenuSorties = New ToolStripMenuItem(TabLangCur(201))
         MenuImport = New ToolStripMenuItem(TabLangCur(101))
+        MenuImportFFJDA = New ToolStripMenuItem(TabLangCur(102))
         MenuImportLot = New ToolStripMenuItem(TabLangCur(280))
         MenuPrintPdf = New ToolStripMenuItem(TabLangCur(301))
         MenuRGC = New ToolStripMenuItem(TabLangCur(251))
         MenuForceWord = New ToolStripMenuItem("Word") With {.CheckOnClick = True, .Checked = boolForceWord}
         MenuAide = New ToolStripMenuItem(TabLangCur(132) & " - " & TabLangCur(312))
-        MenuSorties.DropDownItems.AddRange(New ToolStripItem() {MenuImport, MenuImportLot, New ToolStripSeparator, MenuPrintPdf, MenuRGC, MenuForceWord, New ToolStripSeparator, MenuAide})
+        MenuSorties.DropDownItems.AddRange(New ToolStripItem() {MenuImport, MenuImportFFJDA, MenuImportLot, New ToolStripSeparator, MenuPrintPdf, MenuRGC, MenuForceWord, New ToolStripSeparator, MenuAide})
         MenuStrip1.Items.Insert(MenuStrip1.Items.IndexOf(MenuOptions), MenuSorties)
     End Sub
 
     ''' <summary>
-    ''' Import of one category (FormChoixImport): the FFJDA import through the provider
-    ''' (FormImportExcelFFJDA), a double-click on the dialog the import through Excel
-    ''' (FormFichExcel), the batch one FormImportExelFFJDALOT. The names found go into the open
+    ''' Import of one category through Excel (FormFichExcel): the names found go into the open
     ''' category.
     ''' </summary>
     Private Sub MenuImport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuImport.Click
+        ImporteUneCatégorie(New FormFichExcel)
+    End Sub
+
+    ''' <summary>
+    ''' The FFJDA imports (FormChoixImport): one category through the provider
+    ''' (FormImportExcelFFJDA), or the batch (FormImportExelFFJDALOT).
+    ''' </summary>
+    Private Sub MenuImportFFJDA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuImportFFJDA.Click
         intChoixImport = -1
         Dim Choix As New FormChoixImport
         Choix.ShowDialog()
         Choix.Dispose()
         Select Case intChoixImport
-            Case 0 : ImporteUneCatégorie(New FormFichExcel)
             Case 1 : ImporteUneCatégorie(New FormImportExcelFFJDA)
             Case 2
                 OuvreClassExcelLot()

@@ -38,9 +38,9 @@ Public Class FormImportExcelFFJDA
             cat1.ActiveConnection = XlConnect
             Dim MonT As Object
             For Each MonT In cat1.Tables
-                ' Only table names ending in "_" and shorter than 50 characters are offered as
-                ' sheets.
-                If Mid(MonT.Name, Len(MonT.name), 1) = "_" And Len(MonT.name) < 50 Then
+                ' Table names ending in "_" (the provider's hidden tables) are left out, as in the batch
+                ' import; so are names of 50 characters or more.
+                If Mid(MonT.Name, Len(MonT.name), 1) <> "_" And Len(MonT.name) < 50 Then
                     compteur = compteur + 1
                     ReDim Preserve tb(compteur)
                     tb(compteur) = Ret_SansDollar(MonT.Name)

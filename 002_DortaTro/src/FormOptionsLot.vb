@@ -26,9 +26,9 @@ Public Class FormOptionsLot
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.MaximizeBox = False : Me.MinimizeBox = False
         Me.Name = "FormOptionsLot"
-        LabInfo.SetBounds(12, 8, 496, 80)
+        LabInfo.SetBounds(12, 2, 496, 92)
         Dim LabDossier As New Label With {.Text = TabLangCur(291)}
-        LabDossier.SetBounds(12, 92, 496, 18)
+        LabDossier.SetBounds(12, 95, 496, 16)
         TextBoxDossier.SetBounds(12, 112, 420, 22)
         ButtonDossier.SetBounds(440, 111, 68, 24) : ButtonDossier.Text = "..."
         Dim LabTitre As New Label With {.Text = TabLangCur(78)}
