@@ -30,6 +30,7 @@ Partial Class Form4spécial
     Friend MestoolTip As System.Windows.Forms.ToolTip
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form4spécial))
         Me.ButRéseau = New System.Windows.Forms.Button
         Me.Lab1 = New System.Windows.Forms.Label
         Me.Lab2 = New System.Windows.Forms.Label
@@ -336,6 +337,8 @@ Partial Class Form4spécial
         Me.PictPrintIcon.Name = "PictPrintIcon"
         Me.PictPrintIcon.Size = New System.Drawing.Size(40, 40)
         Me.PictPrintIcon.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictPrintIcon.Image = CType(resources.GetObject("PictPrintIcon.Image"), System.Drawing.Image)
+        Me.PictPrintIcon.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictPrintIcon.TabIndex = 25
         '
         'TextBox1

@@ -184,6 +184,7 @@ Partial Class Form64SRF
     Private components As System.ComponentModel.IContainer
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form64SRF))
         Me.ButRéseau = New System.Windows.Forms.Button
         Me.ButtonRepêchage = New System.Windows.Forms.Button
         Me.LabClassement = New System.Windows.Forms.Label
@@ -1179,6 +1180,8 @@ Partial Class Form64SRF
         Me.PictPrintIcon.Name = "PictPrintIcon"
         Me.PictPrintIcon.Size = New System.Drawing.Size(40, 40)
         Me.PictPrintIcon.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictPrintIcon.Image = CType(resources.GetObject("PictPrintIcon.Image"), System.Drawing.Image)
+        Me.PictPrintIcon.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictPrintIcon.TabIndex = 73
         '
         'Pict_loupe
@@ -1187,6 +1190,8 @@ Partial Class Form64SRF
         Me.Pict_loupe.Name = "Pict_loupe"
         Me.Pict_loupe.Size = New System.Drawing.Size(40, 40)
         Me.Pict_loupe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Pict_loupe.Image = CType(resources.GetObject("Pict_loupe.Image"), System.Drawing.Image)
+        Me.Pict_loupe.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Pict_loupe.TabIndex = 74
         '
         'TextBox1

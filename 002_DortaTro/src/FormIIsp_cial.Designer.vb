@@ -23,6 +23,7 @@ Partial Class FormIIspécial
     Friend WithEvents ButRéseau As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormIIspécial))
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.TextBox7 = New System.Windows.Forms.TextBox
         Me.TextBox67 = New System.Windows.Forms.TextBox
@@ -149,6 +150,8 @@ Partial Class FormIIspécial
         Me.PictPrintIcon.Size = New System.Drawing.Size(40, 40)
         Me.PictPrintIcon.TabIndex = 19
         Me.PictPrintIcon.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictPrintIcon.Image = CType(resources.GetObject("PictPrintIcon.Image"), System.Drawing.Image)
+        Me.PictPrintIcon.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Controls.Add(Me.PictPrintIcon)
         Me.ButRéseau.Location = New System.Drawing.Point(700, 60)
         Me.ButRéseau.Name = "ButRéseau"
