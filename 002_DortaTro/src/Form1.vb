@@ -21,8 +21,42 @@ Public Class Form1
         End Select
         intLgTabLangCur = UBound(TabLangCur)
         ConfigTypTabDefault()
+        ChargeOptions()
         Textes()
         VideCatégorie()
+    End Sub
+
+    ' A registry value under MonRegistre, or Défaut when it is missing.
+    Private Function Reg(ByVal Nom As String, ByVal Défaut As String) As String
+        Dim V As Object = My.Computer.Registry.GetValue(MonRegistre, Nom, Défaut)
+        If V Is Nothing Then Return Défaut Else Return CStr(V)
+    End Function
+
+    ''' <summary>
+    ''' The options the option dialogs saved under MonRegistre, back into the values the
+    ''' scoreboards read, at start.
+    ''' </summary>
+    Public Sub ChargeOptions()
+        JudoTempsCombat = Val(Reg("JudoTpsCombat", "240"))
+        JudoTempsImmobilisation = Val(Reg("JudoTpsImmob", "20"))
+        JudoTempsImmobIP = Val(Reg("JudoTpsImmobIP", "20"))
+        JudoTempsImmobWA = Val(Reg("JudoTpsImmobWA", "10"))
+        JudoTempsImmobYK = Val(Reg("JudoTpsImmobYK", "15"))
+        JudogiBleu = (Reg("JudogiBleuCeintRouge", "rouge") = "bleu")
+        boolJudoNouvRegle = (Reg("JudoNouvRegle", "O") = "O")
+        boolJudoNouvRegle2013 = (Reg("JudoRule2013", "O") = "O")
+        boolHANDI = (Reg("Handicap", "N") = "O")
+        AfficheVainqAuto = (Reg("AfficheVainqAutoStr_0_1", "0") = "1")
+        FightTempsCombat = Val(Reg("FightTpsCombat", "180"))
+        FightTempsMédical = Val(Reg("FightTpsMedical", "120"))
+        NewazaTpsCombat = Val(Reg("NewazaTpsCombat", "360"))
+        NewazaTpsMédic = Val(Reg("NewazaTpsMédic", "120"))
+        NewazaValDuIppon = Val(Reg("NewazaValDuIppon", "100"))
+        intDuoNBJuges = Val(Reg("DuoNBJuges", "5"))
+        intDuoNBdeSéries = Val(Reg("DuoNBdeSéries", "3"))
+        intDuoEgalBcom1Rcom2 = Val(Reg("DuoEgalBcom1Rcom2", "1"))
+        boolDuoNotesExtEnlevées = (Reg("DuoNotesExtrSupp1Gard2", "1") = "1")
+        boolDuoRougeADroiteArbitreCentral = (Reg("DuoREDàD1àG2", "1") = "1")
     End Sub
 
     Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated

@@ -60,8 +60,10 @@ Module ModTirage
         Return Liste
     End Function
 
-    ' Writes the list in the positions given by OrdreDesPlaces and fills tabTri64 to show it.
-    Private Sub PlaceDansTH(ByRef TH() As String, ByVal Liste As List(Of String))
+    ' Writes the list in the positions given by OrdreDesPlaces and fills tabTri64 to show it. With
+    ' Provenances, each competitor takes, among those places still free, the one where the
+    ' nearest competitor of the same provenance is met the latest (seeds have no provenance).
+    Private Sub PlaceDansTH(ByRef TH() As String, ByVal Liste As List(Of String), Optional ByVal Provenances As List(Of String) = Nothing)
         Dim Taille As Integer = TailleDuTableau(Liste.Count)
         Dim Debut As Integer = If(Taille = 128, TIRAGE128deb, TIRAGEdeb)
         If UBound(TH) < gTabfin Then ReDim Preserve TH(gTabfin)
@@ -69,14 +71,41 @@ Module ModTirage
             TH(i) = ""
         Next
         Array.Clear(tabTri64, 0, tabTri64.Length)
-        Dim Ordre() As Integer = OrdreDesPlaces(Taille)
+        Dim Libres As New List(Of Integer)(OrdreDesPlaces(Taille).Take(Liste.Count))
+        Dim ProvDeLaPlace As New Dictionary(Of Integer, String)
         For k = 0 To Liste.Count - 1
-            TH(Debut + Ordre(k) - 1) = Liste(k)
+            Dim Choix As Integer = Libres(0)
+            If Provenances IsNot Nothing AndAlso Provenances(k) <> "" Then
+                Dim Meilleur As Integer = -1
+                For Each p In Libres
+                    Dim Tour As Integer = 99
+                    For Each q In ProvDeLaPlace
+                        If q.Value = Provenances(k) Then Tour = Math.Min(Tour, TourDeRencontre(p, q.Key))
+                    Next
+                    If Tour > Meilleur Then Meilleur = Tour : Choix = p
+                Next
+            End If
+            Libres.Remove(Choix)
+            ProvDeLaPlace(Choix) = If(Provenances Is Nothing, "", Provenances(k))
+            TH(Debut + Choix - 1) = Liste(k)
         Next
         For p = 1 To Taille
             tabTri64(p) = TH(Debut + p - 1)
         Next
     End Sub
+
+    ''' <summary>
+    ''' The round in which the places a and b (1-based) meet: 1 for the two places of a bout, 2 for
+    ''' neighbouring bouts, and so on.
+    ''' </summary>
+    Public Function TourDeRencontre(ByVal a As Integer, ByVal b As Integer) As Integer
+        Dim x As Integer = (a - 1) Xor (b - 1)
+        Dim Tour As Integer = 0
+        While x > 0
+            Tour += 1 : x >>= 1
+        End While
+        Return Tour
+    End Function
 
     ''' <summary>
     ''' Random draw: the competitors of TH are shuffled, then placed.
@@ -115,11 +144,13 @@ Module ModTirage
             End If
         Next
         Dim Ordonnée As New List(Of String)(Têtes)
-        For Each G In Groupes.Values.OrderByDescending(Function(x) x.Count)
-            Ordonnée.AddRange(G)
+        Dim Provs As New List(Of String)(Têtes.Select(Function(t) ""))
+        For Each G In Groupes.OrderByDescending(Function(x) x.Value.Count)
+            Ordonnée.AddRange(G.Value)
+            Provs.AddRange(G.Value.Select(Function(n) If(G.Key = "", Chr(0) & n, G.Key)))
         Next
         TabDesTS = If(Têtes.Count > 0, Têtes.ToArray, Nothing)
-        PlaceDansTH(TH, Ordonnée)
+        PlaceDansTH(TH, Ordonnée, Provs)
         strTypeDeTri = TabLangCur(273)
     End Sub
 
