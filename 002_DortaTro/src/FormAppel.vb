@@ -169,11 +169,14 @@ Public Class FormAppel
     End Sub
 
     ''' <summary>
-    ''' Focus leaving OK also closes the form.
+    ''' Focus leaving OK also closes the form, once: closing validates OK again.
     ''' </summary>
     Private Sub Button1_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Validated
+        If Fermée Then Exit Sub
+        Fermée = True
         Me.Close()
     End Sub
+    Private Fermée As Boolean
 
     Private Sub CentreCtrlsDeMe()
 

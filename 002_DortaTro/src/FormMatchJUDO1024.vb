@@ -112,7 +112,6 @@ Public Class FormMatchJUDO1024
 #Region "Ouverture et fermeture"
 
     Private Sub FormMatchJUDO1024_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Hide()
         ' Sized to the screen as the other scoreboards are.
         AjusteAffichage(Me)
         ' Options not set yet in this session are read as the Judo options saved them.
@@ -150,7 +149,6 @@ Public Class FormMatchJUDO1024
         RemetAZéro()
         ' A bout already played comes back as it was saved, unless only the match sheet is wanted.
         If Not FdeMatchSimple Then RemetMatchSauvé(SlotDuMatch())
-        Me.Show()
     End Sub
 
     Private Function OptionJudo(ByVal Nom As String, ByVal ParDéfaut As Integer) As Integer

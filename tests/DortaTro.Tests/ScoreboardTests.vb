@@ -1,0 +1,148 @@
+' Issue 6: the call screen and the scoreboards, driven through their own code as the sheets open
+' them (names, match number and options in the shared globals, result read back after Close).
+Public Class ScoreboardTests
+
+    Private Sub NouveauBout(ByVal Num As String)
+        SetLang(2)
+        Array.Clear(gTab, 0, gTab.Length)
+        NomduRouge = "ROUGE-FRA" : NomDuBlanc = "BLEU-BEL"
+        NomDuVainqueur = "" : NomDuPerdant = "" : PointsDuVainqueur = "" : PointsDuPerdant = ""
+        NumMatch = Num : TypTabDePoules = False : MatchAnnulé = False : AfficheFinale = ""
+        JudoTempsCombat = 240 : JudoTempsImmobIP = 20 : JudoTempsImmobWA = 10
+        intDuoNBJuges = 5 : intDuoNBdeSéries = 1 : intDuoScoreInt1déc2 = 2 : boolDuoNotesExtEnlevées = False
+    End Sub
+
+    ' Job 1: the call screen shows the called and ready pairs and writes the call file.
+    <Fact>
+    Public Sub CallScreenShowsPairsAndWritesCallFile()
+        NouveauBout("4")
+        Dim Dossier As String = Path.Combine(Path.GetTempPath(), "dt6_appel")
+        Directory.CreateDirectory(Dossier)
+        gPthFichCat = Path.Combine(Dossier, "Seniors.chp")
+        SePrépareRouge = "PRET-GER" : SePrépareBlanc = "AUSSI-ITA" : NumMatch2 = "5"
+        Dim F As New FormAppel
+        F.Show()
+        Assert.Equal("ROUGE", F.Label3.Text)
+        Assert.Equal("PRET-GER", F.Label5.Text)
+        F.Close()
+        Dim Lignes() As String = File.ReadAllLines(Path.Combine(Dossier, "Seniors.prp"))
+        Assert.Equal("Seniors$" & NumDuTapis, Lignes(0))
+        Assert.Equal({"ROUGE-FRA", "BLEU-BEL"}, {Lignes(2), Lignes(3)})
+        Assert.Equal({"PRET-GER", "AUSSI-ITA"}, {Lignes(5), Lignes(6)})
+    End Sub
+
+    ' Judo: two waza-ari make ippon; the winner, the IWYS points and the ticket go back.
+    <Fact>
+    Public Sub JudoBoutEndsWithWinnerAndTicket()
+        NouveauBout("3")
+        Dim F As New FormMatchJUDO1024CLAV
+        F.Show()
+        F.Marque(FormMatchJUDO1024.Rouge, "W", True)
+        F.Marque(FormMatchJUDO1024.Bleu, "S", True)
+        Assert.False(F.BoutFini())
+        F.Marque(FormMatchJUDO1024.Rouge, "W", True)
+        Assert.True(F.BoutFini())
+        F.Close()
+        Assert.Equal("ROUGE-FRA", NomDuVainqueur)
+        Assert.Equal("1200", PointsDuVainqueur)
+        Assert.Equal("0001", PointsDuPerdant)
+        Assert.StartsWith("Judo$1$2$0$$0$0$1$$", gTab(1603))
+    End Sub
+
+    ' The third shido is hansoku-make: the bout goes to the other side, the loser marked "H".
+    <Fact>
+    Public Sub JudoThirdShidoGivesTheBoutAway()
+        NouveauBout("1")
+        Dim F As New FormMatchJUDO1024TER
+        F.Show()
+        F.Marque(FormMatchJUDO1024.Rouge, "W", True)
+        F.Marque(FormMatchJUDO1024.Rouge, "S", True)
+        F.Marque(FormMatchJUDO1024.Rouge, "S", True)
+        Assert.Equal(FormMatchJUDO1024.Rouge, F.Vainqueur())
+        F.Marque(FormMatchJUDO1024.Rouge, "S", True)
+        Assert.Equal(FormMatchJUDO1024.Bleu, F.Vainqueur())
+        F.Close()
+        Assert.Equal("BLEU-BEL", NomDuVainqueur)
+        Assert.Equal("0103H", PointsDuPerdant)
+    End Sub
+
+    ' Osaekomi: waza-ari at JudoTempsImmobWA seconds, ippon (in its place) at JudoTempsImmobIP.
+    <Fact>
+    Public Sub JudoHoldDownScoresAtItsTimes()
+        NouveauBout("2")
+        Dim F As New FormMatchJUDO1024
+        F.Show()
+        F.BasculeImmob(FormMatchJUDO1024.Bleu)
+        For s As Integer = 1 To 10
+            F.TimerImmob_Tick(Nothing, EventArgs.Empty)
+        Next
+        Assert.Equal(1, F.WazaAris(FormMatchJUDO1024.Bleu))
+        For s As Integer = 11 To 20
+            F.TimerImmob_Tick(Nothing, EventArgs.Empty)
+        Next
+        Assert.Equal({1, 0}, {F.Ippons(FormMatchJUDO1024.Bleu), F.WazaAris(FormMatchJUDO1024.Bleu)})
+        Assert.Equal(-1, F.ImmobEnCours)
+        F.Close()
+        Assert.Equal("BLEU-BEL", NomDuVainqueur)
+    End Sub
+
+    ' Level scores at the end of time open the golden score; closed level, the bout is hikiwake.
+    <Fact>
+    Public Sub JudoLevelBoutGoesToGoldenScoreOrHikiwake()
+        NouveauBout("5")
+        JudoTempsCombat = 1
+        Dim F As New FormMatchJUDO1024
+        F.Show()
+        F.Marque(FormMatchJUDO1024.Rouge, "W", True)
+        F.Marque(FormMatchJUDO1024.Bleu, "W", True)
+        F.BasculeChronoMain()
+        F.TimerMain_Tick(Nothing, EventArgs.Empty)
+        Assert.True(F.LabGoldenScore.Visible)
+        Assert.Equal("SonFinTemps", DernierSonJoué)
+        F.DébuteGoldenScore()
+        F.Marque(FormMatchJUDO1024.Bleu, "W", True)
+        Assert.True(F.BoutFini())
+        F.Marque(FormMatchJUDO1024.Bleu, "W", False)
+        F.Close()
+        Assert.Equal("Hikiwake", NomDuVainqueur)
+    End Sub
+
+    ' Duo: marks from the mini table and the keys; the higher total wins, the marks are kept.
+    <Fact>
+    Public Sub DuoBoutEndsWithWinnerAndTicket()
+        NouveauBout("6")
+        Dim F As New FormMatchDuoDéc1024
+        F.Show()
+        For Each v As Double In {9, 8.5, 9, 9, 7.5}
+            F.MetNote(v)
+        Next
+        For Each v As Double In {8, 8, 8, 8, 8}
+            F.MetNote(v)
+        Next
+        Assert.Equal("43.0", F.FormateTotal(F.Total(FormMatchDuoDéc1024.Rouge)))
+        F.Close()
+        Assert.Equal("ROUGE-FRA", NomDuVainqueur)
+        Assert.Equal({"43.0", "40.0"}, {PointsDuVainqueur, PointsDuPerdant})
+        Assert.StartsWith("Duo$9;8.5;9;9;7.5;;|", gTab(1606))
+    End Sub
+
+    ' With the extreme marks removed a series keeps its middle marks; equal totals are hikiwake.
+    <Fact>
+    Public Sub DuoExtremeMarksAndTie()
+        NouveauBout("7")
+        boolDuoNotesExtEnlevées = True
+        Dim F As New FormMatchDuoDéc1024
+        F.Show()
+        For Each v As Double In {10, 6, 8, 8, 8}
+            F.MetNote(v)
+        Next
+        Assert.Equal(24.0, F.TotalLigne(0))
+        For Each v As Double In {8, 8, 8, 2, 9}
+            F.MetNote(v)
+        Next
+        Assert.Equal(-1, F.Vainqueur())
+        F.Close()
+        Assert.Equal("Hikiwake", NomDuVainqueur)
+    End Sub
+
+End Class
