@@ -585,13 +585,13 @@ Public Class Form1
     End Function
 
     ''' <summary>
-    ''' For a table of pools the draw is dealt pool after pool: the order of the draw goes round
-    ''' the pools (so the spread stays), and each pool's competitors follow each other from slot
-    ''' 74 on, as FormTriTabPoules2 reads them.
+    ''' For a table of pools the draw is dealt round the pools, the places taken in the order the
+    ''' draw gives them out (so the spread stays); each pool's competitors then follow each other
+    ''' from slot 74 on, as FormTriTabPoules2 reads them.
     ''' </summary>
     Private Sub RangeEnPoules()
         Dim Tirés As New List(Of String)
-        For p = 1 To ModTirage.TailleDuTableau(nConcurrents)
+        For Each p In ModTirage.OrdreDesPlaces(ModTirage.TailleDuTableau(nConcurrents))
             If Trim(tabTri64(p)) <> "" Then Tirés.Add(tabTri64(p))
         Next
         Dim Sig As String = Trim(gTab(9))

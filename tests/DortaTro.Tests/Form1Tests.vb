@@ -208,4 +208,17 @@ Public Class Form1Tests
             Assert.Equal("Abel-FRA", File.ReadAllLines(ApplicationDirEtFile)(10))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub A_pool_draw_fills_each_pool_to_its_size_and_parts_one_provenance()
+        Using f = NewForm1()
+            NewCategory(f, "A-FRA", "B-FRA", "C-BEL", "D-BEL", "E-GER", "F-ITA", "G-ESP")
+            Assert.True(f.ChoisitTableauDePoules("43", False))
+            Assert.True(f.FaitLeTirage())
+            Dim Poule1 = gTab.Skip(TIRAGEdeb).Take(4).ToArray(), Poule2 = gTab.Skip(TIRAGEdeb + 4).Take(3).ToArray()
+            Assert.Equal(7, Poule1.Concat(Poule2).Where(Function(n) n <> "").Distinct().Count())
+            Assert.Equal(1, Poule1.Count(Function(n) n.EndsWith("FRA")))
+            Assert.Equal("", gTab(TIRAGEdeb + 7))
+        End Using
+    End Sub
 End Class
