@@ -178,7 +178,8 @@ Partial Public Class FormMatchNewaza1024
     Private Sub FormMatchNewaza1024_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Const vrai As Boolean = True
         Const faux As Boolean = False
-        ' Layout happens while the form is hidden, and it is shown only at the end.
+        ' Layout happens while the form is hidden; Show/ShowDialog shows it once Load ends (a Show
+        ' here, once AjusteAffichage has maximized the form, never returns under Mono).
         Me.Hide()
         ValeurDuIppon = "99" : intValeurDuIppon = 99
         Call AjusteAffichage(Me)
@@ -368,7 +369,6 @@ Partial Public Class FormMatchNewaza1024
         PictureCartonB.Visible = faux
         PictureCartonR.Visible = faux
         Call Centrage2020()
-        Me.Show()
 
     End Sub
 
