@@ -247,7 +247,9 @@ Public Class Form1
     ''' that folder.
     ''' </summary>
     Private Sub MenuSafe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSafe.Click
-        If gPthFichCat <> "" Then SauveDansSafe()
+        ' SauveDansSafe leaves gPthFichCat on the safe folder; the category stays where it is.
+        Dim Fich As String = gPthFichCat
+        If Fich <> "" Then SauveDansSafe() : gPthFichCat = Fich
         Dim Dossier As String = My.Computer.FileSystem.SpecialDirectories.Desktop & "\DortatroSafe"
         If System.IO.Directory.Exists(Dossier) AndAlso MsgBox(TabLangCur(323), MsgBoxStyle.YesNo, "DortaTro") = MsgBoxResult.Yes Then
             Dim Dlg As New OpenFileDialog

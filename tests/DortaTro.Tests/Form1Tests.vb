@@ -206,6 +206,7 @@ Public Class Form1Tests
             Dialogs.AnswerDialogs(Sub() SauveDansSafe())
             Assert.Equal(1903, File.ReadAllLines(ApplicationDirEtFile).Length)
             Assert.Equal("Abel-FRA", File.ReadAllLines(ApplicationDirEtFile)(10))
+            File.Delete(ApplicationDirEtFile)
         End Using
     End Sub
 
