@@ -523,17 +523,16 @@ Public Class Form1
         Return True
     End Function
 
-    ' A signature of pools for n competitors: 2, 4, 8 or 16 pools of at most 5, largest first.
+    ' The first signature of pools that CodeOK knows (first list, then second) whose pools hold
+    ' the n competitors, or "" when there is none.
     Private Function SignatureProposée(ByVal n As Integer) As String
-        Dim NbPoules As Integer = 2
-        While n > NbPoules * 5 And NbPoules < 16
-            NbPoules *= 2
-        End While
-        Dim S As String = ""
-        For p = 0 To NbPoules - 1
-            S &= CStr(n \ NbPoules + If(p < n Mod NbPoules, 1, 0))
+        For Each Tb In {SingnaturesDeTabDePoulesOption1, SingnaturesDeTabDePoulesOption2}
+            For i = 0 To UBound(Tb)
+                Dim Code As String = Tb(i, 0)
+                If Code <> "" AndAlso Code.Sum(Function(c) Val(c)) = n Then Return Code
+            Next
         Next
-        Return S
+        Return ""
     End Function
 
     Private Sub DemandeTableauDePoules(ByVal Avec1ersEt2èmes As Boolean)
