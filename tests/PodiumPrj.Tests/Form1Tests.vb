@@ -188,15 +188,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Button3_prints_the_ranks_listing()
+    Public Sub Button3_prints_the_ranks_listing_or_says_there_is_no_printer()
         Dim docs = NewDir()
         File.WriteAllLines(Path.Combine(docs, "PrintPodiumFile.txt"), Enumerable.Range(1, 150).Select(Function(i) "1 : NOM " & i))
         Module1.PathDocAimprimer = docs
         Using f As New Form1
             Dim apercu As New Drawing.Printing.PreviewPrintController
             f.PrintDocument1.PrintController = apercu
-            Invoke(f, "Button3_Click")
-            Assert.True(apercu.GetPreviewPageInfo().Length >= 2)
+            Dialogs.Shown.Clear()
+            Dialogs.AnswerDialogs(Sub() Invoke(f, "Button3_Click"))
+            ' Mono prints, even to a preview, only with a printer installed (e.g. the CUPS-PDF one).
+            If Drawing.Printing.PrinterSettings.InstalledPrinters.Count = 0 Then
+                Assert.Contains(Dialogs.Shown, Function(s) s.Contains("No printers"))
+            Else
+                Assert.True(apercu.GetPreviewPageInfo().Length >= 2)
+            End If
         End Using
     End Sub
 
