@@ -7,7 +7,7 @@ Public Class ScoreboardTests
         Array.Clear(gTab, 0, gTab.Length)
         NomduRouge = "ROUGE-FRA" : NomDuBlanc = "BLEU-BEL"
         NomDuVainqueur = "" : NomDuPerdant = "" : PointsDuVainqueur = "" : PointsDuPerdant = ""
-        NumMatch = Num : TypTabDePoules = False : MatchAnnulé = False : AfficheFinale = ""
+        NumMatch = Num : TypTabDePoules = False : MatchAnnulé = False : AfficheFinale = "" : chTicketTestRetB = ""
         JudoTempsCombat = 240 : JudoTempsImmobIP = 20 : JudoTempsImmobWA = 10
         intDuoNBJuges = 5 : intDuoNBdeSéries = 1 : intDuoScoreInt1déc2 = 2 : boolDuoNotesExtEnlevées = False
     End Sub
@@ -143,6 +143,69 @@ Public Class ScoreboardTests
         Assert.Equal(-1, F.Vainqueur())
         F.Close()
         Assert.Equal("Hikiwake", NomDuVainqueur)
+    End Sub
+
+    ' A click on a scoreboard label as the mouse gives it (the handlers read the button of the event
+    ' or, as Control.MouseButtons, none, which they take as a left click).
+    Private Sub Clic(ByVal F As Form, ByVal Nom As String, Optional ByVal Bouton As MouseButtons = MouseButtons.Left)
+        Dim C As Control = F.Controls.Find(Nom, True)(0)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(C, New Object() {New MouseEventArgs(Bouton, 1, 2, 2, 0)})
+    End Sub
+
+    ' Ne-waza: the 1 to 5 point labels count actions (right click takes one back); points decide.
+    <Fact>
+    Public Sub NewazaBoutEndsWithWinnerAndTicket()
+        NouveauBout("8")
+        NewazaTpsCombat = 360 : NewazaTpsMédic = 120 : b_Equipe = False : b_Equipe_NW = False
+        Dim F As New FormMatchNewaza1024
+        F.Show()
+        Clic(F, "LabPts3Red") : Clic(F, "LabPts3Red")
+        Clic(F, "LabPts2Blue") : Clic(F, "LabPts4Blue") : Clic(F, "LabPts4Blue", MouseButtons.Right)
+        F.Close()
+        Assert.Equal("ROUGE-FRA", NomDuVainqueur)
+        Assert.Equal({"6", "2"}, {PointsDuVainqueur, PointsDuPerdant})
+        Assert.StartsWith("  6  2000000", gTab(1608))
+    End Sub
+
+    ' Level points: the advantages decide the winner shown; closed level, the bout is hikiwake.
+    <Fact>
+    Public Sub NewazaAdvantagesDecideLevelPoints()
+        NouveauBout("9")
+        b_Equipe = False : b_Equipe_NW = False
+        Dim F As New FormMatchNewaza1024
+        F.Show()
+        Clic(F, "LabPts2Red") : Clic(F, "LabPts2Blue") : Clic(F, "LabPtsAVBlue")
+        Dim Gagnant As Object = GetType(FormMatchNewaza1024).GetMethod("WinIs_0Egal_1Red_2Blue_3NbAVRed_4NbAVBlue", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, Nothing)
+        Assert.Equal(4, Gagnant)
+        F.Close()
+        Assert.Equal("Hikiwake", NomDuVainqueur)
+    End Sub
+
+    ' Fighting (FR board): red's ippon of part 1 as a click leaves it (1 mark, 2 points) wins.
+    <Fact>
+    Public Sub FightingBoutEndsWithWinnerAndTicket()
+        NouveauBout("11")
+        FightTempsCombat = 180 : FightTempsMédical = 120 : b_Equipe = False
+        Dim F As New FormMatchFighting1024
+        F.Show()
+        F.LabIpponREDPart1.Text = "1" : F.LabPTSRED.Text = "2"
+        F.Close()
+        Assert.Equal("ROUGE-FRA", NomDuVainqueur)
+        Assert.Contains("$Fighting$", gTab(1611))
+    End Sub
+
+    ' Team match (EU board): the bouts won by each team are counted from the bout buttons.
+    <Fact>
+    Public Sub TeamBoutsCountVictoriesPerTeam()
+        NouveauBout("12")
+        b_Equipe = True
+        Dim F As New FormMatchFightingBIS
+        F.Show()
+        F.Cbt1.BackColor = Drawing.Color.Red : F.Cbt2.BackColor = Drawing.Color.RoyalBlue : F.Cbt3.BackColor = Drawing.Color.Red
+        Dim Compte = Function(Nom As String) CInt(GetType(FormMatchFightingBIS).GetMethod(Nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, Nothing))
+        Assert.Equal({2, 1}, {Compte("nb_Vict_R"), Compte("nb_Vict_B")})
+        F.Close()
+        b_Equipe = False
     End Sub
 
 End Class
