@@ -204,4 +204,6 @@ Partial Class Form64RI
     Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox176 As System.Windows.Forms.TextBox
     Private components As System.ComponentModel.IContainer
+    Friend WithEvents TextBox197 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox198 As System.Windows.Forms.TextBox
 End Class

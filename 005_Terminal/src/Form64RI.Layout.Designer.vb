@@ -204,6 +204,8 @@ Partial Class Form64RI
         Me.TextBox194 = Me.NouvelleCase("TextBox194", 1098, 192)
         Me.TextBox195 = Me.NouvelleCase("TextBox195", 1098, 218)
         Me.TextBox196 = Me.NouvelleCase("TextBox196", 1098, 244)
+        Me.TextBox197 = Me.NouvelleCase("TextBox197", 1098, 270)
+        Me.TextBox198 = Me.NouvelleCase("TextBox198", 1098, 296)
         Me.ButRéseau = New System.Windows.Forms.Button() : Me.ButRéseau.Text = "Réseau"
         Me.ButRéseau.Name = "ButRéseau" : Me.ButRéseau.Location = New System.Drawing.Point(4, 4) : Me.ButRéseau.Size = New System.Drawing.Size(150, 20)
         Me.Controls.Add(Me.ButRéseau)

@@ -157,4 +157,36 @@ Partial Class FormTABINT128B
     Friend WithEvents TextBox99 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox100 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox101 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox128 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox131 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox132 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox133 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox134 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox135 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox136 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox137 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox138 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox139 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox140 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox141 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox142 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox143 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox144 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox145 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox210 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox211 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox212 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox213 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox214 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox215 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox216 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox217 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox280 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox281 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox282 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox283 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox284 As System.Windows.Forms.TextBox
 End Class

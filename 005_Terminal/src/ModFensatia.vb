@@ -53,7 +53,8 @@ Module ModFensatia
 
     ''' <summary>
     ''' Joue un son WAV (le flux d'une ressource, ou le chemin d'un fichier), comme PlaySound de
-    ''' winmm : fdwSound 0 (SND_SYNC) attend la fin du son, 1 (SND_ASYNC) rend la main aussitôt.
+    ''' winmm. Le son est joué dans son propre fil (SoundPlayer.Play) quel que soit fdwSound : sous
+    ''' Mono, sans carte son, PlaySync ne rend jamais la main et bloquerait la chambre d'appel.
     ''' </summary>
     Public Function PlaySound(ByVal Son As Object, ByVal hmod As Integer, ByVal fdwSound As Integer) As Boolean
         Dim Lecteur As System.Media.SoundPlayer
@@ -63,11 +64,7 @@ Module ModFensatia
         Else
             Lecteur = New System.Media.SoundPlayer(CStr(Son))
         End If
-        If (fdwSound And 1) = 1 Then
-            Lecteur.Play()
-        Else
-            Lecteur.PlaySync()
-        End If
+        Lecteur.Play()
         Return True
     End Function
 
