@@ -97,8 +97,10 @@ Partial Public Class Form1
         For Each Chemin In ChpsDuDossier(Dossier)
             Dim TbChp() As String = File.ReadAllLines(Chemin)
             If Trim(TbChp(2)) = "" Then TbChp(2) = IO.Path.GetFileNameWithoutExtension(TbChp(1))
+            ' SortiesCats laisse PathSlash vide pour un chp sans code de tableau.
+            ModSorties.PathSlash = ""
             ModSorties.SortiesCats(TbChp, TbChp(3), TbChp(2), TbChp(0), TbChp(4), Chemin)
-            Crées &= ModSorties.PathSlash & Chr(13)
+            If ModSorties.PathSlash <> "" Then Crées &= ModSorties.PathSlash & Chr(13)
         Next
         MsgBox(TabLangCur(292) & Chr(13) & Crées)
     End Sub
