@@ -189,8 +189,11 @@ Public Class Form1
     ''' </summary>
     Public Sub CréeCatégorie(ByVal Fichier As String)
         gPthFichCat = Fichier
-        gNomFichCat = SansPath(Fichier)
+        gNomFichCat = System.IO.Path.GetFileName(Fichier)
         gTab(1) = Fichier
+        ' A category left without a name takes the file's, as FormRequête proposes it.
+        If Trim(gTab(2)) = "" Then gTab(2) = System.IO.Path.GetFileNameWithoutExtension(Fichier)
+        NomCat = gTab(2)
         gTab(4) = DateSysVersAAAAMMJJHHMMSS(Now.ToString)
         If Trim(gTab(5)) = "" Then gTab(5) = "1"
         RemplitTab2()
@@ -216,7 +219,7 @@ Public Class Form1
     ''' opened only if the user says so.
     ''' </summary>
     Public Sub OuvreCatégorie(ByVal Fich As String)
-        If LCase(ExtFich(SansPath(Fich))) <> "chp" OrElse System.IO.File.ReadAllLines(Fich).Length <> gTabfin + 1 Then
+        If LCase(System.IO.Path.GetExtension(Fich)) <> ".chp" OrElse System.IO.File.ReadAllLines(Fich).Length <> gTabfin + 1 Then
             If MsgBox(TabLangCur(231), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "DortaTro") <> MsgBoxResult.Yes Then Exit Sub
         End If
         MetFichDansgTab(Fich)
@@ -224,7 +227,7 @@ Public Class Form1
             If gTab(i) Is Nothing Then gTab(i) = ""
         Next
         gPthFichCat = Fich
-        gNomFichCat = SansPath(Fich)
+        gNomFichCat = System.IO.Path.GetFileName(Fich)
         Title = gTab(0) : NomCat = gTab(2) : CompetitionType = gTab(5)
         strCodeDuTableauDePoulesEnCours = If(EstTableauDePoules(), Trim(gTab(9)), "")
         gTabAvant = Nothing : gTabAnnulé = Nothing
