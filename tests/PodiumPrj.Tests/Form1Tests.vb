@@ -51,12 +51,15 @@ Public Class Form1Tests
     ' Runs a job, choosing OK in the folder dialog (on the folder it starts from) and closing every other modal window.
     Friend Shared Sub AvecDialogues(action As Action)
         Dim t As New Timer With {.Interval = 100}
+        Dim vus As New Dictionary(Of Form, Integer)
         AddHandler t.Tick, Sub()
                                For Each w As Form In Application.OpenForms.Cast(Of Form).ToList()
                                    If Not w.Modal Then Continue For
                                    Dim ok = w.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
                                    If w.Controls.OfType(Of TreeView).Any() AndAlso ok IsNot Nothing Then
-                                       ok.PerformClick()
+                                       ' The dialog selects its starting folder once shown; OK comes a few ticks later.
+                                       vus(w) = If(vus.ContainsKey(w), vus(w), 0) + 1
+                                       If vus(w) >= 4 Then ok.PerformClick()
                                    Else
                                        Dim msg = w.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                        Dialogs.Shown.Add(w.Text & "|" & If(msg Is Nothing, "", CStr(msg.GetValue(w))))
