@@ -39,4 +39,11 @@ Partial Module ModInit
     ''' </summary>
     Public FrmEncoursImp As Object
 
+    ''' <summary>
+    ''' Every text box of the 128 table (FormTABINT128, then its halves A and B) and their names,
+    ''' in the same order, as FormTABINT128's Load lists them for its print.
+    ''' </summary>
+    Public TabCtrls128MAB() As Control
+    Public TabCtrls128MABNoms() As String
+
 End Module

@@ -159,22 +159,27 @@ Module ModPoules
 
     ''' <summary>
     ''' Between two competitors level on victories, the winner of their bout gets one victory
-    ''' more; the ranking is then sorted again.
+    ''' more; the ranking is then sorted again. The victories are counted in halves here, so
+    ''' that this one never puts him above a competitor who had more.
     ''' </summary>
     Sub Met1VictDePlusAuVainqDeMemeNiveau(ByVal Tb(,) As String)
         Dim i As Integer
-        Dim Fait As Boolean
+        Dim Niveau(UBound(Tb, 1)) As Double
+        For i = 0 To UBound(Tb, 1)
+            Niveau(i) = Val(Tb(i, 1))
+            Tb(i, 1) = CStr(2 * Niveau(i))
+        Next
         For i = 0 To UBound(Tb, 1) - 1
-            If Trim(Tb(i, 0) & "") <> "" And Trim(Tb(i + 1, 0) & "") <> "" And Val(Tb(i, 1)) = Val(Tb(i + 1, 1)) Then
+            If Trim(Tb(i, 0) & "") <> "" And Trim(Tb(i + 1, 0) & "") <> "" And Niveau(i) = Niveau(i + 1) Then
                 Dim V As String = VainqueurEntre(Trim(Tb(i, 0)), Trim(Tb(i + 1, 0)))
                 If V = Trim(Tb(i, 0)) Then
-                    Tb(i, 1) = CStr(Val(Tb(i, 1)) + 1) : Fait = True
+                    Tb(i, 1) = CStr(Val(Tb(i, 1)) + 1)
                 ElseIf V = Trim(Tb(i + 1, 0)) Then
-                    Tb(i + 1, 1) = CStr(Val(Tb(i + 1, 1)) + 1) : Fait = True
+                    Tb(i + 1, 1) = CStr(Val(Tb(i + 1, 1)) + 1)
                 End If
             End If
         Next
-        If Fait Then TrieTabDécisionPouleParNbDeVictoires(Tb)
+        TrieTabDécisionPouleParNbDeVictoires(Tb)
     End Sub
 
     ''' <summary>
@@ -272,7 +277,7 @@ Module ModPoules
         Dim Taille As Integer = CInt(Val(Mid(strCodeDuTableauDePoulesEnCours, n, 1)))
         Dim Tb(Math.Max(Taille, 6)) As String
         Dim i As Integer
-        For i = 1 To UBound(Tb)
+        For i = 0 To UBound(Tb)
             Tb(i) = ""
         Next
         For i = 1 To Taille

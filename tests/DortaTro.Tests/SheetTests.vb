@@ -1,0 +1,204 @@
+Imports System.Reflection
+
+' The jobs of the bracket and pool sheets, through the sheets' own handlers and the modules they
+' call. The forms are built but not shown; their boxes hold what the sheet would show.
+Public Class SheetTests
+
+    Const Vide As String = "- - - - - - - - - - - - - - - - -"
+
+    ' A category file with gTab as the sheets find it when the main window opens them.
+    Private Shared Function NewCategory(Code As String, Discipline As String) As String
+        Dim d = Path.Combine(Path.GetTempPath(), "dortatro_sheets_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(d)
+        Dim Fich = Path.Combine(d, "cat.chp")
+        SetLang(1)
+        ReDim gTab(1902)
+        For i = 0 To 1902
+            gTab(i) = ""
+        Next
+        gTab(0) = "Open" : gTab(2) = "M-66" : gTab(3) = Code : gTab(5) = Discipline
+        File.WriteAllLines(Fich, gTab)
+        gPthFichCat = Fich
+        Title = gTab(0) : NomCat = gTab(2)
+        strCodeDuTableauDePoulesEnCours = ""
+        int_num_de_Poule_en_cours = 0
+        Return Fich
+    End Function
+
+    Private Shared Sub Click(f As Object, Handler As String, Ctrl As String)
+        Dim c = CType(f, Form).Controls.Find(Ctrl, True)(0)
+        f.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, {c, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Box(f As Form, n As Integer) As String
+        Return f.Controls.Find("TextBox" & n, True)(0).Text
+    End Function
+
+    Private Shared Sub SetBox(f As Form, n As Integer, Texte As String)
+        f.Controls.Find("TextBox" & n, True)(0).Text = Texte
+    End Sub
+
+    ' Job 1: a bye goes through by itself: the competitor takes the winner box, the empty place
+    ' goes to the repechage box of the bout, and the result reaches the file.
+    <Fact>
+    Public Sub A_bye_advances_into_the_next_round_and_the_file()
+        Dim Fich = NewCategory("84", "1")
+        Using f As New Form8DR
+            SetBox(f, 1, "AUBERT") : SetBox(f, 2, Vide)
+            Click(f, "Label1_Click", "Label1")
+            Assert.Equal("AUBERT", Box(f, 9))
+            Assert.Equal(Vide, Box(f, 16))
+            Assert.Equal("xxxxx / xxxxx", Box(f, 22))
+        End Using
+        Dim L = File.ReadAllLines(Fich)
+        Assert.Equal({"AUBERT", Vide, "AUBERT"}, L.Skip(801).Take(3).ToArray())
+    End Sub
+
+    ' Job 2: a double-click moves the competitor into the next round box of his pair.
+    <Fact>
+    Public Sub Double_click_moves_a_competitor_to_the_next_round()
+        NewCategory("163", "1")
+        Using f As New Form64DRF
+            SetBox(f, 5, "BRUN")
+            Click(f, "TextBox5_DoubleClick", "TextBox5")
+            Assert.Equal("BRUN", Box(f, 67))
+        End Using
+    End Sub
+
+    ' Job 3: a bout between two competitors opens the call screen and the scoreboard; what the
+    ' scoreboard decides comes back into the winner and score boxes.
+    <Fact>
+    Public Sub A_bout_played_on_the_scoreboard_comes_back_into_the_sheet()
+        NewCategory("84", "1")
+        Using f As New Form8DR
+            SetBox(f, 3, "CARON") : SetBox(f, 4, "DUVAL")
+            Dim Avant = Shown.Count
+            AnswerDialogs(Sub() Click(f, "Label2_Click", "Label2"))
+            Assert.True(Shown.Count >= Avant + 2)
+            Assert.Equal(NomDuVainqueur, Box(f, 10))
+            Assert.Equal(PointsDuVainqueur & " / " & PointsDuPerdant, Box(f, 23))
+        End Using
+    End Sub
+
+    ' Job 4: in the double repechage, a quarter-final sends its loser and those the winner beat
+    ' before into the repechage boxes named by the bout.
+    <Fact>
+    Public Sub Quarter_final_fills_the_repechage_from_the_winners_victims()
+        NewCategory("643", "1")
+        Using f As New Form64DRF
+            Dim Rep = f.GetType().GetField("frmRep", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+            ' Box 1 beat 2 (round of 64), 65 beat 66 (32), 97 beat 98 (16); the quarter-final has
+            ' a bye in box 114.
+            SetBox(f, 1, "ARNAUD") : SetBox(f, 2, "BLANC") : SetBox(f, 65, "ARNAUD")
+            SetBox(f, 66, "COLIN") : SetBox(f, 97, "ARNAUD") : SetBox(f, 98, "DENIS")
+            SetBox(f, 113, "ARNAUD") : SetBox(f, 114, Vide)
+            AnswerDialogs(Sub() Click(f, "Label57_Click", "Label57"))
+            Assert.Equal("ARNAUD", Box(f, 121))
+            Assert.Equal({"BLANC", "COLIN", "DENIS", Vide}, {Box(Rep, 1), Box(Rep, 2), Box(Rep, 10), Box(Rep, 18)})
+        End Using
+    End Sub
+
+    ' Job 4, simple repechage: a semi-final sends the winner's four victims and its loser.
+    <Fact>
+    Public Sub Semi_final_of_the_simple_repechage_fills_five_boxes()
+        NewCategory("644", "1")
+        Using f As New Form64SRF
+            Dim Rep = f.GetType().GetField("frmRep", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+            SetBox(f, 1, "A") : SetBox(f, 2, "B") : SetBox(f, 65, "A") : SetBox(f, 66, "C")
+            SetBox(f, 97, "A") : SetBox(f, 98, "D") : SetBox(f, 113, "A") : SetBox(f, 114, "E")
+            SetBox(f, 121, "A") : SetBox(f, 122, Vide)
+            AnswerDialogs(Sub() Click(f, "Label61_Click", "Label61"))
+            Assert.Equal({"B", "C", "D", "E", Vide}, {Box(Rep, 1), Box(Rep, 2), Box(Rep, 6), Box(Rep, 10), Box(Rep, 14)})
+        End Using
+    End Sub
+
+    ' Job 5: the pool is ranked on victories, and the ranking boxes name the places.
+    <Fact>
+    Public Sub Pool_ranking_orders_by_victories()
+        NewCategory("30", "3")
+        Using f As New Form3
+            EffaceCTRLTEXTES(f)
+            SetBox(f, 1, "ALLARD") : SetBox(f, 2, "BERNARD") : SetBox(f, 3, "CHEVAL")
+            ' Bouts 1-2, 3-1, 2-3: BERNARD wins two, CHEVAL one, ALLARD none.
+            For Each c In {7, 8, 18}
+                SetBox(f, c, "0")
+            Next
+            For Each c In {12, 13, 17}
+                SetBox(f, c, "1")
+            Next
+            For Each c In {37, 38, 42, 43, 47, 48}
+                SetBox(f, c, "5")
+            Next
+            Click(f, "LabCalc_Click", "LabCalc")
+            Assert.Equal({"BERNARD", "CHEVAL", "ALLARD"}, {Box(f, 85), Box(f, 86), Box(f, 87)})
+        End Using
+    End Sub
+
+    ' The rules of the ranking: victories, then full ippons, then points; two level on
+    ' victories are split by their own bout; places shared by several are not ranked.
+    <Fact>
+    Public Sub Ranking_rules_tie_break_on_the_bout_between_them()
+        NewCategory("40", "3")
+        gTab(801) = "ROUX" : gTab(802) = "SOREL" : gTab(803) = "0" : gTab(804) = "1"
+        Dim Tb(,) As String = {{"ROUX", "2", "0", "30"}, {"SOREL", "2", "0", "20"}, {"TANG", "3", "0", "10"}, {"UBAC", "0", "0", "0"}}
+        TrieTabDécisionPouleParNbDeVictoires(Tb)
+        Assert.Equal("TANG", Tb(0, 0))
+        Assert.Equal("ROUX", Tb(1, 0))
+        Met1VictDePlusAuVainqDeMemeNiveau(Tb)
+        Assert.Equal({"TANG", "SOREL", "ROUX", "UBAC"}, Enumerable.Range(0, 4).Select(Function(i) Tb(i, 0)).ToArray())
+        Assert.Equal("2", chPlaceDuNom(Tb, "SOREL"))
+        Assert.Equal("1003", Met0auxDoublés("1223"))
+    End Sub
+
+    ' Job 5, table of pools: each pool of the code has its own draw slots, and a pool sheet
+    ' keeps its pool in its own slot, which the table of pools reads back.
+    <Fact>
+    Public Sub Pools_of_a_table_read_their_draw_and_keep_their_ranking()
+        NewCategory("", "3")
+        strCodeDuTableauDePoulesEnCours = "45"
+        For i = 0 To 8
+            gTab(74 + i) = "N" & i
+        Next
+        Assert.Equal({"", "N4", "N5", "N6", "N7", "N8"}, arrayTabTirageDePouleN(2).Take(6).ToArray())
+        int_num_de_Poule_en_cours = 2
+        Assert.Equal(78, intINDtirage())
+        Using f As New Form5spécial
+            SetBox(f, 85, "N6") : SetBox(f, 86, "N4")
+            Dim Ch As String = f.ChSavePoule4PourTableauDePoules()
+            Assert.Equal("N4", TabFormaté(Split(Ch, "@"))(8))
+        End Using
+    End Sub
+
+    ' Job 6: the final ranking of a pool table sheet goes to slots 1500 on when it closes.
+    <Fact>
+    Public Sub Final_ranking_written_to_slots_1500()
+        Dim Fich = NewCategory("50", "3")
+        Using f As New Form5spécial
+            For k = 1 To 5
+                SetBox(f, 84 + k, "P" & k)
+            Next
+            f.GetType().GetMethod("Form5spécial_FormClosed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, Nothing})
+        End Using
+        Assert.Equal({"P1", "P2", "P3", "P4", "P5"}, File.ReadAllLines(Fich).Skip(1500).Take(5).ToArray())
+    End Sub
+
+    ' An absent competitor loses his pool bouts without a bout; a bout with an empty box is not
+    ' played; the loser of a pair is the one that is not its winner.
+    <Fact>
+    Public Sub Absent_and_empty_boxes_in_pools()
+        NewCategory("30", "3")
+        Using f As New Form3
+            EffaceCTRLTEXTES(f)
+            SetBox(f, 1, "XXXXX") : SetBox(f, 2, "BOYER") : SetBox(f, 3, "")
+            Dim Tb(,) As Integer = {{1, 2, 7, 12, 37, 42}, {3, 1, 17, 8, 47, 38}}
+            ScanPourX(Tb, f)
+            Assert.Equal({"0", "1", "xxxxx"}, {Box(f, 7), Box(f, 12), Box(f, 37)})
+            Assert.Equal("", Box(f, 17))
+            LanceMatchPoule(2, f, Tb)
+            Assert.Equal("", NomDuVainqueur)
+        End Using
+        Assert.Equal("B", renvoieIntru("A", "A", "B"))
+        Assert.Equal("C", renvoieIntru("D", "C", "D"))
+    End Sub
+
+End Class
