@@ -194,4 +194,109 @@ Public Class OutputTests
         Dans_Tb_Enlève_la_colonne_ligue_si_tous_de_la_même_ligue(Tb)
         Assert.Equal({"M66$DUPONT$FRA$Club A", "M66$MARTIN$BEL$Club B"}, Tb)
     End Sub
+    ' The program opens its templates as folder & "\Tables\DocTab8.odt". Without MONO_IOMAP, Mono
+    ' reads that path in some calls as a file named "bin\Tables\DocTab8.odt" beside the folder and
+    ' in others as Tables/DocTab8.odt: the template is put in both places for the run (xunit runs
+    ' a shadow copy of the program; the template comes from the build's folder). Returns the
+    ' text the stand-in writes beside the template when the document is shown.
+    Private Shared Function Modèle(Nom As String) As Func(Of String())
+        Dim Dossier = Path.GetDirectoryName(GetType(ModuleOOo).Assembly.Location)
+        Dim Source = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tables", Nom)
+        Dim Copies = {Dossier & "\Tables\" & Nom, Path.Combine(Dossier, "Tables", Nom)}
+        Directory.CreateDirectory(Path.Combine(Dossier, "Tables"))
+        For Each c In Copies
+            File.Copy(Source, c, True)
+            File.Delete(c & ".txt")
+        Next
+        Return Function() File.ReadAllLines(Copies.First(Function(c) File.Exists(c & ".txt")) & ".txt")
+    End Function
+
+    ' The entries of a sheet of 8 as FormTABINT8 gives them: names 1-8, the podium 26-33, their
+    ' countries from 34 and 42.
+    Private Shared Function Feuille8() As String()
+        Dim tbw(64) As String
+        For i = 1 To 64 : tbw(i) = "" : Next
+        For i = 1 To 8
+            tbw(i) = Split(Noms8(i - 1), "-")(0)
+            tbw(i + 33) = Split(Noms8(i - 1), "-")(1)
+        Next
+        tbw(26) = tbw(1) : tbw(42) = "FRA"
+        Return tbw
+    End Function
+
+    ' Job 4, OpenOffice: the bracket document's frames "id1".. receive the names and the flags.
+    <Fact>
+    Public Sub Bracket_document_through_OpenOffice_fills_the_frames()
+        SetLang(eLang.Fr)
+        Dim Lu = Modèle("DocTab8.odt")
+        Dialogs.Shown.Clear()
+        Dialogs.AnswerDialogs(Sub() ModuleOOo.AfficheTABOOo(Feuille8(), 8))
+        Assert.Empty(Dialogs.Shown)
+        Dim L = Lu()
+        Assert.StartsWith("Frame1" & vbTab & " DUPONT Jean" & vbTab & "[image: ", L(0))
+        Assert.EndsWith("fr.gif]", L(0))
+        Assert.Equal("Frame2" & vbTab & " MARTIN Paul", Split(L(1), vbTab & "[")(0))
+        Assert.Equal("Frame9" & vbTab & "", L(8))
+    End Sub
+
+    ' Job 4, Word: the same entries go into the text boxes of the Word template.
+    <Fact>
+    Public Sub Bracket_document_through_Word_fills_the_text_boxes()
+        SetLang(eLang.Fr)
+        Dim Lu = Modèle("DocTab8.doc")
+        Dialogs.AnswerDialogs(Sub() ModuleTABINT.AfficheTABWORD(Feuille8(), 8))
+        Dim L = Lu()
+        Assert.StartsWith("TextBox1" & vbTab & " DUPONT Jean" & vbTab & "[image: ", L(0))
+        Assert.Equal("TextBox3" & vbTab & " SATO Ken", Split(L(2), vbTab & "[")(0))
+    End Sub
+
+    ' Job 4: a template that is missing is named in the message, and nothing is written.
+    <Fact>
+    Public Sub Bracket_document_without_its_template_says_which_is_missing()
+        SetLang(eLang.Fr)
+        Dialogs.Shown.Clear()
+        Dialogs.AnswerDialogs(Sub() ModuleOOo.AfficheTABOOo(Feuille8(), 16))
+        Assert.Contains(Dialogs.Shown, Function(s) s.Contains(TabLangCur(224)) And s.Contains("DocTab16.odt"))
+    End Sub
+    ' Runs a print of a sheet: the report viewer (Form2) it opens is read, then closed; Dialogs
+    ' answers the other modal forms.
+    Private Shared Function TexteDuViewer(Action As Action) As String
+        Dim Texte As String = Nothing
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                                   Dim v = TryCast(f, Form2)
+                                   If v IsNot Nothing AndAlso v.Modal Then Texte = v.CrystalReportViewer1.Controls(0).Text : v.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            Dialogs.AnswerDialogs(Action)
+        Finally
+            t.Stop() : t.Dispose()
+        End Try
+        Return Texte
+    End Function
+
+    ' Job 1: the print icon of a sheet shows its report with the names and results of the sheet;
+    ' in trial mode it only says that the function is for registered users.
+    <Fact>
+    Public Sub Print_icon_of_a_sheet_shows_its_names_in_the_viewer()
+        SetLang(eLang.Fr)
+        MetFichDansgTab(Chp(NewDir(), "M-66", "84", Noms8))
+        Using f As New Form8DR
+            Invoke(f, "Form8DR_Load")
+            Dim Texte = TexteDuViewer(Sub() Invoke(f, "PictureBox1_Click"))
+            Assert.Contains("SATO Ken-JPN-TOK-Club C", Texte)
+            Assert.Contains(TabLangCur(52), Texte)
+            ModeEssai = True
+            Try
+                Dialogs.Shown.Clear()
+                Assert.Null(TexteDuViewer(Sub() Invoke(f, "PictureBox1_Click")))
+                Assert.Contains(Dialogs.Shown, Function(s) s.Contains(TabLangCur(210)))
+            Finally
+                ModeEssai = False
+            End Try
+        End Using
+    End Sub
 End Class
