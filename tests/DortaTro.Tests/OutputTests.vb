@@ -299,4 +299,29 @@ Public Class OutputTests
             End Try
         End Using
     End Sub
+    ' Job 3: FormReqRGC keeps the header and footer of the grade-championship report, and the
+    ' report that ImprR builds for a sheet (as its RGC label does) shows them with the names.
+    <Fact>
+    Public Sub Grade_championship_report_has_the_header_and_footer_of_FormReqRGC()
+        SetLang(eLang.Fr)
+        MetFichDansgTab(Chp(NewDir(), "M-66", "84", Noms8))
+        NomCat = "M-66" : Title = "Open de Paris" : nConcurrents = 8
+        EraseTypTabDefault() : TypTabR84 = True
+        Using r As New FormReqRGC
+            Invoke(r, "FormReqRGC_Load")
+            r.TextBox1.Text = "Ligue IDF"
+            r.TextBox4.Text = "Pied RGC"
+            Invoke(r, "ButOK_Click")
+        End Using
+        Assert.Equal("Ligue IDF", Microsoft.Win32.Registry.GetValue(MonRegistre, "RGCText1", ""))
+        Using f As New Form8DR
+            Invoke(f, "Form8DR_Load")
+            Dim Tab = f.GetType().GetField("Tab8DRAvanceText", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+            Dim Texte = TexteDuViewer(Sub() ImprR(f, Tab, f, Tab))
+            Assert.Contains("Ligue IDF", Texte)
+            Assert.Contains("Pied RGC", Texte)
+            Assert.Contains("Open de Paris - M-66", Texte)
+            Assert.Contains("DUPONT Jean", Texte)
+        End Using
+    End Sub
 End Class
