@@ -324,4 +324,19 @@ Public Class OutputTests
             Assert.Contains("DUPONT Jean", Texte)
         End Using
     End Sub
+    ' Job 7: the print button of the keyboard help hands the window to PrintForm (its preview, or
+    ' Mono's refusal where no printer is installed) and gives its buttons back afterwards.
+    <Fact>
+    Public Sub Keyboard_help_prints_through_PrintForm()
+        SetLang(eLang.Fr)
+        Using f As New FormAideW
+            f.Show()
+            Dialogs.Shown.Clear()
+            Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtonIMPR_Click"))
+            Assert.NotEmpty(Dialogs.Shown)
+            Assert.True(f.ButtonIMPR.Visible And f.ButtonOK.Visible)
+            Assert.False(f.Label1.Visible)
+            Assert.Equal(TabLangCur(312), f.Label1.Text)
+        End Using
+    End Sub
 End Class
