@@ -169,7 +169,7 @@ Public Class DispatchTests
                     enTêtes.Add(EnTête(f, no).Text)
                 Next
                 SurModal(Of Form2)(Sub() CType(f.Controls.Find("ButtonOK", True)(0), Button).PerformClick(),
-                                   Sub(p) texte = p.CrystalReportViewer1.Text)
+                                   Sub(p) texte = p.CrystalReportViewer1.Controls(0).Text)
             End Sub)
         Dim lignes = texte.Split({vbCrLf, vbLf}, StringSplitOptions.None)
         Assert.Equal("Open 2026", lignes(0))
