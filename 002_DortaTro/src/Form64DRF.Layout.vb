@@ -526,7 +526,8 @@ Partial Class Form64DRF
         Me.ButRéseau.Location = New System.Drawing.Point(760, 30)
         Me.ButRéseau.Name = "ButRéseau"
         Me.ButRéseau.Size = New System.Drawing.Size(40, 40)
-        Me.ButRéseau.Text = "ButRéseau"
+        Me.ButRéseau.Text = "Réseau"
+        Me.ButRéseau.Visible = False
         Me.ButRéseau.TabIndex = 0
         '
         'ButtonRepêchage

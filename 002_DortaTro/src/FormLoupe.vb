@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The magnifier that F9 opens on a sheet: it shows, twice as large, the part of the screen
-''' around the mouse pointer. F9 or Esc closes it.
+''' around the mouse pointer. F9, Esc or a click closes it.
 ''' </summary>
 Public Class FormLoupe
     Inherits System.Windows.Forms.Form
@@ -62,6 +62,10 @@ Public Class FormLoupe
 
     Private Sub FormLoupe_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.F9 Or e.KeyCode = Keys.Escape Then Me.Close()
+    End Sub
+
+    Private Sub PictLoupe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictLoupe.Click
+        Me.Close()
     End Sub
 
     Private Sub FormLoupe_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
