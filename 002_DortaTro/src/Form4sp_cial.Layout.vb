@@ -1,4 +1,5 @@
-' Plain layout written for the build: the controls that this form's code and callers use.
+' Plain layout written for the build: the controls that this form's code and callers use, as the
+' grid of a pool (names, victory and points boxes, totals, places, ranking).
 Partial Class Form4spécial
     Friend WithEvents ButRéseau As System.Windows.Forms.Button
     Friend WithEvents Lab1 As System.Windows.Forms.Label
@@ -107,234 +108,234 @@ Partial Class Form4spécial
         '
         'ButRéseau
         '
-        Me.ButRéseau.Location = New System.Drawing.Point(760, 30)
+        Me.ButRéseau.Location = New System.Drawing.Point(700, 100)
         Me.ButRéseau.Name = "ButRéseau"
-        Me.ButRéseau.Size = New System.Drawing.Size(40, 40)
+        Me.ButRéseau.Size = New System.Drawing.Size(80, 24)
         Me.ButRéseau.Text = "Réseau"
         Me.ButRéseau.Visible = False
         Me.ButRéseau.TabIndex = 0
         '
         'Lab1
         '
-        Me.Lab1.Location = New System.Drawing.Point(4, 10)
+        Me.Lab1.Location = New System.Drawing.Point(10, 30)
         Me.Lab1.Name = "Lab1"
-        Me.Lab1.Size = New System.Drawing.Size(18, 10)
-        Me.Lab1.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Lab1.Size = New System.Drawing.Size(30, 18)
+        Me.Lab1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Lab1.Text = "1"
         Me.Lab1.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab1.TabIndex = 1
         '
         'Lab2
         '
-        Me.Lab2.Location = New System.Drawing.Point(23, 10)
+        Me.Lab2.Location = New System.Drawing.Point(44, 30)
         Me.Lab2.Name = "Lab2"
-        Me.Lab2.Size = New System.Drawing.Size(18, 10)
-        Me.Lab2.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Lab2.Size = New System.Drawing.Size(30, 18)
+        Me.Lab2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Lab2.Text = "2"
         Me.Lab2.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab2.TabIndex = 2
         '
         'Lab3
         '
-        Me.Lab3.Location = New System.Drawing.Point(42, 10)
+        Me.Lab3.Location = New System.Drawing.Point(78, 30)
         Me.Lab3.Name = "Lab3"
-        Me.Lab3.Size = New System.Drawing.Size(18, 10)
-        Me.Lab3.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Lab3.Size = New System.Drawing.Size(30, 18)
+        Me.Lab3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Lab3.Text = "3"
         Me.Lab3.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab3.TabIndex = 3
         '
         'Lab4
         '
-        Me.Lab4.Location = New System.Drawing.Point(61, 10)
+        Me.Lab4.Location = New System.Drawing.Point(112, 30)
         Me.Lab4.Name = "Lab4"
-        Me.Lab4.Size = New System.Drawing.Size(18, 10)
-        Me.Lab4.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Lab4.Size = New System.Drawing.Size(30, 18)
+        Me.Lab4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Lab4.Text = "4"
         Me.Lab4.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab4.TabIndex = 4
         '
         'Lab5
         '
-        Me.Lab5.Location = New System.Drawing.Point(80, 10)
+        Me.Lab5.Location = New System.Drawing.Point(146, 30)
         Me.Lab5.Name = "Lab5"
-        Me.Lab5.Size = New System.Drawing.Size(18, 10)
-        Me.Lab5.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Lab5.Size = New System.Drawing.Size(30, 18)
+        Me.Lab5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Lab5.Text = "5"
         Me.Lab5.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab5.TabIndex = 5
         '
         'Lab6
         '
-        Me.Lab6.Location = New System.Drawing.Point(99, 10)
+        Me.Lab6.Location = New System.Drawing.Point(180, 30)
         Me.Lab6.Name = "Lab6"
-        Me.Lab6.Size = New System.Drawing.Size(18, 10)
-        Me.Lab6.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Lab6.Size = New System.Drawing.Size(30, 18)
+        Me.Lab6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Lab6.Text = "6"
         Me.Lab6.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab6.TabIndex = 6
         '
         'LabCalc
         '
-        Me.LabCalc.Location = New System.Drawing.Point(4, 578)
+        Me.LabCalc.Location = New System.Drawing.Point(560, 30)
         Me.LabCalc.Name = "LabCalc"
-        Me.LabCalc.Size = New System.Drawing.Size(90, 11)
-        Me.LabCalc.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabCalc.Size = New System.Drawing.Size(78, 18)
+        Me.LabCalc.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabCalc.TabIndex = 7
         '
         'LabClasAide
         '
-        Me.LabClasAide.Location = New System.Drawing.Point(100, 578)
+        Me.LabClasAide.Location = New System.Drawing.Point(644, 30)
         Me.LabClasAide.Name = "LabClasAide"
-        Me.LabClasAide.Size = New System.Drawing.Size(90, 11)
-        Me.LabClasAide.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabClasAide.Size = New System.Drawing.Size(20, 18)
+        Me.LabClasAide.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabClasAide.TabIndex = 8
         '
         'LabClass1
         '
-        Me.LabClass1.Location = New System.Drawing.Point(196, 578)
+        Me.LabClass1.Location = New System.Drawing.Point(40, 200)
         Me.LabClass1.Name = "LabClass1"
-        Me.LabClass1.Size = New System.Drawing.Size(90, 11)
-        Me.LabClass1.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabClass1.Size = New System.Drawing.Size(70, 16)
+        Me.LabClass1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabClass1.TabIndex = 9
         '
         'LabClass2
         '
-        Me.LabClass2.Location = New System.Drawing.Point(292, 578)
+        Me.LabClass2.Location = New System.Drawing.Point(40, 220)
         Me.LabClass2.Name = "LabClass2"
-        Me.LabClass2.Size = New System.Drawing.Size(90, 11)
-        Me.LabClass2.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabClass2.Size = New System.Drawing.Size(70, 16)
+        Me.LabClass2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabClass2.TabIndex = 10
         '
         'LabClass3
         '
-        Me.LabClass3.Location = New System.Drawing.Point(388, 578)
+        Me.LabClass3.Location = New System.Drawing.Point(40, 240)
         Me.LabClass3.Name = "LabClass3"
-        Me.LabClass3.Size = New System.Drawing.Size(90, 11)
-        Me.LabClass3.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabClass3.Size = New System.Drawing.Size(70, 16)
+        Me.LabClass3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabClass3.TabIndex = 11
         '
         'LabClass4
         '
-        Me.LabClass4.Location = New System.Drawing.Point(484, 578)
+        Me.LabClass4.Location = New System.Drawing.Point(40, 260)
         Me.LabClass4.Name = "LabClass4"
-        Me.LabClass4.Size = New System.Drawing.Size(90, 11)
-        Me.LabClass4.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabClass4.Size = New System.Drawing.Size(70, 16)
+        Me.LabClass4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabClass4.TabIndex = 12
         '
         'LabClassement
         '
-        Me.LabClassement.Location = New System.Drawing.Point(580, 578)
+        Me.LabClassement.Location = New System.Drawing.Point(10, 176)
         Me.LabClassement.Name = "LabClassement"
-        Me.LabClassement.Size = New System.Drawing.Size(90, 11)
-        Me.LabClassement.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabClassement.Size = New System.Drawing.Size(200, 18)
+        Me.LabClassement.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabClassement.TabIndex = 13
         '
         'LabNom
         '
-        Me.LabNom.Location = New System.Drawing.Point(676, 578)
+        Me.LabNom.Location = New System.Drawing.Point(10, 42)
         Me.LabNom.Name = "LabNom"
-        Me.LabNom.Size = New System.Drawing.Size(90, 11)
-        Me.LabNom.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabNom.Size = New System.Drawing.Size(150, 16)
+        Me.LabNom.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabNom.TabIndex = 14
         '
         'LabRGC
         '
-        Me.LabRGC.Location = New System.Drawing.Point(4, 566)
+        Me.LabRGC.Location = New System.Drawing.Point(680, 60)
         Me.LabRGC.Name = "LabRGC"
-        Me.LabRGC.Size = New System.Drawing.Size(90, 11)
-        Me.LabRGC.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabRGC.Size = New System.Drawing.Size(60, 18)
+        Me.LabRGC.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabRGC.TabIndex = 15
         '
         'LabRepos1
         '
-        Me.LabRepos1.Location = New System.Drawing.Point(100, 566)
+        Me.LabRepos1.Location = New System.Drawing.Point(250, 10)
         Me.LabRepos1.Name = "LabRepos1"
-        Me.LabRepos1.Size = New System.Drawing.Size(90, 11)
-        Me.LabRepos1.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabRepos1.Size = New System.Drawing.Size(80, 16)
+        Me.LabRepos1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabRepos1.TabIndex = 16
         '
         'LabRepos2
         '
-        Me.LabRepos2.Location = New System.Drawing.Point(196, 566)
+        Me.LabRepos2.Location = New System.Drawing.Point(340, 10)
         Me.LabRepos2.Name = "LabRepos2"
-        Me.LabRepos2.Size = New System.Drawing.Size(90, 11)
-        Me.LabRepos2.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.LabRepos2.Size = New System.Drawing.Size(80, 16)
+        Me.LabRepos2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.LabRepos2.TabIndex = 17
         '
         'Label118
         '
-        Me.Label118.Location = New System.Drawing.Point(118, 10)
+        Me.Label118.Location = New System.Drawing.Point(10, 10)
         Me.Label118.Name = "Label118"
-        Me.Label118.Size = New System.Drawing.Size(18, 10)
-        Me.Label118.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Label118.Size = New System.Drawing.Size(30, 16)
+        Me.Label118.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Label118.Text = "118"
         Me.Label118.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label118.TabIndex = 18
         '
         'Label119
         '
-        Me.Label119.Location = New System.Drawing.Point(137, 10)
+        Me.Label119.Location = New System.Drawing.Point(44, 10)
         Me.Label119.Name = "Label119"
-        Me.Label119.Size = New System.Drawing.Size(18, 10)
-        Me.Label119.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Label119.Size = New System.Drawing.Size(30, 16)
+        Me.Label119.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Label119.Text = "119"
         Me.Label119.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label119.TabIndex = 19
         '
         'Label120
         '
-        Me.Label120.Location = New System.Drawing.Point(156, 10)
+        Me.Label120.Location = New System.Drawing.Point(78, 10)
         Me.Label120.Name = "Label120"
-        Me.Label120.Size = New System.Drawing.Size(18, 10)
-        Me.Label120.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Label120.Size = New System.Drawing.Size(30, 16)
+        Me.Label120.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Label120.Text = "120"
         Me.Label120.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label120.TabIndex = 20
         '
         'Label121
         '
-        Me.Label121.Location = New System.Drawing.Point(175, 10)
+        Me.Label121.Location = New System.Drawing.Point(112, 10)
         Me.Label121.Name = "Label121"
-        Me.Label121.Size = New System.Drawing.Size(18, 10)
-        Me.Label121.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Label121.Size = New System.Drawing.Size(30, 16)
+        Me.Label121.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Label121.Text = "121"
         Me.Label121.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label121.TabIndex = 21
         '
         'Label122
         '
-        Me.Label122.Location = New System.Drawing.Point(194, 10)
+        Me.Label122.Location = New System.Drawing.Point(146, 10)
         Me.Label122.Name = "Label122"
-        Me.Label122.Size = New System.Drawing.Size(18, 10)
-        Me.Label122.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Label122.Size = New System.Drawing.Size(30, 16)
+        Me.Label122.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Label122.Text = "122"
         Me.Label122.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label122.TabIndex = 22
         '
         'Label123
         '
-        Me.Label123.Location = New System.Drawing.Point(213, 10)
+        Me.Label123.Location = New System.Drawing.Point(180, 10)
         Me.Label123.Name = "Label123"
-        Me.Label123.Size = New System.Drawing.Size(18, 10)
-        Me.Label123.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Label123.Size = New System.Drawing.Size(30, 16)
+        Me.Label123.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Label123.Text = "123"
         Me.Label123.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label123.TabIndex = 23
         '
         'Label134
         '
-        Me.Label134.Location = New System.Drawing.Point(232, 10)
+        Me.Label134.Location = New System.Drawing.Point(650, 60)
         Me.Label134.Name = "Label134"
-        Me.Label134.Size = New System.Drawing.Size(18, 10)
-        Me.Label134.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.Label134.Size = New System.Drawing.Size(24, 18)
+        Me.Label134.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.Label134.Text = "134"
         Me.Label134.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label134.TabIndex = 24
         '
         'PictPrintIcon
         '
-        Me.PictPrintIcon.Location = New System.Drawing.Point(760, 74)
+        Me.PictPrintIcon.Location = New System.Drawing.Point(740, 8)
         Me.PictPrintIcon.Name = "PictPrintIcon"
         Me.PictPrintIcon.Size = New System.Drawing.Size(40, 40)
         Me.PictPrintIcon.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -344,397 +345,397 @@ Partial Class Form4spécial
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(4, 30)
+        Me.TextBox1.Location = New System.Drawing.Point(10, 60)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox1.Size = New System.Drawing.Size(150, 16)
+        Me.TextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox1.TabIndex = 26
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(4, 41)
+        Me.TextBox2.Location = New System.Drawing.Point(10, 86)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox2.Size = New System.Drawing.Size(150, 16)
+        Me.TextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox2.TabIndex = 27
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(4, 52)
+        Me.TextBox3.Location = New System.Drawing.Point(10, 112)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox3.Size = New System.Drawing.Size(150, 16)
+        Me.TextBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox3.TabIndex = 28
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(4, 63)
+        Me.TextBox4.Location = New System.Drawing.Point(10, 138)
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox4.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox4.Size = New System.Drawing.Size(150, 16)
+        Me.TextBox4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox4.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox4.TabIndex = 29
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(4, 74)
+        Me.TextBox7.Location = New System.Drawing.Point(170, 60)
         Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox7.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox7.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox7.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox7.TabIndex = 30
         '
         'TextBox8
         '
-        Me.TextBox8.Location = New System.Drawing.Point(4, 85)
+        Me.TextBox8.Location = New System.Drawing.Point(204, 60)
         Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox8.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox8.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox8.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox8.TabIndex = 31
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(4, 96)
+        Me.TextBox9.Location = New System.Drawing.Point(238, 60)
         Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox9.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox9.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox9.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox9.TabIndex = 32
         '
         'TextBox12
         '
-        Me.TextBox12.Location = New System.Drawing.Point(4, 107)
+        Me.TextBox12.Location = New System.Drawing.Point(170, 86)
         Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox12.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox12.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox12.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox12.TabIndex = 33
         '
         'TextBox13
         '
-        Me.TextBox13.Location = New System.Drawing.Point(4, 118)
+        Me.TextBox13.Location = New System.Drawing.Point(204, 86)
         Me.TextBox13.Name = "TextBox13"
-        Me.TextBox13.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox13.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox13.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox13.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox13.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox13.TabIndex = 34
         '
         'TextBox14
         '
-        Me.TextBox14.Location = New System.Drawing.Point(4, 129)
+        Me.TextBox14.Location = New System.Drawing.Point(238, 86)
         Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox14.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox14.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox14.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox14.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox14.TabIndex = 35
         '
         'TextBox17
         '
-        Me.TextBox17.Location = New System.Drawing.Point(4, 140)
+        Me.TextBox17.Location = New System.Drawing.Point(170, 112)
         Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox17.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox17.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox17.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox17.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox17.TabIndex = 36
         '
         'TextBox18
         '
-        Me.TextBox18.Location = New System.Drawing.Point(4, 151)
+        Me.TextBox18.Location = New System.Drawing.Point(204, 112)
         Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox18.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox18.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox18.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox18.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox18.TabIndex = 37
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(4, 162)
+        Me.TextBox19.Location = New System.Drawing.Point(238, 112)
         Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox19.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox19.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox19.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox19.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox19.TabIndex = 38
         '
         'TextBox22
         '
-        Me.TextBox22.Location = New System.Drawing.Point(4, 173)
+        Me.TextBox22.Location = New System.Drawing.Point(170, 138)
         Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox22.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox22.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox22.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox22.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox22.TabIndex = 39
         '
         'TextBox23
         '
-        Me.TextBox23.Location = New System.Drawing.Point(4, 184)
+        Me.TextBox23.Location = New System.Drawing.Point(204, 138)
         Me.TextBox23.Name = "TextBox23"
-        Me.TextBox23.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox23.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox23.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox23.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox23.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox23.TabIndex = 40
         '
         'TextBox24
         '
-        Me.TextBox24.Location = New System.Drawing.Point(4, 195)
+        Me.TextBox24.Location = New System.Drawing.Point(238, 138)
         Me.TextBox24.Name = "TextBox24"
-        Me.TextBox24.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox24.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox24.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox24.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox24.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox24.TabIndex = 41
         '
         'TextBox37
         '
-        Me.TextBox37.Location = New System.Drawing.Point(4, 206)
+        Me.TextBox37.Location = New System.Drawing.Point(385, 60)
         Me.TextBox37.Name = "TextBox37"
-        Me.TextBox37.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox37.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox37.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox37.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox37.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox37.TabIndex = 42
         '
         'TextBox38
         '
-        Me.TextBox38.Location = New System.Drawing.Point(4, 217)
+        Me.TextBox38.Location = New System.Drawing.Point(429, 60)
         Me.TextBox38.Name = "TextBox38"
-        Me.TextBox38.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox38.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox38.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox38.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox38.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox38.TabIndex = 43
         '
         'TextBox39
         '
-        Me.TextBox39.Location = New System.Drawing.Point(4, 228)
+        Me.TextBox39.Location = New System.Drawing.Point(473, 60)
         Me.TextBox39.Name = "TextBox39"
-        Me.TextBox39.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox39.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox39.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox39.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox39.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox39.TabIndex = 44
         '
         'TextBox42
         '
-        Me.TextBox42.Location = New System.Drawing.Point(4, 239)
+        Me.TextBox42.Location = New System.Drawing.Point(385, 86)
         Me.TextBox42.Name = "TextBox42"
-        Me.TextBox42.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox42.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox42.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox42.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox42.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox42.TabIndex = 45
         '
         'TextBox43
         '
-        Me.TextBox43.Location = New System.Drawing.Point(4, 250)
+        Me.TextBox43.Location = New System.Drawing.Point(429, 86)
         Me.TextBox43.Name = "TextBox43"
-        Me.TextBox43.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox43.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox43.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox43.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox43.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox43.TabIndex = 46
         '
         'TextBox44
         '
-        Me.TextBox44.Location = New System.Drawing.Point(4, 261)
+        Me.TextBox44.Location = New System.Drawing.Point(473, 86)
         Me.TextBox44.Name = "TextBox44"
-        Me.TextBox44.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox44.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox44.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox44.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox44.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox44.TabIndex = 47
         '
         'TextBox47
         '
-        Me.TextBox47.Location = New System.Drawing.Point(4, 272)
+        Me.TextBox47.Location = New System.Drawing.Point(385, 112)
         Me.TextBox47.Name = "TextBox47"
-        Me.TextBox47.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox47.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox47.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox47.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox47.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox47.TabIndex = 48
         '
         'TextBox48
         '
-        Me.TextBox48.Location = New System.Drawing.Point(4, 283)
+        Me.TextBox48.Location = New System.Drawing.Point(429, 112)
         Me.TextBox48.Name = "TextBox48"
-        Me.TextBox48.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox48.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox48.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox48.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox48.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox48.TabIndex = 49
         '
         'TextBox49
         '
-        Me.TextBox49.Location = New System.Drawing.Point(4, 294)
+        Me.TextBox49.Location = New System.Drawing.Point(473, 112)
         Me.TextBox49.Name = "TextBox49"
-        Me.TextBox49.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox49.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox49.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox49.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox49.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox49.TabIndex = 50
         '
         'TextBox52
         '
-        Me.TextBox52.Location = New System.Drawing.Point(4, 305)
+        Me.TextBox52.Location = New System.Drawing.Point(385, 138)
         Me.TextBox52.Name = "TextBox52"
-        Me.TextBox52.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox52.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox52.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox52.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox52.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox52.TabIndex = 51
         '
         'TextBox53
         '
-        Me.TextBox53.Location = New System.Drawing.Point(4, 316)
+        Me.TextBox53.Location = New System.Drawing.Point(429, 138)
         Me.TextBox53.Name = "TextBox53"
-        Me.TextBox53.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox53.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox53.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox53.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox53.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox53.TabIndex = 52
         '
         'TextBox54
         '
-        Me.TextBox54.Location = New System.Drawing.Point(4, 327)
+        Me.TextBox54.Location = New System.Drawing.Point(473, 138)
         Me.TextBox54.Name = "TextBox54"
-        Me.TextBox54.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox54.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox54.Size = New System.Drawing.Size(40, 16)
+        Me.TextBox54.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox54.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox54.TabIndex = 53
         '
         'TextBox67
         '
-        Me.TextBox67.Location = New System.Drawing.Point(4, 338)
+        Me.TextBox67.Location = New System.Drawing.Point(345, 60)
         Me.TextBox67.Name = "TextBox67"
-        Me.TextBox67.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox67.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox67.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox67.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox67.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox67.TabIndex = 54
         '
         'TextBox68
         '
-        Me.TextBox68.Location = New System.Drawing.Point(4, 349)
+        Me.TextBox68.Location = New System.Drawing.Point(345, 86)
         Me.TextBox68.Name = "TextBox68"
-        Me.TextBox68.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox68.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox68.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox68.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox68.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox68.TabIndex = 55
         '
         'TextBox69
         '
-        Me.TextBox69.Location = New System.Drawing.Point(4, 360)
+        Me.TextBox69.Location = New System.Drawing.Point(345, 112)
         Me.TextBox69.Name = "TextBox69"
-        Me.TextBox69.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox69.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox69.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox69.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox69.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox69.TabIndex = 56
         '
         'TextBox70
         '
-        Me.TextBox70.Location = New System.Drawing.Point(4, 371)
+        Me.TextBox70.Location = New System.Drawing.Point(345, 138)
         Me.TextBox70.Name = "TextBox70"
-        Me.TextBox70.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox70.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox70.Size = New System.Drawing.Size(30, 16)
+        Me.TextBox70.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox70.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox70.TabIndex = 57
         '
         'TextBox73
         '
-        Me.TextBox73.Location = New System.Drawing.Point(4, 382)
+        Me.TextBox73.Location = New System.Drawing.Point(560, 60)
         Me.TextBox73.Name = "TextBox73"
-        Me.TextBox73.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox73.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox73.Size = New System.Drawing.Size(44, 16)
+        Me.TextBox73.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox73.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox73.TabIndex = 58
         '
         'TextBox74
         '
-        Me.TextBox74.Location = New System.Drawing.Point(4, 393)
+        Me.TextBox74.Location = New System.Drawing.Point(560, 86)
         Me.TextBox74.Name = "TextBox74"
-        Me.TextBox74.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox74.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox74.Size = New System.Drawing.Size(44, 16)
+        Me.TextBox74.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox74.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox74.TabIndex = 59
         '
         'TextBox75
         '
-        Me.TextBox75.Location = New System.Drawing.Point(4, 404)
+        Me.TextBox75.Location = New System.Drawing.Point(560, 112)
         Me.TextBox75.Name = "TextBox75"
-        Me.TextBox75.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox75.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox75.Size = New System.Drawing.Size(44, 16)
+        Me.TextBox75.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox75.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox75.TabIndex = 60
         '
         'TextBox76
         '
-        Me.TextBox76.Location = New System.Drawing.Point(4, 415)
+        Me.TextBox76.Location = New System.Drawing.Point(560, 138)
         Me.TextBox76.Name = "TextBox76"
-        Me.TextBox76.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox76.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox76.Size = New System.Drawing.Size(44, 16)
+        Me.TextBox76.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox76.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox76.TabIndex = 61
         '
         'TextBox79
         '
-        Me.TextBox79.Location = New System.Drawing.Point(4, 426)
+        Me.TextBox79.Location = New System.Drawing.Point(614, 60)
         Me.TextBox79.Name = "TextBox79"
-        Me.TextBox79.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox79.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox79.Size = New System.Drawing.Size(24, 16)
+        Me.TextBox79.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox79.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox79.TabIndex = 62
         '
         'TextBox80
         '
-        Me.TextBox80.Location = New System.Drawing.Point(4, 437)
+        Me.TextBox80.Location = New System.Drawing.Point(614, 86)
         Me.TextBox80.Name = "TextBox80"
-        Me.TextBox80.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox80.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox80.Size = New System.Drawing.Size(24, 16)
+        Me.TextBox80.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox80.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox80.TabIndex = 63
         '
         'TextBox81
         '
-        Me.TextBox81.Location = New System.Drawing.Point(4, 448)
+        Me.TextBox81.Location = New System.Drawing.Point(614, 112)
         Me.TextBox81.Name = "TextBox81"
-        Me.TextBox81.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox81.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox81.Size = New System.Drawing.Size(24, 16)
+        Me.TextBox81.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox81.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox81.TabIndex = 64
         '
         'TextBox82
         '
-        Me.TextBox82.Location = New System.Drawing.Point(4, 459)
+        Me.TextBox82.Location = New System.Drawing.Point(614, 138)
         Me.TextBox82.Name = "TextBox82"
-        Me.TextBox82.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox82.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox82.Size = New System.Drawing.Size(24, 16)
+        Me.TextBox82.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox82.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox82.TabIndex = 65
         '
         'TextBox85
         '
-        Me.TextBox85.Location = New System.Drawing.Point(4, 470)
+        Me.TextBox85.Location = New System.Drawing.Point(120, 200)
         Me.TextBox85.Name = "TextBox85"
-        Me.TextBox85.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox85.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox85.Size = New System.Drawing.Size(200, 16)
+        Me.TextBox85.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox85.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox85.TabIndex = 66
         '
         'TextBox86
         '
-        Me.TextBox86.Location = New System.Drawing.Point(4, 481)
+        Me.TextBox86.Location = New System.Drawing.Point(120, 220)
         Me.TextBox86.Name = "TextBox86"
-        Me.TextBox86.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox86.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox86.Size = New System.Drawing.Size(200, 16)
+        Me.TextBox86.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox86.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox86.TabIndex = 67
         '
         'TextBox87
         '
-        Me.TextBox87.Location = New System.Drawing.Point(4, 492)
+        Me.TextBox87.Location = New System.Drawing.Point(120, 240)
         Me.TextBox87.Name = "TextBox87"
-        Me.TextBox87.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox87.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox87.Size = New System.Drawing.Size(200, 16)
+        Me.TextBox87.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox87.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox87.TabIndex = 68
         '
         'TextBox88
         '
-        Me.TextBox88.Location = New System.Drawing.Point(4, 503)
+        Me.TextBox88.Location = New System.Drawing.Point(120, 260)
         Me.TextBox88.Name = "TextBox88"
-        Me.TextBox88.Size = New System.Drawing.Size(116, 10)
-        Me.TextBox88.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
+        Me.TextBox88.Size = New System.Drawing.Size(200, 16)
+        Me.TextBox88.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.TextBox88.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox88.TabIndex = 69
         '
