@@ -544,11 +544,11 @@ Public Class FormMain
         frm.Lab_Tap_8.Text = "Tapis 8"
 
 
-        ' Cancelling the folder choice stops polling and closes frm.
+        ' Cancelling the folder choice stops polling and hides frm, which the next GO! shows again.
         DossierMaitre = Renvoie_Dossier_Choisi()
         If DossierMaitre = "" Then
             Timer1.Stop()
-            frm.Close()
+            frm.Hide()
             Exit Sub
         End If
 
