@@ -14,6 +14,7 @@ Public Class Dialog1
             B.Name = "Button" & n
             B.Text = CStr(n)
             B.Tag = n
+            B.ForeColor = System.Drawing.Color.White
             B.BackgroundImage = Images(n - 1)
             B.BackgroundImageLayout = ImageLayout.Stretch
             B.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Bold)
