@@ -4,15 +4,6 @@
 Partial Public Class Form64DRF
 
     ''' <summary>
-    ''' This sheet keeps the results of its bouts 1 to 81 (the places' bouts included) in
-    ''' Tab64DRFresults, which the table shared with Terminal declares shorter: it is given its rows
-    ''' before the first sheet loads them.
-    ''' </summary>
-    Shared Sub New()
-        If UBound(Tab64DRFresults, 1) < 80 Then ReDim Tab64DRFresults(80, 3)
-    End Sub
-
-    ''' <summary>
     ''' Report items of each bout (set in Sub New), same rows as Tab64DRFAvanceText.
     ''' </summary>
     Protected Tab64DRFreport(,) As Integer

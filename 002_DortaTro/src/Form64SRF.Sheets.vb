@@ -4,15 +4,6 @@
 Partial Public Class Form64SRF
 
     ''' <summary>
-    ''' This sheet keeps the results of its bouts 1 to 73 (the places' bouts included) in
-    ''' Tab64SRFresults, which the table shared with Terminal declares shorter: it is given its rows
-    ''' before the first sheet loads them.
-    ''' </summary>
-    Shared Sub New()
-        If UBound(Tab64SRFresults, 1) < 72 Then ReDim Tab64SRFresults(72, 3)
-    End Sub
-
-    ''' <summary>
     ''' Box n's text goes to gTab(265 + n) and the tags of boxes 1 to 126 to gTab(465 + n), the
     ''' slots AffichePanelEnregistré reads them from.
     ''' </summary>

@@ -48,8 +48,8 @@ Partial Module ModInit
     Public TabMAINbisAvanceText(,) As Integer
 
     'Résultats des combats : ligne = n° du combat - 1 ; colonnes rouge, blanc, vainqueur, points
-    Public Tab64DRFresults(78, 3) As String
-    Public Tab64SRFresults(70, 3) As String
+    Public Tab64DRFresults(80, 3) As String
+    Public Tab64SRFresults(72, 3) As String
     Public Tab64RIresults(124, 3) As String
 
 #End Region
