@@ -209,6 +209,9 @@ Public Class Form2PoulesBIS
 
     Private Sub Form2Poules_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Poule = True
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
         AjusteAffichageTabs(Me)
         Text = Text
@@ -241,7 +244,7 @@ Public Class Form2PoulesBIS
         TextBox1.SelectionStart = 0
         TextBox1.SelectionLength = 0
         Charge_Les_ToolsTips_Des_Résultats_Déjà_Enregistrés()
-        Me.Show()
+        If Recharge Then Me.Show()
     End Sub
 
     ''' <summary>

@@ -218,6 +218,9 @@ Public Class Form3
 
         ' The form stays hidden while it is filled and is shown at the end. Load also runs again
         ' from ButRéseau and Alt+F.
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
         AjusteAffichageTabs(Me)
 
@@ -285,7 +288,7 @@ Public Class Form3
             PasseTexteCasesDePoule_tb_Coul_Rouge_versNoir_et_Noir_versBleu(Me)
         End If
 
-        Me.Show()
+        If Recharge Then Me.Show()
         TextBox1.Focus()
         TextBox1.SelectionLength = 0
 

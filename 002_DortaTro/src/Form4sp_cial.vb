@@ -299,6 +299,9 @@ Partial Public Class Form4spécial
 
         ' The form stays hidden while its controls are filled. It is shown at the end only when
         ' this is not a multi-pool print.
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
         AjusteAffichageTabs(Me)
         TypTabDePoules = True
@@ -406,7 +409,8 @@ Partial Public Class Form4spécial
 
 
         If Not (boolImpMultiPoules) Then
-            Me.Show() : TextBox1.Focus() : TextBox1.SelectionLength = 0
+            If Recharge Then Me.Show()
+            TextBox1.Focus() : TextBox1.SelectionLength = 0
         End If
 
         MestoolTip.AutoPopDelay = 5000

@@ -212,8 +212,10 @@ Public Class Form8DR
 
     Private Sub Form8DR_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' The form stays hidden while it is refilled and while empty draw slots are handled, and
-        ' is shown again at the end. The same applies when ButRéseau or Alt+F reload it.
+        ' The form stays hidden while it is refilled and while empty draw slots are handled. When
+        ' ButRéseau or Alt+F reload it, it is shown again at the end; on the first load ShowDialog
+        ' shows it (Mono never returns from a Show here once AjusteAffichageTabs has maximized it).
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
 
         'Nov.07 Suite
@@ -405,7 +407,7 @@ Public Class Form8DR
             Labelc5d.Text = "6-"
         End If
 
-        Me.Show()
+        If Recharge Then Me.Show()
         TextBox1.Focus()
         TextBox1.SelectionLength = 0
     End Sub

@@ -41,19 +41,25 @@ Public Class FormLoupe
 
     ''' <summary>
     ''' Copies the screen around the pointer (the picture's size divided by the zoom) into the
-    ''' picture, which stretches it.
+    ''' picture, which stretches it. Near an edge the area is kept inside the screen: a copy that
+    ''' goes past it fails (under X a BadMatch) and left the picture blank.
     ''' </summary>
     Private Sub TimerLoupe_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerLoupe.Tick
-        Dim W As Integer = Math.Max(1, PictLoupe.Width \ Zoom)
-        Dim H As Integer = Math.Max(1, PictLoupe.Height \ Zoom)
         Dim Pos As Point = Cursor.Position
+        Dim Ecran As Rectangle = Screen.FromPoint(Pos).Bounds
+        Dim W As Integer = Math.Min(Ecran.Width, Math.Max(1, PictLoupe.Width \ Zoom))
+        Dim H As Integer = Math.Min(Ecran.Height, Math.Max(1, PictLoupe.Height \ Zoom))
+        Dim X As Integer = Math.Max(Ecran.Left, Math.Min(Pos.X - W \ 2, Ecran.Right - W))
+        Dim Y As Integer = Math.Max(Ecran.Top, Math.Min(Pos.Y - H \ 2, Ecran.Bottom - H))
         Dim Img As New Bitmap(W, H)
         Try
             Using g As Graphics = Graphics.FromImage(Img)
-                g.CopyFromScreen(Pos.X - W \ 2, Pos.Y - H \ 2, 0, 0, New Size(W, H))
+                g.CopyFromScreen(X, Y, 0, 0, New Size(W, H))
             End Using
         Catch ex As Exception
-            ' No screen to copy from (a display without capture): the picture stays blank.
+            ' No screen to copy from (a display without capture): the picture stays as it was.
+            Img.Dispose()
+            Exit Sub
         End Try
         Dim Ancienne As Image = PictLoupe.Image
         PictLoupe.Image = Img

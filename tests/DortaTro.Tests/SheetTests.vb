@@ -201,4 +201,16 @@ Public Class SheetTests
         Assert.Equal("C", renvoieIntru("D", "C", "D"))
     End Sub
 
+    ' Job 7, F9: the magnifier copies the screen around the pointer; in a corner of the screen
+    ' the area stays inside it, so the picture shows the screen rather than staying blank.
+    <Fact>
+    Public Sub Magnifier_in_a_corner_shows_the_screen()
+        Cursor.Position = New Drawing.Point(0, 0)
+        Using f As New FormLoupe
+            f.GetType().GetMethod("TimerLoupe_Tick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+            Dim Img = CType(f.Controls.Find("PictLoupe", True)(0), PictureBox).Image
+            Assert.Equal(255, CType(Img, Drawing.Bitmap).GetPixel(0, 0).A)
+        End Using
+    End Sub
+
 End Class
