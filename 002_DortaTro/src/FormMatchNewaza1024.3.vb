@@ -369,6 +369,9 @@ Partial Public Class FormMatchNewaza1024
         PictureCartonB.Visible = faux
         PictureCartonR.Visible = faux
         Call Centrage2020()
+        ' Mono stacks the labels' windows against the designer's order (the columns Label5 and
+        ' Label7 hid the points, shidos and medical clocks): restack them in the designer's order.
+        For Each c As Control In Controls.Cast(Of Control).Reverse().ToArray() : c.BringToFront() : Next
 
     End Sub
 
