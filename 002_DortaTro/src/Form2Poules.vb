@@ -170,6 +170,9 @@ Public Class Form2Poules
     Private Sub Form2Poules_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Poule = True
         ' The form stays hidden while it is laid out and filled, and is shown at the end.
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
         AjusteAffichageTabs(Me)
         Me.Text = Me.Text
@@ -205,7 +208,7 @@ Public Class Form2Poules
         TextBox1.SelectionStart = 0
         TextBox1.SelectionLength = 0
         Charge_Les_ToolsTips_Des_Résultats_Déjà_Enregistrés()
-        Me.Show()
+        If Recharge Then Me.Show()
     End Sub
     Private Sub LancePoule(ByVal srtFrm As String, ByVal strNum As String)
         ' The pool number is set before the pool form opens. An unknown type exits before Me.Hide,

@@ -118,6 +118,9 @@ Partial Public Class Form2x3
     Private Sub Form2x3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form stays hidden while controls are laid out and filled, and is shown again at the
         ' end.
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
         AjusteAffichageTabs(Me)
         Poule = True
@@ -240,7 +243,7 @@ Partial Public Class Form2x3
         If boolJudoRegleINT = True Then
             PasseTexteCasesDePoule_tb_Coul_Rouge_versNoir_et_Noir_versBleu(Me)
         End If
-        Me.Show()
+        If Recharge Then Me.Show()
         TextBox1.Focus()
         TextBox1.SelectionLength = 0
     End Sub

@@ -323,6 +323,9 @@ Partial Public Class Form3spécial
     Public Sub Form3spécial_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Load
         ' The form stays hidden during setup and is shown again below only when several pools are
         ' not being printed.
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
         AjusteAffichageTabs(Me)
         Me.Text = LibelléOptionTabDePoules(strCodeDuTableauDePoulesEnCours, "0")
@@ -387,7 +390,7 @@ Partial Public Class Form3spécial
         ScanPourX(Poule3AvanceText, Me)
 
         If boolImpMultiPoules = False Then
-            Me.Show()
+            If Recharge Then Me.Show()
             TextBox1.Focus()
             TextBox1.SelectionLength = 0
         End If

@@ -17,6 +17,9 @@ Partial Public Class Form64DRF
 
         ' Hidden first so the clearing and filling below never paint on screen; the single
         ' Me.Show() near the end is the only point where it appears.
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
 
         Call AjusteAffichageTabs(Me)
@@ -752,7 +755,7 @@ Partial Public Class Form64DRF
 
         ' The form is shown only after every box and result row is filled; Focus on the next line
         ' needs the form visible to take effect.
-        Me.Show()
+        If Recharge Then Me.Show()
         TextBox1.Focus()
         ' Leaves no text selected in the first slot, so a typed key does not replace the whole
         ' name.

@@ -23,6 +23,9 @@ Partial Public Class Form64RI
         ' form is shown once at the end. TextGagnant is assigned only inside the Select Case
         ' blocks below.
         Dim TextGagnant As String
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
         ' Tab layout is adjusted on both forms while they are still hidden.
         Call AjusteAffichageTabs(Me)
@@ -452,7 +455,7 @@ Partial Public Class Form64RI
         Pict_loupe.Left = PictPrintIcon.Left
         ' Show comes after every fill, so the placeholders are never seen being written. Focus
         ' must follow Show because a hidden control cannot take focus.
-        Me.Show()
+        If Recharge Then Me.Show()
         TextBox1.Focus()
         ' Setting SelectionLength to 0 keeps the loaded text in TextBox1 from showing as selected.
         TextBox1.SelectionLength = 0

@@ -19,6 +19,9 @@ Partial Public Class Form64SRF
 
         ' The form stays hidden while it is filled. It is shown only by Me.Show at the end, after
         ' every slot, label and icon is set.
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
 
 
@@ -557,7 +560,7 @@ Partial Public Class Form64SRF
         ' left edge; only the vertical placement from the helper is kept.
         Pict_loupe.Left = PictPrintIcon.Left
 
-        Me.Show()
+        If Recharge Then Me.Show()
 
 
         TextBox1.Focus()

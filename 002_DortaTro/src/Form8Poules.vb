@@ -275,6 +275,9 @@ Public Class Form8Poules
    Private Sub Form8Poules_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
       Poule = True
       ' The form stays hidden while it is laid out and filled, and it is shown at the end of Load.
+      ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+      ' AjusteAffichageTabs has maximized it.
+      Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
       Me.Hide()
 
       AjusteAffichageTabs(Me) 'Ajuste l'affichage
@@ -335,7 +338,7 @@ Public Class Form8Poules
       PictPrintIcon.Width = 34
       PictPrintIcon.Height = 30
       Centre_Ctrl1_Ctrl2(Me, "ButRéseau", "PictPrintIcon", "LabRGS")
-      Me.Show()
+      If Recharge Then Me.Show()
    End Sub
 
    Private Sub LancePoule(ByVal srtFrm As String, ByVal strNum As String)
