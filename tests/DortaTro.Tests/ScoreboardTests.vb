@@ -194,6 +194,22 @@ Public Class ScoreboardTests
         Assert.Contains("$Fighting$", gTab(1611))
     End Sub
 
+    ' Job 4: a click on the result opens the bout's timeline (FormTicketFight) with the names; a
+    ' second click closes it.
+    <Fact>
+    Public Sub FightingResultClickShowsTheTimeline()
+        NouveauBout("13")
+        FightTempsCombat = 180 : FightTempsMédical = 120 : b_Equipe = False
+        Dim F As New FormMatchFighting1024
+        F.Show()
+        Clic(F, "LabResult")
+        Assert.True(FrmTicket.Visible)
+        Assert.Equal({"ROUGE-FRA", "BLEU-BEL"}, {FrmTicket.LabelNomR.Text, FrmTicket.LabelNomB.Text})
+        Clic(F, "LabResult")
+        Assert.True(FrmTicketBascule)
+        F.Close()
+    End Sub
+
     ' Team match (EU board): the bouts won by each team are counted from the bout buttons.
     <Fact>
     Public Sub TeamBoutsCountVictoriesPerTeam()
