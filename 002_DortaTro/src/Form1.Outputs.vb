@@ -16,6 +16,8 @@ Partial Public Class Form1
     ' Once shown: the language table is then loaded (Form1_Load).
     Private Sub Form1_Sorties_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         boolForceWord = (My.Computer.Registry.GetValue(MonRegistre, "ForceWord", "N") = "O")
+        ' The RGC report's header and footer as FormReqRGC last saved them.
+        RGCText1 = My.Computer.Registry.GetValue(MonRegistre, "RGCText1", "") : RGCText2 = My.Computer.Registry.GetValue(MonRegistre, "RGCText2", "") : RGCText4 = My.Computer.Registry.GetValue(MonRegistre, "RGCText4", "")
         MenuSorties = New ToolStripMenuItem(TabLangCur(201))
         MenuImport = New ToolStripMenuItem(TabLangCur(101))
         MenuImportFFJDA = New ToolStripMenuItem(TabLangCur(102))
