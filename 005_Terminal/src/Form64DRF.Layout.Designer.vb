@@ -335,6 +335,8 @@ Partial Class Form64DRF
         Me.KeyPreview = True
         Me.Name = "Form64DRF"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        'Maximisée dès le départ, comme AjusteAffichage la met : Mono se bloque sur un Show() dans Load quand l'état change après un Hide().
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
     End Sub
 

@@ -9,6 +9,8 @@ Partial Public Class Form64RI
         ' ShowDialog blocks until the repechage dialog closes, so the panel is saved only
         ' afterwards.
         frmRep.ShowDialog(Me)
+        ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau).
+        Me.Enabled = True
         Me.Show()
         SauvePanel()
     End Sub

@@ -706,6 +706,8 @@ Partial Class Form64RIrep
         Me.KeyPreview = True
         Me.Name = "Form64RIrep"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        'Maximisée dès le départ, comme AjusteAffichageTabs la met : Mono se bloque sur un Show() dans Load quand l'état change après un Hide().
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
     End Sub
 

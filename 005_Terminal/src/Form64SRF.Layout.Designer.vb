@@ -281,6 +281,8 @@ Partial Class Form64SRF
         Me.KeyPreview = True
         Me.Name = "Form64SRF"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        'Maximisée dès le départ, comme AjusteAffichage la met : Mono se bloque sur un Show() dans Load quand l'état change après un Hide().
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
     End Sub
 

@@ -578,6 +578,8 @@ Partial Class FormTABINT64
         Me.KeyPreview = True
         Me.Name = "FormTABINT64"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        'Maximisée dès le départ, comme AjusteAffichage la met : Mono se bloque sur un Show() dans Load quand l'état change après un Hide().
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
     End Sub
 

@@ -101,4 +101,99 @@ Public Class TerminalTests
         Terminal.Moduletestparam.gTab(12) = "- - - - - - - - - - - - - - - - -"
         Assert.Equal(4, Terminal.ModInit.intNb_De_Concurrents())
     End Sub
+
+    'Answers the next file dialog with the given path (Mono's dialog is a modal form of its own); closes any other modal form (the MsgBox that follows).
+    Private Shared Sub AnswerFileDialog(fichier As String, action As Action)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If Not f.Modal Then Continue For
+                                   Dim all = Descendants(f).ToList()
+                                   Dim nom = all.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox))
+                                   Dim ok = all.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save")
+                                   If nom Is Nothing OrElse ok Is Nothing Then f.Close() : Continue For
+                                   nom.Text = fichier
+                                   ok.PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
+    'Opens the category file as FormMain does before it opens a sheet
+    Private Shared Sub Ouvre(chp As String)
+        Terminal.Moduletestparam.gPthFichCat = chp
+        Terminal.Moduletestparam.MetFichDansgTab(chp)
+        Terminal.Moduletestparam.nConcurrents = Terminal.ModInit.intNb_De_Concurrents()
+    End Sub
+
+    <Fact>
+    Public Sub AltF_merges_the_other_file_and_AltE_copies_it()
+        Dim d = NewDir()
+        Dim chp = NewChp(d, "166", 16)
+        Dim autre = File.ReadAllLines(chp)
+        autre(805) = "R" : autre(808) = "10 / 0" : autre(806) = "différent"
+        File.WriteAllLines(Path.Combine(d, "autre.chp"), autre, System.Text.Encoding.UTF8)
+        Ouvre(chp)
+        Terminal.Moduletestparam.gTab(806) = "gardé"
+        AnswerFileDialog(Path.Combine(d, "autre.chp"), Sub() Terminal.ModInit.FusionAvecgPthFichCat())
+        Dim fusion = File.ReadAllLines(chp)
+        Assert.Equal("R", fusion(805))
+        Assert.Equal("gardé", fusion(806))
+        Assert.Equal("10 / 0", fusion(808))
+        AnswerFileDialog(Path.Combine(d, "copie.chp"), Sub() Terminal.ModInit.CopieVers())
+        Assert.Equal(File.ReadAllLines(chp), File.ReadAllLines(Path.Combine(d, "copie.chp")))
+    End Sub
+
+    <Fact>
+    Public Sub Closing_TABINT16_writes_the_sheet_back_to_the_file()
+        Dim d = NewDir()
+        Dim chp = NewChp(d, "166", 16)
+        Ouvre(chp)
+        Dim f As New Terminal.FormTABINT16
+        f.Show()
+        f.TextBox42.Text = "NOM1"
+        f.TextBox66.Text = "NOM2"
+        f.Close()
+        Dim t = File.ReadAllLines(chp)
+        Assert.Equal("NOM1-NOM2", t(1500))
+        Assert.Equal("-", t(1501))
+    End Sub
+
+    <Fact>
+    Public Sub Repechage_opens_enabled_goes_back_and_the_sheet_is_written_on_close()
+        Dim d = NewDir()
+        Dim chp = NewChp(d, "641", 64)
+        Dim lignes = File.ReadAllLines(chp)
+        lignes(464) = "REP3"
+        File.WriteAllLines(chp, lignes, System.Text.Encoding.UTF8)
+        Ouvre(chp)
+        Dim f As New Terminal.Form64RI
+        f.Show()
+        Dim activée As Boolean = False
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               If Not f.frmRep.Visible Then Exit Sub
+                               t.Stop()
+                               activée = f.frmRep.Enabled
+                               Invoke(f.frmRep, "TextBox1_DoubleClick", f.frmRep.TextBox3, EventArgs.Empty)
+                               Invoke(f.frmRep, "Form64RIrep_KeyUp", f.frmRep, New KeyEventArgs(Keys.Escape))
+                           End Sub
+        t.Start()
+        Invoke(f, "ButtonRepêchage_Click", f, EventArgs.Empty)
+        Assert.True(activée)
+        Assert.True(f.Visible)
+        Assert.True(f.Enabled)
+        f.Close()
+        Assert.Equal("REP3", File.ReadAllLines(chp)(527))
+    End Sub
 End Class
