@@ -582,23 +582,27 @@ Public Class Form1
             Case RadioInchangé.Checked : TirageInchangé(gTab)
             Case Else : TirageRépartition(gTab)
         End Select
-        If EstTableauDePoules() Then RangeEnPoules()
+        If EstTableauDePoules() Then
+            RangeEnPoules(Trim(gTab(9)))
+        ElseIf Array.IndexOf({"20", "30", "40", "50", "61"}, Trim(gTab(3))) >= 0 Then
+            ' A single pool reads its competitors from slot 74 on, one after the other.
+            RangeEnPoules(CStr(nConcurrents))
+        End If
         EffacePanel()
         AfficheCatégorie()
         Return True
     End Function
 
     ''' <summary>
-    ''' For a table of pools the draw is dealt round the pools, the places taken in the order the
+    ''' For a table of pools (signature Sig) the draw is dealt round the pools, the places taken in the order the
     ''' draw gives them out (so the spread stays); each pool's competitors then follow each other
     ''' from slot 74 on, as FormTriTabPoules2 reads them.
     ''' </summary>
-    Private Sub RangeEnPoules()
+    Private Sub RangeEnPoules(ByVal Sig As String)
         Dim Tirés As New List(Of String)
         For Each p In ModTirage.OrdreDesPlaces(ModTirage.TailleDuTableau(nConcurrents))
             If Trim(tabTri64(p)) <> "" Then Tirés.Add(tabTri64(p))
         Next
-        Dim Sig As String = Trim(gTab(9))
         Dim Poules(Len(Sig) - 1) As List(Of String)
         For k = 0 To Len(Sig) - 1
             Poules(k) = New List(Of String)

@@ -221,5 +221,12 @@ Public Class Form1Tests
             Assert.Equal(1, Poule1.Count(Function(n) n.EndsWith("FRA")))
             Assert.Equal("", gTab(TIRAGEdeb + 7))
         End Using
+        Using f = NewForm1()
+            NewCategory(f, "A-FRA", "B-FRA", "C-BEL", "D-BEL")
+            Assert.True(f.ChoisitType("40"))
+            Assert.True(f.FaitLeTirage())
+            ' The pool sheet reads its four names from slots 74 to 77.
+            Assert.Equal({"A-FRA", "B-FRA", "C-BEL", "D-BEL"}, gTab.Skip(TIRAGEdeb).Take(4).OrderBy(Function(n) n).ToArray())
+        End Using
     End Sub
 End Class
