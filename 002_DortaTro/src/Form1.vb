@@ -230,6 +230,7 @@ Public Class Form1
         gNomFichCat = System.IO.Path.GetFileName(Fich)
         Title = gTab(0) : NomCat = gTab(2) : CompetitionType = gTab(5)
         strCodeDuTableauDePoulesEnCours = If(EstTableauDePoules(), Trim(gTab(9)), "")
+        FixeTypTab(Trim(gTab(3)))
         gTabAvant = Nothing : gTabAnnulé = Nothing
         Modifié = False
         AfficheCatégorie()
@@ -493,6 +494,13 @@ Public Class Form1
         AvantChangement()
         gTab(3) = Code : gTab(9) = "Header réservé" : gTab(MATCHESfin) = ""
         TabDePoulesAvecTabFinalDes1ersEt2èmes = False
+        FixeTypTab(Code)
+        AfficheCatégorie()
+        Return True
+    End Function
+
+    ' The TypTabR flag of the table code (the prints and reports choose by it).
+    Private Sub FixeTypTab(ByVal Code As String)
         EraseTypTabDefault()
         Select Case Code
             Case "20" : TypTabR20 = True
@@ -522,9 +530,7 @@ Public Class Form1
             Case "646" : TypTabR646 = True
             Case "128" : TypTabR128 = True
         End Select
-        AfficheCatégorie()
-        Return True
-    End Function
+    End Sub
 
     ' The first signature of pools that CodeOK knows (first list, then second) whose pools hold
     ' the n competitors, or "" when there is none.

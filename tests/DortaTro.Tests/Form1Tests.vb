@@ -65,12 +65,17 @@ Public Class Form1Tests
         Dim Fich As String
         Using f = NewForm1()
             Fich = NewCategory(f, "Abel-FRA-IDF-C1", "Zed-BEL-L2-C2")
+            f.AjouteConcurrent("Cid-ESP-L3-C3") : f.AjouteConcurrent("Dan-GER-L4-C4") : f.AjouteConcurrent("Eva-ITA-L5-C5")
+            Assert.True(f.ChoisitType("84"))
             SavegTabDnsFich()
         End Using
         Using f = NewForm1()
             f.OuvreCatégorie(Fich)
-            Assert.Equal({"Abel-FRA-IDF-C1", "Zed-BEL-L2-C2"}, f.ListBoxNoms.Items.Cast(Of String).ToArray())
+            Assert.Equal({"Abel-FRA-IDF-C1", "Zed-BEL-L2-C2", "Cid-ESP-L3-C3", "Dan-GER-L4-C4", "Eva-ITA-L5-C5"}, f.ListBoxNoms.Items.Cast(Of String).ToArray())
             Assert.Equal("M-66", NomCat)
+            ' The prints and the RGC report choose by the flag of the table code.
+            Assert.True(TypTabR84)
+            Assert.False(TypTabR20)
         End Using
     End Sub
 
