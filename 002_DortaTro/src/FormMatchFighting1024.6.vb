@@ -21,9 +21,8 @@ Partial Public Class FormMatchFighting1024
         If sender.mousebuttons = MouseButtons.Right And sender.text = "" Then
             Exit Sub
         ElseIf sender.mousebuttons = MouseButtons.Right Then
-            ' A right-click on an awarded mark shrinks the fight ticket first. It does not exit,
-            ' so the IncrémentePoints calls below run for both buttons.
-            RéduitTicketFight(sender)
+            ' A right-click on an awarded mark does not exit: IncrémentePoints below takes the
+            ' mark back and shrinks the fight ticket once, for both buttons.
             ' Runs only once the result text contains "FI". Upper-case "Z" is passed for the red
             ' side and lower-case "z" for blue, so the case of this letter must be kept.
             If InStr(LabResult.Text, "FI") <> 0 Then EnlèveLetre_L_etTempsDanschTicketTestRetB("Z")
@@ -39,7 +38,6 @@ Partial Public Class FormMatchFighting1024
         If sender.mousebuttons = MouseButtons.Right And sender.text = "" Then
             Exit Sub
         ElseIf sender.mousebuttons = MouseButtons.Right Then
-            RéduitTicketFight(sender)
             If InStr(LabResult.Text, "FI") <> 0 Then EnlèveLetre_L_etTempsDanschTicketTestRetB("Z")
         End If
         IncrémentePoints(sender) : IncrémentePoints(LabPTSRED) : IncrémentePoints(LabPTSRED)
@@ -49,7 +47,6 @@ Partial Public Class FormMatchFighting1024
         If sender.mousebuttons = MouseButtons.Right And sender.text = "" Then
             Exit Sub
         ElseIf sender.mousebuttons = MouseButtons.Right Then
-            RéduitTicketFight(sender)
             If InStr(LabResult.Text, "FI") <> 0 Then EnlèveLetre_L_etTempsDanschTicketTestRetB("Z")
         End If
         IncrémentePoints(sender) : IncrémentePoints(LabPTSRED) : IncrémentePoints(LabPTSRED)
@@ -59,7 +56,6 @@ Partial Public Class FormMatchFighting1024
         If sender.mousebuttons = MouseButtons.Right And sender.text = "" Then
             Exit Sub
         ElseIf sender.mousebuttons = MouseButtons.Right Then
-            RéduitTicketFight(sender)
             If InStr(LabResult.Text, "FI") <> 0 Then EnlèveLetre_L_etTempsDanschTicketTestRetB("Z")
         End If
         ' The 3 PTS mark makes three calls on the total, where the other ippon marks make two.
@@ -70,7 +66,6 @@ Partial Public Class FormMatchFighting1024
         If sender.mousebuttons = MouseButtons.Right And sender.text = "" Then
             Exit Sub
         ElseIf sender.mousebuttons = MouseButtons.Right Then
-            RéduitTicketFight(sender)
             ' Same steps as on the red side, with "z" to select the blue side.
             If InStr(LabResult.Text, "FI") <> 0 Then EnlèveLetre_L_etTempsDanschTicketTestRetB("z")
         End If
@@ -81,7 +76,6 @@ Partial Public Class FormMatchFighting1024
         If sender.mousebuttons = MouseButtons.Right And sender.text = "" Then
             Exit Sub
         ElseIf sender.mousebuttons = MouseButtons.Right Then
-            RéduitTicketFight(sender)
             If InStr(LabResult.Text, "FI") <> 0 Then EnlèveLetre_L_etTempsDanschTicketTestRetB("z")
         End If
         IncrémentePoints(sender) : IncrémentePoints(LabPTSBLUE) : IncrémentePoints(LabPTSBLUE)
@@ -91,7 +85,6 @@ Partial Public Class FormMatchFighting1024
         If sender.mousebuttons = MouseButtons.Right And sender.text = "" Then
             Exit Sub
         ElseIf sender.mousebuttons = MouseButtons.Right Then
-            RéduitTicketFight(sender)
             If InStr(LabResult.Text, "FI") <> 0 Then EnlèveLetre_L_etTempsDanschTicketTestRetB("z")
         End If
         IncrémentePoints(sender) : IncrémentePoints(LabPTSBLUE) : IncrémentePoints(LabPTSBLUE)
@@ -101,7 +94,6 @@ Partial Public Class FormMatchFighting1024
         If sender.mousebuttons = MouseButtons.Right And sender.text = "" Then
             Exit Sub
         ElseIf sender.mousebuttons = MouseButtons.Right Then
-            RéduitTicketFight(sender)
             If InStr(LabResult.Text, "FI") <> 0 Then EnlèveLetre_L_etTempsDanschTicketTestRetB("z")
         End If
         IncrémentePoints(sender) : IncrémentePoints(LabPTSBLUE) : IncrémentePoints(LabPTSBLUE) : IncrémentePoints(LabPTSBLUE)
