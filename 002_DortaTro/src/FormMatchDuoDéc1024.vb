@@ -217,10 +217,11 @@ Public Class FormMatchDuoDéc1024
     End Function
 
     ''' <summary>
-    ''' Totals as the options show them: whole numbers, or with one decimal (intDuoScoreInt1déc2 = 2).
+    ''' Totals as the options show them: whole numbers when chosen (intDuoScoreInt1déc2 = 1), else
+    ''' with one decimal.
     ''' </summary>
     Friend Function FormateTotal(ByVal t As Double) As String
-        If intDuoScoreInt1déc2 = 2 Then Return t.ToString("0.0", System.Globalization.CultureInfo.InvariantCulture)
+        If intDuoScoreInt1déc2 <> 1 Then Return t.ToString("0.0", System.Globalization.CultureInfo.InvariantCulture)
         Return t.ToString("0", System.Globalization.CultureInfo.InvariantCulture)
     End Function
 
@@ -266,11 +267,12 @@ Public Class FormMatchDuoDéc1024
 
     ''' <summary>
     ''' Puts a mark (0 to 10) into the current cell and, unless Attendre is set, goes back to the
-    ''' first empty cell. A half point above 10, or in whole-number display, is refused.
+    ''' first empty cell. A half point above 10, or in whole-number display (intDuoScoreInt1déc2 = 1),
+    ''' is refused.
     ''' </summary>
     Friend Sub MetNote(ByVal Valeur As Double, Optional ByVal Attendre As Boolean = False)
         If Valeur < 0 Or Valeur > 10 Then Exit Sub
-        If intDuoScoreInt1déc2 <> 2 And Valeur <> Math.Floor(Valeur) Then Exit Sub
+        If intDuoScoreInt1déc2 = 1 And Valeur <> Math.Floor(Valeur) Then Exit Sub
         Notes(LigneCour, JugeCour) = Valeur
         EntierEnAttente = Attendre
         If Not Attendre Then RetourPremièreCaseVide()
@@ -280,6 +282,8 @@ Public Class FormMatchDuoDéc1024
 
     Private Sub LabMini_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Dim v As Integer = CInt(CType(sender, Label).Text)
+        ' A mark typed just before (waiting for its half point) stays: the click fills the next cell.
+        If EntierEnAttente Then RetourPremièreCaseVide()
         If e.Button = MouseButtons.Right And v < 10 Then MetNote(v + 0.5) Else MetNote(v)
     End Sub
 
@@ -299,7 +303,7 @@ Public Class FormMatchDuoDéc1024
         If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then Chiffre = e.KeyCode - Keys.D0
         If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then Chiffre = e.KeyCode - Keys.NumPad0
         If Chiffre >= 0 Then
-            If EntierEnAttente And Chiffre = 5 And intDuoScoreInt1déc2 = 2 Then
+            If EntierEnAttente And Chiffre = 5 And intDuoScoreInt1déc2 <> 1 Then
                 MetNote(Notes(LigneCour, JugeCour) + 0.5)
             Else
                 If EntierEnAttente Then RetourPremièreCaseVide()

@@ -145,6 +145,22 @@ Public Class ScoreboardTests
         Assert.Equal("Hikiwake", NomDuVainqueur)
     End Sub
 
+    ' Duo with no score display chosen: a right click on the mini table gives the half point, and
+    ' a click after a typed mark (waiting for its half) fills the next cell.
+    <Fact>
+    Public Sub DuoHalfPointsAndTypedMarks()
+        NouveauBout("10")
+        intDuoScoreInt1déc2 = 0 : intDuoNBJuges = 3
+        Dim F As New FormMatchDuoDéc1024
+        F.Show()
+        Clic(F, "LabMini8", MouseButtons.Right)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, New Object() {New KeyEventArgs(Keys.D9)})
+        Clic(F, "LabMini7")
+        Assert.Equal({8.5, 9.0, 7.0}, {F.Notes(0, 0), F.Notes(0, 1), F.Notes(0, 2)})
+        Assert.Equal("24.5", F.FormateTotal(F.TotalLigne(0)))
+        F.Close()
+    End Sub
+
     ' A click on a scoreboard label as the mouse gives it (the handlers read the button of the event
     ' or, as Control.MouseButtons, none, which they take as a left click).
     Private Sub Clic(ByVal F As Form, ByVal Nom As String, Optional ByVal Bouton As MouseButtons = MouseButtons.Left)
