@@ -89,6 +89,7 @@ Public Class FormMain
                                 FrmPoules = New Form2PoulesBIS
                         End Select
                         FrmPoules.Text = NomCat + " - " + LibelléOptionTabDePoules(strCodeDuTableauDePoulesEnCours, intNBdeCombatsAssociésACodeDeTabX(strCodeDuTableauDePoulesEnCours))
+                        Suivre(FrmPoules)
                         FrmPoules.ShowDialog()
                         FrmPoules.Dispose()
 
@@ -112,6 +113,7 @@ Public Class FormMain
                                 FrmPoules = New Form8PoulesBIS
                         End Select
                         FrmPoules.Text = NomCat + " - " + LibelléOptionTabDePoules(strCodeDuTableauDePoulesEnCours, intNBdeCombatsAssociésACodeDeTabX(strCodeDuTableauDePoulesEnCours))
+                        If Not TabDePoulesAvecTabFinalDes1ersEt2èmes Then Suivre(FrmPoules)
                         FrmPoules.ShowDialog()
                         FrmPoules.Dispose()
 
@@ -147,6 +149,7 @@ Public Class FormMain
 
                         Dim frm3 As New Form3
 
+                        Suivre(frm3)
                         frm3.ShowDialog()
 
                         frm3.Dispose()
@@ -186,6 +189,7 @@ Public Class FormMain
 
                                 frm62.Visible = False
 
+                                Suivre(frm62)
                                 frm62.ShowDialog()
                                 frm62.Dispose()
 
@@ -206,6 +210,7 @@ Public Class FormMain
                             Case "84"
                                 Dim frm8SR As New Form8DR
 
+                                Suivre(frm8SR)
                                 frm8SR.ShowDialog()
 
                                 frm8SR.Dispose()
@@ -224,6 +229,7 @@ Public Class FormMain
 
                                 Dim FRM8BI As New FormTABINT8
 
+                                Suivre(FRM8BI)
                                 FRM8BI.ShowDialog()
 
                                 FRM8BI.Dispose()
@@ -323,6 +329,7 @@ Public Class FormMain
 
                                 Dim FRM32B As New FormTABINT32
 
+                                Suivre(FRM32B)
                                 FRM32B.ShowDialog()
 
                                 FRM32B.Dispose()
@@ -365,6 +372,7 @@ Public Class FormMain
 
                         Dim FRM128B As New FormTABINT128
 
+                        Suivre(FRM128B)
                         FRM128B.ShowDialog()
 
                         FRM128B.Dispose()
@@ -388,6 +396,34 @@ Public Class FormMain
 
     End Sub
 
+
+    ' Les feuilles de DortaTro suivent le fichier comme elles le font en réseau : leur Load relit gTab et
+    ' réaffiche tout (le bouton Réseau le relance après BoutNetW). Quand le fichier de la catégorie change,
+    ' gTab en est relu et la feuille rechargée par son Load.
+    Private WithEvents TimerSuivi As New Timer
+    Private FeuilleSuivie As Form
+    Private DateFichSuivi As Date
+
+    Private Sub Suivre(ByVal Frm As Form)
+        FeuilleSuivie = Frm
+        DateFichSuivi = System.IO.File.GetLastWriteTime(gPthFichCat)
+        TimerSuivi.Interval = 10000
+        TimerSuivi.Start()
+    End Sub
+
+    Private Sub TimerSuivi_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerSuivi.Tick
+        If FeuilleSuivie Is Nothing OrElse FeuilleSuivie.IsDisposed Then
+            TimerSuivi.Stop()
+            Exit Sub
+        End If
+        If Not FeuilleSuivie.Visible Or System.IO.File.GetLastWriteTime(gPthFichCat) = DateFichSuivi Then Exit Sub
+        DateFichSuivi = System.IO.File.GetLastWriteTime(gPthFichCat)
+        MetFichDansgTab(gPthFichCat)
+        GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(FeuilleSuivie, New Object() {System.EventArgs.Empty})
+        ' Leur Load les met plein écran la première fois ; sous Mono, cachées puis remontrées, elles reviennent en taille normale.
+        FeuilleSuivie.WindowState = FormWindowState.Normal
+        FeuilleSuivie.WindowState = FormWindowState.Maximized
+    End Sub
 
     ''' <summary>
     ''' End stops the program at once, without closing the forms first.

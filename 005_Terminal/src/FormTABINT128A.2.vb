@@ -177,11 +177,11 @@ Partial Public Class FormTABINT128A
     End Sub
 
     ''' <summary>
-    ''' Each tick reloads gTab from the file, replacing unsaved panel edits, and shows the form
-    ''' again even after it was hidden.
+    ''' Each tick, while the form is shown, reloads gTab from the file, replacing unsaved panel
+    ''' edits; hidden (FormTABINT128 loads it, then hides it), it stays hidden.
     ''' </summary>
     Private Sub MyTimerEvent(ByVal myObject As Object, ByVal myEventArgs As EventArgs)
-
+        If Not Me.Visible Then Exit Sub
         MetFichDansgTab(gPthFichCat)
         AffichePanelEnregistrésTABINT128A()
         Me.Refresh()

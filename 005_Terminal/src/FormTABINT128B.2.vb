@@ -172,6 +172,8 @@ Partial Public Class FormTABINT128B
 
     End Sub
     Private Sub MyTimerEvent(ByVal myObject As Object, ByVal myEventArgs As EventArgs)
+        ' Caché (FormTABINT128 le charge puis le cache), il ne se remontre pas de lui-même.
+        If Not Me.Visible Then Exit Sub
         ' The file is reloaded before the panel is redrawn, so the screen shows what another
         ' station last saved.
         MetFichDansgTab(gPthFichCat)

@@ -196,4 +196,40 @@ Public Class TerminalTests
         f.Close()
         Assert.Equal("REP3", File.ReadAllLines(chp)(527))
     End Sub
+
+    'Terminal.exe "file.chp" with three competitors opens DortaTro's own Form3 with the draw, then follows the file
+    <Fact>
+    Public Sub A_three_file_opens_DortaTros_sheet_with_the_draw_and_follows_the_file()
+        Dim d = NewDir()
+        Dim chp = NewChp(d, "30", 3)
+        Dim lignes = File.ReadAllLines(chp)
+        lignes(74) = "DUPONT Jean-Lyon" : lignes(75) = "MARTIN Paul-Nice" : lignes(76) = "DURAND Luc-Paris"
+        File.WriteAllLines(chp, lignes, System.Text.Encoding.UTF8)
+        Terminal.ModInit.Fcom = chp
+        Dim vu As String = Nothing, suivi As String = Nothing
+        Try
+            Using f As New Terminal.FormMain
+                Dim t As New Timer With {.Interval = 300}
+                AddHandler t.Tick, Sub()
+                                       Dim feuille = Application.OpenForms.OfType(Of Terminal.Form3).FirstOrDefault()
+                                       If feuille Is Nothing OrElse Not feuille.Visible Then Exit Sub
+                                       t.Stop()
+                                       vu = feuille.TextBox1.Text
+                                       lignes(74) = "PETIT Marc-Metz"
+                                       File.WriteAllLines(chp, lignes, System.Text.Encoding.UTF8)
+                                       File.SetLastWriteTime(chp, Date.Now.AddMinutes(1))
+                                       Invoke(f, "TimerSuivi_Tick", f, EventArgs.Empty)
+                                       suivi = feuille.TextBox1.Text
+                                       feuille.Close()
+                                   End Sub
+                t.Start()
+                Invoke(f, "PictureBox1_Click", f, EventArgs.Empty)
+                t.Dispose()
+            End Using
+        Finally
+            Terminal.ModInit.Fcom = ""
+        End Try
+        Assert.Equal("DUPONT Jean-Lyon", vu)
+        Assert.Equal("PETIT Marc-Metz", suivi)
+    End Sub
 End Class
