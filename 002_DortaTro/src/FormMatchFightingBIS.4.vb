@@ -30,8 +30,8 @@ Partial Public Class FormMatchFightingBIS
         Dim blnFIN As Boolean
         blnFIN = True
 
-        ' The form stays hidden while the controls are moved, and is shown again only once the
-        ' layout is final.
+        ' The form stays hidden while the controls are moved; ShowDialog shows it once Load ends (a
+        ' Show here, once AjusteAffichageFightBIS has maximized the form, never returns under Mono).
         Me.Hide()
 
         If b_Equipe Then
@@ -563,9 +563,7 @@ Partial Public Class FormMatchFightingBIS
         LabFinale.Top = LabNomCat.Top
         LabBannièreWinner.Top = LabNomCat.Top
 
-        Me.Show()
-
-        ' The timers are reset only after the form is visible again.
+        ' The timers are reset once the layout is final.
         réinitTimeMain()
         réinitTimeMED()
 
