@@ -247,7 +247,9 @@ Partial Public Class Form64DRF
 
         ' Show raises frmRep's Load the first time, so its controls exist before
         ' AffichePanelEnregistré is called on it; the next line keeps it off screen.
-        frmRep.Show()
+        ' Only the first load shows it: a reload (Alt+F, ButRéseau) left it on screen under Mono,
+        ' whose Visible = False came before the window manager had mapped it.
+        If Not Recharge Then frmRep.Show()
 		frmRep.Visible = False 'frmrep n'est pas utile à l'utilisateur, il est use seulement par pgmtion
 
         ' TypeOf ... Is Control is False for an empty entry, so unset TabCtrls2 slots are skipped
@@ -755,7 +757,8 @@ Partial Public Class Form64DRF
 
         ' The form is shown only after every box and result row is filled; Focus on the next line
         ' needs the form visible to take effect.
-        If Recharge Then Me.Show()
+        ' Mono shows again a hidden form in the normal state: it is put back full screen.
+        If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
         TextBox1.Focus()
         ' Leaves no text selected in the first slot, so a typed key does not replace the whole
         ' name.

@@ -26,8 +26,14 @@ Partial Public Class Form64DRF
         ' ShowDialog blocks until the repechage screen closes, so the two lines below run only
         ' after it has closed. A form shown with ShowDialog is not disposed when it closes, so the
         ' same frmRep instance can be shown again on a later click.
+        ' Mono remontre à l'état normal une form cachée puis remontrée : le repêchage prend tout l'écran.
+        frmRep.WindowState = FormWindowState.Normal : frmRep.StartPosition = FormStartPosition.Manual : frmRep.Bounds = Screen.PrimaryScreen.WorkingArea
         frmRep.ShowDialog(Me)
+        ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau).
+        Me.Enabled = True
         Me.Show()
+        ' Mono rend à l'état normal une form cachée puis remontrée : elle est remise en plein écran.
+        Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
         ' The save runs only once the modal screen has returned and this form is visible again. It
         ' never runs while the repechage screen is open.
         SauvePanel()

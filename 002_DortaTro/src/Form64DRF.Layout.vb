@@ -523,7 +523,7 @@ Partial Class Form64DRF
         '
         'ButRéseau
         '
-        Me.ButRéseau.Location = New System.Drawing.Point(760, 30)
+        Me.ButRéseau.Location = New System.Drawing.Point(628, 140)
         Me.ButRéseau.Name = "ButRéseau"
         Me.ButRéseau.Size = New System.Drawing.Size(40, 40)
         Me.ButRéseau.Text = "Réseau"
@@ -532,7 +532,7 @@ Partial Class Form64DRF
         '
         'ButtonRepêchage
         '
-        Me.ButtonRepêchage.Location = New System.Drawing.Point(760, 74)
+        Me.ButtonRepêchage.Location = New System.Drawing.Point(672, 140)
         Me.ButtonRepêchage.Name = "ButtonRepêchage"
         Me.ButtonRepêchage.Size = New System.Drawing.Size(40, 40)
         Me.ButtonRepêchage.Text = "ButtonRepêchage"
@@ -1238,7 +1238,7 @@ Partial Class Form64DRF
         '
         'PictPrintIcon
         '
-        Me.PictPrintIcon.Location = New System.Drawing.Point(760, 118)
+        Me.PictPrintIcon.Location = New System.Drawing.Point(628, 184)
         Me.PictPrintIcon.Name = "PictPrintIcon"
         Me.PictPrintIcon.Size = New System.Drawing.Size(40, 40)
         Me.PictPrintIcon.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -1248,7 +1248,7 @@ Partial Class Form64DRF
         '
         'Pict_loupe
         '
-        Me.Pict_loupe.Location = New System.Drawing.Point(760, 162)
+        Me.Pict_loupe.Location = New System.Drawing.Point(672, 184)
         Me.Pict_loupe.Name = "Pict_loupe"
         Me.Pict_loupe.Size = New System.Drawing.Size(40, 40)
         Me.Pict_loupe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -1260,7 +1260,7 @@ Partial Class Form64DRF
         '
         Me.TextBox1.Location = New System.Drawing.Point(4, 30)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox1.Size = New System.Drawing.Size(86, 9)
         Me.TextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox1.TabIndex = 75
@@ -1269,7 +1269,7 @@ Partial Class Form64DRF
         '
         Me.TextBox2.Location = New System.Drawing.Point(4, 39)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox2.Size = New System.Drawing.Size(86, 9)
         Me.TextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox2.TabIndex = 76
@@ -1278,7 +1278,7 @@ Partial Class Form64DRF
         '
         Me.TextBox3.Location = New System.Drawing.Point(4, 48)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox3.Size = New System.Drawing.Size(86, 9)
         Me.TextBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox3.TabIndex = 77
@@ -1287,7 +1287,7 @@ Partial Class Form64DRF
         '
         Me.TextBox4.Location = New System.Drawing.Point(4, 57)
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox4.Size = New System.Drawing.Size(86, 9)
         Me.TextBox4.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox4.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox4.TabIndex = 78
@@ -1296,7 +1296,7 @@ Partial Class Form64DRF
         '
         Me.TextBox5.Location = New System.Drawing.Point(4, 66)
         Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox5.Size = New System.Drawing.Size(86, 9)
         Me.TextBox5.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox5.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox5.TabIndex = 79
@@ -1305,7 +1305,7 @@ Partial Class Form64DRF
         '
         Me.TextBox6.Location = New System.Drawing.Point(4, 75)
         Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox6.Size = New System.Drawing.Size(86, 9)
         Me.TextBox6.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox6.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox6.TabIndex = 80
@@ -1314,7 +1314,7 @@ Partial Class Form64DRF
         '
         Me.TextBox7.Location = New System.Drawing.Point(4, 84)
         Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox7.Size = New System.Drawing.Size(86, 9)
         Me.TextBox7.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox7.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox7.TabIndex = 81
@@ -1323,7 +1323,7 @@ Partial Class Form64DRF
         '
         Me.TextBox8.Location = New System.Drawing.Point(4, 93)
         Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox8.Size = New System.Drawing.Size(86, 9)
         Me.TextBox8.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox8.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox8.TabIndex = 82
@@ -1332,7 +1332,7 @@ Partial Class Form64DRF
         '
         Me.TextBox9.Location = New System.Drawing.Point(4, 102)
         Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox9.Size = New System.Drawing.Size(86, 9)
         Me.TextBox9.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox9.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox9.TabIndex = 83
@@ -1341,7 +1341,7 @@ Partial Class Form64DRF
         '
         Me.TextBox10.Location = New System.Drawing.Point(4, 111)
         Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox10.Size = New System.Drawing.Size(86, 9)
         Me.TextBox10.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox10.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox10.TabIndex = 84
@@ -1350,7 +1350,7 @@ Partial Class Form64DRF
         '
         Me.TextBox11.Location = New System.Drawing.Point(4, 120)
         Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox11.Size = New System.Drawing.Size(86, 9)
         Me.TextBox11.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox11.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox11.TabIndex = 85
@@ -1359,7 +1359,7 @@ Partial Class Form64DRF
         '
         Me.TextBox12.Location = New System.Drawing.Point(4, 129)
         Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox12.Size = New System.Drawing.Size(86, 9)
         Me.TextBox12.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox12.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox12.TabIndex = 86
@@ -1368,7 +1368,7 @@ Partial Class Form64DRF
         '
         Me.TextBox13.Location = New System.Drawing.Point(4, 138)
         Me.TextBox13.Name = "TextBox13"
-        Me.TextBox13.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox13.Size = New System.Drawing.Size(86, 9)
         Me.TextBox13.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox13.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox13.TabIndex = 87
@@ -1377,7 +1377,7 @@ Partial Class Form64DRF
         '
         Me.TextBox14.Location = New System.Drawing.Point(4, 147)
         Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox14.Size = New System.Drawing.Size(86, 9)
         Me.TextBox14.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox14.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox14.TabIndex = 88
@@ -1386,7 +1386,7 @@ Partial Class Form64DRF
         '
         Me.TextBox15.Location = New System.Drawing.Point(4, 156)
         Me.TextBox15.Name = "TextBox15"
-        Me.TextBox15.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox15.Size = New System.Drawing.Size(86, 9)
         Me.TextBox15.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox15.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox15.TabIndex = 89
@@ -1395,7 +1395,7 @@ Partial Class Form64DRF
         '
         Me.TextBox16.Location = New System.Drawing.Point(4, 165)
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox16.Size = New System.Drawing.Size(86, 9)
         Me.TextBox16.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox16.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox16.TabIndex = 90
@@ -1404,7 +1404,7 @@ Partial Class Form64DRF
         '
         Me.TextBox17.Location = New System.Drawing.Point(4, 174)
         Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox17.Size = New System.Drawing.Size(86, 9)
         Me.TextBox17.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox17.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox17.TabIndex = 91
@@ -1413,7 +1413,7 @@ Partial Class Form64DRF
         '
         Me.TextBox18.Location = New System.Drawing.Point(4, 183)
         Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox18.Size = New System.Drawing.Size(86, 9)
         Me.TextBox18.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox18.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox18.TabIndex = 92
@@ -1422,7 +1422,7 @@ Partial Class Form64DRF
         '
         Me.TextBox19.Location = New System.Drawing.Point(4, 192)
         Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox19.Size = New System.Drawing.Size(86, 9)
         Me.TextBox19.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox19.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox19.TabIndex = 93
@@ -1431,7 +1431,7 @@ Partial Class Form64DRF
         '
         Me.TextBox20.Location = New System.Drawing.Point(4, 201)
         Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox20.Size = New System.Drawing.Size(86, 9)
         Me.TextBox20.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox20.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox20.TabIndex = 94
@@ -1440,7 +1440,7 @@ Partial Class Form64DRF
         '
         Me.TextBox21.Location = New System.Drawing.Point(4, 210)
         Me.TextBox21.Name = "TextBox21"
-        Me.TextBox21.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox21.Size = New System.Drawing.Size(86, 9)
         Me.TextBox21.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox21.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox21.TabIndex = 95
@@ -1449,7 +1449,7 @@ Partial Class Form64DRF
         '
         Me.TextBox22.Location = New System.Drawing.Point(4, 219)
         Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox22.Size = New System.Drawing.Size(86, 9)
         Me.TextBox22.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox22.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox22.TabIndex = 96
@@ -1458,7 +1458,7 @@ Partial Class Form64DRF
         '
         Me.TextBox23.Location = New System.Drawing.Point(4, 228)
         Me.TextBox23.Name = "TextBox23"
-        Me.TextBox23.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox23.Size = New System.Drawing.Size(86, 9)
         Me.TextBox23.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox23.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox23.TabIndex = 97
@@ -1467,7 +1467,7 @@ Partial Class Form64DRF
         '
         Me.TextBox24.Location = New System.Drawing.Point(4, 237)
         Me.TextBox24.Name = "TextBox24"
-        Me.TextBox24.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox24.Size = New System.Drawing.Size(86, 9)
         Me.TextBox24.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox24.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox24.TabIndex = 98
@@ -1476,7 +1476,7 @@ Partial Class Form64DRF
         '
         Me.TextBox25.Location = New System.Drawing.Point(4, 246)
         Me.TextBox25.Name = "TextBox25"
-        Me.TextBox25.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox25.Size = New System.Drawing.Size(86, 9)
         Me.TextBox25.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox25.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox25.TabIndex = 99
@@ -1485,7 +1485,7 @@ Partial Class Form64DRF
         '
         Me.TextBox26.Location = New System.Drawing.Point(4, 255)
         Me.TextBox26.Name = "TextBox26"
-        Me.TextBox26.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox26.Size = New System.Drawing.Size(86, 9)
         Me.TextBox26.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox26.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox26.TabIndex = 100
@@ -1494,7 +1494,7 @@ Partial Class Form64DRF
         '
         Me.TextBox27.Location = New System.Drawing.Point(4, 264)
         Me.TextBox27.Name = "TextBox27"
-        Me.TextBox27.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox27.Size = New System.Drawing.Size(86, 9)
         Me.TextBox27.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox27.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox27.TabIndex = 101
@@ -1503,7 +1503,7 @@ Partial Class Form64DRF
         '
         Me.TextBox28.Location = New System.Drawing.Point(4, 273)
         Me.TextBox28.Name = "TextBox28"
-        Me.TextBox28.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox28.Size = New System.Drawing.Size(86, 9)
         Me.TextBox28.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox28.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox28.TabIndex = 102
@@ -1512,7 +1512,7 @@ Partial Class Form64DRF
         '
         Me.TextBox29.Location = New System.Drawing.Point(4, 282)
         Me.TextBox29.Name = "TextBox29"
-        Me.TextBox29.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox29.Size = New System.Drawing.Size(86, 9)
         Me.TextBox29.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox29.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox29.TabIndex = 103
@@ -1521,7 +1521,7 @@ Partial Class Form64DRF
         '
         Me.TextBox30.Location = New System.Drawing.Point(4, 291)
         Me.TextBox30.Name = "TextBox30"
-        Me.TextBox30.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox30.Size = New System.Drawing.Size(86, 9)
         Me.TextBox30.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox30.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox30.TabIndex = 104
@@ -1530,7 +1530,7 @@ Partial Class Form64DRF
         '
         Me.TextBox31.Location = New System.Drawing.Point(4, 300)
         Me.TextBox31.Name = "TextBox31"
-        Me.TextBox31.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox31.Size = New System.Drawing.Size(86, 9)
         Me.TextBox31.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox31.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox31.TabIndex = 105
@@ -1539,7 +1539,7 @@ Partial Class Form64DRF
         '
         Me.TextBox32.Location = New System.Drawing.Point(4, 309)
         Me.TextBox32.Name = "TextBox32"
-        Me.TextBox32.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox32.Size = New System.Drawing.Size(86, 9)
         Me.TextBox32.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox32.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox32.TabIndex = 106
@@ -1548,7 +1548,7 @@ Partial Class Form64DRF
         '
         Me.TextBox33.Location = New System.Drawing.Point(4, 318)
         Me.TextBox33.Name = "TextBox33"
-        Me.TextBox33.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox33.Size = New System.Drawing.Size(86, 9)
         Me.TextBox33.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox33.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox33.TabIndex = 107
@@ -1557,7 +1557,7 @@ Partial Class Form64DRF
         '
         Me.TextBox34.Location = New System.Drawing.Point(4, 327)
         Me.TextBox34.Name = "TextBox34"
-        Me.TextBox34.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox34.Size = New System.Drawing.Size(86, 9)
         Me.TextBox34.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox34.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox34.TabIndex = 108
@@ -1566,7 +1566,7 @@ Partial Class Form64DRF
         '
         Me.TextBox35.Location = New System.Drawing.Point(4, 336)
         Me.TextBox35.Name = "TextBox35"
-        Me.TextBox35.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox35.Size = New System.Drawing.Size(86, 9)
         Me.TextBox35.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox35.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox35.TabIndex = 109
@@ -1575,7 +1575,7 @@ Partial Class Form64DRF
         '
         Me.TextBox36.Location = New System.Drawing.Point(4, 345)
         Me.TextBox36.Name = "TextBox36"
-        Me.TextBox36.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox36.Size = New System.Drawing.Size(86, 9)
         Me.TextBox36.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox36.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox36.TabIndex = 110
@@ -1584,7 +1584,7 @@ Partial Class Form64DRF
         '
         Me.TextBox37.Location = New System.Drawing.Point(4, 354)
         Me.TextBox37.Name = "TextBox37"
-        Me.TextBox37.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox37.Size = New System.Drawing.Size(86, 9)
         Me.TextBox37.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox37.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox37.TabIndex = 111
@@ -1593,7 +1593,7 @@ Partial Class Form64DRF
         '
         Me.TextBox38.Location = New System.Drawing.Point(4, 363)
         Me.TextBox38.Name = "TextBox38"
-        Me.TextBox38.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox38.Size = New System.Drawing.Size(86, 9)
         Me.TextBox38.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox38.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox38.TabIndex = 112
@@ -1602,7 +1602,7 @@ Partial Class Form64DRF
         '
         Me.TextBox39.Location = New System.Drawing.Point(4, 372)
         Me.TextBox39.Name = "TextBox39"
-        Me.TextBox39.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox39.Size = New System.Drawing.Size(86, 9)
         Me.TextBox39.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox39.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox39.TabIndex = 113
@@ -1611,7 +1611,7 @@ Partial Class Form64DRF
         '
         Me.TextBox40.Location = New System.Drawing.Point(4, 381)
         Me.TextBox40.Name = "TextBox40"
-        Me.TextBox40.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox40.Size = New System.Drawing.Size(86, 9)
         Me.TextBox40.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox40.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox40.TabIndex = 114
@@ -1620,7 +1620,7 @@ Partial Class Form64DRF
         '
         Me.TextBox41.Location = New System.Drawing.Point(4, 390)
         Me.TextBox41.Name = "TextBox41"
-        Me.TextBox41.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox41.Size = New System.Drawing.Size(86, 9)
         Me.TextBox41.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox41.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox41.TabIndex = 115
@@ -1629,7 +1629,7 @@ Partial Class Form64DRF
         '
         Me.TextBox42.Location = New System.Drawing.Point(4, 399)
         Me.TextBox42.Name = "TextBox42"
-        Me.TextBox42.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox42.Size = New System.Drawing.Size(86, 9)
         Me.TextBox42.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox42.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox42.TabIndex = 116
@@ -1638,7 +1638,7 @@ Partial Class Form64DRF
         '
         Me.TextBox43.Location = New System.Drawing.Point(4, 408)
         Me.TextBox43.Name = "TextBox43"
-        Me.TextBox43.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox43.Size = New System.Drawing.Size(86, 9)
         Me.TextBox43.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox43.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox43.TabIndex = 117
@@ -1647,7 +1647,7 @@ Partial Class Form64DRF
         '
         Me.TextBox44.Location = New System.Drawing.Point(4, 417)
         Me.TextBox44.Name = "TextBox44"
-        Me.TextBox44.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox44.Size = New System.Drawing.Size(86, 9)
         Me.TextBox44.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox44.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox44.TabIndex = 118
@@ -1656,7 +1656,7 @@ Partial Class Form64DRF
         '
         Me.TextBox45.Location = New System.Drawing.Point(4, 426)
         Me.TextBox45.Name = "TextBox45"
-        Me.TextBox45.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox45.Size = New System.Drawing.Size(86, 9)
         Me.TextBox45.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox45.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox45.TabIndex = 119
@@ -1665,7 +1665,7 @@ Partial Class Form64DRF
         '
         Me.TextBox46.Location = New System.Drawing.Point(4, 435)
         Me.TextBox46.Name = "TextBox46"
-        Me.TextBox46.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox46.Size = New System.Drawing.Size(86, 9)
         Me.TextBox46.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox46.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox46.TabIndex = 120
@@ -1674,7 +1674,7 @@ Partial Class Form64DRF
         '
         Me.TextBox47.Location = New System.Drawing.Point(4, 444)
         Me.TextBox47.Name = "TextBox47"
-        Me.TextBox47.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox47.Size = New System.Drawing.Size(86, 9)
         Me.TextBox47.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox47.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox47.TabIndex = 121
@@ -1683,7 +1683,7 @@ Partial Class Form64DRF
         '
         Me.TextBox48.Location = New System.Drawing.Point(4, 453)
         Me.TextBox48.Name = "TextBox48"
-        Me.TextBox48.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox48.Size = New System.Drawing.Size(86, 9)
         Me.TextBox48.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox48.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox48.TabIndex = 122
@@ -1692,7 +1692,7 @@ Partial Class Form64DRF
         '
         Me.TextBox49.Location = New System.Drawing.Point(4, 462)
         Me.TextBox49.Name = "TextBox49"
-        Me.TextBox49.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox49.Size = New System.Drawing.Size(86, 9)
         Me.TextBox49.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox49.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox49.TabIndex = 123
@@ -1701,7 +1701,7 @@ Partial Class Form64DRF
         '
         Me.TextBox50.Location = New System.Drawing.Point(4, 471)
         Me.TextBox50.Name = "TextBox50"
-        Me.TextBox50.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox50.Size = New System.Drawing.Size(86, 9)
         Me.TextBox50.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox50.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox50.TabIndex = 124
@@ -1710,7 +1710,7 @@ Partial Class Form64DRF
         '
         Me.TextBox51.Location = New System.Drawing.Point(4, 480)
         Me.TextBox51.Name = "TextBox51"
-        Me.TextBox51.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox51.Size = New System.Drawing.Size(86, 9)
         Me.TextBox51.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox51.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox51.TabIndex = 125
@@ -1719,7 +1719,7 @@ Partial Class Form64DRF
         '
         Me.TextBox52.Location = New System.Drawing.Point(4, 489)
         Me.TextBox52.Name = "TextBox52"
-        Me.TextBox52.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox52.Size = New System.Drawing.Size(86, 9)
         Me.TextBox52.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox52.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox52.TabIndex = 126
@@ -1728,7 +1728,7 @@ Partial Class Form64DRF
         '
         Me.TextBox53.Location = New System.Drawing.Point(4, 498)
         Me.TextBox53.Name = "TextBox53"
-        Me.TextBox53.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox53.Size = New System.Drawing.Size(86, 9)
         Me.TextBox53.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox53.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox53.TabIndex = 127
@@ -1737,7 +1737,7 @@ Partial Class Form64DRF
         '
         Me.TextBox54.Location = New System.Drawing.Point(4, 507)
         Me.TextBox54.Name = "TextBox54"
-        Me.TextBox54.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox54.Size = New System.Drawing.Size(86, 9)
         Me.TextBox54.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox54.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox54.TabIndex = 128
@@ -1746,7 +1746,7 @@ Partial Class Form64DRF
         '
         Me.TextBox55.Location = New System.Drawing.Point(4, 516)
         Me.TextBox55.Name = "TextBox55"
-        Me.TextBox55.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox55.Size = New System.Drawing.Size(86, 9)
         Me.TextBox55.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox55.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox55.TabIndex = 129
@@ -1755,7 +1755,7 @@ Partial Class Form64DRF
         '
         Me.TextBox56.Location = New System.Drawing.Point(4, 525)
         Me.TextBox56.Name = "TextBox56"
-        Me.TextBox56.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox56.Size = New System.Drawing.Size(86, 9)
         Me.TextBox56.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox56.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox56.TabIndex = 130
@@ -1764,7 +1764,7 @@ Partial Class Form64DRF
         '
         Me.TextBox57.Location = New System.Drawing.Point(4, 534)
         Me.TextBox57.Name = "TextBox57"
-        Me.TextBox57.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox57.Size = New System.Drawing.Size(86, 9)
         Me.TextBox57.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox57.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox57.TabIndex = 131
@@ -1773,7 +1773,7 @@ Partial Class Form64DRF
         '
         Me.TextBox58.Location = New System.Drawing.Point(4, 543)
         Me.TextBox58.Name = "TextBox58"
-        Me.TextBox58.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox58.Size = New System.Drawing.Size(86, 9)
         Me.TextBox58.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox58.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox58.TabIndex = 132
@@ -1782,7 +1782,7 @@ Partial Class Form64DRF
         '
         Me.TextBox59.Location = New System.Drawing.Point(4, 552)
         Me.TextBox59.Name = "TextBox59"
-        Me.TextBox59.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox59.Size = New System.Drawing.Size(86, 9)
         Me.TextBox59.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox59.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox59.TabIndex = 133
@@ -1791,7 +1791,7 @@ Partial Class Form64DRF
         '
         Me.TextBox60.Location = New System.Drawing.Point(4, 561)
         Me.TextBox60.Name = "TextBox60"
-        Me.TextBox60.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox60.Size = New System.Drawing.Size(86, 9)
         Me.TextBox60.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox60.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox60.TabIndex = 134
@@ -1800,7 +1800,7 @@ Partial Class Form64DRF
         '
         Me.TextBox61.Location = New System.Drawing.Point(4, 570)
         Me.TextBox61.Name = "TextBox61"
-        Me.TextBox61.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox61.Size = New System.Drawing.Size(86, 9)
         Me.TextBox61.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox61.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox61.TabIndex = 135
@@ -1809,7 +1809,7 @@ Partial Class Form64DRF
         '
         Me.TextBox62.Location = New System.Drawing.Point(4, 579)
         Me.TextBox62.Name = "TextBox62"
-        Me.TextBox62.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox62.Size = New System.Drawing.Size(86, 9)
         Me.TextBox62.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox62.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox62.TabIndex = 136
@@ -1818,7 +1818,7 @@ Partial Class Form64DRF
         '
         Me.TextBox63.Location = New System.Drawing.Point(4, 588)
         Me.TextBox63.Name = "TextBox63"
-        Me.TextBox63.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox63.Size = New System.Drawing.Size(86, 9)
         Me.TextBox63.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox63.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox63.TabIndex = 137
@@ -1827,7 +1827,7 @@ Partial Class Form64DRF
         '
         Me.TextBox64.Location = New System.Drawing.Point(4, 597)
         Me.TextBox64.Name = "TextBox64"
-        Me.TextBox64.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox64.Size = New System.Drawing.Size(86, 9)
         Me.TextBox64.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox64.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox64.TabIndex = 138
@@ -2401,547 +2401,547 @@ Partial Class Form64DRF
         '
         'TextBox128
         '
-        Me.TextBox128.Location = New System.Drawing.Point(740, 30)
+        Me.TextBox128.Location = New System.Drawing.Point(730, 30)
         Me.TextBox128.Name = "TextBox128"
-        Me.TextBox128.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox128.Size = New System.Drawing.Size(70, 9)
         Me.TextBox128.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox128.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox128.TabIndex = 202
         '
         'TextBox129
         '
-        Me.TextBox129.Location = New System.Drawing.Point(740, 39)
+        Me.TextBox129.Location = New System.Drawing.Point(730, 39)
         Me.TextBox129.Name = "TextBox129"
-        Me.TextBox129.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox129.Size = New System.Drawing.Size(70, 9)
         Me.TextBox129.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox129.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox129.TabIndex = 203
         '
         'TextBox130
         '
-        Me.TextBox130.Location = New System.Drawing.Point(740, 48)
+        Me.TextBox130.Location = New System.Drawing.Point(730, 48)
         Me.TextBox130.Name = "TextBox130"
-        Me.TextBox130.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox130.Size = New System.Drawing.Size(70, 9)
         Me.TextBox130.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox130.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox130.TabIndex = 204
         '
         'TextBox131
         '
-        Me.TextBox131.Location = New System.Drawing.Point(740, 57)
+        Me.TextBox131.Location = New System.Drawing.Point(730, 57)
         Me.TextBox131.Name = "TextBox131"
-        Me.TextBox131.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox131.Size = New System.Drawing.Size(70, 9)
         Me.TextBox131.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox131.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox131.TabIndex = 205
         '
         'TextBox132
         '
-        Me.TextBox132.Location = New System.Drawing.Point(740, 66)
+        Me.TextBox132.Location = New System.Drawing.Point(730, 66)
         Me.TextBox132.Name = "TextBox132"
-        Me.TextBox132.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox132.Size = New System.Drawing.Size(70, 9)
         Me.TextBox132.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox132.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox132.TabIndex = 206
         '
         'TextBox133
         '
-        Me.TextBox133.Location = New System.Drawing.Point(740, 75)
+        Me.TextBox133.Location = New System.Drawing.Point(730, 75)
         Me.TextBox133.Name = "TextBox133"
-        Me.TextBox133.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox133.Size = New System.Drawing.Size(70, 9)
         Me.TextBox133.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox133.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox133.TabIndex = 207
         '
         'TextBox134
         '
-        Me.TextBox134.Location = New System.Drawing.Point(740, 84)
+        Me.TextBox134.Location = New System.Drawing.Point(730, 84)
         Me.TextBox134.Name = "TextBox134"
-        Me.TextBox134.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox134.Size = New System.Drawing.Size(70, 9)
         Me.TextBox134.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox134.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox134.TabIndex = 208
         '
         'TextBox135
         '
-        Me.TextBox135.Location = New System.Drawing.Point(740, 93)
+        Me.TextBox135.Location = New System.Drawing.Point(730, 93)
         Me.TextBox135.Name = "TextBox135"
-        Me.TextBox135.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox135.Size = New System.Drawing.Size(70, 9)
         Me.TextBox135.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox135.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox135.TabIndex = 209
         '
         'TextBox136
         '
-        Me.TextBox136.Location = New System.Drawing.Point(740, 102)
+        Me.TextBox136.Location = New System.Drawing.Point(730, 102)
         Me.TextBox136.Name = "TextBox136"
-        Me.TextBox136.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox136.Size = New System.Drawing.Size(70, 9)
         Me.TextBox136.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox136.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox136.TabIndex = 210
         '
         'TextBox137
         '
-        Me.TextBox137.Location = New System.Drawing.Point(740, 111)
+        Me.TextBox137.Location = New System.Drawing.Point(730, 111)
         Me.TextBox137.Name = "TextBox137"
-        Me.TextBox137.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox137.Size = New System.Drawing.Size(70, 9)
         Me.TextBox137.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox137.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox137.TabIndex = 211
         '
         'TextBox138
         '
-        Me.TextBox138.Location = New System.Drawing.Point(740, 120)
+        Me.TextBox138.Location = New System.Drawing.Point(730, 120)
         Me.TextBox138.Name = "TextBox138"
-        Me.TextBox138.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox138.Size = New System.Drawing.Size(70, 9)
         Me.TextBox138.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox138.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox138.TabIndex = 212
         '
         'TextBox139
         '
-        Me.TextBox139.Location = New System.Drawing.Point(740, 129)
+        Me.TextBox139.Location = New System.Drawing.Point(730, 129)
         Me.TextBox139.Name = "TextBox139"
-        Me.TextBox139.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox139.Size = New System.Drawing.Size(70, 9)
         Me.TextBox139.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox139.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox139.TabIndex = 213
         '
         'TextBox140
         '
-        Me.TextBox140.Location = New System.Drawing.Point(740, 138)
+        Me.TextBox140.Location = New System.Drawing.Point(730, 138)
         Me.TextBox140.Name = "TextBox140"
-        Me.TextBox140.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox140.Size = New System.Drawing.Size(70, 9)
         Me.TextBox140.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox140.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox140.TabIndex = 214
         '
         'TextBox141
         '
-        Me.TextBox141.Location = New System.Drawing.Point(740, 147)
+        Me.TextBox141.Location = New System.Drawing.Point(730, 147)
         Me.TextBox141.Name = "TextBox141"
-        Me.TextBox141.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox141.Size = New System.Drawing.Size(70, 9)
         Me.TextBox141.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox141.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox141.TabIndex = 215
         '
         'TextBox142
         '
-        Me.TextBox142.Location = New System.Drawing.Point(740, 156)
+        Me.TextBox142.Location = New System.Drawing.Point(730, 156)
         Me.TextBox142.Name = "TextBox142"
-        Me.TextBox142.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox142.Size = New System.Drawing.Size(70, 9)
         Me.TextBox142.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox142.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox142.TabIndex = 216
         '
         'TextBox143
         '
-        Me.TextBox143.Location = New System.Drawing.Point(740, 165)
+        Me.TextBox143.Location = New System.Drawing.Point(730, 165)
         Me.TextBox143.Name = "TextBox143"
-        Me.TextBox143.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox143.Size = New System.Drawing.Size(70, 9)
         Me.TextBox143.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox143.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox143.TabIndex = 217
         '
         'TextBox144
         '
-        Me.TextBox144.Location = New System.Drawing.Point(740, 174)
+        Me.TextBox144.Location = New System.Drawing.Point(730, 174)
         Me.TextBox144.Name = "TextBox144"
-        Me.TextBox144.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox144.Size = New System.Drawing.Size(70, 9)
         Me.TextBox144.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox144.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox144.TabIndex = 218
         '
         'TextBox145
         '
-        Me.TextBox145.Location = New System.Drawing.Point(740, 183)
+        Me.TextBox145.Location = New System.Drawing.Point(730, 183)
         Me.TextBox145.Name = "TextBox145"
-        Me.TextBox145.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox145.Size = New System.Drawing.Size(70, 9)
         Me.TextBox145.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox145.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox145.TabIndex = 219
         '
         'TextBox146
         '
-        Me.TextBox146.Location = New System.Drawing.Point(740, 192)
+        Me.TextBox146.Location = New System.Drawing.Point(730, 192)
         Me.TextBox146.Name = "TextBox146"
-        Me.TextBox146.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox146.Size = New System.Drawing.Size(70, 9)
         Me.TextBox146.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox146.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox146.TabIndex = 220
         '
         'TextBox147
         '
-        Me.TextBox147.Location = New System.Drawing.Point(740, 201)
+        Me.TextBox147.Location = New System.Drawing.Point(730, 201)
         Me.TextBox147.Name = "TextBox147"
-        Me.TextBox147.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox147.Size = New System.Drawing.Size(70, 9)
         Me.TextBox147.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox147.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox147.TabIndex = 221
         '
         'TextBox148
         '
-        Me.TextBox148.Location = New System.Drawing.Point(740, 210)
+        Me.TextBox148.Location = New System.Drawing.Point(730, 210)
         Me.TextBox148.Name = "TextBox148"
-        Me.TextBox148.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox148.Size = New System.Drawing.Size(70, 9)
         Me.TextBox148.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox148.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox148.TabIndex = 222
         '
         'TextBox149
         '
-        Me.TextBox149.Location = New System.Drawing.Point(740, 219)
+        Me.TextBox149.Location = New System.Drawing.Point(730, 219)
         Me.TextBox149.Name = "TextBox149"
-        Me.TextBox149.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox149.Size = New System.Drawing.Size(70, 9)
         Me.TextBox149.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox149.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox149.TabIndex = 223
         '
         'TextBox150
         '
-        Me.TextBox150.Location = New System.Drawing.Point(740, 228)
+        Me.TextBox150.Location = New System.Drawing.Point(730, 228)
         Me.TextBox150.Name = "TextBox150"
-        Me.TextBox150.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox150.Size = New System.Drawing.Size(70, 9)
         Me.TextBox150.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox150.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox150.TabIndex = 224
         '
         'TextBox151
         '
-        Me.TextBox151.Location = New System.Drawing.Point(740, 237)
+        Me.TextBox151.Location = New System.Drawing.Point(730, 237)
         Me.TextBox151.Name = "TextBox151"
-        Me.TextBox151.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox151.Size = New System.Drawing.Size(70, 9)
         Me.TextBox151.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox151.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox151.TabIndex = 225
         '
         'TextBox152
         '
-        Me.TextBox152.Location = New System.Drawing.Point(740, 246)
+        Me.TextBox152.Location = New System.Drawing.Point(730, 246)
         Me.TextBox152.Name = "TextBox152"
-        Me.TextBox152.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox152.Size = New System.Drawing.Size(70, 9)
         Me.TextBox152.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox152.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox152.TabIndex = 226
         '
         'TextBox153
         '
-        Me.TextBox153.Location = New System.Drawing.Point(740, 255)
+        Me.TextBox153.Location = New System.Drawing.Point(730, 255)
         Me.TextBox153.Name = "TextBox153"
-        Me.TextBox153.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox153.Size = New System.Drawing.Size(70, 9)
         Me.TextBox153.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox153.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox153.TabIndex = 227
         '
         'TextBox154
         '
-        Me.TextBox154.Location = New System.Drawing.Point(740, 264)
+        Me.TextBox154.Location = New System.Drawing.Point(730, 264)
         Me.TextBox154.Name = "TextBox154"
-        Me.TextBox154.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox154.Size = New System.Drawing.Size(70, 9)
         Me.TextBox154.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox154.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox154.TabIndex = 228
         '
         'TextBox155
         '
-        Me.TextBox155.Location = New System.Drawing.Point(740, 273)
+        Me.TextBox155.Location = New System.Drawing.Point(730, 273)
         Me.TextBox155.Name = "TextBox155"
-        Me.TextBox155.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox155.Size = New System.Drawing.Size(70, 9)
         Me.TextBox155.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox155.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox155.TabIndex = 229
         '
         'TextBox156
         '
-        Me.TextBox156.Location = New System.Drawing.Point(740, 282)
+        Me.TextBox156.Location = New System.Drawing.Point(730, 282)
         Me.TextBox156.Name = "TextBox156"
-        Me.TextBox156.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox156.Size = New System.Drawing.Size(70, 9)
         Me.TextBox156.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox156.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox156.TabIndex = 230
         '
         'TextBox157
         '
-        Me.TextBox157.Location = New System.Drawing.Point(740, 291)
+        Me.TextBox157.Location = New System.Drawing.Point(730, 291)
         Me.TextBox157.Name = "TextBox157"
-        Me.TextBox157.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox157.Size = New System.Drawing.Size(70, 9)
         Me.TextBox157.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox157.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox157.TabIndex = 231
         '
         'TextBox158
         '
-        Me.TextBox158.Location = New System.Drawing.Point(740, 300)
+        Me.TextBox158.Location = New System.Drawing.Point(730, 300)
         Me.TextBox158.Name = "TextBox158"
-        Me.TextBox158.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox158.Size = New System.Drawing.Size(70, 9)
         Me.TextBox158.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox158.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox158.TabIndex = 232
         '
         'TextBox159
         '
-        Me.TextBox159.Location = New System.Drawing.Point(740, 309)
+        Me.TextBox159.Location = New System.Drawing.Point(730, 309)
         Me.TextBox159.Name = "TextBox159"
-        Me.TextBox159.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox159.Size = New System.Drawing.Size(70, 9)
         Me.TextBox159.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox159.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox159.TabIndex = 233
         '
         'TextBox160
         '
-        Me.TextBox160.Location = New System.Drawing.Point(740, 318)
+        Me.TextBox160.Location = New System.Drawing.Point(730, 318)
         Me.TextBox160.Name = "TextBox160"
-        Me.TextBox160.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox160.Size = New System.Drawing.Size(70, 9)
         Me.TextBox160.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox160.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox160.TabIndex = 234
         '
         'TextBox161
         '
-        Me.TextBox161.Location = New System.Drawing.Point(740, 327)
+        Me.TextBox161.Location = New System.Drawing.Point(730, 327)
         Me.TextBox161.Name = "TextBox161"
-        Me.TextBox161.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox161.Size = New System.Drawing.Size(70, 9)
         Me.TextBox161.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox161.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox161.TabIndex = 235
         '
         'TextBox162
         '
-        Me.TextBox162.Location = New System.Drawing.Point(740, 336)
+        Me.TextBox162.Location = New System.Drawing.Point(730, 336)
         Me.TextBox162.Name = "TextBox162"
-        Me.TextBox162.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox162.Size = New System.Drawing.Size(70, 9)
         Me.TextBox162.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox162.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox162.TabIndex = 236
         '
         'TextBox163
         '
-        Me.TextBox163.Location = New System.Drawing.Point(740, 345)
+        Me.TextBox163.Location = New System.Drawing.Point(730, 345)
         Me.TextBox163.Name = "TextBox163"
-        Me.TextBox163.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox163.Size = New System.Drawing.Size(70, 9)
         Me.TextBox163.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox163.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox163.TabIndex = 237
         '
         'TextBox164
         '
-        Me.TextBox164.Location = New System.Drawing.Point(740, 354)
+        Me.TextBox164.Location = New System.Drawing.Point(730, 354)
         Me.TextBox164.Name = "TextBox164"
-        Me.TextBox164.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox164.Size = New System.Drawing.Size(70, 9)
         Me.TextBox164.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox164.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox164.TabIndex = 238
         '
         'TextBox165
         '
-        Me.TextBox165.Location = New System.Drawing.Point(740, 363)
+        Me.TextBox165.Location = New System.Drawing.Point(730, 363)
         Me.TextBox165.Name = "TextBox165"
-        Me.TextBox165.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox165.Size = New System.Drawing.Size(70, 9)
         Me.TextBox165.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox165.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox165.TabIndex = 239
         '
         'TextBox166
         '
-        Me.TextBox166.Location = New System.Drawing.Point(740, 372)
+        Me.TextBox166.Location = New System.Drawing.Point(730, 372)
         Me.TextBox166.Name = "TextBox166"
-        Me.TextBox166.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox166.Size = New System.Drawing.Size(70, 9)
         Me.TextBox166.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox166.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox166.TabIndex = 240
         '
         'TextBox167
         '
-        Me.TextBox167.Location = New System.Drawing.Point(740, 381)
+        Me.TextBox167.Location = New System.Drawing.Point(730, 381)
         Me.TextBox167.Name = "TextBox167"
-        Me.TextBox167.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox167.Size = New System.Drawing.Size(70, 9)
         Me.TextBox167.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox167.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox167.TabIndex = 241
         '
         'TextBox168
         '
-        Me.TextBox168.Location = New System.Drawing.Point(740, 390)
+        Me.TextBox168.Location = New System.Drawing.Point(730, 390)
         Me.TextBox168.Name = "TextBox168"
-        Me.TextBox168.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox168.Size = New System.Drawing.Size(70, 9)
         Me.TextBox168.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox168.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox168.TabIndex = 242
         '
         'TextBox169
         '
-        Me.TextBox169.Location = New System.Drawing.Point(740, 399)
+        Me.TextBox169.Location = New System.Drawing.Point(730, 399)
         Me.TextBox169.Name = "TextBox169"
-        Me.TextBox169.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox169.Size = New System.Drawing.Size(70, 9)
         Me.TextBox169.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox169.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox169.TabIndex = 243
         '
         'TextBox170
         '
-        Me.TextBox170.Location = New System.Drawing.Point(740, 408)
+        Me.TextBox170.Location = New System.Drawing.Point(730, 408)
         Me.TextBox170.Name = "TextBox170"
-        Me.TextBox170.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox170.Size = New System.Drawing.Size(70, 9)
         Me.TextBox170.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox170.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox170.TabIndex = 244
         '
         'TextBox171
         '
-        Me.TextBox171.Location = New System.Drawing.Point(740, 417)
+        Me.TextBox171.Location = New System.Drawing.Point(730, 417)
         Me.TextBox171.Name = "TextBox171"
-        Me.TextBox171.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox171.Size = New System.Drawing.Size(70, 9)
         Me.TextBox171.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox171.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox171.TabIndex = 245
         '
         'TextBox172
         '
-        Me.TextBox172.Location = New System.Drawing.Point(740, 426)
+        Me.TextBox172.Location = New System.Drawing.Point(730, 426)
         Me.TextBox172.Name = "TextBox172"
-        Me.TextBox172.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox172.Size = New System.Drawing.Size(70, 9)
         Me.TextBox172.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox172.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox172.TabIndex = 246
         '
         'TextBox173
         '
-        Me.TextBox173.Location = New System.Drawing.Point(740, 435)
+        Me.TextBox173.Location = New System.Drawing.Point(730, 435)
         Me.TextBox173.Name = "TextBox173"
-        Me.TextBox173.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox173.Size = New System.Drawing.Size(70, 9)
         Me.TextBox173.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox173.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox173.TabIndex = 247
         '
         'TextBox174
         '
-        Me.TextBox174.Location = New System.Drawing.Point(740, 444)
+        Me.TextBox174.Location = New System.Drawing.Point(730, 444)
         Me.TextBox174.Name = "TextBox174"
-        Me.TextBox174.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox174.Size = New System.Drawing.Size(70, 9)
         Me.TextBox174.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox174.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox174.TabIndex = 248
         '
         'TextBox175
         '
-        Me.TextBox175.Location = New System.Drawing.Point(740, 453)
+        Me.TextBox175.Location = New System.Drawing.Point(730, 453)
         Me.TextBox175.Name = "TextBox175"
-        Me.TextBox175.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox175.Size = New System.Drawing.Size(70, 9)
         Me.TextBox175.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox175.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox175.TabIndex = 249
         '
         'TextBox176
         '
-        Me.TextBox176.Location = New System.Drawing.Point(740, 462)
+        Me.TextBox176.Location = New System.Drawing.Point(730, 462)
         Me.TextBox176.Name = "TextBox176"
-        Me.TextBox176.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox176.Size = New System.Drawing.Size(70, 9)
         Me.TextBox176.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox176.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox176.TabIndex = 250
         '
         'TextBox177
         '
-        Me.TextBox177.Location = New System.Drawing.Point(740, 471)
+        Me.TextBox177.Location = New System.Drawing.Point(730, 471)
         Me.TextBox177.Name = "TextBox177"
-        Me.TextBox177.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox177.Size = New System.Drawing.Size(70, 9)
         Me.TextBox177.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox177.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox177.TabIndex = 251
         '
         'TextBox178
         '
-        Me.TextBox178.Location = New System.Drawing.Point(740, 480)
+        Me.TextBox178.Location = New System.Drawing.Point(730, 480)
         Me.TextBox178.Name = "TextBox178"
-        Me.TextBox178.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox178.Size = New System.Drawing.Size(70, 9)
         Me.TextBox178.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox178.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox178.TabIndex = 252
         '
         'TextBox179
         '
-        Me.TextBox179.Location = New System.Drawing.Point(740, 489)
+        Me.TextBox179.Location = New System.Drawing.Point(730, 489)
         Me.TextBox179.Name = "TextBox179"
-        Me.TextBox179.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox179.Size = New System.Drawing.Size(70, 9)
         Me.TextBox179.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox179.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox179.TabIndex = 253
         '
         'TextBox180
         '
-        Me.TextBox180.Location = New System.Drawing.Point(740, 498)
+        Me.TextBox180.Location = New System.Drawing.Point(730, 498)
         Me.TextBox180.Name = "TextBox180"
-        Me.TextBox180.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox180.Size = New System.Drawing.Size(70, 9)
         Me.TextBox180.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox180.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox180.TabIndex = 254
         '
         'TextBox181
         '
-        Me.TextBox181.Location = New System.Drawing.Point(740, 507)
+        Me.TextBox181.Location = New System.Drawing.Point(730, 507)
         Me.TextBox181.Name = "TextBox181"
-        Me.TextBox181.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox181.Size = New System.Drawing.Size(70, 9)
         Me.TextBox181.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox181.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox181.TabIndex = 255
         '
         'TextBox182
         '
-        Me.TextBox182.Location = New System.Drawing.Point(740, 516)
+        Me.TextBox182.Location = New System.Drawing.Point(730, 516)
         Me.TextBox182.Name = "TextBox182"
-        Me.TextBox182.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox182.Size = New System.Drawing.Size(70, 9)
         Me.TextBox182.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox182.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox182.TabIndex = 256
         '
         'TextBox183
         '
-        Me.TextBox183.Location = New System.Drawing.Point(740, 525)
+        Me.TextBox183.Location = New System.Drawing.Point(730, 525)
         Me.TextBox183.Name = "TextBox183"
-        Me.TextBox183.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox183.Size = New System.Drawing.Size(70, 9)
         Me.TextBox183.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox183.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox183.TabIndex = 257
         '
         'TextBox184
         '
-        Me.TextBox184.Location = New System.Drawing.Point(740, 534)
+        Me.TextBox184.Location = New System.Drawing.Point(730, 534)
         Me.TextBox184.Name = "TextBox184"
-        Me.TextBox184.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox184.Size = New System.Drawing.Size(70, 9)
         Me.TextBox184.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox184.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox184.TabIndex = 258
         '
         'TextBox185
         '
-        Me.TextBox185.Location = New System.Drawing.Point(740, 543)
+        Me.TextBox185.Location = New System.Drawing.Point(730, 543)
         Me.TextBox185.Name = "TextBox185"
-        Me.TextBox185.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox185.Size = New System.Drawing.Size(70, 9)
         Me.TextBox185.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox185.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox185.TabIndex = 259
         '
         'TextBox186
         '
-        Me.TextBox186.Location = New System.Drawing.Point(740, 552)
+        Me.TextBox186.Location = New System.Drawing.Point(730, 552)
         Me.TextBox186.Name = "TextBox186"
-        Me.TextBox186.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox186.Size = New System.Drawing.Size(70, 9)
         Me.TextBox186.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox186.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox186.TabIndex = 260
         '
         'TextBox187
         '
-        Me.TextBox187.Location = New System.Drawing.Point(740, 561)
+        Me.TextBox187.Location = New System.Drawing.Point(730, 561)
         Me.TextBox187.Name = "TextBox187"
-        Me.TextBox187.Size = New System.Drawing.Size(100, 9)
+        Me.TextBox187.Size = New System.Drawing.Size(70, 9)
         Me.TextBox187.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.TextBox187.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox187.TabIndex = 261
         '
         'TextBox188
         '
-        Me.TextBox188.Location = New System.Drawing.Point(844, 30)
+        Me.TextBox188.Location = New System.Drawing.Point(628, 30)
         Me.TextBox188.Name = "TextBox188"
         Me.TextBox188.Size = New System.Drawing.Size(100, 9)
         Me.TextBox188.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -2950,7 +2950,7 @@ Partial Class Form64DRF
         '
         'TextBox189
         '
-        Me.TextBox189.Location = New System.Drawing.Point(844, 39)
+        Me.TextBox189.Location = New System.Drawing.Point(628, 39)
         Me.TextBox189.Name = "TextBox189"
         Me.TextBox189.Size = New System.Drawing.Size(100, 9)
         Me.TextBox189.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -2959,7 +2959,7 @@ Partial Class Form64DRF
         '
         'TextBox190
         '
-        Me.TextBox190.Location = New System.Drawing.Point(844, 48)
+        Me.TextBox190.Location = New System.Drawing.Point(628, 48)
         Me.TextBox190.Name = "TextBox190"
         Me.TextBox190.Size = New System.Drawing.Size(100, 9)
         Me.TextBox190.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -2968,7 +2968,7 @@ Partial Class Form64DRF
         '
         'TextBox191
         '
-        Me.TextBox191.Location = New System.Drawing.Point(844, 57)
+        Me.TextBox191.Location = New System.Drawing.Point(628, 57)
         Me.TextBox191.Name = "TextBox191"
         Me.TextBox191.Size = New System.Drawing.Size(100, 9)
         Me.TextBox191.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -2977,7 +2977,7 @@ Partial Class Form64DRF
         '
         'TextBox192
         '
-        Me.TextBox192.Location = New System.Drawing.Point(844, 66)
+        Me.TextBox192.Location = New System.Drawing.Point(628, 66)
         Me.TextBox192.Name = "TextBox192"
         Me.TextBox192.Size = New System.Drawing.Size(100, 9)
         Me.TextBox192.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -2986,7 +2986,7 @@ Partial Class Form64DRF
         '
         'TextBox193
         '
-        Me.TextBox193.Location = New System.Drawing.Point(844, 75)
+        Me.TextBox193.Location = New System.Drawing.Point(628, 75)
         Me.TextBox193.Name = "TextBox193"
         Me.TextBox193.Size = New System.Drawing.Size(100, 9)
         Me.TextBox193.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -2995,7 +2995,7 @@ Partial Class Form64DRF
         '
         'TextBox194
         '
-        Me.TextBox194.Location = New System.Drawing.Point(844, 84)
+        Me.TextBox194.Location = New System.Drawing.Point(628, 84)
         Me.TextBox194.Name = "TextBox194"
         Me.TextBox194.Size = New System.Drawing.Size(100, 9)
         Me.TextBox194.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -3004,7 +3004,7 @@ Partial Class Form64DRF
         '
         'TextBox195
         '
-        Me.TextBox195.Location = New System.Drawing.Point(844, 93)
+        Me.TextBox195.Location = New System.Drawing.Point(628, 93)
         Me.TextBox195.Name = "TextBox195"
         Me.TextBox195.Size = New System.Drawing.Size(100, 9)
         Me.TextBox195.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -3013,7 +3013,7 @@ Partial Class Form64DRF
         '
         'TextBox196
         '
-        Me.TextBox196.Location = New System.Drawing.Point(844, 102)
+        Me.TextBox196.Location = New System.Drawing.Point(628, 102)
         Me.TextBox196.Name = "TextBox196"
         Me.TextBox196.Size = New System.Drawing.Size(100, 9)
         Me.TextBox196.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -3022,7 +3022,7 @@ Partial Class Form64DRF
         '
         'TextBox197
         '
-        Me.TextBox197.Location = New System.Drawing.Point(844, 111)
+        Me.TextBox197.Location = New System.Drawing.Point(628, 111)
         Me.TextBox197.Name = "TextBox197"
         Me.TextBox197.Size = New System.Drawing.Size(100, 9)
         Me.TextBox197.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -3031,7 +3031,7 @@ Partial Class Form64DRF
         '
         'TextBox198
         '
-        Me.TextBox198.Location = New System.Drawing.Point(844, 120)
+        Me.TextBox198.Location = New System.Drawing.Point(628, 120)
         Me.TextBox198.Name = "TextBox198"
         Me.TextBox198.Size = New System.Drawing.Size(100, 9)
         Me.TextBox198.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -3401,6 +3401,8 @@ Partial Class Form64DRF
         AddHandler Me.Label76.Click, AddressOf Me.Label76_Click
         AddHandler Me.Label79.Click, AddressOf Me.Label79_Click
         Me.Name = "Form64DRF"
+        'Maximisée dès le départ, comme AjusteAffichageTabs la met : Mono se bloque sur un Show() dans Load quand l'état change après un Hide().
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.Text = "Form64DRF"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -831,6 +831,8 @@ Partial Class Form64DRFrep
         Me.Controls.Add(Me.Label61)
         Me.Controls.Add(Me.ButtonTableau)
         Me.Name = "Form64DRFrep"
+        'Maximisée dès le départ, comme AjusteAffichageTabs la met : Mono se bloque sur un Show() dans Load quand l'état change après un Hide().
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.Text = "Form64DRFrep"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -14,6 +14,8 @@ Partial Public Class Form64DRFrep
     End Sub
 
     Private Sub Form64DRFrep_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'Mono rend désactivée une form déjà montrée (Show) puis cachée quand elle revient par ShowDialog : le bouton Repêchage l'active à chaque affichage.
+        AddHandler Me.VisibleChanged, Sub() If Me.Visible Then Me.Enabled = True
         Tab64DRFrepAvanceText = TabMAINbisAvanceText
         ' TabCtrls2(n) is box n, cleared by the main sheet after this first Show.
         TabCtrls2(1) = TextBox1

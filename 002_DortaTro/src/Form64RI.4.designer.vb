@@ -332,6 +332,8 @@ Partial Class Form64RI
         Me.Controls.Add(Me.TextBox180)
         Me.KeyPreview = True
         Me.Name = "Form64RI"
+        'Maximisée dès le départ, comme AjusteAffichageTabs la met : Mono se bloque sur un Show() dans Load quand l'état change après un Hide().
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Form64RI"
         CType(Me.PictPrintIcon, System.ComponentModel.ISupportInitialize).EndInit()

@@ -96,7 +96,9 @@ Partial Public Class Form64RI
         AfficheFinale = ""
         ' Show followed by Visible = False makes frmRep run its Load handler without being seen.
         ' frmRep.AffichePanelEnregistré is called on it further down.
-        frmRep.Show()
+        ' Only the first load shows it: a reload (Alt+F, ButRéseau) left it on screen under Mono,
+        ' whose Visible = False came before the window manager had mapped it.
+        If Not Recharge Then frmRep.Show()
         frmRep.Visible = False
         Me.Visible = False
 
@@ -455,7 +457,8 @@ Partial Public Class Form64RI
         Pict_loupe.Left = PictPrintIcon.Left
         ' Show comes after every fill, so the placeholders are never seen being written. Focus
         ' must follow Show because a hidden control cannot take focus.
-        If Recharge Then Me.Show()
+        ' Mono shows again a hidden form in the normal state: it is put back full screen.
+        If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
         TextBox1.Focus()
         ' Setting SelectionLength to 0 keeps the loaded text in TextBox1 from showing as selected.
         TextBox1.SelectionLength = 0

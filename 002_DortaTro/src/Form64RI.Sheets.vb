@@ -33,8 +33,14 @@ Partial Public Class Form64RI
 
     Private Sub ButtonRepêchage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonRepêchage.Click
         Me.Hide()
+        ' Mono remontre à l'état normal une form cachée puis remontrée : le repêchage prend tout l'écran.
+        frmRep.WindowState = FormWindowState.Normal : frmRep.StartPosition = FormStartPosition.Manual : frmRep.Bounds = Screen.PrimaryScreen.WorkingArea
         frmRep.ShowDialog(Me)
+        ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau).
+        Me.Enabled = True
         Me.Show()
+        ' Mono rend à l'état normal une form cachée puis remontrée : elle est remise en plein écran.
+        Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
         SauvePanel()
     End Sub
 

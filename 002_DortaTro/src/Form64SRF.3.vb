@@ -244,7 +244,9 @@ Partial Public Class Form64SRF
         '-- Set Focus frmRep pour init des assignations de  Tab64SRFAvanceText, TabCtrls et TabCtrls2
         '------------------------------------------------------------------------------------------
 
-        frmRep.Show()
+        ' Only the first load shows it: a reload (Alt+F, ButRéseau) left it on screen under Mono,
+        ' whose Visible = False came before the window manager had mapped it.
+        If Not Recharge Then frmRep.Show()
         ' Show raises frmRep's Load the first time it is displayed, and setting Visible back to
         ' False hides it again, so only its load work remains.
         frmRep.Visible = False
@@ -560,7 +562,8 @@ Partial Public Class Form64SRF
         ' left edge; only the vertical placement from the helper is kept.
         Pict_loupe.Left = PictPrintIcon.Left
 
-        If Recharge Then Me.Show()
+        ' Mono shows again a hidden form in the normal state: it is put back full screen.
+        If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
 
 
         TextBox1.Focus()

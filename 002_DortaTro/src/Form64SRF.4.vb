@@ -8,10 +8,16 @@ Partial Public Class Form64SRF
 		' ShowDialog blocks until the repechage sheet closes, so the two lines after it run only
 		' then. The bracket is hidden just before, so only one of the two windows is on screen at
 		' a time.
+		' Mono remontre à l'état normal une form cachée puis remontrée : le repêchage prend tout l'écran.
+		frmRep.WindowState = FormWindowState.Normal : frmRep.StartPosition = FormStartPosition.Manual : frmRep.Bounds = Screen.PrimaryScreen.WorkingArea
 		frmRep.ShowDialog(Me)
+		' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau).
+		Me.Enabled = True
 		' The bracket comes back only once the modal sheet has closed. Showing it earlier would
 		' put both windows on screen together.
 		Me.Show()
+		' Mono rend à l'état normal une form cachée puis remontrée : elle est remise en plein écran.
+		Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
 		' The panel is saved after the dialog returns, so whatever the repechage sheet did is
 		' already done when saving starts. The DialogResult is not checked, so the save runs
 		' however the sheet was closed.

@@ -439,6 +439,8 @@ Partial Class Form64SRFrep
         Me.Controls.Add(Me.Label63)
         Me.Controls.Add(Me.ButtonTableau)
         Me.Name = "Form64SRFrep"
+        'Maximisée dès le départ, comme AjusteAffichageTabs la met : Mono se bloque sur un Show() dans Load quand l'état change après un Hide().
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.Text = "Form64SRFrep"
         Me.ResumeLayout(False)
         Me.PerformLayout()
