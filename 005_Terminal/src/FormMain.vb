@@ -419,7 +419,16 @@ Public Class FormMain
         If Not FeuilleSuivie.Visible Or System.IO.File.GetLastWriteTime(gPthFichCat) = DateFichSuivi Then Exit Sub
         DateFichSuivi = System.IO.File.GetLastWriteTime(gPthFichCat)
         MetFichDansgTab(gPthFichCat)
+        ' Le Load de certaines (FormTABINT8, FormTABINT32) remet l'échelle à chaque fois : la mise en page reste celle de l'ouverture.
+        Dim Places As New List(Of Object())
+        For Each Ctrl As Control In FeuilleSuivie.Controls
+            Places.Add(New Object() {Ctrl, Ctrl.Bounds, Ctrl.Font})
+        Next
         GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(FeuilleSuivie, New Object() {System.EventArgs.Empty})
+        For Each Place As Object() In Places
+            CType(Place(0), Control).Bounds = CType(Place(1), Rectangle)
+            CType(Place(0), Control).Font = CType(Place(2), Font)
+        Next
         ' Leur Load les met plein écran la première fois ; sous Mono, cachées puis remontrées, elles reviennent en taille normale.
         FeuilleSuivie.WindowState = FormWindowState.Normal
         FeuilleSuivie.WindowState = FormWindowState.Maximized
