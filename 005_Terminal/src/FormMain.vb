@@ -156,16 +156,18 @@ Public Class FormMain
 
                     Case 4
 
-                        Dim frm4 As New Form4
+                        Dim frm4 As New Form4spécial
 
+                        Suivre(frm4)
                         frm4.ShowDialog()
 
                         frm4.Dispose()
 
                     Case 5
 
-                        Dim frm5 As New Form5
+                        Dim frm5 As New Form5spécial
 
+                        Suivre(frm5)
                         frm5.ShowDialog()
 
                         frm5.Dispose()
@@ -178,8 +180,9 @@ Public Class FormMain
 
                             Case "61"
 
-                                Dim frm61 As New Form6
+                                Dim frm61 As New Form6spécial
 
+                                Suivre(frm61)
                                 frm61.ShowDialog()
 
                                 frm61.Dispose()
