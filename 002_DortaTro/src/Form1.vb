@@ -196,8 +196,7 @@ Public Class Form1
         NomCat = gTab(2)
         gTab(4) = DateSysVersAAAAMMJJHHMMSS(Now.ToString)
         If Trim(gTab(5)) = "" Then gTab(5) = "1"
-        RemplitTab2()
-        gTab(8) = "1"
+        gTab(8) = "1" : gTab(9) = "Header réservé"
         For i = 0 To gTabfin
             If gTab(i) Is Nothing Then gTab(i) = ""
         Next
@@ -413,7 +412,7 @@ Public Class Form1
 
     ''' <summary>
     ''' A table of pools holds its signature (a code CodeOK knows) in gTab(9); the other files
-    ''' hold the "Header réservé" that RemplitTab2 writes there.
+    ''' hold the "Header réservé" that CréeCatégorie writes there.
     ''' </summary>
     Public Function EstTableauDePoules() As Boolean
         Return CodeOK(Trim(gTab(9)))

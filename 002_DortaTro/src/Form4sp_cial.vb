@@ -93,6 +93,12 @@ Partial Public Class Form4spécial
     Private Sub SauvePanel()
         Dim Bascule_Mil_Pts As Boolean = False
 
+        ' A single pool (the table "40") also keeps its boxes at gTab(265 + box), where the prints and the podium read them.
+        If int_num_de_Poule_en_cours = 0 Then
+            For Each n As Integer In {1, 2, 3, 4, 7, 8, 9, 12, 13, 14, 17, 18, 19, 22, 23, 24, 37, 38, 39, 42, 43, 44, 47, 48, 49, 52, 53, 54, 67, 68, 69, 70, 73, 74, 75, 76, 79, 80, 81, 82, 85, 86, 87, 88}
+                gTab(265 + n) = RenvoieCtrl(n, Me).Text
+            Next
+        End If
         ' The toggle is applied before the save and undone after it, so the two calls must stay
         ' paired. Otherwise the form is left in the other display mode.
         If gTab(5) = "1" And Not (isMil_dans_TextBox_de_Poules_spéciale(Me)) Then Bascule_Mill_Points_dans_Frm(Me) : Bascule_Mil_Pts = True

@@ -57,6 +57,8 @@ Public Class Form1Tests
             Assert.Equal(14, L(4).Length)
             Assert.Equal("3", L(5))
             Assert.Equal("1", L(8))
+            ' No bout is played yet: the scoreboards take a filled ticket for a bout played.
+            Assert.All(L.Skip(MATCHESdeb).Take(300), Sub(t) Assert.Equal("", t))
         End Using
     End Sub
 

@@ -169,6 +169,17 @@ Public Class SheetTests
         End Using
     End Sub
 
+    ' A single pool of 4 keeps its boxes where the prints and the podium read them (gTab(265 + box)).
+    <Fact>
+    Public Sub A_single_pool_of_4_saves_its_boxes_for_the_prints()
+        NewCategory("40", "3")
+        Using f As New Form4spécial
+            SetBox(f, 1, "ROUX") : SetBox(f, 7, "1") : SetBox(f, 85, "SOREL")
+            f.GetType().GetMethod("SauvePanel", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+        End Using
+        Assert.Equal({"ROUX", "1", "SOREL"}, {gTab(266), gTab(272), gTab(350)})
+    End Sub
+
     ' Job 6: the final ranking of a pool table sheet goes to slots 1500 on when it closes.
     <Fact>
     Public Sub Final_ranking_written_to_slots_1500()
