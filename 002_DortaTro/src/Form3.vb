@@ -124,6 +124,17 @@ Public Class Form3
                 Tab3DRresults(NoMatch - 1, 5) = PointsDuPerdant
         End Select
 
+        ' Under judo rules the points cells show the short points (ippon 10, waza-ari 7...) with
+        ' the score in Tag, as Load and CLASS leave them (FlipPointsMil2Pts): the bout's two cells
+        ' join them, so CLASS adds points and not scores.
+        If gTab(5) = "1" And (NomDuVainqueur = NomduRouge Or NomDuVainqueur = NomDuBlanc) Then
+            For Col As Integer = 4 To 5
+                Dim Cel As Control = RenvoieCtrl(Poule3AvanceText(NoMatch - 1, Col), Me)
+                Cel.Tag = Cel.Text
+                Cel.Text = Mil2PtsSimple(Cel.Text)
+            Next
+        End If
+
         ' The order matters: results go into gTab, the grid is refreshed from them, the grid is
         ' copied back into gTab, and only then is the file written, so the file holds both.
         SauveResultsDsgTab(Tab3DRresults)

@@ -444,6 +444,9 @@ Partial Public Class Form64RI
     ''' </summary>
     Private Sub Form64RI_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
+            ' Esc closes the sheet, as on the other sheets.
+            Case Keys.Escape
+                Close()
             ' F9 shows the magnifier with ShowDialog. That call blocks until the magnifier is
             ' closed, so Dispose only runs after the user dismisses it.
             Case Keys.F9

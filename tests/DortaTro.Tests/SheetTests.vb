@@ -134,6 +134,40 @@ Public Class SheetTests
         End Using
     End Sub
 
+    ' Job 5 under judo rules: pool bouts played on the scoreboard (two waza-ari) leave their
+    ' short points in the cells, so CLASS shows the points column and ranks on it.
+    <Fact>
+    Public Sub Judo_pool_points_show_after_CLASS()
+        NewCategory("30", "1")
+        boolJudoNouvRegle = True : Scoreboard_Judo_Clavier = True
+        Using f As New Form3
+            EffaceCTRLTEXTES(f)
+            SetBox(f, 1, "ALLARD") : SetBox(f, 2, "BERNARD") : SetBox(f, 3, "CHEVAL")
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each m In Application.OpenForms.Cast(Of Form).ToList()
+                                       If TypeOf m Is FormMatchJUDO1024 AndAlso m.Visible Then
+                                           CType(m, FormMatchJUDO1024).Marque(FormMatchJUDO1024.Rouge, "W", True)
+                                           CType(m, FormMatchJUDO1024).Marque(FormMatchJUDO1024.Rouge, "W", True)
+                                           m.Close()
+                                       ElseIf m.Modal Then
+                                           m.Close()
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            ' Bout 1: ALLARD beats BERNARD; bout 3, after a first CLASS: BERNARD beats CHEVAL.
+            Click(f, "Lab1_Click", "Lab1")
+            Click(f, "Label134_Click", "Label134")
+            Assert.Equal({"10", "0"}, {Box(f, 37), Box(f, 42)})
+            Click(f, "Lab3_Click", "Lab3")
+            t.Stop()
+            Click(f, "Label134_Click", "Label134")
+            Assert.Equal({"10", "10", "0"}, {Box(f, 73), Box(f, 74), Box(f, 75)})
+            Assert.Equal({"ALLARD", "BERNARD", "CHEVAL"}, {Box(f, 85), Box(f, 86), Box(f, 87)})
+        End Using
+    End Sub
+
     ' The rules of the ranking: victories, then full ippons, then points; two level on
     ' victories are split by their own bout; places shared by several are not ranked.
     <Fact>
