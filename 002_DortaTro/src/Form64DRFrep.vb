@@ -85,7 +85,7 @@ Partial Public Class Form64DRFrep
     Friend Sub SauvePanel()
         Dim i As Integer
         For i = 1 To 50
-            gTab(591 + i) = RenvoieCtrl(i, Me).Text
+            gTab(591 + i) = Me.Controls("TextBox" & i).Text
         Next
     End Sub
 

@@ -8,12 +8,13 @@ Partial Public Class Form64SRF
     ''' slots AffichePanelEnregistré reads them from.
     ''' </summary>
     Private Sub SauvePanel()
+        ' Each box is looked up once among the form's own controls: a search by name through every
+        ' control and its children for each slot made each bye of the load take a quarter second.
         Dim i As Integer
         For i = 1 To 196
-            gTab(265 + i) = RenvoieCtrl(i, Me).Text
-        Next
-        For i = 1 To 126
-            gTab(465 + i) = RenvoieCtrl(i, Me).Tag
+            Dim Cel As Control = Me.Controls("TextBox" & i)
+            gTab(265 + i) = Cel.Text
+            If i <= 126 Then gTab(465 + i) = Cel.Tag
         Next
     End Sub
 
