@@ -18,19 +18,17 @@ Module ModuleDiverses
     End Sub
 
     ''' <summary>
-    ''' Centres the controls named Ctrl1 and Ctrl2 of Frm on the one named CtrlMod, side by side,
-    ''' Ctrl1 on the left; a name missing from the form leaves the others as they are.
+    ''' Centres the controls named Ctrl1 and Ctrl2 of Frm horizontally on the one named CtrlMod,
+    ''' each keeping its own height (the sheets stack them above it, as their designers place
+    ''' them); a name missing from the form leaves the others as they are.
     ''' </summary>
     Public Sub Centre_Ctrl1_Ctrl2(ByVal Frm As Form, ByVal Ctrl1 As String, ByVal Ctrl2 As String, ByVal CtrlMod As String)
         Dim C1() As Control = Frm.Controls.Find(Ctrl1, True)
         Dim C2() As Control = Frm.Controls.Find(Ctrl2, True)
         Dim CM() As Control = Frm.Controls.Find(CtrlMod, True)
         If C1.Length = 0 Or C2.Length = 0 Or CM.Length = 0 Then Exit Sub
-        Dim Largeur As Integer = C1(0).Width + 5 + C2(0).Width
-        C1(0).Left = CM(0).Left + (CM(0).Width - Largeur) \ 2
-        C2(0).Left = C1(0).Left + C1(0).Width + 5
-        Centre_Vertical_Ctlx_sur_Ctlmod(C1(0), CM(0))
-        Centre_Vertical_Ctlx_sur_Ctlmod(C2(0), CM(0))
+        Centre_Ctlx_sur_Ctlmod(C1(0), CM(0))
+        Centre_Ctlx_sur_Ctlmod(C2(0), CM(0))
     End Sub
     ' ------------------------------------------------ Grade-championship report (ModOptions)
 
