@@ -208,7 +208,7 @@ Public Class Form2Poules
         TextBox1.SelectionStart = 0
         TextBox1.SelectionLength = 0
         Charge_Les_ToolsTips_Des_Résultats_Déjà_Enregistrés()
-        If Recharge Then Me.Show()
+        If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
     End Sub
     Private Sub LancePoule(ByVal srtFrm As String, ByVal strNum As String)
         ' The pool number is set before the pool form opens. An unknown type exits before Me.Hide,
@@ -234,7 +234,7 @@ Public Class Form2Poules
         Me.Hide()
         F.ShowDialog()
         F.Dispose()
-        Me.Show()
+        Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
     End Sub
     Private Sub Lance_Match()
         Dim F As Form

@@ -244,7 +244,7 @@ Public Class Form2PoulesBIS
         TextBox1.SelectionStart = 0
         TextBox1.SelectionLength = 0
         Charge_Les_ToolsTips_Des_Résultats_Déjà_Enregistrés()
-        If Recharge Then Me.Show()
+        If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
     End Sub
 
     ''' <summary>
@@ -273,7 +273,7 @@ Public Class Form2PoulesBIS
         Me.Hide()
         frmcur.ShowDialog()
         frmcur.Dispose()
-        Me.Show()
+        Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
     End Sub
     Private Sub Lance_Match()
         Dim frmCur As Form

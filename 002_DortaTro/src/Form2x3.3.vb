@@ -243,7 +243,7 @@ Partial Public Class Form2x3
         If boolJudoRegleINT = True Then
             PasseTexteCasesDePoule_tb_Coul_Rouge_versNoir_et_Noir_versBleu(Me)
         End If
-        If Recharge Then Me.Show()
+        If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
         TextBox1.Focus()
         TextBox1.SelectionLength = 0
     End Sub

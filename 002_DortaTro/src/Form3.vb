@@ -299,7 +299,7 @@ Public Class Form3
             PasseTexteCasesDePoule_tb_Coul_Rouge_versNoir_et_Noir_versBleu(Me)
         End If
 
-        If Recharge Then Me.Show()
+        If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
         TextBox1.Focus()
         TextBox1.SelectionLength = 0
 

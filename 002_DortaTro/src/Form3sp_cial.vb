@@ -390,7 +390,7 @@ Partial Public Class Form3spécial
         ScanPourX(Poule3AvanceText, Me)
 
         If boolImpMultiPoules = False Then
-            If Recharge Then Me.Show()
+            If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
             TextBox1.Focus()
             TextBox1.SelectionLength = 0
         End If

@@ -224,7 +224,7 @@ Partial Public Class Form6spécial
         Next
         ScanPourX(Poule6AvanceText, Me)
         If Not boolImpMultiPoules Then
-            If Recharge Then Me.Show()
+            If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
             TextBox1.Focus()
             TextBox1.SelectionLength = 0
         End If

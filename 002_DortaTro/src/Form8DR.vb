@@ -407,7 +407,7 @@ Public Class Form8DR
             Labelc5d.Text = "6-"
         End If
 
-        If Recharge Then Me.Show()
+        If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
         TextBox1.Focus()
         TextBox1.SelectionLength = 0
     End Sub

@@ -338,7 +338,7 @@ Public Class Form8Poules
       PictPrintIcon.Width = 34
       PictPrintIcon.Height = 30
       Centre_Ctrl1_Ctrl2(Me, "ButRéseau", "PictPrintIcon", "LabRGS")
-      If Recharge Then Me.Show()
+      If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
    End Sub
 
    Private Sub LancePoule(ByVal srtFrm As String, ByVal strNum As String)
@@ -359,7 +359,7 @@ Public Class Form8Poules
       Me.Hide()
       FRMencours.ShowDialog()
       FRMencours.Dispose()
-      Me.Show()
+      Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
 
    End Sub
 
