@@ -196,6 +196,9 @@ Partial Public Class FormIIspécial
 
     Public Sub FormIIspécial_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim k As Integer
+        ' On the first load ShowDialog shows the form: Mono never returns from a Show here once
+        ' AjusteAffichageTabs has maximized it.
+        Dim Recharge As Boolean = (CStr(Me.Tag) = "loaded")
         Me.Hide()
         AjusteAffichageTabs(Me)
         If Len(strCodeDuTableauDePoulesEnCours) > 0 And int_num_de_Poule_en_cours > 0 Then
@@ -221,7 +224,7 @@ Partial Public Class FormIIspécial
         Next
         ScanPourX(Poule2AvanceText, Me)
         If Not boolImpMultiPoules Then
-            Me.Show()
+            If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
             TextBox1.Focus()
             TextBox1.SelectionLength = 0
         End If

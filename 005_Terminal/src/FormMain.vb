@@ -139,8 +139,9 @@ Public Class FormMain
 
                     Case 2
 
-                        Dim frm2P As New FormII
+                        Dim frm2P As New FormIIspécial
 
+                        Suivre(frm2P)
                         frm2P.ShowDialog()
 
                         frm2P.Dispose()

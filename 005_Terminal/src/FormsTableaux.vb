@@ -1,14 +1,6 @@
 ' Les feuilles que FormMain ouvre par code de tableau et qu'aucune partie ne contient (ni sous un autre
 ' nom qui compile ici) : la vue la plus simple, FormVueTableau, avec le nombre de places de leur panel.
 ' Form64DRFrep et Form64SRFrep montrent le repêchage (TextBox128 à TextBox190) de Form64DRF et Form64SRF.
-' FormII : FormIIspécial de DortaTro se bloque sous Mono (Me.Show() dans son Load, ouvert par ShowDialog).
-
-Public Class FormII
-    Inherits FormVueTableau
-    Public Sub New()
-        MyBase.New(3, 1)
-    End Sub
-End Class
 
 Public Class Form4Poules
     Inherits FormVueTableau
