@@ -1793,37 +1793,9 @@ Public Class FormRepart8
         ListeTapisX_MouseDown(ListeTapis8, e, 8)
     End Sub
 
-    ''' <summary>
-    ''' MouseDown d'un tapis. Bouton gauche : retient l'entrée sous la souris et la "drag box" autour
-    ''' du point, que MouseMove doit quitter pour lancer le glisser-déposer. Bouton droit : le premier
-    ''' tapis cliqué passe en Aqua, un clic droit sur un second tapis échange leurs contenus.
-    ''' </summary>
+    ''' <summary>MouseDown d'un tapis : ClicSurUnTapis (ModRepart) sur les champs de cet écran.</summary>
     Private Sub ListeTapisX_MouseDown(ByVal Liste As ListBox, ByVal e As System.Windows.Forms.MouseEventArgs, ByVal NoTapis As Integer)
-        intNOtapisEnCoursPendantDrag = NoTapis
-        indexOfItemUnderMouseToDrag = Liste.IndexFromPoint(e.X, e.Y)
-        dragBoxFromMouseDown = Rectangle.Empty
-        If e.Button = MouseButtons.Right Then
-            If Not TransfertDroitEnCours Then
-                CtrlSourceDeClicDroitOrigine = Liste
-                Liste.BackColor = Color.Aqua
-                TransfertDroitEnCours = True
-            Else
-                Tab1 = New String(CtrlSourceDeClicDroitOrigine.Items.Count - 1) {}
-                CtrlSourceDeClicDroitOrigine.Items.CopyTo(Tab1, 0)
-                Tab2 = New String(Liste.Items.Count - 1) {}
-                Liste.Items.CopyTo(Tab2, 0)
-                CtrlSourceDeClicDroitOrigine.Items.Clear()
-                CtrlSourceDeClicDroitOrigine.Items.AddRange(Tab2)
-                Liste.Items.Clear()
-                Liste.Items.AddRange(Tab1)
-                CtrlSourceDeClicDroitOrigine.BackColor = Color.White
-                TransfertDroitEnCours = False
-                RecalcTapisXint()
-            End If
-        ElseIf e.Button = MouseButtons.Left AndAlso indexOfItemUnderMouseToDrag <> ListBox.NoMatches Then
-            Dim dragSize As Size = SystemInformation.DragSize
-            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
-        End If
+        ClicSurUnTapis(Liste, e, NoTapis, indexOfItemUnderMouseToDrag, dragBoxFromMouseDown, TransfertDroitEnCours, CtrlSourceDeClicDroitOrigine, Tab1, Tab2, AddressOf RecalcTapisXint)
     End Sub
 
 End Class

@@ -226,4 +226,42 @@ Module ModRepart
         System.IO.File.WriteAllLines(NomFich, Lignes, New System.Text.UTF8Encoding(False))
     End Sub
 
+    ''' <summary>
+    ''' MouseDown d'un tapis NoTapis d'un écran de répartition, sur les champs de cet écran.
+    ''' Bouton gauche : retient l'entrée sous la souris et la "drag box" autour du point, que
+    ''' MouseMove doit quitter pour lancer le glisser-déposer. Bouton droit : le premier tapis
+    ''' cliqué passe en Aqua, un clic droit sur un second tapis échange leurs contenus, puis
+    ''' RecalcTapisXint (celui de l'écran) recalcule les tapis.
+    ''' </summary>
+    Public Sub ClicSurUnTapis(ByVal Liste As ListBox, ByVal e As MouseEventArgs, ByVal NoTapis As Integer,
+                              ByRef indexOfItemUnderMouseToDrag As Integer, ByRef dragBoxFromMouseDown As Rectangle,
+                              ByRef TransfertDroitEnCours As Boolean, ByRef CtrlSourceDeClicDroitOrigine As ListBox,
+                              ByRef Tab1() As String, ByRef Tab2() As String, ByVal RecalcTapisXint As Action)
+        intNOtapisEnCoursPendantDrag = NoTapis
+        indexOfItemUnderMouseToDrag = Liste.IndexFromPoint(e.X, e.Y)
+        dragBoxFromMouseDown = Rectangle.Empty
+        If e.Button = MouseButtons.Right Then
+            If Not TransfertDroitEnCours Then
+                CtrlSourceDeClicDroitOrigine = Liste
+                Liste.BackColor = Color.Aqua
+                TransfertDroitEnCours = True
+            Else
+                Tab1 = New String(CtrlSourceDeClicDroitOrigine.Items.Count - 1) {}
+                CtrlSourceDeClicDroitOrigine.Items.CopyTo(Tab1, 0)
+                Tab2 = New String(Liste.Items.Count - 1) {}
+                Liste.Items.CopyTo(Tab2, 0)
+                CtrlSourceDeClicDroitOrigine.Items.Clear()
+                CtrlSourceDeClicDroitOrigine.Items.AddRange(Tab2)
+                Liste.Items.Clear()
+                Liste.Items.AddRange(Tab1)
+                CtrlSourceDeClicDroitOrigine.BackColor = Color.White
+                TransfertDroitEnCours = False
+                RecalcTapisXint()
+            End If
+        ElseIf e.Button = MouseButtons.Left AndAlso indexOfItemUnderMouseToDrag <> ListBox.NoMatches Then
+            Dim dragSize As Size = SystemInformation.DragSize
+            dragBoxFromMouseDown = New Rectangle(New Point(e.X - (dragSize.Width \ 2), e.Y - (dragSize.Height \ 2)), dragSize)
+        End If
+    End Sub
+
 End Module
