@@ -80,7 +80,7 @@ Partial Class FormTABINT64
     Friend WithEvents Lab33 As System.Windows.Forms.Label
     Friend WithEvents Lab34 As System.Windows.Forms.Label
     Friend WithEvents Lab35 As System.Windows.Forms.Label
-    'Controls and members that the code of Terminal uses and no declaration holds (their layout: FormTABINT64.Layout.Designer.vb).
+    'Controls and members that the code of Terminal uses and no declaration holds (their layout: DortaTro's FormTABINT64.Designer.vb and its parts).
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
@@ -228,4 +228,5 @@ Partial Class FormTABINT64
     Friend WithEvents TextBox164 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox165 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox166 As System.Windows.Forms.TextBox
+    Friend WithEvents LabRGC As System.Windows.Forms.Label
 End Class

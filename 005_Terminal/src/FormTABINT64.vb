@@ -58,6 +58,9 @@ Partial Public Class FormTABINT64
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        'The follow-the-file timer: DortaTro's layout, linked for InitializeComponent, creates none.
+        components = New System.ComponentModel.Container()
+        Timer1 = New System.Windows.Forms.Timer(components)
     End Sub
 
     <DebuggerNonUserCode()>
