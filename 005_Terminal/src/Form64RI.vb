@@ -275,6 +275,9 @@ Partial Public Class Form64RI
 
         ' Cet appel de code est requis par le concepteur Windows Form.
         InitializeComponent()
+        'The follow-the-file timer: DortaTro's layout, linked for InitializeComponent, creates none.
+        components = New System.ComponentModel.Container()
+        Timer1 = New System.Windows.Forms.Timer(components)
 
         ' Ajoutez une initialisation quelconque après l'appel
         ' InitializeComponent()
