@@ -145,6 +145,9 @@ Partial Public Class FormTABINT128A
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        'The follow-the-file timer: DortaTro's layout, linked for InitializeComponent, creates none.
+        components = New System.ComponentModel.Container()
+        Timer1 = New System.Windows.Forms.Timer(components)
     End Sub
 
     'Form remplace la méthode Dispose pour nettoyer la liste des composants.

@@ -62,7 +62,7 @@ Partial Class FormTABINT128B
     Friend WithEvents TextBox104 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox103 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox102 As System.Windows.Forms.TextBox
-    'Controls and members that the code of Terminal uses and no declaration holds (their layout: FormTABINT128B.Layout.Designer.vb).
+    'Controls and members that the code of Terminal uses and no declaration holds (their layout: DortaTro's FormTABINT128B.Designer.vb and its parts).
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
@@ -157,36 +157,4 @@ Partial Class FormTABINT128B
     Friend WithEvents TextBox99 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox100 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox101 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox128 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox131 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox132 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox133 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox134 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox135 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox136 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox137 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox138 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox139 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox140 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox141 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox142 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox143 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox144 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox145 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox210 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox211 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox212 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox213 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox214 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox215 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox216 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox217 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox280 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox281 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox282 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox283 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox284 As System.Windows.Forms.TextBox
 End Class

@@ -37,6 +37,9 @@ Partial Public Class FormTABINT128B
 
     Public Sub New()
         InitializeComponent()
+        'The follow-the-file timer: DortaTro's layout, linked for InitializeComponent, creates none.
+        components = New System.ComponentModel.Container()
+        Timer1 = New System.Windows.Forms.Timer(components)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
