@@ -232,4 +232,22 @@ Public Class TerminalTests
         Assert.Equal("DUPONT Jean-Lyon", vu)
         Assert.Equal("PETIT Marc-Metz", suivi)
     End Sub
+
+    'A 64 sheet (code 646), laid out by DortaTro's designer pieces, shows the draw and then follows the file on its timer
+    <Fact>
+    Public Sub A_646_sheet_shows_the_draw_and_follows_the_file()
+        Dim d = NewDir()
+        Dim chp = NewChp(d, "646", 64)
+        Ouvre(chp)
+        Using f As New Terminal.FormTABINT64
+            f.Show()
+            Dim vu = f.TextBox1.Text
+            Dim lignes = File.ReadAllLines(chp)
+            lignes(266) = "PETIT Marc-Metz"
+            File.WriteAllLines(chp, lignes, System.Text.Encoding.UTF8)
+            Invoke(f, "MyTimerEvent", Nothing, EventArgs.Empty)
+            Assert.Equal("T74", vu)
+            Assert.Equal("PETIT Marc-Metz", f.TextBox1.Text)
+        End Using
+    End Sub
 End Class
