@@ -421,6 +421,10 @@ Public Class FormMain
             Exit Sub
         End If
         If Not FeuilleSuivie.Visible Or System.IO.File.GetLastWriteTime(gPthFichCat) = DateFichSuivi Then Exit Sub
+        ' Une fenêtre modale ouverte par-dessus (les moitiés A/B de FormTABINT128) : le suivi attend qu'elle se ferme.
+        For Each F As Form In Application.OpenForms
+            If F IsNot FeuilleSuivie AndAlso F.Visible AndAlso F.Modal Then Exit Sub
+        Next
         DateFichSuivi = System.IO.File.GetLastWriteTime(gPthFichCat)
         MetFichDansgTab(gPthFichCat)
         ' Le Load de certaines (FormTABINT8, FormTABINT32) remet l'échelle à chaque fois : la mise en page reste celle de l'ouverture.
