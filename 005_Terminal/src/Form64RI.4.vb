@@ -12,6 +12,8 @@ Partial Public Class Form64RI
         ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau).
         Me.Enabled = True
         Me.Show()
+        ' Mono rend à l'état normal une form cachée puis remontrée : elle est remise en plein écran.
+        Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
         SauvePanel()
     End Sub
 
