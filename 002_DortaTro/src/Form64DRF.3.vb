@@ -18,7 +18,7 @@ Partial Public Class Form64DRF
     ''' in this order. Calling SauvePanel before ShowDialog would save before the repechage screen
     ''' is finished with.
     ''' </summary>
-    Private Sub ButtonRepêchage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonRepêchage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRepêchage.Click
 
         ' This form is hidden first so that only the repechage screen is on view while it is open.
         ' Passing Me to ShowDialog still makes this form its owner.
@@ -469,74 +469,74 @@ Partial Public Class Form64DRF
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox108_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox108_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox108.DoubleClick
         TraiteDblClic(sender)
     End Sub
-    Private Sub TextBox109_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox109_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox109.DoubleClick
         TraiteDblClic(sender)
     End Sub
-    Private Sub TextBox110_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox110_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox110.DoubleClick
         TraiteDblClic(sender)
     End Sub
-    Private Sub TextBox111_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox111_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox111.DoubleClick
         TraiteDblClic(sender)
     End Sub
-    Private Sub TextBox112_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox112_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox112.DoubleClick
         TraiteDblClic(sender)
     End Sub
-    Private Sub TextBox113_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        TraiteDblClic(sender)
-    End Sub
-
-    Private Sub TextBox114_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox113_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox113.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox115_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox114_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox114.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox116_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox115_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox115.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox117_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox116_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox116.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox118_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox117_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox117.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox119_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox118_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox118.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox120_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox119_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox119.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox121_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox120_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox120.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox122_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox121_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox121.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox123_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox122_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox122.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox124_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox123_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox123.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox125_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox124_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox124.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox126_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox125_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox125.DoubleClick
+        TraiteDblClic(sender)
+    End Sub
+
+    Private Sub TextBox126_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox126.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
@@ -545,7 +545,7 @@ Partial Public Class Form64DRF
     ''' both calls below. The trailing False and the five zeros are the same in every label handler;
     ''' only the match number changes from one label to the next.
     ''' </summary>
-    Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label1.Click
         ' The array goes in as the same object this form holds, not as a copy of its cells. Any
         ' cell LanceMatchNo changes is therefore seen in Tab64DRFAvanceText once the call returns.
         ' frmRep is passed as the same instance that the repechage button shows.
@@ -555,149 +555,149 @@ Partial Public Class Form64DRF
         ' would file one match's result under another match's number.
         RangeDonDansTab64DRFresults(1)
     End Sub
-    Private Sub Label2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.Click
         ' Same pattern as label 1, with match number 2 in both calls. When adding or changing a
         ' label handler, keep the two numbers equal and keep LanceMatchNo first.
         LanceMatchNo(2, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(2)
     End Sub
-    Private Sub Label3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label3.Click
         LanceMatchNo(3, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(3)
     End Sub
-    Private Sub Label4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.Click
         LanceMatchNo(4, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(4)
     End Sub
-    Private Sub Label5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label5.Click
         LanceMatchNo(5, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(5)
     End Sub
-    Private Sub Label6_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label6.Click
         LanceMatchNo(6, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(6)
     End Sub
-    Private Sub Label7_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.Click
         LanceMatchNo(7, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(7)
     End Sub
-    Private Sub Label8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label8.Click
         LanceMatchNo(8, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(8)
     End Sub
-    Private Sub Label9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label9.Click
         LanceMatchNo(9, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(9)
     End Sub
-    Private Sub Label10_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label10.Click
         LanceMatchNo(10, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(10)
     End Sub
-    Private Sub Label11_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label11.Click
         LanceMatchNo(11, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(11)
     End Sub
-    Private Sub Label12_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label12.Click
         LanceMatchNo(12, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(12)
     End Sub
-    Private Sub Label13_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label13.Click
         LanceMatchNo(13, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(13)
     End Sub
-    Private Sub Label14_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label14.Click
         LanceMatchNo(14, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(14)
     End Sub
-    Private Sub Label15_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label15.Click
         LanceMatchNo(15, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(15)
     End Sub
-    Private Sub Label16_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label16.Click
         LanceMatchNo(16, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(16)
     End Sub
-    Private Sub Label17_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label17.Click
         LanceMatchNo(17, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(17)
     End Sub
-    Private Sub Label18_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label18.Click
         LanceMatchNo(18, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(18)
     End Sub
-    Private Sub Label19_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label19.Click
         LanceMatchNo(19, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(19)
     End Sub
-    Private Sub Label20_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label20.Click
         LanceMatchNo(20, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(20)
     End Sub
-    Private Sub Label21_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label21.Click
         LanceMatchNo(21, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(21)
     End Sub
-    Private Sub Label22_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label22.Click
         LanceMatchNo(22, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(22)
     End Sub
-    Private Sub Label23_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label23.Click
         LanceMatchNo(23, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(23)
     End Sub
-    Private Sub Label24_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label24.Click
         LanceMatchNo(24, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(24)
     End Sub
-    Private Sub Label25_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label25.Click
         LanceMatchNo(25, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(25)
     End Sub
-    Private Sub Label26_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label26.Click
         LanceMatchNo(26, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(26)
     End Sub
-    Private Sub Label27_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label27.Click
         LanceMatchNo(27, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(27)
     End Sub
-    Private Sub Label28_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label28.Click
         LanceMatchNo(28, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(28)
     End Sub
-    Private Sub Label29_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label29.Click
         LanceMatchNo(29, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(29)
     End Sub
-    Private Sub Label30_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label30.Click
         LanceMatchNo(30, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
 
         RangeDonDansTab64DRFresults(30)

@@ -20,157 +20,157 @@ Partial Public Class Form64DRF
     ''' Ordinary bout. Run the match first, then record it under the same number; Label32 to Label56
     ''' follow the same pattern.
     ''' </summary>
-    Private Sub Label31_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label31_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label31.Click
 
         LanceMatchNo(31, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(31)
 
     End Sub
-    Private Sub Label32_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label32_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label32.Click
 
         LanceMatchNo(32, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(32)
 
     End Sub
-    Private Sub Label33_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label33_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label33.Click
 
         LanceMatchNo(33, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(33)
 
     End Sub
-    Private Sub Label34_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label34_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label34.Click
 
         LanceMatchNo(34, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(34)
 
     End Sub
-    Private Sub Label35_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label35_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label35.Click
 
         LanceMatchNo(35, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(35)
 
     End Sub
-    Private Sub Label36_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label36_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label36.Click
 
         LanceMatchNo(36, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(36)
 
     End Sub
-    Private Sub Label37_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label37_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label37.Click
 
         LanceMatchNo(37, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(37)
 
     End Sub
-    Private Sub Label38_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label38_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label38.Click
 
         LanceMatchNo(38, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(38)
 
     End Sub
-    Private Sub Label39_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label39.Click
 
         LanceMatchNo(39, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(39)
 
     End Sub
-    Private Sub Label40_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label40.Click
 
         LanceMatchNo(40, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(40)
 
     End Sub
-    Private Sub Label41_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label41_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label41.Click
 
         LanceMatchNo(41, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(41)
 
     End Sub
-    Private Sub Label42_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label42_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label42.Click
 
         LanceMatchNo(42, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(42)
 
     End Sub
-    Private Sub Label43_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label43_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label43.Click
 
         LanceMatchNo(43, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(43)
 
     End Sub
-    Private Sub Label44_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label44_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label44.Click
 
         LanceMatchNo(44, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(44)
 
     End Sub
-    Private Sub Label45_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label45_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label45.Click
 
         LanceMatchNo(45, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(45)
 
     End Sub
-    Private Sub Label46_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label46_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label46.Click
 
         LanceMatchNo(46, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(46)
 
     End Sub
-    Private Sub Label47_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label47_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label47.Click
 
         LanceMatchNo(47, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(47)
 
     End Sub
-    Private Sub Label48_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label48_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label48.Click
 
         LanceMatchNo(48, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(48)
 
     End Sub
-    Private Sub Label49_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label49_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label49.Click
 
         LanceMatchNo(49, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(49)
 
     End Sub
-    Private Sub Label50_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label50.Click
 
         LanceMatchNo(50, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(50)
 
     End Sub
-    Private Sub Label51_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label51_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label51.Click
 
         LanceMatchNo(51, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(51)
 
     End Sub
-    Private Sub Label52_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label52_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label52.Click
 
         LanceMatchNo(52, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(52)
 
     End Sub
-    Private Sub Label53_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label53_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label53.Click
 
         LanceMatchNo(53, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(53)
 
     End Sub
-    Private Sub Label54_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label54_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label54.Click
 
         LanceMatchNo(54, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(54)
 
     End Sub
-    Private Sub Label55_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label55_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label55.Click
 
         LanceMatchNo(55, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(55)
 
     End Sub
-    Private Sub Label56_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label56_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label56.Click
 
         LanceMatchNo(56, Me, frmRep, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)
         RangeDonDansTab64DRFresults(56)
@@ -180,28 +180,28 @@ Partial Public Class Form64DRF
     ''' Each of these four bouts passes True and its own four numbers, and sets the heading text
     ''' before the match runs.
     ''' </summary>
-    Private Sub Label57_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label57_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label57.Click
 
         AfficheFinale = TabLangCur(195)
         LanceMatchNo(57, Me, frmRep, Tab64DRFAvanceText, True, 1, 2, 10, 18, 0)
         RangeDonDansTab64DRFresults(57)
 
     End Sub
-    Private Sub Label58_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label58_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label58.Click
 
         AfficheFinale = TabLangCur(195)
         LanceMatchNo(58, Me, frmRep, Tab64DRFAvanceText, True, 3, 4, 12, 20, 0)
         RangeDonDansTab64DRFresults(58)
 
     End Sub
-    Private Sub Label59_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label59_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label59.Click
 
         AfficheFinale = TabLangCur(195)
         LanceMatchNo(59, Me, frmRep, Tab64DRFAvanceText, True, 5, 6, 14, 22, 0)
         RangeDonDansTab64DRFresults(59)
 
     End Sub
-    Private Sub Label60_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label60_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label60.Click
 
         AfficheFinale = TabLangCur(195)
         LanceMatchNo(60, Me, frmRep, Tab64DRFAvanceText, True, 7, 8, 16, 24, 0)
@@ -212,14 +212,14 @@ Partial Public Class Form64DRF
     ''' These two pass only the last number (32 here, 30 for Label76) and use a different heading
     ''' from 57-60.
     ''' </summary>
-    Private Sub Label75_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label75_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label75.Click
 
         AfficheFinale = TabLangCur(194)
         LanceMatchNo(75, Me, frmRep, Tab64DRFAvanceText, True, 0, 0, 0, 0, 32)
         RangeDonDansTab64DRFresults(75)
 
     End Sub
-    Private Sub Label76_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label76_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label76.Click
 
         AfficheFinale = TabLangCur(194)
         LanceMatchNo(76, Me, frmRep, Tab64DRFAvanceText, True, 0, 0, 0, 0, 30)
@@ -230,7 +230,7 @@ Partial Public Class Form64DRF
     ''' Passes this form twice instead of frmRep. The winner and loser names are only valid after
     ''' LanceMatchNo returns, so they are copied afterwards.
     ''' </summary>
-    Private Sub Label79_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label79_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label79.Click
 
         AfficheFinale = TabLangCur(193)
         LanceMatchNo(79, Me, Me, Tab64DRFAvanceText, False, 0, 0, 0, 0, 0)

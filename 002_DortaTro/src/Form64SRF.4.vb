@@ -285,119 +285,119 @@ Partial Public Class Form64SRF
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox65_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox65_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox65.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox66_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox66_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox66.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox67_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox67_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox67.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox68_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox68_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox68.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox69_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox69_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox69.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox70_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox70_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox70.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox71_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox71_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox71.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox72_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox72_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox72.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox73_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox73_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox73.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox74_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox74_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox74.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox75_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox75_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox75.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox76_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox76_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox76.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox77_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox77_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox77.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox78_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox78_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox78.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox79_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox79_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox79.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox80_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox80_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox80.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox81_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox81_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox81.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox82_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox82_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox82.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox83_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox83_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox83.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox84_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox84_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox84.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox85_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox85_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox85.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox86_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox86_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox86.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox87_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox87_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox87.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox88_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox88_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox88.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox89_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox89_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox89.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox90_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox90_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox90.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox91_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox91_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox91.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox92_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox92_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox92.DoubleClick
         TraiteDblClic(sender)
     End Sub
 
-    Private Sub TextBox93_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox93_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox93.DoubleClick
         TraiteDblClic(sender)
     End Sub
 

@@ -205,7 +205,7 @@ Partial Public Class Form64SRF
     End Sub
 
 
-    Private Sub Label61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label61.Click
 
         AfficheFinale = TabLangCur(194)
         ' Bouts 61 and 62 work on the repechage form (frmRep) with True, while every other bout
@@ -221,7 +221,7 @@ Partial Public Class Form64SRF
     ''' The repechage form is brought forward and repainted before and after the bout, so it shows
     ''' the state LanceMatchNo leaves there.
     ''' </summary>
-    Private Sub Label62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label62.Click
         AfficheFinale = TabLangCur(194)
         frmRep.Activate()
         frmRep.Refresh()
@@ -232,7 +232,7 @@ Partial Public Class Form64SRF
 
     End Sub
 
-    Private Sub Label71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label71.Click
         AfficheFinale = TabLangCur(193)
         LanceMatchNo(71, Me, Me, Tab64SRFAvanceText, False, 0, 0, 0, 0, 0)
         ' The names are copied right after the bout and before the results are stored, so the

@@ -44,7 +44,7 @@ Partial Class Form64DRF
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents PictPrintIcon As System.Windows.Forms.PictureBox
     Friend WithEvents LabRGC As System.Windows.Forms.Label
-    'Controls and members that the code of Terminal uses and no declaration holds (their layout: Form64DRF.Layout.Designer.vb).
+    'Controls and members that the code of Terminal uses and no declaration holds (their layout: DortaTro's Form64DRF.Layout.vb, linked).
     Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
@@ -224,9 +224,56 @@ Partial Class Form64DRF
     Friend WithEvents TextBox188 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox189 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox190 As System.Windows.Forms.TextBox
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Private components As System.ComponentModel.IContainer
+    'The follow-the-file timer: DortaTro's layout, linked for InitializeComponent, creates none (components first: Timer1 is added to it).
+    Private components As System.ComponentModel.IContainer = New System.ComponentModel.Container()
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer = New System.Windows.Forms.Timer(components)
     Private frmRep As Form64DRFrep
     Protected Tab64DRFAvanceText(,) As Integer
     Private Tab64DRFreport(,) As Integer
+    'The bout labels that DortaTro's linked layout creates (this viewer runs no bout: no click is handled on them).
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
 End Class
