@@ -368,6 +368,8 @@ ByVal e As System.EventArgs) Handles ButtonRepêchage.Click
         ' the form becomes visible.
         Timer1.Enabled = True
         Me.Show()
+        ' Mono rend à l'état normal une form cachée puis remontrée : elle est remise en plein écran.
+        Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
     End Sub
 
 

@@ -355,6 +355,8 @@ Partial Public Class Form64SRF
         ' interval after the dialog closes, not at once.
         Timer1.Enabled = True
         Me.Show()
+        ' Mono rend à l'état normal une form cachée puis remontrée : elle est remise en plein écran.
+        Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
     End Sub
 
 End Class
