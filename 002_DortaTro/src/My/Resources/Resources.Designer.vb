@@ -1,7 +1,8 @@
 Option Strict On
 Option Explicit On
 
-Namespace My.Resources
+'Under DortaTro's full name, so that Terminal, which links this file, finds it there too.
+Namespace Global.DortaTro.My.Resources
 
     'My.Resources: the bitmaps the forms name (blank placeholders in Resources.resx).
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
