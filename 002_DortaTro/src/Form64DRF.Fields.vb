@@ -1,9 +1,5 @@
-' The declarations of this form's controls that its designer pieces lack (added for the build), in their own piece so that Terminal can link the layout (Form64DRF.Layout.vb) and keep its own declarations.
+' The declarations of this form's controls that the designer pieces of both DortaTro and Terminal lack (added for the build); Terminal links this piece with the layout (Form64DRF.Layout.vb).
 Partial Class Form64DRF
-    Friend WithEvents ButtonRepêchage As System.Windows.Forms.Button
-    Friend WithEvents LabClassement As System.Windows.Forms.Label
-    Friend WithEvents LabRepechage As System.Windows.Forms.Label
-    Friend WithEvents LabVainqueur As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -20,22 +16,6 @@ Partial Class Form64DRF
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents Label18 As System.Windows.Forms.Label
-    Friend WithEvents Label19 As System.Windows.Forms.Label
-    Friend WithEvents Label20 As System.Windows.Forms.Label
-    Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents Label22 As System.Windows.Forms.Label
-    Friend WithEvents Label23 As System.Windows.Forms.Label
-    Friend WithEvents Label24 As System.Windows.Forms.Label
-    Friend WithEvents Label25 As System.Windows.Forms.Label
-    Friend WithEvents Label26 As System.Windows.Forms.Label
-    Friend WithEvents Label27 As System.Windows.Forms.Label
-    Friend WithEvents Label28 As System.Windows.Forms.Label
-    Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents Label30 As System.Windows.Forms.Label
-    Friend WithEvents Label31 As System.Windows.Forms.Label
-    Friend WithEvents Label32 As System.Windows.Forms.Label
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents Label35 As System.Windows.Forms.Label
@@ -64,11 +44,7 @@ Partial Class Form64DRF
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents Label60 As System.Windows.Forms.Label
-    Friend WithEvents Label75 As System.Windows.Forms.Label
-    Friend WithEvents Label76 As System.Windows.Forms.Label
     Friend WithEvents Label79 As System.Windows.Forms.Label
-    Friend WithEvents LabelTableau As System.Windows.Forms.Label
-    Friend WithEvents PictPrintIcon As System.Windows.Forms.PictureBox
     Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
@@ -242,5 +218,4 @@ Partial Class Form64DRF
     Friend WithEvents TextBox188 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox189 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox190 As System.Windows.Forms.TextBox
-    Private components As System.ComponentModel.IContainer
 End Class

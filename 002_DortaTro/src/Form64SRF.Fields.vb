@@ -1,9 +1,5 @@
-' The declarations of this form's controls that its designer pieces lack (added for the build), in their own piece so that Terminal can link the layout (Form64SRF.Layout.vb) and keep its own declarations.
+' The declarations of this form's controls that the designer pieces of both DortaTro and Terminal lack (added for the build); Terminal links this piece with the layout (Form64SRF.Layout.vb).
 Partial Class Form64SRF
-    Friend WithEvents Label61 As System.Windows.Forms.Label
-    Friend WithEvents Label62 As System.Windows.Forms.Label
-    Friend WithEvents Label71 As System.Windows.Forms.Label
-    Friend WithEvents PictPrintIcon As System.Windows.Forms.PictureBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
@@ -120,8 +116,6 @@ Partial Class Form64SRF
     Friend WithEvents TextBox123 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox124 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox125 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox128 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox131 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox132 As System.Windows.Forms.TextBox
@@ -136,22 +130,6 @@ Partial Class Form64SRF
     Friend WithEvents TextBox141 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox142 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox143 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox144 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox145 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox146 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox147 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox148 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox149 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox150 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox151 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox152 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox153 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox154 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox155 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox156 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox157 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox158 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox159 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox160 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox161 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox162 As System.Windows.Forms.TextBox
@@ -160,26 +138,10 @@ Partial Class Form64SRF
     Friend WithEvents TextBox165 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox166 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox167 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox168 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox169 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox170 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox171 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox172 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox173 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox174 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox175 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox177 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox178 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox179 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox180 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox181 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox182 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox183 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox184 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox185 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox186 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox187 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox188 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox189 As System.Windows.Forms.TextBox
-    Private components As System.ComponentModel.IContainer
 End Class

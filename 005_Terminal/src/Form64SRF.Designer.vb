@@ -40,162 +40,18 @@ Partial Class Form64SRF
     Friend WithEvents PictPrintIcon As System.Windows.Forms.PictureBox
     Friend WithEvents LabRGC As System.Windows.Forms.Label
     'Controls and members that the code of Terminal uses and no declaration holds (their layout: DortaTro's Form64SRF.Layout.vb, linked).
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox19 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox26 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox27 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox30 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox32 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox33 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox34 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox35 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox36 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox39 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox41 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox42 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox43 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox44 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox45 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox46 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox47 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox48 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox49 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox50 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox51 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox53 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox54 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox56 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox57 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox58 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox59 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox60 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox61 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox62 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox63 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox64 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox65 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox66 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox67 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox68 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox69 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox70 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox71 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox72 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox73 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox74 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox75 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox76 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox77 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox78 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox79 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox80 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox81 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox82 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox83 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox84 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox85 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox86 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox87 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox88 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox89 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox90 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox91 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox92 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox93 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox94 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox95 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox96 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox97 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox98 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox99 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox100 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox101 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox102 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox103 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox104 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox105 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox106 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox107 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox108 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox109 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox110 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox111 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox112 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox113 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox114 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox115 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox116 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox117 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox118 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox119 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox120 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox121 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox122 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox123 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox124 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox125 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox126 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox131 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox132 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox133 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox134 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox135 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox136 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox137 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox138 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox139 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox140 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox141 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox142 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox143 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox160 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox161 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox162 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox163 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox164 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox165 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox166 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox167 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox176 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox177 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox178 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox179 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox184 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox185 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox188 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox190 As System.Windows.Forms.TextBox
     'The follow-the-file timer: DortaTro's layout, linked for InitializeComponent, creates none (components first: Timer1 is added to it).
     Private components As System.ComponentModel.IContainer = New System.ComponentModel.Container()
