@@ -1,4 +1,4 @@
-' The declarations of this form's controls that its designer pieces lack (added for the build), in their own piece so that Terminal can link the designer pieces and keep its own declarations.
+' The declarations of this form's controls that the designer pieces of both DortaTro and Terminal lack (added for the build); Terminal links this piece with the designer pieces.
 Partial Public Class Form64RI
     Friend WithEvents LinkLabel23 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
@@ -27,13 +27,4 @@ Partial Public Class Form64RI
     Friend WithEvents LinkLabel25 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel26 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel27 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel28 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel29 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel30 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel31 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel32 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Labelc5g As System.Windows.Forms.Label
-    Friend WithEvents Labelc3g As System.Windows.Forms.Label
-    Friend WithEvents Labelc2 As System.Windows.Forms.Label
-    Friend WithEvents Labelc1 As System.Windows.Forms.Label
 End Class

@@ -1,6 +1,5 @@
-' The declarations of this form's controls that its designer pieces lack (added for the build), in their own piece so that Terminal can link the designer pieces and keep its own declarations.
+' The declarations of this form's controls that the designer pieces of both DortaTro and Terminal lack (added for the build); Terminal links this piece with the designer pieces.
 Partial Class FormTABINT64
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
@@ -127,14 +126,6 @@ Partial Class FormTABINT64
     Friend WithEvents TextBox125 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox126 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox138 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox139 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox140 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox141 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox142 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox143 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox144 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox145 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox146 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox147 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox148 As System.Windows.Forms.TextBox
@@ -156,5 +147,4 @@ Partial Class FormTABINT64
     Friend WithEvents TextBox164 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox165 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox166 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox167 As System.Windows.Forms.TextBox
 End Class
