@@ -7,6 +7,7 @@ Partial Public Class Form64RIrep
     Private Sub Form64RIrep_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         AffichePanelEnregistré()
         AjusteAffichageTabs(Me)
+        Me.Text = NomCat & " - " & TabLangCur(136)
         'Mono rend désactivée une form déjà montrée (Show) puis cachée quand elle revient par ShowDialog : le bouton Repêchage l'active à chaque affichage.
         AddHandler Me.VisibleChanged, Sub() If Me.Visible Then Me.Enabled = True
     End Sub
