@@ -91,7 +91,8 @@ Module ModRepart
         intNbTapis = NbTapis
         For No = 1 To 8
             MetDansTabTapis(No, Listes(No).ToArray())
-            MetDansTabSave(No, Listes(No).ToArray())
+            ' Un tapis vide garde, comme FormRepart1, une sauvegarde d'une case à Nothing (ce que Réinit attend).
+            MetDansTabSave(No, If(Listes(No).Count = 0, New String(0) {}, Listes(No).ToArray()))
         Next
     End Sub
 
