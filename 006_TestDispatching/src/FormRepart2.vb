@@ -357,6 +357,7 @@ Public Class FormRepart2
 
     'Code permettant un retour à FormRepart1
     Private Sub ButtonRet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRet.Click
+        MàJ_nbx_Tapis(Me, 2)
         saveFich("c:\TestDispatch.txt")
         Me.Close()
     End Sub
