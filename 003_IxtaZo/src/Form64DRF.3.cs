@@ -28,7 +28,7 @@ namespace IxtaZo
             Timer1.Tick += MyTimerEvent;
             Timer1.Interval = 10000;
             Timer1.Start();
-            Text = ModuleInit.NomCat + " - " + ModuleInit.Title;
+            Text = ModuleInit.NomCat;
             LabClassement.Text = ModLang.TabLangCur0[52];
             LabelTableau.Text = ModLang.TabLangCur0[38];
             LabVainqueur.Text = ModLang.TabLangCur0[56];
