@@ -125,7 +125,8 @@ Module ModTirage
     ''' <summary>
     ''' Spread draw: the seeded competitors (marked with "*") take the first places of the order
     ''' (top, bottom, then the quarters); the others, grouped by provenance (the part after the
-    ''' first "-") from the largest group down and shuffled inside each group, take the next ones,
+    ''' first "-") from the largest group down, groups of one size drawn in turn and names shuffled
+    ''' inside each group, take the next ones,
     ''' so that two competitors of the same provenance meet as late as possible.
     ''' </summary>
     Public Sub TirageRépartition(ByRef TH() As String)
@@ -145,7 +146,7 @@ Module ModTirage
         Next
         Dim Ordonnée As New List(Of String)(Têtes)
         Dim Provs As New List(Of String)(Têtes.Select(Function(t) ""))
-        For Each G In Groupes.OrderByDescending(Function(x) x.Value.Count)
+        For Each G In Groupes.OrderByDescending(Function(x) x.Value.Count).ThenBy(Function(x) Hasard.Next)
             Ordonnée.AddRange(G.Value)
             Provs.AddRange(G.Value.Select(Function(n) If(G.Key = "", Chr(0) & n, G.Key)))
         Next
