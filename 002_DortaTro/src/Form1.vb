@@ -580,7 +580,8 @@ Public Class Form1
     ''' </summary>
     Public Function FaitLeTirage() As Boolean
         If nConcurrents = 0 Then MsgBox(TabLangCur(227)) : Return False
-        If Trim(gTab(3)) = "" And Not EstTableauDePoules() Then MsgBox(TabLangCur(161)) : Return False
+        ' A code that the "Types de tableaux" menu doesn't offer for the number of competitors is refused.
+        If Not EstTableauDePoules() AndAlso Not TypesPossibles(nConcurrents).Exists(Function(T) T.Key = Trim(gTab(3))) Then MsgBox(TabLangCur(161)) : Return False
         AvantChangement()
         Select Case True
             Case RadioAléatoire.Checked : TriAléatoireLot(gTab)
@@ -589,9 +590,10 @@ Public Class Form1
         End Select
         If EstTableauDePoules() Then
             RangeEnPoules(Trim(gTab(9)))
-        ElseIf Array.IndexOf({"20", "30", "40", "50", "61"}, Trim(gTab(3))) >= 0 Then
-            ' A single pool reads its competitors from slot 74 on, one after the other.
-            RangeEnPoules(CStr(nConcurrents))
+        ElseIf Array.IndexOf({"20", "30", "40", "50", "61", "62"}, Trim(gTab(3))) >= 0 Then
+            ' A single pool reads its competitors from slot 74 on, one after the other; the 2x3
+            ' (62) its two pools of three, 74 to 76 and 77 to 79.
+            RangeEnPoules(If(Trim(gTab(3)) = "62", "33", CStr(nConcurrents)))
         End If
         EffacePanel()
         AfficheCatégorie()
