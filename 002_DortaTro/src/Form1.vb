@@ -156,6 +156,8 @@ Public Class Form1
         If Not DemandeEnregistrement() Then Exit Sub
         VideCatégorie()
         Dim Req As New FormRequête
+        ' Only its OK button clears RetourAnnulé: closed by its close box, the request is cancelled.
+        RetourAnnulé = True
         Req.ShowDialog()
         Req.Dispose()
         If RetourAnnulé Then
