@@ -105,6 +105,12 @@ Public Class Form1
         ButtonTirage.Text = TabLangCur(284)
         ButtonTableau.Text = TabLangCur(135)
         LabAide.Text = TabLangCur(91) & vbCrLf & TabLangCur(157)
+        ' The "Exporter…" menu, once Form1_Sorties_Shown has made it.
+        If MenuSorties IsNot Nothing Then
+            MenuSorties.Text = TabLangCur(201) : MenuImport.Text = TabLangCur(101) : MenuImportFFJDA.Text = TabLangCur(102)
+            MenuImportLot.Text = TabLangCur(280) : MenuPrintPdf.Text = TabLangCur(301) : MenuRGC.Text = TabLangCur(251)
+            MenuAide.Text = TabLangCur(132) & " - " & TabLangCur(312)
+        End If
     End Sub
 
     ' No category open: gTab empty.
