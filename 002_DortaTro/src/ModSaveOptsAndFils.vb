@@ -52,6 +52,8 @@ Module ModSaveOptsAndFils
     End Property
 
     Private TeamCats(7) As String
+    ' Form_Team's designer values, kept while the registry holds none.
+    Private ReadOnly TeamCatsParDéfaut() As String = {"", "F-62", "F+62", "M-62", "M-69", "M-77", "M-85", "M+85"}
 
     ''' <summary>
     ''' Team category of bout n (1 to 7), read once from MonRegistre ("Team_cat_n") and kept as
@@ -59,8 +61,8 @@ Module ModSaveOptsAndFils
     ''' </summary>
     Private Function LitTeamCat(ByVal n As Integer) As String
         If TeamCats(n) Is Nothing Then
-            TeamCats(n) = CStr(My.Computer.Registry.GetValue(MonRegistre, "Team_cat_" & n, ""))
-            If TeamCats(n) Is Nothing Then TeamCats(n) = ""
+            TeamCats(n) = CStr(My.Computer.Registry.GetValue(MonRegistre, "Team_cat_" & n, TeamCatsParDéfaut(n)))
+            If TeamCats(n) Is Nothing Then TeamCats(n) = TeamCatsParDéfaut(n)
         End If
         Return TeamCats(n)
     End Function
