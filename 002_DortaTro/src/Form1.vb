@@ -764,12 +764,16 @@ Public Class Form1
     End Sub
 
     Private Sub MenuOptFight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOptFight.Click
+        Dim Equipe As String = gTab(8)
         Dim F As New FormOptionsFight : F.ShowDialog() : F.Dispose()
+        If gTab(8) <> Equipe Then Modifié = True
         Form1_Activated(sender, e)
     End Sub
 
     Private Sub MenuOptNewaza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOptNewaza.Click
+        Dim Equipe As String = gTab(8)
         Dim F As New FormOptionsNewaza : F.ShowDialog() : F.Dispose()
+        If gTab(8) <> Equipe Then Modifié = True
         Form1_Activated(sender, e)
     End Sub
 
