@@ -300,6 +300,11 @@ Public Class FormMatchJUDO1024
             StoppeChronoMain()
             If ImmobEnCours >= 0 Then StoppeImmob()
             ShowVainqueur()
+        ElseIf LabBannièreWinner.Visible Then
+            ' A mark changed under the banner: it stays while the bout is decided, and follows the score.
+            LabBannièreWinner.Visible = False
+            If BoutFini() Then ShowVainqueur()
+            If chMSStoSSint(LabChronoMAIN.Text) = 0 And Not GoldenScore And Not BoutFini() Then FinDuTemps()
         End If
     End Sub
 
@@ -500,6 +505,8 @@ Public Class FormMatchJUDO1024
             If chMSStoSSint(LabChronoMAIN.Text) = 0 And Not GoldenScore And Not BoutFini() Then FinDuTemps()
             Exit Sub
         End If
+        ' A decided bout takes no new hold-down.
+        If BoutFini() Then Exit Sub
         StoppeImmob()
         ImmobEnCours = Cté
         ImmobSecondes = 0
