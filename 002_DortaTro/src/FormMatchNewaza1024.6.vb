@@ -469,7 +469,12 @@ Partial Public Class FormMatchNewaza1024
                 InitialiseTimerMain() : InitialiseTimerMédicRed() : InitialiseTimerMédicBlue()
                 Met_Cbt_x_Gris0_Rouge1_Bleu_2_Jaune_3_Vert_4(sender, 3)
                 Dim n As Integer = CInt(Mid(sender.Name, 4))
+                Lab_cat_team_show.Font = New Font("Microsoft Sans Serif", 140, FontStyle.Bold)
+                Lab_cat_team_show.ForeColor = Color.Green
                 Lab_cat_team_show.Text = Choose(n, Team_cat_1, Team_cat_2, Team_cat_3, Team_cat_4, Team_cat_5, Team_cat_6, Team_cat_7)
+                ' Large on the main clock as on FightingBIS, whose team panel sits just above its clock (here
+                ' the panel lies beside the clock at the bottom of the screen).
+                Lab_cat_team_show.Top = LabChronoMAIN.Top : Centre_Ctlx_sur_Ctlmod(Lab_cat_team_show, LabChronoMAIN)
                 Lab_cat_team_show.Visible = True
                 Lab_cat_team_show.BringToFront()
             Case MouseButtons.Right
