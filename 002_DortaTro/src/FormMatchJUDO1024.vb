@@ -300,9 +300,9 @@ Public Class FormMatchJUDO1024
             StoppeChronoMain()
             If ImmobEnCours >= 0 Then StoppeImmob()
             ShowVainqueur()
-        ElseIf LabBannièreWinner.Visible Then
-            ' A mark changed under the banner: it stays while the bout is decided, and follows the score.
-            LabBannièreWinner.Visible = False
+        ElseIf LabBannièreWinner.Visible Or LabGoldenScore.Visible Then
+            ' A mark changed once the winner or the golden score shows: both follow the score.
+            LabBannièreWinner.Visible = False : LabGoldenScore.Visible = False
             If BoutFini() Then ShowVainqueur()
             If chMSStoSSint(LabChronoMAIN.Text) = 0 And Not GoldenScore And Not BoutFini() Then FinDuTemps()
         End If
