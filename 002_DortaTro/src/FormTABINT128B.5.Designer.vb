@@ -267,6 +267,7 @@ Partial Class FormTABINT128B
         Me.Controls.Add(Me.Label20)
         Me.Controls.Add(Me.Label22)
         Me.Controls.Add(Me.Label23)
+        Me.KeyPreview = True
         Me.Name = "FormTABINT128B"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
