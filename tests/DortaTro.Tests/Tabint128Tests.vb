@@ -77,8 +77,9 @@ Public Class Tabint128Tests
         Assert.Equal("DUVAL", File.ReadAllLines(Fich)(1034))
     End Sub
 
-    ' Bouts 121 to 124 end the halves: A's bout 121 puts its winner in its own box 125 and in box
-    ' 16 of the main sheet that shows the half.
+    ' Bouts 121 to 124 end the halves: A's bout 121 puts its winner in its own box 125 and in the
+    ' semi-final box 9 of the main sheet that shows the half, its loser in the main sheet's
+    ' repechage box 16.
     <Fact>
     Public Sub A_bout_121_feeds_the_main_sheet()
         NewCategory()
@@ -87,7 +88,7 @@ Public Class Tabint128Tests
             f.Controls.Find("TextBox121", True)(0).Text = "ARNAUD"
             f.Controls.Find("TextBox122", True)(0).Text = Vide
             Click(f, "Lab1_Click", "Lab121")
-            Assert.Equal({"ARNAUD", "ARNAUD"}, {Box(f, 125), Box(Main, 16)})
+            Assert.Equal({"ARNAUD", "ARNAUD", ""}, {Box(f, 125), Box(Main, 9), Box(Main, 16)})
         End Using
     End Sub
 
