@@ -1,5 +1,6 @@
-' Load, panel restore and save, results row, double-click and the way back of FormTABINT128A, one copy for DortaTro and
-' Terminal (Terminal links this piece; its follow-the-file timer stays in Terminal's own FormTABINT128A.2.vb).
+' Load, panel restore and save, results row, double-click and the way back of FormTABINT128A,
+' one copy for DortaTro and Terminal (Terminal links this piece; its follow-the-file timer stays
+' in Terminal's own FormTABINT128A.2.vb).
 Partial Public Class FormTABINT128A
 
     ''' <summary>
