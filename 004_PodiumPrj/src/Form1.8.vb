@@ -43,6 +43,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Mono draws on a printer's page in points (1/72 in) whatever its PageUnit: scaled by 0.72, the page holds the lines counted here in hundredths of an inch.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintDocument1.PrintController.IsPreview Then ev.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
         Dim linesPerPage As Single = ev.MarginBounds.Height / printFont.GetHeight(ev.Graphics)
         Dim count As Integer = 0
         Dim line As String = Nothing

@@ -224,6 +224,9 @@ Namespace CrystalDecisions.CrystalReports.Engine
                     AddHandler doc.BeginPrint, Sub(s, e) nxt = 0
                     AddHandler doc.PrintPage,
                         Sub(s, e)
+                            ' Mono draws on a printer's page in points (1/72 in) whatever its PageUnit: scaled by
+                            ' 0.72, the page is drawn in the hundredths of an inch of its margins.
+                            e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
                             Dim y As Single = e.MarginBounds.Top
                             Dim h = f.GetHeight(e.Graphics)
                             While nxt < txt.Count AndAlso y + h <= e.MarginBounds.Bottom
