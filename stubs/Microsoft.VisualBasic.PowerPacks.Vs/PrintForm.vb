@@ -1,11 +1,12 @@
 ' Stand-in for the PrintForm component of Visual Basic PowerPacks
 ' (Microsoft.VisualBasic.PowerPacks.Printing): draws the form's client area, or its whole
 ' scrollable area, into a picture (DrawToBitmap, control by control, since Mono's draws no
-' child controls) and prints that picture through a PrintDocument, to the print preview, the
-' printer or a file as PrintAction says.
+' child controls) and prints that picture through a PrintDocument, to the print preview (whose
+' Print button prints it), the printer or a file as PrintAction says.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
+Imports System.Linq
 Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.PowerPacks.Printing
@@ -50,6 +51,9 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                     document.DocumentName = DocumentName
                     document.PrinterSettings = PrinterSettings
                     AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
+                                                       ' Mono draws on a printer's page in points (1/72 in) whatever its PageUnit: scaled
+                                                       ' by 0.72, the page is drawn in the hundredths of an inch of its margins.
+                                                       If Not document.PrintController.IsPreview Then e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
                                                        Dim cadre As Rectangle = e.MarginBounds
                                                        Dim echelle As Double = Math.Min(1.0, Math.Min(cadre.Width / image.Width, cadre.Height / image.Height))
                                                        e.Graphics.DrawImage(image, cadre.X, cadre.Y, CInt(image.Width * echelle), CInt(image.Height * echelle))
@@ -59,6 +63,14 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                         Case PrintAction.PrintToPreview
                             Using apercu As New PrintPreviewDialog()
                                 apercu.Document = document
+                                ' Mono's preview dialog leaves its Print button (its toolbar's first) without action: it prints here.
+                                For Each barre As ToolBar In apercu.Controls.OfType(Of ToolBar)()
+                                    AddHandler barre.ButtonClick, Sub(s As Object, e As ToolBarButtonClickEventArgs)
+                                                                      If e.Button IsNot barre.Buttons(0) Then Exit Sub
+                                                                      document.PrintController = New StandardPrintController()
+                                                                      document.Print()
+                                                                  End Sub
+                                Next
                                 apercu.ShowDialog()
                             End Using
                         Case PrintAction.PrintToFile
