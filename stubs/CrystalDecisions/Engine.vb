@@ -258,11 +258,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
             For i = 0 To Math.Max(lines.Count - 1, 0) Step PerPage
                 pages.Add(lines.GetRange(i, Math.Min(PerPage, Math.Max(lines.Count - i, 0))))
             Next
-            Dim latin1 = Encoding.GetEncoding(28591)
+            ' The font's WinAnsiEncoding is Windows-1252 (it holds the en dash that Latin-1 lacks).
+            Dim ansi = Encoding.GetEncoding(1252)
             Dim ms As New MemoryStream
             Dim offsets As New List(Of Long)
             Dim put = Sub(s As String)
-                          Dim b = latin1.GetBytes(s)
+                          Dim b = ansi.GetBytes(s)
                           ms.Write(b, 0, b.Length)
                       End Sub
             Dim obj = Sub(body As String)
@@ -285,7 +286,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Next
                 c.Append("ET")
                 obj("<< /Type /Page /Parent 2 0 R /MediaBox [0 0 595 842] /Resources << /Font << /F1 3 0 R >> >> /Contents " & (5 + 2 * p) & " 0 R >>")
-                obj("<< /Length " & latin1.GetByteCount(c.ToString()) & " >>" & vbLf & "stream" & vbLf & c.ToString() & vbLf & "endstream")
+                obj("<< /Length " & ansi.GetByteCount(c.ToString()) & " >>" & vbLf & "stream" & vbLf & c.ToString() & vbLf & "endstream")
             Next
             Dim xref = ms.Position
             Dim x As New StringBuilder("xref" & vbLf & "0 " & (offsets.Count + 1) & vbLf & "0000000000 65535 f " & vbLf)
@@ -297,14 +298,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Return ms.ToArray()
         End Function
 
-        ''' <summary>PDF string escapes; characters outside Latin-1 become '?'.</summary>
+        ''' <summary>PDF string escapes; the encoding turns characters outside Windows-1252 into '?'.</summary>
         Private Shared Function Escape(ByVal s As String) As String
             Dim b As New StringBuilder
             For Each ch In s
                 Select Case ch
                     Case "\"c, "("c, ")"c : b.Append("\"c).Append(ch)
                     Case ChrW(0) To ChrW(31) : b.Append(" "c)
-                    Case Is > ChrW(255) : b.Append("?"c)
                     Case Else : b.Append(ch)
                 End Select
             Next
