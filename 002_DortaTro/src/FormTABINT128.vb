@@ -200,20 +200,17 @@ Public Class FormTABINT128
 
     End Sub
     Private Sub ButtonTab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonTab_A.Click
-        ' Mono remontre à l'état normal une form cachée puis remontrée : la moitié prend tout l'écran.
-        FormTABINT128A.WindowState = FormWindowState.Normal : FormTABINT128A.StartPosition = FormStartPosition.Manual : FormTABINT128A.Bounds = Screen.PrimaryScreen.WorkingArea
-        ' Mono rend désactivée une form déjà montrée puis cachée (ce Load la montre et la cache, un dialogue ouvert entre-temps la désactive) : ShowDialog la refuserait.
-        FormTABINT128A.Enabled = True
-        FormTABINT128A.ShowDialog(Me)
-        ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau principal, Echap).
-        Me.Enabled = True
+        MontreMoitié(FormTABINT128A)
     End Sub
     Private Sub ButtonTab_B_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonTab_B.Click
+        MontreMoitié(FormTABINT128B)
+    End Sub
+    Private Sub MontreMoitié(ByVal Moitié As Form)
         ' Mono remontre à l'état normal une form cachée puis remontrée : la moitié prend tout l'écran.
-        FormTABINT128B.WindowState = FormWindowState.Normal : FormTABINT128B.StartPosition = FormStartPosition.Manual : FormTABINT128B.Bounds = Screen.PrimaryScreen.WorkingArea
+        Moitié.WindowState = FormWindowState.Normal : Moitié.StartPosition = FormStartPosition.Manual : Moitié.Bounds = Screen.PrimaryScreen.WorkingArea
         ' Mono rend désactivée une form déjà montrée puis cachée (ce Load la montre et la cache, un dialogue ouvert entre-temps la désactive) : ShowDialog la refuserait.
-        FormTABINT128B.Enabled = True
-        FormTABINT128B.ShowDialog(Me)
+        Moitié.Enabled = True
+        Moitié.ShowDialog(Me)
         ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau principal, Echap).
         Me.Enabled = True
     End Sub
