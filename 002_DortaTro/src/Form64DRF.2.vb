@@ -43,6 +43,7 @@ Partial Public Class Form64DRF
         TabMAINbisAvanceText = Tab64DRFAvanceText
         ' The TabCtrls index equals the TextBox number, 1 to 198. Slots 1 to 64 are the
         ' first-round names, and 193 to 196 show the two placement results read at the end.
+        ReDim TabCtrls(300) ' its declared size: a TABINT sheet opened before leaves it shorter
         TabCtrls(1) = TextBox1
         TabCtrls(2) = TextBox2
         TabCtrls(3) = TextBox3

@@ -49,6 +49,7 @@ Partial Public Class Form64RI
         TabMAINbisAvanceText = Tab64RIAvanceText
         ' Initialisation de la comm avec la fenêtre Mère
         ' Initialisation du tableau de contrôles qui reçoivent les résultats
+        ReDim TabCtrls(300) ' its declared size: a TABINT sheet opened before leaves it shorter
         TabCtrls(1) = TextBox1 : TabCtrls(2) = TextBox2 : TabCtrls(3) = TextBox3 : TabCtrls(4) = TextBox4 : TabCtrls(5) = TextBox5
         ' TabCtrls(n) always holds TextBoxn for n from 1 to 198. Index 0 is never set here, so
         ' loops over TabCtrls start at 1.

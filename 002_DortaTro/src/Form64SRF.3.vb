@@ -38,6 +38,7 @@ Partial Public Class Form64SRF
 
         ' Index n holds TextBoxn for n from 1 to 198; index 0 is never set here. The clearing loop
         ' below relies on this numbering.
+        ReDim TabCtrls(300) ' its declared size: a TABINT sheet opened before leaves it shorter
         TabCtrls(1) = TextBox1
         TabCtrls(2) = TextBox2
         TabCtrls(3) = TextBox3

@@ -1,0 +1,59 @@
+Imports System.Reflection
+
+' Faults of the sheets seen in use, each job from the main window as the user runs it.
+Public Class SheetFaultTests
+
+    Private Shared Sub Invoke(f As Object, Name As String, Optional Ctrl As String = Nothing)
+        Dim Sender As Object = If(Ctrl Is Nothing, f, CType(f, Form).Controls.Find(Ctrl, True)(0))
+        f.GetType().GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, {Sender, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Box(f As Form, n As Integer) As String
+        Return f.Controls.Find("TextBox" & n, True)(0).Text
+    End Function
+
+    ' The main window with a new judo category of n competitors, its table type chosen and drawn.
+    Private Shared Function Catégorie(n As Integer, Code As String) As Form1
+        SetLang(1)
+        Dim f As New Form1
+        f.Show()
+        Dim d = Path.Combine(Path.GetTempPath(), "dortatro_faults_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(d)
+        Array.Clear(gTab, 0, gTab.Length)
+        gTab(0) = "Open" : gTab(2) = "M-66" : gTab(5) = "1"
+        f.CréeCatégorie(Path.Combine(d, "cat.chp"))
+        For i = 1 To n
+            f.AjouteConcurrent("NOM" & i)
+        Next
+        f.ChoisitType(Code)
+        f.FaitLeTirage()
+        Return f
+    End Function
+
+    ' The judo board scores for the given side and closes; the call screen is closed.
+    Private Shared Function Tableau(Côté As Integer) As Timer
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each m In Application.OpenForms.Cast(Of Form).ToList()
+                                   If TypeOf m Is FormMatchJUDO1024 AndAlso m.Visible Then
+                                       CType(m, FormMatchJUDO1024).Marque(Côté, "I", True)
+                                       m.Close()
+                                   ElseIf m.Modal Then
+                                       m.Close()
+                                   End If
+                               Next
+                           End Sub
+        Return t
+    End Function
+
+    ' 1: a TABINT sheet leaves TabCtrls shorter; a 643 sheet opened after it loads.
+    <Fact>
+    Public Sub A_643_sheet_opens_after_a_TABINT_sheet()
+        Using f = Catégorie(8, "86")
+            AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
+        End Using
+        Using f = Catégorie(33, "643")
+            AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
+        End Using
+    End Sub
+End Class
