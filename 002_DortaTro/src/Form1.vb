@@ -749,6 +749,7 @@ Public Class Form1
         SavegTabDnsFich()
         Modifié = False
         strCodeDuTableauDePoulesEnCours = If(EstTableauDePoules(), Trim(gTab(9)), "")
+        TypTabDePoules = EstTableauDePoules() ' the bouts of a bracket or a single pool keep their own ticket (1600 + bout)
         Dim F As Form = CType(Activator.CreateInstance(T), Form)
         Me.Hide()
         F.ShowDialog()

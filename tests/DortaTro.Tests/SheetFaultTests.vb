@@ -56,4 +56,25 @@ Public Class SheetFaultTests
             AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
         End Using
     End Sub
+
+    ' 2: after a pool sheet, a single pool opened from the main window plays each bout from its
+    ' own ticket: bout 2, won by an ippon of blue, is not a hikiwake on bout 1's red ippon.
+    <Fact>
+    Public Sub A_single_pool_after_a_pool_sheet_starts_each_bout_afresh()
+        boolJudoNouvRegle = True : Scoreboard_Judo_Clavier = True
+        TypTabDePoules = True
+        Using f = Catégorie(5, "50"), p As New Form5spécial
+            AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
+            p.Form5spécial_Load(p, EventArgs.Empty)
+            Dim t = Tableau(FormMatchJUDO1024.Rouge)
+            t.Start()
+            Invoke(p, "Lab_Click", "Lab1")
+            t.Stop()
+            t = Tableau(FormMatchJUDO1024.Bleu)
+            t.Start()
+            Invoke(p, "Lab_Click", "Lab2")
+            t.Stop()
+            Assert.Equal({"1", "0", "0", "1"}, {Box(p, 7), Box(p, 12), Box(p, 17), Box(p, 22)})
+        End Using
+    End Sub
 End Class
