@@ -77,4 +77,18 @@ Public Class SheetFaultTests
             Assert.Equal({"1", "0", "0", "1"}, {Box(p, 7), Box(p, 12), Box(p, 17), Box(p, 22)})
         End Using
     End Sub
+
+    ' 4: on the full repechage sheet a double-click on a first-round name moves it into the next
+    ' round, as it does from box 45 on.
+    <Fact>
+    Public Sub Double_click_on_a_first_round_name_of_Form64RI()
+        Using f As New Form64RI
+            For Each n In {1, 44}
+                Dim t = f.Controls.Find("TextBox" & n, True)(0)
+                t.Text = "NOM" & n
+                t.GetType().GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {EventArgs.Empty})
+            Next
+            Assert.Equal({"NOM1", "NOM44"}, {Box(f, 65), Box(f, 86)})
+        End Using
+    End Sub
 End Class
