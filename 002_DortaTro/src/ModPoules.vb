@@ -137,10 +137,16 @@ Module ModPoules
         Next
     End Sub
 
+    ' The bout rows and the sheet of the pool last scanned (ScanPourX runs at each pool sheet's
+    ' load and after its bouts): a pool of a table of pools keeps its bouts on its sheet, its
+    ' pool string (404 on) and its match sheets (454 to 694), not in the results from 801.
+    Private RencontresDeLaPoule(,) As Integer, FeuilleDeLaPoule As Object
+
     ''' <summary>
     ''' The winner of the bout between two names, from the results kept in gTab (801 on, a bout
-    ''' a row: red, white, then "1" / "0" for the pools or the winner's name). "" when they did
-    ''' not meet. Every slot is tried as the start of a row, whatever the width of the rows.
+    ''' a row: red, white, then "1" / "0" for the pools or the winner's name), else from the
+    ''' bouts of the pool sheet last scanned. "" when they did not meet. Every slot is tried as
+    ''' the start of a row, whatever the width of the rows.
     ''' </summary>
     Function VainqueurEntre(ByVal Nom1 As String, ByVal Nom2 As String) As String
         Dim i As Integer
@@ -152,6 +158,17 @@ Module ModPoules
                     Case Trim(gTab(i + 3) & "") = "1" : Return B
                     Case Trim(gTab(i + 2) & "") = R, Trim(gTab(i + 2) & "") = B : Return Trim(gTab(i + 2))
                 End Select
+            End If
+        Next
+        If FeuilleDeLaPoule Is Nothing Then Return ""
+        For i = 0 To UBound(RencontresDeLaPoule, 1)
+            Dim C(3) As String
+            For k = 0 To 3
+                C(k) = Trim(RenvoieCtrl(RencontresDeLaPoule(i, k), FeuilleDeLaPoule)?.Text)
+            Next
+            If (C(0) = Nom1 And C(1) = Nom2) Or (C(0) = Nom2 And C(1) = Nom1) Then
+                If C(2) = "1" Then Return C(0)
+                If C(3) = "1" Then Return C(1)
             End If
         Next
         Return ""
@@ -215,6 +232,7 @@ Module ModPoules
     ''' </summary>
     Sub ScanPourX(ByVal TbInd(,) As Integer, ByVal frm As Object)
         Dim i, k As Integer
+        RencontresDeLaPoule = TbInd : FeuilleDeLaPoule = frm
         For i = 0 To UBound(TbInd, 1)
             Dim R As String = RenvoieCtrl(TbInd(i, 0), frm).Text
             Dim B As String = RenvoieCtrl(TbInd(i, 1), frm).Text

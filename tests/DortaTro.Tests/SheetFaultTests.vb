@@ -12,7 +12,8 @@ Public Class SheetFaultTests
         Return f.Controls.Find("TextBox" & n, True)(0).Text
     End Function
 
-    ' The main window with a new judo category of n competitors, its table type chosen and drawn.
+    ' The main window with a new judo category of n competitors, its table type chosen (a
+    ' table of pools, with its firsts and seconds, when Code is "P" and its signature) and drawn.
     Private Shared Function Catégorie(n As Integer, Code As String) As Form1
         SetLang(1)
         Dim f As New Form1
@@ -25,7 +26,7 @@ Public Class SheetFaultTests
         For i = 1 To n
             f.AjouteConcurrent("NOM" & i)
         Next
-        f.ChoisitType(Code)
+        If Code.StartsWith("P") Then f.ChoisitTableauDePoules(Mid(Code, 2), True) Else f.ChoisitType(Code)
         f.FaitLeTirage()
         Return f
     End Function
@@ -90,5 +91,33 @@ Public Class SheetFaultTests
             Next
             Assert.Equal({"NOM1", "NOM44"}, {Box(f, 65), Box(f, 86)})
         End Using
+    End Sub
+
+    ' 5: in a pool of a table of pools, two level on wins are split by their own bout: the pool
+    ' of 4 (1 beat 2, 3 beat 4; 1 and 2 two wins each, 3 and 4 one) ranks 1, 2, 3, 4, no "nc".
+    <Fact>
+    Public Sub Pool_of_a_table_splits_two_level_on_wins_by_their_bout()
+        Dim Classement() As String = Nothing
+        Using f = Catégorie(8, "P44"), b As New Form2PoulesBIS
+            Invoke(b, "Form2Poules_Load")
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each p In Application.OpenForms.OfType(Of Form4spécial)().Where(Function(m) m.Visible).ToList()
+                                       For Each c In {7, 17, 8, 13, 24, 14}
+                                           p.Controls.Find("TextBox" & c, True)(0).Text = "1"
+                                       Next
+                                       For Each c In {12, 22, 18, 23, 9, 19}
+                                           p.Controls.Find("TextBox" & c, True)(0).Text = "0"
+                                       Next
+                                       Invoke(p, "LabCalc_Click", "LabCalc")
+                                       Classement = {85, 86, 87, 88, 1, 2, 3, 4}.Select(Function(c) Box(p, c)).ToArray()
+                                       p.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            Invoke(b, "ButPoule1_Click", "ButPoule1")
+            t.Stop()
+        End Using
+        Assert.Equal(Classement.Skip(4), Classement.Take(4))
     End Sub
 End Class
