@@ -117,7 +117,7 @@ Partial Class Form4spécial
         '
         'Lab1
         '
-        Me.Lab1.Location = New System.Drawing.Point(10, 30)
+        Me.Lab1.Location = New System.Drawing.Point(10, 8)
         Me.Lab1.Name = "Lab1"
         Me.Lab1.Size = New System.Drawing.Size(30, 18)
         Me.Lab1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
@@ -127,51 +127,51 @@ Partial Class Form4spécial
         '
         'Lab2
         '
-        Me.Lab2.Location = New System.Drawing.Point(44, 30)
+        Me.Lab2.Location = New System.Drawing.Point(44, 8)
         Me.Lab2.Name = "Lab2"
         Me.Lab2.Size = New System.Drawing.Size(30, 18)
         Me.Lab2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Lab2.Text = "2"
+        Me.Lab2.Text = "3"
         Me.Lab2.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab2.TabIndex = 2
         '
         'Lab3
         '
-        Me.Lab3.Location = New System.Drawing.Point(78, 30)
+        Me.Lab3.Location = New System.Drawing.Point(78, 8)
         Me.Lab3.Name = "Lab3"
         Me.Lab3.Size = New System.Drawing.Size(30, 18)
         Me.Lab3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Lab3.Text = "3"
+        Me.Lab3.Text = "1"
         Me.Lab3.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab3.TabIndex = 3
         '
         'Lab4
         '
-        Me.Lab4.Location = New System.Drawing.Point(112, 30)
+        Me.Lab4.Location = New System.Drawing.Point(112, 8)
         Me.Lab4.Name = "Lab4"
         Me.Lab4.Size = New System.Drawing.Size(30, 18)
         Me.Lab4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Lab4.Text = "4"
+        Me.Lab4.Text = "2"
         Me.Lab4.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab4.TabIndex = 4
         '
         'Lab5
         '
-        Me.Lab5.Location = New System.Drawing.Point(146, 30)
+        Me.Lab5.Location = New System.Drawing.Point(146, 8)
         Me.Lab5.Name = "Lab5"
         Me.Lab5.Size = New System.Drawing.Size(30, 18)
         Me.Lab5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Lab5.Text = "5"
+        Me.Lab5.Text = "4"
         Me.Lab5.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab5.TabIndex = 5
         '
         'Lab6
         '
-        Me.Lab6.Location = New System.Drawing.Point(180, 30)
+        Me.Lab6.Location = New System.Drawing.Point(180, 8)
         Me.Lab6.Name = "Lab6"
         Me.Lab6.Size = New System.Drawing.Size(30, 18)
         Me.Lab6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Lab6.Text = "6"
+        Me.Lab6.Text = "2"
         Me.Lab6.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Lab6.TabIndex = 6
         '
@@ -265,71 +265,71 @@ Partial Class Form4spécial
         '
         'Label118
         '
-        Me.Label118.Location = New System.Drawing.Point(10, 10)
+        Me.Label118.Location = New System.Drawing.Point(10, 26)
         Me.Label118.Name = "Label118"
         Me.Label118.Size = New System.Drawing.Size(30, 16)
         Me.Label118.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Label118.Text = "118"
+        Me.Label118.Text = "2"
         Me.Label118.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label118.TabIndex = 18
         '
         'Label119
         '
-        Me.Label119.Location = New System.Drawing.Point(44, 10)
+        Me.Label119.Location = New System.Drawing.Point(44, 26)
         Me.Label119.Name = "Label119"
         Me.Label119.Size = New System.Drawing.Size(30, 16)
         Me.Label119.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Label119.Text = "119"
+        Me.Label119.Text = "4"
         Me.Label119.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label119.TabIndex = 19
         '
         'Label120
         '
-        Me.Label120.Location = New System.Drawing.Point(78, 10)
+        Me.Label120.Location = New System.Drawing.Point(78, 26)
         Me.Label120.Name = "Label120"
         Me.Label120.Size = New System.Drawing.Size(30, 16)
         Me.Label120.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Label120.Text = "120"
+        Me.Label120.Text = "3"
         Me.Label120.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label120.TabIndex = 20
         '
         'Label121
         '
-        Me.Label121.Location = New System.Drawing.Point(112, 10)
+        Me.Label121.Location = New System.Drawing.Point(112, 26)
         Me.Label121.Name = "Label121"
         Me.Label121.Size = New System.Drawing.Size(30, 16)
         Me.Label121.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Label121.Text = "121"
+        Me.Label121.Text = "4"
         Me.Label121.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label121.TabIndex = 21
         '
         'Label122
         '
-        Me.Label122.Location = New System.Drawing.Point(146, 10)
+        Me.Label122.Location = New System.Drawing.Point(146, 26)
         Me.Label122.Name = "Label122"
         Me.Label122.Size = New System.Drawing.Size(30, 16)
         Me.Label122.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Label122.Text = "122"
+        Me.Label122.Text = "1"
         Me.Label122.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label122.TabIndex = 22
         '
         'Label123
         '
-        Me.Label123.Location = New System.Drawing.Point(180, 10)
+        Me.Label123.Location = New System.Drawing.Point(180, 26)
         Me.Label123.Name = "Label123"
         Me.Label123.Size = New System.Drawing.Size(30, 16)
         Me.Label123.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Label123.Text = "123"
+        Me.Label123.Text = "3"
         Me.Label123.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label123.TabIndex = 23
         '
         'Label134
         '
-        Me.Label134.Location = New System.Drawing.Point(650, 60)
+        Me.Label134.Location = New System.Drawing.Point(650, 8)
         Me.Label134.Name = "Label134"
-        Me.Label134.Size = New System.Drawing.Size(24, 18)
+        Me.Label134.Size = New System.Drawing.Size(40, 18)
         Me.Label134.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.Label134.Text = "134"
+        Me.Label134.Text = "CLASS."
         Me.Label134.BackColor = System.Drawing.Color.LightSteelBlue
         Me.Label134.TabIndex = 24
         '

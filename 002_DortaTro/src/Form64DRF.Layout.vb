@@ -297,7 +297,7 @@ Partial Class Form64DRF
         '
         'LabClassement
         '
-        Me.LabClassement.Location = New System.Drawing.Point(4, 578)
+        Me.LabClassement.Location = New System.Drawing.Point(628, 18)
         Me.LabClassement.Name = "LabClassement"
         Me.LabClassement.Size = New System.Drawing.Size(90, 11)
         Me.LabClassement.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -305,15 +305,15 @@ Partial Class Form64DRF
         '
         'LabRepechage
         '
-        Me.LabRepechage.Location = New System.Drawing.Point(100, 578)
+        Me.LabRepechage.Location = New System.Drawing.Point(216, 3)
         Me.LabRepechage.Name = "LabRepechage"
-        Me.LabRepechage.Size = New System.Drawing.Size(90, 11)
+        Me.LabRepechage.Size = New System.Drawing.Size(360, 14)
         Me.LabRepechage.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
         Me.LabRepechage.TabIndex = 3
         '
         'LabVainqueur
         '
-        Me.LabVainqueur.Location = New System.Drawing.Point(196, 578)
+        Me.LabVainqueur.Location = New System.Drawing.Point(628, 300)
         Me.LabVainqueur.Name = "LabVainqueur"
         Me.LabVainqueur.Size = New System.Drawing.Size(90, 11)
         Me.LabVainqueur.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -921,7 +921,7 @@ Partial Class Form64DRF
         '
         'Label61
         '
-        Me.Label61.Location = New System.Drawing.Point(506, 169)
+        Me.Label61.Location = New System.Drawing.Point(610, 93)
         Me.Label61.Name = "Label61"
         Me.Label61.Size = New System.Drawing.Size(14, 9)
         Me.Label61.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -931,7 +931,7 @@ Partial Class Form64DRF
         '
         'Label62
         '
-        Me.Label62.Location = New System.Drawing.Point(506, 457)
+        Me.Label62.Location = New System.Drawing.Point(610, 75)
         Me.Label62.Name = "Label62"
         Me.Label62.Size = New System.Drawing.Size(14, 9)
         Me.Label62.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -941,7 +941,7 @@ Partial Class Form64DRF
         '
         'Label75
         '
-        Me.Label75.Location = New System.Drawing.Point(4, 10)
+        Me.Label75.Location = New System.Drawing.Point(506, 169)
         Me.Label75.Name = "Label75"
         Me.Label75.Size = New System.Drawing.Size(18, 10)
         Me.Label75.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -951,7 +951,7 @@ Partial Class Form64DRF
         '
         'Label76
         '
-        Me.Label76.Location = New System.Drawing.Point(23, 10)
+        Me.Label76.Location = New System.Drawing.Point(506, 457)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(18, 10)
         Me.Label76.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -961,7 +961,7 @@ Partial Class Form64DRF
         '
         'Label79
         '
-        Me.Label79.Location = New System.Drawing.Point(42, 10)
+        Me.Label79.Location = New System.Drawing.Point(610, 313)
         Me.Label79.Name = "Label79"
         Me.Label79.Size = New System.Drawing.Size(18, 10)
         Me.Label79.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
@@ -971,7 +971,7 @@ Partial Class Form64DRF
         '
         'LabelTableau
         '
-        Me.LabelTableau.Location = New System.Drawing.Point(292, 578)
+        Me.LabelTableau.Location = New System.Drawing.Point(4, 3)
         Me.LabelTableau.Name = "LabelTableau"
         Me.LabelTableau.Size = New System.Drawing.Size(90, 11)
         Me.LabelTableau.Font = New System.Drawing.Font("Microsoft Sans Serif", 5.25!)
