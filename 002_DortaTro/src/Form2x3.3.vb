@@ -131,6 +131,7 @@ Partial Public Class Form2x3
         If OuvertEnRéseau = True Then ButRéseau.Visible = True
         ' Each TabCtrls slot index matches the textbox number; gaps are numbers this form has no
         ' box for.
+        ReDim TabCtrls(300) ' its declared size: a TABINT sheet opened before leaves it shorter
         TabCtrls(1) = TextBox1
         TabCtrls(2) = TextBox2
         TabCtrls(3) = TextBox3

@@ -241,6 +241,7 @@ Public Class Form3
 
         ' These must be registered before ScanPourX and the ranking code, which refer to cells by
         ' these numbers.
+        ReDim TabCtrls(300) ' its declared size: a TABINT sheet opened before leaves it shorter
         TabCtrls(1) = TextBox1
         TabCtrls(2) = TextBox2
         TabCtrls(3) = TextBox3

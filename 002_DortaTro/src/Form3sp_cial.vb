@@ -342,6 +342,7 @@ Partial Public Class Form3spécial
 
         ' Each slot index equals the text box number used in Poule3AvanceText and in the CalcS and
         ' Place calls.
+        ReDim TabCtrls(300) ' its declared size: a TABINT sheet opened before leaves it shorter
         TabCtrls(1) = TextBox1
         TabCtrls(2) = TextBox2
         TabCtrls(3) = TextBox3

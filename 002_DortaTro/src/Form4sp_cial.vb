@@ -331,6 +331,7 @@ Partial Public Class Form4spécial
 
         ' Each TabCtrls index equals the number in the TextBox name, so the array has gaps where
         ' no box is registered.
+        ReDim TabCtrls(300) ' its declared size: a TABINT sheet opened before leaves it shorter
         TabCtrls(1) = TextBox1
         TabCtrls(2) = TextBox2
         TabCtrls(3) = TextBox3

@@ -47,15 +47,17 @@ Public Class SheetFaultTests
         Return t
     End Function
 
-    ' 1: a TABINT sheet leaves TabCtrls shorter; a 643 sheet opened after it loads.
+    ' 1: a TABINT sheet leaves TabCtrls shorter; a 643 sheet and a pool of 4 opened after it load.
     <Fact>
     Public Sub A_643_sheet_opens_after_a_TABINT_sheet()
-        Using f = Catégorie(8, "86")
-            AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
-        End Using
-        Using f = Catégorie(33, "643")
-            AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
-        End Using
+        For Each Code In {"643", "40"}
+            Using f = Catégorie(8, "86")
+                AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
+            End Using
+            Using f = Catégorie(If(Code = "40", 4, 33), Code)
+                AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
+            End Using
+        Next
     End Sub
 
     ' 2: after a pool sheet, a single pool opened from the main window plays each bout from its
