@@ -750,6 +750,7 @@ Public Class Form1
         Modifié = False
         strCodeDuTableauDePoulesEnCours = If(EstTableauDePoules(), Trim(gTab(9)), "")
         TypTabDePoules = EstTableauDePoules() ' the bouts of a bracket or a single pool keep their own ticket (1600 + bout)
+        int_num_de_Poule_en_cours = 0 ' a pool of a table sets its number when it opens; a single pool has none
         Dim F As Form = CType(Activator.CreateInstance(T), Form)
         Me.Hide()
         F.ShowDialog()
