@@ -1,6 +1,9 @@
 Imports System.Reflection
 Imports System.Windows.Forms
 
+' The forms and the module's tables are shared by the whole program, so the tests run one after the other.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' The jobs of Terminal, driven through FormMain's and the viewers' own handlers.
 Public Class TerminalTests
 
