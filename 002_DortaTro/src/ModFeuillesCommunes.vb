@@ -188,6 +188,7 @@ Module ModFeuillesCommunes
         End If
         Dim TIRAGEorigin As Integer = intINDtirage()
         If OuvertEnRéseau Then Frm.Controls("ButRéseau").Visible = True
+        ReDim TabCtrls(300) ' its declared size: a TABINT sheet opened before leaves it shorter
         For Each n As Integer In LesCases
             TabCtrls(n) = RenvoieCtrl(n, Frm)
         Next

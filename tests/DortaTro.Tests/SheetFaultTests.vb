@@ -47,14 +47,14 @@ Public Class SheetFaultTests
         Return t
     End Function
 
-    ' 1: a TABINT sheet leaves TabCtrls shorter; a 643 sheet and a pool of 4 opened after it load.
+    ' 1: a TABINT sheet leaves TabCtrls shorter; a 643 sheet and pools of 4 and 5 opened after it load.
     <Fact>
     Public Sub A_643_sheet_opens_after_a_TABINT_sheet()
-        For Each Code In {"643", "40"}
+        For Each Code In {"643", "40", "50"}
             Using f = Catégorie(8, "86")
                 AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
             End Using
-            Using f = Catégorie(If(Code = "40", 4, 33), Code)
+            Using f = Catégorie(If(Code = "643", 33, Val(Code) \ 10), Code)
                 AnswerDialogs(Sub() Invoke(f, "ButtonTableau_Click", "ButtonTableau"))
             End Using
         Next
