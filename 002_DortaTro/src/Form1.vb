@@ -615,7 +615,10 @@ Public Class Form1
     ''' </summary>
     Private Sub RangeEnPoules(ByVal Sig As String)
         Dim Tirés As New List(Of String)
-        For Each p In ModTirage.OrdreDesPlaces(ModTirage.TailleDuTableau(nConcurrents))
+        Dim Places() As Integer = ModTirage.OrdreDesPlaces(ModTirage.TailleDuTableau(nConcurrents))
+        ' The unchanged draw of a single pool keeps the list order.
+        If RadioInchangé.Checked AndAlso Not EstTableauDePoules() Then Array.Sort(Places)
+        For Each p In Places
             If Trim(tabTri64(p)) <> "" Then Tirés.Add(tabTri64(p))
         Next
         Dim Poules(Len(Sig) - 1) As List(Of String)

@@ -59,4 +59,14 @@ Public Class DrawTests
             Assert.Equal({"", ""}, {gTab(80), gTab(81)})
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The_unchanged_draw_keeps_the_list_order_of_a_single_pool()
+        Using f = NewForm1("AUBERT", "BAERT", "CONTI", "DIAZ", "EBERT")
+            Assert.True(f.ChoisitType("50"))
+            f.RadioInchangé.Checked = True
+            Assert.True(f.FaitLeTirage())
+            Assert.Equal({"AUBERT", "BAERT", "CONTI", "DIAZ", "EBERT"}, gTab.Skip(TIRAGEdeb).Take(5).ToArray())
+        End Using
+    End Sub
 End Class
