@@ -1334,46 +1334,45 @@ Public Class FormRepart8
         ListeTapis8.Items.Clear()
 
         'remplit tapis onglet1 avec chaines dans Tabtapis1
-        If UBound(TabSave1) >= 0 Then
-            ' This is skipped when the saved array is empty; UBound still needs the array to be
-            ' non-Nothing.
+        ' An empty mat is saved as one slot holding Nothing: it is skipped, as an empty array is.
+        If UBound(TabSave1) >= 0 AndAlso TabSave1(0) <> Nothing Then
             ListeTapis1.Items.AddRange(TabSave1)
         End If
 
         'remplis aussi l'autre colonne
         'remplit tapis onglet1 avec chaines dans Tabtapis2
-        If UBound(TabSave2) >= 0 Then
+        If UBound(TabSave2) >= 0 AndAlso TabSave2(0) <> Nothing Then
             ListeTapis2.Items.AddRange(TabSave2)
         End If
 
         'remplit tapis onglet1 avec chaines dans Tabtapis3
-        If UBound(TabSave3) >= 0 Then
+        If UBound(TabSave3) >= 0 AndAlso TabSave3(0) <> Nothing Then
             ListeTapis3.Items.AddRange(TabSave3)
         End If
 
         'remplit tapis onglet1 avec chaines dans Tabtapis4
-        If UBound(TabSave4) >= 0 Then
+        If UBound(TabSave4) >= 0 AndAlso TabSave4(0) <> Nothing Then
             ListeTapis4.Items.AddRange(TabSave4)
         End If
 
         'remplit tapis onglet1 avec chaines dans Tabtapis5
-        If UBound(TabSave5) >= 0 Then
+        If UBound(TabSave5) >= 0 AndAlso TabSave5(0) <> Nothing Then
             ListeTapis5.Items.AddRange(TabSave5)
         End If
 
         'remplit tapis onglet1 avec chaines dans Tabtapis6
-        If UBound(TabSave6) >= 0 Then
+        If UBound(TabSave6) >= 0 AndAlso TabSave6(0) <> Nothing Then
             ListeTapis6.Items.AddRange(TabSave6)
         End If
 
 
         'remplit tapis onglet7 avec chaines dans Tabtapis7
-        If UBound(TabSave7) >= 0 Then
+        If UBound(TabSave7) >= 0 AndAlso TabSave7(0) <> Nothing Then
             ListeTapis7.Items.AddRange(TabSave7)
         End If
 
         'remplit tapis onglet8 avec chaines dans Tabtapis8
-        If UBound(TabSave8) >= 0 Then
+        If UBound(TabSave8) >= 0 AndAlso TabSave8(0) <> Nothing Then
             ListeTapis8.Items.AddRange(TabSave8)
         End If
         ' The totals come from the saved arrays, not from the lists.
