@@ -299,6 +299,8 @@ Public Class FormMatchJUDO1024
         If Ajoute AndAlso BoutFini() Then
             StoppeChronoMain()
             If ImmobEnCours >= 0 Then StoppeImmob()
+            ' A decided bout goes to no golden score: its label goes with the winner shown.
+            LabGoldenScore.Visible = False
             ShowVainqueur()
         ElseIf LabBannièreWinner.Visible Or LabGoldenScore.Visible Then
             ' A mark changed once the winner or the golden score shows: both follow the score.
