@@ -51,9 +51,8 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                     document.DocumentName = DocumentName
                     document.PrinterSettings = PrinterSettings
                     AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
-                                                       ' Mono draws on a printer's page in points (1/72 in) whatever its PageUnit: scaled
-                                                       ' by 0.72, the page is drawn in the hundredths of an inch of its margins.
-                                                       If Not document.PrintController.IsPreview Then e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+                                                       ' Under Mono a picture drawn on a printer's page already comes out at its size in hundredths of
+                                                       ' an inch (only text positions need the points scale, and no text is drawn): printed at its size.
                                                        Dim cadre As Rectangle = e.MarginBounds
                                                        Dim echelle As Double = Math.Min(1.0, Math.Min(cadre.Width / image.Width, cadre.Height / image.Height))
                                                        e.Graphics.DrawImage(image, cadre.X, cadre.Y, CInt(image.Width * echelle), CInt(image.Height * echelle))
