@@ -64,4 +64,15 @@ Public Class ResetTests
         Assert.Equal({"Open 2026", "Tapis 1 = 1h 57 min.", "A : 1h 12 min.", "D : 0h 45 min.", "Tapis 2 = 1h 25 min.", "B : 0h 55 min.", "C : 0h 30 min."},
                      File.ReadAllLines("c:\TestDispatch.txt"))
     End Sub
+
+    ' An empty mat is saved as one slot holding Nothing: the 8-mat Reset skips it.
+    <Fact>
+    Public Sub Reset_on_8_mats_after_a_dispatch_that_leaves_a_mat_empty()
+        Répartit(Of FormRepart8)("8", "A : 1h 00 min." & vbCrLf & "B : 0h 30 min." & vbCrLf & "C : 0h 20 min.",
+            Sub(f)
+                f.ButtonRéinit.PerformClick()
+                Assert.Equal({"B : 0h 30 min."}, Entrées(f, 2))
+                Assert.Empty(Entrées(f, 8))
+            End Sub)
+    End Sub
 End Class
