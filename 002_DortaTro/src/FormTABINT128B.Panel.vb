@@ -9,7 +9,9 @@ Partial Public Class FormTABINT128B
     Private Const PlusPourIDCol1 = 145
 
     Private Sub ButtonTABPRINCIPAL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTABPRINCIPAL.Click
-        ' Hide keeps the form and its boxes: FormTABINT128's button B shows it again.
+        ' FormTABINT128's button B shows it again, and under Mono its Load restores the panel from
+        ' gTab: the panel goes there first.
+        SauvePanelTABINT128B()
         Me.Hide()
     End Sub
 
