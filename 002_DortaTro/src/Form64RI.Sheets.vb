@@ -36,6 +36,8 @@ Partial Public Class Form64RI
         ' Mono remontre à l'état normal une form cachée puis remontrée : le repêchage prend tout l'écran.
         frmRep.WindowState = FormWindowState.Normal : frmRep.StartPosition = FormStartPosition.Manual : frmRep.Bounds = Screen.PrimaryScreen.WorkingArea
         frmRep.ShowDialog(Me)
+        ' Shown again, the repechage window runs its Load under Mono, which restores its panel from gTab.
+        frmRep.SauvePanel()
         ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau).
         Me.Enabled = True
         Me.Show()

@@ -11,6 +11,8 @@ Partial Public Class Form64RI
         ' ShowDialog blocks until the repechage dialog closes, so the panel is saved only
         ' afterwards.
         frmRep.ShowDialog(Me)
+        ' Shown again, the repechage window runs its Load under Mono, which restores its panel from gTab.
+        frmRep.SauvePanel()
         ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau).
         Me.Enabled = True
         Me.Show()

@@ -440,9 +440,8 @@ Partial Public Class Form64RIrep
     End Sub
     Private Sub ButtonTableau_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonTableau.Click
 
-        ' Hide only makes the form invisible; it does not close or dispose it. The text boxes keep
-        ' their contents and the same instance can be shown again. Edits made since the last save
-        ' stay in the boxes but do not reach gTab until SauvePanel runs.
+        ' Hide only makes the form invisible; it does not close or dispose it, and the same instance
+        ' can be shown again. Form64RI's repechage button puts the panel into gTab once it is hidden.
         Me.Hide()
     End Sub
 End Class
