@@ -41,14 +41,22 @@ Public Class ResetTests
         Return CType(f.Controls.Find("ListeTapis" & no, True)(0), ListBox).Items.Cast(Of Object).Select(Function(x) x.ToString()).ToArray()
     End Function
 
+    ' An empty mat is saved as one slot holding Nothing: Reset skips it, on 4 mats as on 8.
     <Fact>
     Public Sub Reset_after_a_dispatch_that_leaves_a_mat_empty()
-        Répartit(Of FormRepart4)("4", "A : 1h 00 min." & vbCrLf & "B : 0h 30 min." & vbCrLf & "C : 0h 20 min.",
+        Dim Catégories = "A : 1h 00 min." & vbCrLf & "B : 0h 30 min." & vbCrLf & "C : 0h 20 min."
+        Répartit(Of FormRepart4)("4", Catégories,
             Sub(f)
                 f.ButtonRéinit.PerformClick()
                 Assert.Equal({"A : 1h 00 min."}, Entrées(f, 1))
                 Assert.Equal({"C : 0h 20 min."}, Entrées(f, 3))
                 Assert.Empty(Entrées(f, 4))
+            End Sub)
+        Répartit(Of FormRepart8)("8", Catégories,
+            Sub(f)
+                f.ButtonRéinit.PerformClick()
+                Assert.Equal({"B : 0h 30 min."}, Entrées(f, 2))
+                Assert.Empty(Entrées(f, 8))
             End Sub)
     End Sub
 
@@ -63,16 +71,5 @@ Public Class ResetTests
             End Sub)
         Assert.Equal({"Open 2026", "Tapis 1 = 1h 57 min.", "A : 1h 12 min.", "D : 0h 45 min.", "Tapis 2 = 1h 25 min.", "B : 0h 55 min.", "C : 0h 30 min."},
                      File.ReadAllLines("c:\TestDispatch.txt"))
-    End Sub
-
-    ' An empty mat is saved as one slot holding Nothing: the 8-mat Reset skips it.
-    <Fact>
-    Public Sub Reset_on_8_mats_after_a_dispatch_that_leaves_a_mat_empty()
-        Répartit(Of FormRepart8)("8", "A : 1h 00 min." & vbCrLf & "B : 0h 30 min." & vbCrLf & "C : 0h 20 min.",
-            Sub(f)
-                f.ButtonRéinit.PerformClick()
-                Assert.Equal({"B : 0h 30 min."}, Entrées(f, 2))
-                Assert.Empty(Entrées(f, 8))
-            End Sub)
     End Sub
 End Class
