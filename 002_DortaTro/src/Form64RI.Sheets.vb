@@ -36,14 +36,15 @@ Partial Public Class Form64RI
         ' Mono remontre à l'état normal une form cachée puis remontrée : le repêchage prend tout l'écran.
         frmRep.WindowState = FormWindowState.Normal : frmRep.StartPosition = FormStartPosition.Manual : frmRep.Bounds = Screen.PrimaryScreen.WorkingArea
         frmRep.ShowDialog(Me)
-        ' Shown again, the repechage window runs its Load under Mono, which restores its panel from gTab.
-        frmRep.SauvePanel()
         ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau).
         Me.Enabled = True
         Me.Show()
         ' Mono rend à l'état normal une form cachée puis remontrée : elle est remise en plein écran.
         Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
         SauvePanel()
+        ' Shown again, the repechage window runs its Load under Mono, which restores its panel from gTab:
+        ' saved after the sheet's panel, whose hidden boxes 197/198 take the repechage's slots 462/463.
+        frmRep.SauvePanel()
     End Sub
 
     ''' <summary>

@@ -211,6 +211,8 @@ Public Class FormTABINT128
         ' Mono rend désactivée une form déjà montrée puis cachée (ce Load la montre et la cache, un dialogue ouvert entre-temps la désactive) : ShowDialog la refuserait.
         Moitié.Enabled = True
         Moitié.ShowDialog(Me)
+        ' Shown again, the half runs its Load under Mono, which restores its panel from gTab: the panel goes there whichever way the half was left.
+        If Moitié Is FormTABINT128A Then FormTABINT128A.SauvePanelTABINT128A() Else FormTABINT128B.SauvePanelTABINT128B()
         ' Mono laisse cette form désactivée quand le dialogue se termine par Hide (bouton Tableau principal, Echap).
         Me.Enabled = True
     End Sub

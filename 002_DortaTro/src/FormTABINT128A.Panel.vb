@@ -143,9 +143,6 @@ Partial Public Class FormTABINT128A
     Const PlusPourIDCol1 As Integer = 145
 
     Private Sub ButtonTABPRINCIPAL_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonTABPRINCIPAL.Click
-        ' FormTABINT128's button A shows it again, and under Mono its Load restores the panel from
-        ' gTab: the panel goes there first.
-        SauvePanelTABINT128A()
         Me.Hide()
     End Sub
     Public Sub FormTABINT128A_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -267,7 +264,7 @@ Partial Public Class FormTABINT128A
     End Sub
 
 
-    Private Sub SauvePanelTABINT128A()
+    Friend Sub SauvePanelTABINT128A()
         ' pour sauvegarder en mémoire avant de quitter la fiche
         Dim InstanceControls As Control
         Dim ii As Integer

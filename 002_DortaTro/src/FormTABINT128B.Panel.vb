@@ -9,9 +9,6 @@ Partial Public Class FormTABINT128B
     Private Const PlusPourIDCol1 = 145
 
     Private Sub ButtonTABPRINCIPAL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTABPRINCIPAL.Click
-        ' FormTABINT128's button B shows it again, and under Mono its Load restores the panel from
-        ' gTab: the panel goes there first.
-        SauvePanelTABINT128B()
         Me.Hide()
     End Sub
 
@@ -134,7 +131,7 @@ Partial Public Class FormTABINT128B
 
 
     End Sub
-    Private Sub SauvePanelTABINT128B()
+    Friend Sub SauvePanelTABINT128B()
         ' Starting at -1 puts the first saved box in gTab(572).
         Dim TotalEnreg As Integer = -1
         For Each ctrl As Control In Me.Controls

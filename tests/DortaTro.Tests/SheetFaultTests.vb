@@ -122,4 +122,21 @@ Public Class SheetFaultTests
         End Using
         Assert.Equal(Classement.Skip(4), Classement.Take(4))
     End Sub
+    ' 6: after bout 1 of the full repechage sheet, its loser stays in the repechage's first box
+    ' (slot 462, shared with the sheet's hidden box 197) once that window has been shown again.
+    <Fact>
+    Public Sub A_bout_loser_stays_in_the_repechage_shown_again()
+        boolJudoNouvRegle = True : Scoreboard_Judo_Clavier = True
+        Using f = Catégorie(64, "641"), s As New Form64RI
+            s.Show()
+            Dim t = Tableau(FormMatchJUDO1024.Rouge)
+            t.Start()
+            Invoke(s, "Label1m_Click", "Label1m")
+            t.Stop()
+            Dim Perdant = gTab(462)
+            AnswerDialogs(Sub() Invoke(s, "ButtonRepêchage_Click", "ButtonRepêchage"))
+            Assert.NotEqual("", Perdant)
+            Assert.Equal(Perdant, gTab(462))
+        End Using
+    End Sub
 End Class

@@ -93,19 +93,27 @@ Public Class Tabint128Tests
     End Sub
 
     ' Under Mono a half shown again runs its Load again. A name moved on half A, the half left by
-    ' its main-table button and loaded again: the move is still there, over the panel a bout of
-    ' half A saved before.
+    ' its close box (shown from the 128 sheet's button A) and loaded again: the move is still
+    ' there, over the panel a bout of half A saved before.
     <Fact>
     Public Sub A_move_on_half_A_stays_when_the_half_is_shown_again()
         NewCategory()
         gTab(138) = "ROUX-FRA" : gTab(315) = "TextBox65$"
-        Using f As New FormTABINT128A
-            f.FormTABINT128A_Load(f, EventArgs.Empty)
-            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Controls("TextBox1"), {EventArgs.Empty})
-            Click(f, "ButtonTABPRINCIPAL_Click", "ButtonTABPRINCIPAL")
-            f.FormTABINT128A_Load(f, EventArgs.Empty)
-            Assert.Equal("ROUX", Box(f, 65))
+        Dim A As FormTABINT128A = Nothing
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each h In Application.OpenForms.OfType(Of FormTABINT128A)().Where(Function(m) m.Visible).ToList()
+                                   GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(h.Controls("TextBox1"), {EventArgs.Empty})
+                                   A = h : h.Close()
+                               Next
+                           End Sub
+        Using s As New FormTABINT128
+            t.Start()
+            Click(s, "ButtonTab_Click", "ButtonTab_A")
+            t.Stop()
         End Using
+        A.FormTABINT128A_Load(A, EventArgs.Empty)
+        Assert.Equal("ROUX", Box(A, 65))
     End Sub
 
 End Class
