@@ -118,9 +118,9 @@ Public Class FormImportExcelFFJDA
         Dim ClefTrouvée, SixRéglages As Boolean
         ClefTrouvée = False
         SixRéglages = False
-        ' Only columns 0 to 10 are searched for the name label. The first matching column becomes
-        ' the name column.
-        For i = 0 To 10
+        ' Only columns 0 to 10 (or fewer, as the sheet has) are searched for the name label. The
+        ' first matching column becomes the name column.
+        For i = 0 To Math.Min(10, ColonneVinde)
             NomCol = ds.Tables(0).Columns(i).ColumnName
             NomCol = Trim(UCase(NomCol))
             If ChercheCh(NomCol, TabLangCur(104)) Or ChercheCh(NomCol, "Name") Or ChercheCh(NomCol, "Nom") Then
@@ -139,7 +139,7 @@ Public Class FormImportExcelFFJDA
                 ' Rows(0).Item would throw on a deleted row.
                 ds.Tables(0).Rows(0).Delete()
                 ds.Tables(0).AcceptChanges()
-                For i = 0 To 10
+                For i = 0 To Math.Min(10, ColonneVinde)
                     NomCol = Trim(ds.Tables(0).Rows(0).Item(i).ToString)  ' Pour récup le contenu de la cel
                     If ChercheCh(NomCol, TabLangCur(104)) Or ChercheCh(NomCol, "Name") Or ChercheCh(NomCol, "Nom") Then
                         ClefTrouvée = True
@@ -186,6 +186,9 @@ Public Class FormImportExcelFFJDA
                     ds.Tables(0).Columns(i).ColumnName = saGradeI & saGradeI
                 End Try
             Next i
+            ' The row used as the header is removed so it is not imported as a competitor.
+            ds.Tables(0).Rows(0).Delete()
+            ds.Tables(0).AcceptChanges()
         End If
         ProgressBar1.Value = 15
         PrenomPresent = False
