@@ -21,16 +21,7 @@ Namespace ADODB
                         Optional ByVal Password As String = "", Optional ByVal Options As Integer = -1)
             If _classeur IsNot Nothing Then Throw New COMException("Operation is not allowed when the object is open.", &H800A0E79)
             If ConnectionString <> "" Then Me.ConnectionString = ConnectionString
-            Dim chaine As New DbConnectionStringBuilder()
-            chaine.ConnectionString = Me.ConnectionString
-            Dim fournisseur As String = Valeur(chaine, "Provider")
-            If Not (fournisseur.StartsWith("Microsoft.Jet.OLEDB", StringComparison.OrdinalIgnoreCase) OrElse
-                    fournisseur.StartsWith("Microsoft.ACE.OLEDB", StringComparison.OrdinalIgnoreCase)) Then
-                Throw New COMException("Provider cannot be found. It may not be properly installed.", &H800A0E7A)
-            End If
-            If InStr(Valeur(chaine, "Extended Properties"), "Excel", CompareMethod.Text) = 0 Then
-                Throw New COMException("Only Excel workbooks can be opened by this provider here.", &H80004005)
-            End If
+            Dim chaine As DbConnectionStringBuilder = ChaineExcel(Me.ConnectionString)
             Try
                 _classeur = Microsoft.Office.Interop.Excel.Workbooks.LireClasseur(Valeur(chaine, "Data Source"))
             Catch ex As COMException
@@ -53,7 +44,25 @@ Namespace ADODB
             End Get
         End Property
 
-        Private Shared Function Valeur(ByVal chaine As DbConnectionStringBuilder, ByVal cle As String) As String
+        ''' <summary>
+        ''' The parts of a Jet 4.0 or ACE connection string on an Excel workbook ("Extended Properties"
+        ''' naming Excel); error 3706 for another provider.
+        ''' </summary>
+        Friend Shared Function ChaineExcel(ByVal connectionString As String) As DbConnectionStringBuilder
+            Dim chaine As New DbConnectionStringBuilder()
+            chaine.ConnectionString = connectionString
+            Dim fournisseur As String = Valeur(chaine, "Provider")
+            If Not (fournisseur.StartsWith("Microsoft.Jet.OLEDB", StringComparison.OrdinalIgnoreCase) OrElse
+                    fournisseur.StartsWith("Microsoft.ACE.OLEDB", StringComparison.OrdinalIgnoreCase)) Then
+                Throw New COMException("Provider cannot be found. It may not be properly installed.", &H800A0E7A)
+            End If
+            If InStr(Valeur(chaine, "Extended Properties"), "Excel", CompareMethod.Text) = 0 Then
+                Throw New COMException("Only Excel workbooks can be opened by this provider here.", &H80004005)
+            End If
+            Return chaine
+        End Function
+
+        Friend Shared Function Valeur(ByVal chaine As DbConnectionStringBuilder, ByVal cle As String) As String
             Dim v As Object = Nothing
             If chaine.TryGetValue(cle, v) Then Return CStr(v).Trim()
             Return ""

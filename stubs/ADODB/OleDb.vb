@@ -19,18 +19,9 @@ Namespace OleDb
         Private ReadOnly _entete As Boolean = True
 
         Public Sub New(ByVal connectionString As String)
-            Dim chaine As New DbConnectionStringBuilder()
-            chaine.ConnectionString = connectionString
-            Dim fournisseur As String = Valeur(chaine, "Provider")
-            If Not (fournisseur.StartsWith("Microsoft.Jet.OLEDB", StringComparison.OrdinalIgnoreCase) OrElse
-                    fournisseur.StartsWith("Microsoft.ACE.OLEDB", StringComparison.OrdinalIgnoreCase)) Then
-                Throw New COMException("Provider cannot be found. It may not be properly installed.", &H800A0E7A)
-            End If
-            Dim proprietes As String = Valeur(chaine, "Extended Properties")
-            If InStr(proprietes, "Excel", CompareMethod.Text) = 0 Then
-                Throw New COMException("Only Excel workbooks can be opened by this provider here.", &H80004005)
-            End If
-            _classeur = Valeur(chaine, "Data Source")
+            Dim chaine As DbConnectionStringBuilder = ADODB.Connection.ChaineExcel(connectionString)
+            Dim proprietes As String = ADODB.Connection.Valeur(chaine, "Extended Properties")
+            _classeur = ADODB.Connection.Valeur(chaine, "Data Source")
             _entete = Not Regex.IsMatch(proprietes, "HDR\s*=\s*NO", RegexOptions.IgnoreCase)
         End Sub
 
@@ -99,12 +90,6 @@ Namespace OleDb
                 End Select
             End If
             Return GetType(String)
-        End Function
-
-        Private Shared Function Valeur(ByVal chaine As DbConnectionStringBuilder, ByVal cle As String) As String
-            Dim v As Object = Nothing
-            If chaine.TryGetValue(cle, v) Then Return CStr(v).Trim()
-            Return ""
         End Function
     End Class
 

@@ -236,4 +236,97 @@ Public Class Form1Tests
             Assert.Equal({"A-FRA", "B-FRA", "C-BEL", "D-BEL"}, gTab.Skip(TIRAGEdeb).Take(4).OrderBy(Function(n) n).ToArray())
         End Using
     End Sub
+
+    ' The FFJDA imports as Exporter… > Importation from Excel shows them; the timer plays the user:
+    ' the choice (grade field checked), the file dialog, the batch's folder, the sheet, the
+    ' categories. Returns the categories listed; message boxes are closed.
+    Private Shared Function JoueImportFFJDA(f As Form1, Bouton As String, Fich As String, Catégorie As String, Dossier As String) As String()
+        Dim Listées() As String = Nothing, Occupé = False, Choisie = False
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each m As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If Not m.Modal Then Continue For
+                                   Dim Ctl = Function(n As String) TryCast(m.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(m), Control)
+                                   Dim Liste = TryCast(If(Ctl("ListBox2"), Ctl("CheckedListBox1")), ListBox)
+                                   If TypeOf m Is FormChoixImport Then
+                                       CType(Ctl("CheckBox1"), CheckBox).Checked = True
+                                       CType(Ctl(Bouton), Button).PerformClick()
+                                   ElseIf TypeOf m Is FormOptionsLot Then
+                                       Ctl("TextBoxDossier").Text = Dossier
+                                       CType(Ctl("ButtonOK"), Button).PerformClick()
+                                   ElseIf Liste IsNot Nothing Then
+                                       ' The form's handler runs once the tick is over, so that the timer can close its message boxes.
+                                       If Occupé Then Continue For
+                                       Occupé = True
+                                       Dim Feuilles = CType(Ctl("ListBox1"), ListBox), Forme = m
+                                       m.BeginInvoke(Sub()
+                                                         Try
+                                                             If Feuilles.Visible AndAlso Choisie Then
+                                                                 Forme.Close() ' the sheet was not read
+                                                             ElseIf Feuilles.Visible AndAlso Feuilles.Items.Count > 0 Then
+                                                                 Choisie = True
+                                                                 Feuilles.SelectedItem = "Liste FFJDA"
+                                                                 Invoke(Forme, "ListBox1_DoubleClick")
+                                                             ElseIf Liste.Visible Then
+                                                                 Listées = Liste.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray()
+                                                                 Liste.SelectedIndex = Array.FindIndex(Listées, Function(c) c.StartsWith(Catégorie & " "))
+                                                                 If TypeOf Liste Is CheckedListBox Then
+                                                                     CType(Liste, CheckedListBox).SetItemChecked(Liste.SelectedIndex, True)
+                                                                     Invoke(Forme, "ButtonOK_Click")
+                                                                 Else
+                                                                     Invoke(Forme, "ListBox2_DoubleClick")
+                                                                 End If
+                                                             End If
+                                                         Finally
+                                                             Occupé = False
+                                                         End Try
+                                                     End Sub)
+                                   ElseIf Not Dialogs.AnswerFileDialog(m, Fich) Then
+                                       m.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            Invoke(f, "MenuImportFFJDA_Click")
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return Listées
+    End Function
+
+    Private Shared Function ClasseurFFJDA() As String
+        ' The header row lies under a title and a blank row, as the forms search for it.
+        Return OutputTests.Classeur("Liste FFJDA", {"Championnat départemental"}, {}, {"Nom", "Prénom", "Sexe", "Catégorie", "Grade", "Club", "Pays"},
+                                    {"CONTI", "Luca", "M", "-60", "2ème dan", "JC Nice", "ITA"}, {"DIAZ", "Ana", "F", "-52", "VERTE", "JC Pau", "ESP"},
+                                    {"AUBERT", "Jean", "M", "-60", "1er DAN", "JC Lyon", "FRA"})
+    End Function
+
+    ' Single FFJDA import: the sheet's categories with their counts, then the names of the one
+    ' double-clicked into the open category, each after its grade.
+    <Fact>
+    Public Sub FFJDA_import_puts_the_names_of_the_chosen_category_into_the_open_one()
+        Using f = NewForm1()
+            NewCategory(f)
+            Dim Listées = JoueImportFFJDA(f, "ButtonImportFFJDA", ClasseurFFJDA(), "M-60", "")
+            Assert.Equal({"F-52 Nb= 1", "M-60 Nb= 2"}, Listées)
+            Assert.Equal({"1D AUBERT Jean-FRA-JC Lyon", "2D CONTI Luca-ITA-JC Nice", ""}, gTab.Skip(10).Take(3).ToArray())
+        End Using
+    End Sub
+
+    ' Batch FFJDA import: one category file per checked category, in the folder chosen, listed.
+    <Fact>
+    Public Sub FFJDA_batch_import_writes_a_file_for_the_checked_category()
+        Using f = NewForm1()
+            Dim Dossier = NewDir()
+            TabNomsFichiers_LOT = Nothing
+            Dim Listées = JoueImportFFJDA(f, "ButtonImportFFJDALOT", ClasseurFFJDA(), "M-60", Dossier)
+            Assert.Equal({"F-52 Nb= 1", "M-60 Nb= 2"}, Listées)
+            ' The program joins folder and name with "\" (Mono without MONO_IOMAP keeps it in the name).
+            Assert.Equal(Dossier & "\M-60.chp", Assert.Single(TabNomsFichiers_LOT))
+            Dim Chp = File.ReadAllLines(TabNomsFichiers_LOT(0))
+            Assert.Equal({"1D AUBERT Jean-FRA-JC Lyon", "2D CONTI Luca-ITA-JC Nice", ""}, Chp.Skip(10).Take(3).ToArray())
+        End Using
+    End Sub
 End Class

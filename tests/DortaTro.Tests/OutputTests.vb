@@ -36,7 +36,7 @@ Public Class OutputTests
         f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(f, {f, EventArgs.Empty})
     End Sub
 
-    Private Shared Function Classeur(Feuille As String, ParamArray Lignes()() As Object) As String
+    Friend Shared Function Classeur(Feuille As String, ParamArray Lignes()() As Object) As String
         Dim Fich = Path.Combine(NewDir(), "inscrits.xlsx")
         Using wb As New XLWorkbook()
             Dim ws = wb.Worksheets.Add(Feuille)

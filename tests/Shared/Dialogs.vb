@@ -23,4 +23,20 @@ Public Module Dialogs
             t.Dispose()
         End Try
     End Sub
+
+    ' Mono's file dialog is a modal form of its own: gives it the path and presses Open (or Save);
+    ' False when the form is not a file dialog.
+    Public Function AnswerFileDialog(f As Form, fichier As String) As Boolean
+        Dim all = Descendants(f).ToList()
+        Dim nom = all.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox))
+        Dim ok = all.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save")
+        If nom Is Nothing OrElse ok Is Nothing Then Return False
+        nom.Text = fichier
+        ok.PerformClick()
+        Return True
+    End Function
+
+    Private Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
 End Module

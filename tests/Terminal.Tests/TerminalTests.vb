@@ -110,13 +110,7 @@ Public Class TerminalTests
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If Not f.Modal Then Continue For
-                                   Dim all = Descendants(f).ToList()
-                                   Dim nom = all.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox))
-                                   Dim ok = all.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save")
-                                   If nom Is Nothing OrElse ok Is Nothing Then f.Close() : Continue For
-                                   nom.Text = fichier
-                                   ok.PerformClick()
+                                   If f.Modal AndAlso Not Dialogs.AnswerFileDialog(f, fichier) Then f.Close()
                                Next
                            End Sub
         t.Start()
@@ -127,10 +121,6 @@ Public Class TerminalTests
             t.Dispose()
         End Try
     End Sub
-
-    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
-    End Function
 
     'Opens the category file as FormMain does before it opens a sheet
     Private Shared Sub Ouvre(chp As String)
