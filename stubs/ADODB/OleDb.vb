@@ -3,7 +3,7 @@
 ' is found before the project import System.Data, so "OleDb.OleDbConnection" in the code comes
 ' here. On the connection strings that name an Excel workbook it answers "select * from [Sheet$]"
 ' with the sheet's used range, read through the Excel stand-in's reader as ADODB.Connection does:
-' HDR=YES (the default) takes the first row as column names, a blank one named F1, F2 ... by its
+' HDR=YES (the default) takes the first row as column names, a blank or repeated one named F1, F2 ... by its
 ' position; HDR=NO names them all so and keeps every row as data; empty cells are DBNull.
 Imports System.Data
 Imports System.Data.Common
