@@ -32,7 +32,7 @@ Public Class SheetFaultTests
     End Function
 
     ' The judo board scores for the given side and closes; the call screen is closed.
-    Private Shared Function Tableau(Côté As Integer) As Timer
+    Friend Shared Function Tableau(Côté As Integer) As Timer
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each m In Application.OpenForms.Cast(Of Form).ToList()

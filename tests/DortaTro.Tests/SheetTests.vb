@@ -143,18 +143,7 @@ Public Class SheetTests
         Using f As New Form3
             EffaceCTRLTEXTES(f)
             SetBox(f, 1, "ALLARD") : SetBox(f, 2, "BERNARD") : SetBox(f, 3, "CHEVAL")
-            Dim t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each m In Application.OpenForms.Cast(Of Form).ToList()
-                                       If TypeOf m Is FormMatchJUDO1024 AndAlso m.Visible Then
-                                           CType(m, FormMatchJUDO1024).Marque(FormMatchJUDO1024.Rouge, "W", True)
-                                           CType(m, FormMatchJUDO1024).Marque(FormMatchJUDO1024.Rouge, "W", True)
-                                           m.Close()
-                                       ElseIf m.Modal Then
-                                           m.Close()
-                                       End If
-                                   Next
-                               End Sub
+            Dim t = SheetFaultTests.Tableau(FormMatchJUDO1024.Rouge)
             t.Start()
             ' Bout 1: ALLARD beats BERNARD; bout 3, after a first CLASS: BERNARD beats CHEVAL.
             Click(f, "Lab1_Click", "Lab1")

@@ -55,18 +55,7 @@ Public Class Tabint128Tests
         Using f As New FormTABINT128B
             f.Controls.Find("TextBox3", True)(0).Text = "CARON"
             f.Controls.Find("TextBox4", True)(0).Text = "DUVAL"
-            Dim t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each m In Application.OpenForms.Cast(Of Form).ToList()
-                                       If TypeOf m Is FormMatchJUDO1024 AndAlso m.Visible Then
-                                           CType(m, FormMatchJUDO1024).Marque(FormMatchJUDO1024.Bleu, "W", True)
-                                           CType(m, FormMatchJUDO1024).Marque(FormMatchJUDO1024.Bleu, "W", True)
-                                           m.Close()
-                                       ElseIf m.Modal Then
-                                           m.Close()
-                                       End If
-                                   Next
-                               End Sub
+            Dim t = SheetFaultTests.Tableau(FormMatchJUDO1024.Bleu)
             t.Start()
             Click(f, "Lab33_Click", "Lab34")
             t.Stop()
