@@ -463,8 +463,8 @@ namespace IxtaZo
         /// <summary>
         /// Keeps everything up to and including Str1, inserts Str3, then Str2, and carries on
         /// scanning after the first Str2 found. For "a[x]b" with "[", "]" and "y": num2 = 1, num3 =
-        /// 3, text4 = "a[", text6 = "]b", text becomes "a[y]" and left becomes "b". An empty Str1,
-        /// or a Str1 that does not occur, returns strSource unchanged.
+        /// 3, text4 = "a[", text6 = "]b", text becomes "a[y]" and left becomes "b", and the result
+        /// is "a[y]b". An empty Str1, or a Str1 that does not occur, returns strSource unchanged.
         /// </summary>
         public static string RemplaceCeQuIlyaEntre_Str1_ET_Str2_Par_Str3_Dans_StrSource(string strSource, string Str1, string Str2, string Str3)
         {
@@ -517,7 +517,7 @@ namespace IxtaZo
                     Interaction.MsgBox(ex2.Message, MsgBoxStyle.OkOnly, null);
                     ProjectData.ClearProjectError();
                 }
-                result = text;
+                result = text + left;
             }
             return result;
         }
