@@ -184,7 +184,7 @@ namespace IxtaZo
         /// <summary>
         /// Terminal.exe is expected in the same folder as this executable.
         /// </summary>
-        public static string PathDeTerminal = checked(System.IO.Path.GetDirectoryName(System.Windows.Forms.Application.ExecutablePath) + "\\Terminal.exe");
+        public static string PathDeTerminal = System.IO.Path.GetDirectoryName(System.Windows.Forms.Application.ExecutablePath) + "\\Terminal.exe";
 
         public static string PathDeIxtaZo = System.Windows.Forms.Application.ExecutablePath;
 
@@ -387,11 +387,11 @@ namespace IxtaZo
         /// </summary>
         public static string SansExt(string ch)
         {
-            int num = Strings.InStr(1, ch, ".", CompareMethod.Binary);
+            int posPoint = Strings.InStr(1, ch, ".", CompareMethod.Binary);
             string result;
-            if (num != 0)
+            if (posPoint != 0)
             {
-                result = Strings.Mid(ch, 1, checked(num - 1));
+                result = Strings.Mid(ch, 1, posPoint - 1);
             }
             else
             {
@@ -402,20 +402,20 @@ namespace IxtaZo
 
         /// <summary>
         /// Scans backwards for the last backslash. "c:\dir\file.txt" gives "file.txt". With no
-        /// backslash, num ends at 0 and the whole string is returned.
+        /// backslash, posBarre ends at 0 and the whole string is returned.
         /// </summary>
         public static string SansPath(string chtp)
         {
-            int num = Strings.Len(chtp);
-            while (num >= 1)
+            int posBarre = Strings.Len(chtp);
+            while (posBarre >= 1)
             {
-                if (Operators.CompareString(Strings.Mid(chtp, num, 1), Conversions.ToString('\\'), false) == 0)
+                if (Operators.CompareString(Strings.Mid(chtp, posBarre, 1), "\\", false) == 0)
                 {
                     break;
                 }
-                num = checked(num + -1);
+                posBarre--;
             }
-            return Strings.Mid(chtp, num + 1, checked(Strings.Len(chtp) - num));
+            return Strings.Mid(chtp, posBarre + 1, Strings.Len(chtp) - posBarre);
         }
 
         /// <summary>
@@ -424,15 +424,12 @@ namespace IxtaZo
         /// </summary>
         public static string strToEncodingWindows1252(string ch)
         {
-            EncoderReplacementFallback encoderShouldEmitUTF8Identifier = new EncoderReplacementFallback(Conversions.ToString('?'));
-            DecoderReplacementFallback decoderShouldEmitUTF8Identifier = new DecoderReplacementFallback(Conversions.ToString('?'));
-            Encoding encoding = Encoding.GetEncoding("windows-1252", encoderShouldEmitUTF8Identifier, decoderShouldEmitUTF8Identifier);
-            string s = ch;
-            int byteCount = encoding.GetByteCount(s);
-            // byteCount - 1 + 1 is just byteCount. Empty input gives a zero-length array and an
-            // empty result.
-            byte[] bytes = new byte[checked(byteCount - 1 + 1)];
-            byteCount = encoding.GetBytes(s, 0, checked(s.Length), bytes, 0);
+            EncoderReplacementFallback encoderFallback = new EncoderReplacementFallback("?");
+            DecoderReplacementFallback decoderFallback = new DecoderReplacementFallback("?");
+            Encoding encoding = Encoding.GetEncoding("windows-1252", encoderFallback, decoderFallback);
+            // Empty input gives a zero-length array and an empty result.
+            byte[] bytes = new byte[encoding.GetByteCount(ch)];
+            encoding.GetBytes(ch, 0, ch.Length, bytes, 0);
             return encoding.GetString(bytes);
         }
 
@@ -441,13 +438,11 @@ namespace IxtaZo
         /// </summary>
         public static string strToEncodingWindows1250(string ch)
         {
-            EncoderReplacementFallback encoderShouldEmitUTF8Identifier = new EncoderReplacementFallback(Conversions.ToString('?'));
-            DecoderReplacementFallback decoderShouldEmitUTF8Identifier = new DecoderReplacementFallback(Conversions.ToString('?'));
-            Encoding encoding = Encoding.GetEncoding("windows-1250", encoderShouldEmitUTF8Identifier, decoderShouldEmitUTF8Identifier);
-            string s = ch;
-            int byteCount = encoding.GetByteCount(s);
-            byte[] bytes = new byte[checked(byteCount - 1 + 1)];
-            byteCount = encoding.GetBytes(s, 0, checked(s.Length), bytes, 0);
+            EncoderReplacementFallback encoderFallback = new EncoderReplacementFallback("?");
+            DecoderReplacementFallback decoderFallback = new DecoderReplacementFallback("?");
+            Encoding encoding = Encoding.GetEncoding("windows-1250", encoderFallback, decoderFallback);
+            byte[] bytes = new byte[encoding.GetByteCount(ch)];
+            encoding.GetBytes(ch, 0, ch.Length, bytes, 0);
             return encoding.GetString(bytes);
         }
 
@@ -456,29 +451,30 @@ namespace IxtaZo
         /// </summary>
         public static string RemplaceStr1ParStr2DansStrSource(string strSource, string Str1, string Str2)
         {
-            compteur = checked(compteur + 1);
+            compteur++;
             return Strings.Replace(strSource, Str1, Str2, 1, -1, CompareMethod.Binary);
         }
 
         /// <summary>
         /// Keeps everything up to and including Str1, inserts Str3, then Str2, and carries on
-        /// scanning after the first Str2 found. For "a[x]b" with "[", "]" and "y": num2 = 1, num3 =
-        /// 3, text4 = "a[", text6 = "]b", text becomes "a[y]" and left becomes "b", and the result
-        /// is "a[y]b". An empty Str1, or a Str1 that does not occur, returns strSource unchanged.
+        /// scanning after the first Str2 found. For "a[x]b" with "[", "]" and "y": posStr1 = 1,
+        /// posStr2 = 3, jusquàStr1 = "a[", depuisStr2 = "]b", résultat becomes "a[y]" and reste
+        /// becomes "b", and the result is "a[y]b". An empty Str1, or a Str1 that does not occur,
+        /// returns strSource unchanged.
         /// </summary>
         public static string RemplaceCeQuIlyaEntre_Str1_ET_Str2_Par_Str3_Dans_StrSource(string strSource, string Str1, string Str2, string Str3)
         {
-            string left = strSource;
-            string text = "";
-            string text4 = "";
-            string text6 = "";
+            string reste = strSource;
+            string résultat = "";
+            string jusquàStr1 = "";
+            string depuisStr2 = "";
             Demande demande = new Demande();
             string result;
             if (Operators.CompareString(Str1, "", false) == 0)
             {
                 result = strSource;
             }
-            else if (left.IndexOf(Str1) < 0)
+            else if (reste.IndexOf(Str1) < 0)
             {
                 result = strSource;
             }
@@ -486,25 +482,25 @@ namespace IxtaZo
             {
                 try
                 {
-                    while (left.IndexOf(Str1) >= 0)
+                    while (reste.IndexOf(Str1) >= 0)
                     {
                         // Both searches start from the beginning of what is left, so Str2 is
                         // matched wherever it first appears, not only after Str1.
-                        int num2 = left.IndexOf(Str1);
-                        int num3 = left.IndexOf(Str2);
+                        int posStr1 = reste.IndexOf(Str1);
+                        int posStr2 = reste.IndexOf(Str2);
                         // If Str2 is missing, or sits at index 0, the rest of the string is taken
                         // as the section to replace.
-                        if (num3 <= 0)
+                        if (posStr2 <= 0)
                         {
-                            num3 = Strings.Len(left);
+                            posStr2 = Strings.Len(reste);
                         }
-                        text4 = Strings.Mid(left, 1, checked(num2 + Strings.Len(Str1)));
-                        text6 = Strings.Mid(left, checked(num3 + 1));
-                        text = text + text4 + Str3 + Str2;
-                        left = Strings.Mid(text6, checked(Strings.Len(Str2) + 1));
+                        jusquàStr1 = Strings.Mid(reste, 1, posStr1 + Strings.Len(Str1));
+                        depuisStr2 = Strings.Mid(reste, posStr2 + 1);
+                        résultat = résultat + jusquàStr1 + Str3 + Str2;
+                        reste = Strings.Mid(depuisStr2, Strings.Len(Str2) + 1);
                         // Counts one replacement per pass in the shared counter.
-                        compteur = checked(compteur + 1);
-                        if (num3 <= 0)
+                        compteur++;
+                        if (posStr2 <= 0)
                         {
                             break;
                         }
@@ -513,11 +509,10 @@ namespace IxtaZo
                 catch (Exception ex)
                 {
                     ProjectData.SetProjectError(ex);
-                    Exception ex2 = ex;
-                    Interaction.MsgBox(ex2.Message, MsgBoxStyle.OkOnly, null);
+                    Interaction.MsgBox(ex.Message, MsgBoxStyle.OkOnly, null);
                     ProjectData.ClearProjectError();
                 }
-                result = text + left;
+                result = résultat + reste;
             }
             return result;
         }
@@ -567,8 +562,7 @@ namespace IxtaZo
                 catch (Exception ex)
                 {
                     ProjectData.SetProjectError(ex);
-                    Exception ex2 = ex;
-                    Interaction.MsgBox(ex2.Message, MsgBoxStyle.OkOnly, null);
+                    Interaction.MsgBox(ex.Message, MsgBoxStyle.OkOnly, null);
                     ProjectData.ClearProjectError();
                 }
             }
@@ -591,11 +585,11 @@ namespace IxtaZo
                 try
                 {
                     int upperBound = Information.UBound(Tab, 1);
-                    for (int num = 0; num <= upperBound; num = checked(num + 1))
+                    for (int i = 0; i <= upperBound; i++)
                     {
-                        string ligne = Conversions.ToString(NewLateBinding.LateIndexGet(Tab, new object[] { num }, null));
-                        string sansNuméro = Strings.Mid(ligne, checked(Strings.InStr(ligne, "=", CompareMethod.Binary) + 2));
-                        NewLateBinding.LateIndexSet(Tab, new object[] { num, sansNuméro }, null);
+                        string ligne = Conversions.ToString(NewLateBinding.LateIndexGet(Tab, new object[] { i }, null));
+                        string sansNuméro = Strings.Mid(ligne, Strings.InStr(ligne, "=", CompareMethod.Binary) + 2);
+                        NewLateBinding.LateIndexSet(Tab, new object[] { i, sansNuméro }, null);
                     }
                 }
                 catch (Exception ex)
@@ -612,7 +606,7 @@ namespace IxtaZo
         /// </summary>
         public static string LigneSansNuméro(string stLigne)
         {
-            return Strings.Mid(stLigne, checked(Strings.InStr(stLigne, "=", CompareMethod.Text) + 2), Strings.Len(stLigne));
+            return Strings.Mid(stLigne, Strings.InStr(stLigne, "=", CompareMethod.Text) + 2, Strings.Len(stLigne));
         }
 
         /// <summary>
@@ -624,14 +618,13 @@ namespace IxtaZo
         {
             // "NoFich" is returned when the registry value is absent, so the copy then goes to a
             // path built on that text and the failure is reported by the catch below.
-            string path = Conversions.ToString(MyProject.Computer.Registry.GetValue(ModuleInit.MonRegistre, "PathDesLangues", "NoFich"));
-            string path2 = path + "\\Other.chl";
+            string dossierLangues = Conversions.ToString(MyProject.Computer.Registry.GetValue(ModuleInit.MonRegistre, "PathDesLangues", "NoFich"));
+            string fichierOther = dossierLangues + "\\Other.chl";
             try
             {
-                StreamWriter streamWriter = new StreamWriter(path2, false, Encoding.UTF8);
-                int num = 0;
+                StreamWriter streamWriter = new StreamWriter(fichierOther, false, Encoding.UTF8);
                 int upperBound = Information.UBound(Tab, 1);
-                for (int i = num; i <= upperBound; i = checked(i + 1))
+                for (int i = 0; i <= upperBound; i++)
                 {
                     string numéro = Conversions.ToString(i) + " = ";
                     streamWriter.WriteLine(Operators.ConcatenateObject(numéro, NewLateBinding.LateIndexGet(Tab, new object[] { i }, null)));
@@ -641,8 +634,7 @@ namespace IxtaZo
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
-                Interaction.MsgBox(ex2.Message, MsgBoxStyle.OkOnly, null);
+                Interaction.MsgBox(ex.Message, MsgBoxStyle.OkOnly, null);
                 ProjectData.ClearProjectError();
             }
             SaveFileDialog saveFileDialog = new SaveFileDialog
@@ -650,14 +642,13 @@ namespace IxtaZo
                 FileName = System.IO.Path.GetFileName(ModuleInit.strFichActuel),
                 InitialDirectory = Conversions.ToString(Operators.CompareString(ModuleInit.PathAct, ModuleInit.DirLangues, false) == 0)
             };
-            bool flag = true;
             string filter;
             // Tools is tested before Champ, so when both are true the IxtaZo filter wins.
-            if (flag == ModuleInit.Tools)
+            if (ModuleInit.Tools)
             {
                 filter = "IxtaZo Lang Files(*.CHT)|*.CHT|All files (*.*)|*.*";
             }
-            else if (flag == ModuleInit.Champ)
+            else if (ModuleInit.Champ)
             {
                 filter = "DortaTro Lang Files(*.CHL)|*.CHL|All files (*.*)|*.*";
             }
@@ -672,21 +663,19 @@ namespace IxtaZo
             {
                 try
                 {
-                    StreamWriter streamWriter2 = new StreamWriter(saveFileDialog.FileName, false, Encoding.UTF8);
-                    int num2 = 0;
-                    int upperBound2 = Information.UBound(Tab, 1);
-                    for (int i = num2; i <= upperBound2; i = checked(i + 1))
+                    StreamWriter streamWriter = new StreamWriter(saveFileDialog.FileName, false, Encoding.UTF8);
+                    int upperBound = Information.UBound(Tab, 1);
+                    for (int i = 0; i <= upperBound; i++)
                     {
                         string numéro = Conversions.ToString(i) + " = ";
-                        streamWriter2.WriteLine(Operators.ConcatenateObject(numéro, NewLateBinding.LateIndexGet(Tab, new object[] { i }, null)));
+                        streamWriter.WriteLine(Operators.ConcatenateObject(numéro, NewLateBinding.LateIndexGet(Tab, new object[] { i }, null)));
                     }
-                    streamWriter2.Close();
+                    streamWriter.Close();
                 }
-                catch (Exception ex3)
+                catch (Exception ex)
                 {
-                    ProjectData.SetProjectError(ex3);
-                    Exception ex4 = ex3;
-                    Interaction.MsgBox(ex4.Message, MsgBoxStyle.OkOnly, null);
+                    ProjectData.SetProjectError(ex);
+                    Interaction.MsgBox(ex.Message, MsgBoxStyle.OkOnly, null);
                     ProjectData.ClearProjectError();
                 }
             }
