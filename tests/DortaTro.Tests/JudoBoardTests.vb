@@ -1,4 +1,4 @@
-' Issue 20, point 4: the judo board after the bout is decided, driven by its own keys.
+' The judo board after the bout is decided, driven by its own keys.
 Public Class JudoBoardTests
 
     Private Function NouveauBoardClavier() As FormMatchJUDO1024CLAV

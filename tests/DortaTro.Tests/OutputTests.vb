@@ -50,7 +50,7 @@ Public Class OutputTests
         Return Fich
     End Function
 
-    ' Job 2, start sheets: PrintCat, as FormChpForPrint calls it for each checked file, writes
+    ' Start sheets: PrintCat, as FormChpForPrint calls it for each checked file, writes
     ' one PDF named after the category file, with its names.
     <Fact>
     Public Sub Start_sheets_go_to_one_PDF_per_category_file()
@@ -70,7 +70,7 @@ Public Class OutputTests
         Next
     End Sub
 
-    ' Job 2, finished sheets: SortiesCats, as FormSortiesPDF calls it, writes the PDF of the
+    ' Finished sheets: SortiesCats, as FormSortiesPDF calls it, writes the PDF of the
     ' finished table with its bouts and winners.
     <Fact>
     Public Sub Finished_sheet_goes_to_a_PDF_with_its_bouts()
@@ -90,7 +90,7 @@ Public Class OutputTests
         Assert.Contains("10-0", Txt)
     End Sub
 
-    ' Job 5: the import through Excel (FormFichExcel) reads the names of the chosen sheet.
+    ' The import through Excel (FormFichExcel) reads the names of the chosen sheet.
     <Fact>
     Public Sub Excel_import_reads_the_names_of_the_sheet()
         SetLang(eLang.Fr)
@@ -125,7 +125,7 @@ Public Class OutputTests
         Assert.Contains(Dialogs.Shown, Function(s) s.Contains(TabLangCur(103)))
     End Sub
 
-    ' Job 6: the batch import through Excel (FormImportPCLOT) writes one category file per code,
+    ' The batch import through Excel (FormImportPCLOT) writes one category file per code,
     ' with its header and the draw made.
     <Fact>
     Public Sub Batch_import_writes_one_category_file_per_code()
@@ -224,7 +224,7 @@ Public Class OutputTests
         Return tbw
     End Function
 
-    ' Job 4, OpenOffice: the bracket document's frames "id1".. receive the names and the flags.
+    ' OpenOffice: the bracket document's frames "id1".. receive the names and the flags.
     <Fact>
     Public Sub Bracket_document_through_OpenOffice_fills_the_frames()
         SetLang(eLang.Fr)
@@ -239,7 +239,7 @@ Public Class OutputTests
         Assert.Equal("Frame9" & vbTab & "", L(8))
     End Sub
 
-    ' Job 4, Word: the same entries go into the text boxes of the Word template.
+    ' Word: the same entries go into the text boxes of the Word template.
     <Fact>
     Public Sub Bracket_document_through_Word_fills_the_text_boxes()
         SetLang(eLang.Fr)
@@ -250,7 +250,7 @@ Public Class OutputTests
         Assert.Equal("TextBox3" & vbTab & " SATO Ken", Split(L(2), vbTab & "[")(0))
     End Sub
 
-    ' Job 4: a template that is missing is named in the message, and nothing is written.
+    ' A template that is missing is named in the message, and nothing is written.
     <Fact>
     Public Sub Bracket_document_without_its_template_says_which_is_missing()
         SetLang(eLang.Fr)
@@ -278,7 +278,7 @@ Public Class OutputTests
         Return Texte
     End Function
 
-    ' Job 1: the print icon of a sheet shows its report with the names and results of the sheet;
+    ' The print icon of a sheet shows its report with the names and results of the sheet;
     ' in trial mode it only says that the function is for registered users.
     <Fact>
     Public Sub Print_icon_of_a_sheet_shows_its_names_in_the_viewer()
@@ -299,7 +299,7 @@ Public Class OutputTests
             End Try
         End Using
     End Sub
-    ' Job 3: FormReqRGC keeps the header and footer of the grade-championship report, and the
+    ' FormReqRGC keeps the header and footer of the grade-championship report, and the
     ' report that ImprR builds for a sheet (as its RGC label does) shows them with the names.
     <Fact>
     Public Sub Grade_championship_report_has_the_header_and_footer_of_FormReqRGC()
@@ -324,7 +324,7 @@ Public Class OutputTests
             Assert.Contains("DUPONT Jean", Texte)
         End Using
     End Sub
-    ' Job 7: the print button of the keyboard help hands the window to PrintForm (its preview, or
+    ' The print button of the keyboard help hands the window to PrintForm (its preview, or
     ' Mono's refusal where no printer is installed) and gives its buttons back afterwards.
     <Fact>
     Public Sub Keyboard_help_prints_through_PrintForm()

@@ -1,4 +1,4 @@
-' Issue 6: the call screen and the scoreboards, driven through their own code as the sheets open
+' The call screen and the scoreboards, driven through their own code as the sheets open
 ' them (names, match number and options in the shared globals, result read back after Close).
 Public Class ScoreboardTests
 
@@ -12,7 +12,7 @@ Public Class ScoreboardTests
         intDuoNBJuges = 5 : intDuoNBdeSéries = 1 : intDuoScoreInt1déc2 = 2 : boolDuoNotesExtEnlevées = False
     End Sub
 
-    ' Job 1: the call screen shows the called and ready pairs and writes the call file.
+    ' The call screen shows the called and ready pairs and writes the call file.
     <Fact>
     Public Sub CallScreenShowsPairsAndWritesCallFile()
         NouveauBout("4")
@@ -210,7 +210,7 @@ Public Class ScoreboardTests
         Assert.Contains("$Fighting$", gTab(1611))
     End Sub
 
-    ' Job 4: a click on the result opens the bout's timeline (FormTicketFight) with the names; a
+    ' A click on the result opens the bout's timeline (FormTicketFight) with the names; a
     ' second click closes it.
     <Fact>
     Public Sub FightingResultClickShowsTheTimeline()

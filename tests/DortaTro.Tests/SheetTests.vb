@@ -38,7 +38,7 @@ Public Class SheetTests
         f.Controls.Find("TextBox" & n, True)(0).Text = Texte
     End Sub
 
-    ' Job 1: a bye goes through by itself: the competitor takes the winner box, the empty place
+    ' A bye goes through by itself: the competitor takes the winner box, the empty place
     ' goes to the repechage box of the bout, and the result reaches the file.
     <Fact>
     Public Sub A_bye_advances_into_the_next_round_and_the_file()
@@ -54,7 +54,7 @@ Public Class SheetTests
         Assert.Equal({"AUBERT", Vide, "AUBERT"}, L.Skip(801).Take(3).ToArray())
     End Sub
 
-    ' Job 2: a double-click moves the competitor into the next round box of his pair.
+    ' A double-click moves the competitor into the next round box of his pair.
     <Fact>
     Public Sub Double_click_moves_a_competitor_to_the_next_round()
         NewCategory("163", "1")
@@ -65,7 +65,7 @@ Public Class SheetTests
         End Using
     End Sub
 
-    ' Job 3: a bout between two competitors opens the call screen and the scoreboard; what the
+    ' A bout between two competitors opens the call screen and the scoreboard; what the
     ' scoreboard decides comes back into the winner and score boxes.
     <Fact>
     Public Sub A_bout_played_on_the_scoreboard_comes_back_into_the_sheet()
@@ -80,7 +80,7 @@ Public Class SheetTests
         End Using
     End Sub
 
-    ' Job 4: in the double repechage, a quarter-final sends its loser and those the winner beat
+    ' In the double repechage, a quarter-final sends its loser and those the winner beat
     ' before into the repechage boxes named by the bout.
     <Fact>
     Public Sub Quarter_final_fills_the_repechage_from_the_winners_victims()
@@ -98,7 +98,7 @@ Public Class SheetTests
         End Using
     End Sub
 
-    ' Job 4, simple repechage: a semi-final sends the winner's four victims and its loser.
+    ' Simple repechage: a semi-final sends the winner's four victims and its loser.
     <Fact>
     Public Sub Semi_final_of_the_simple_repechage_fills_five_boxes()
         NewCategory("644", "1")
@@ -112,7 +112,7 @@ Public Class SheetTests
         End Using
     End Sub
 
-    ' Job 5: the pool is ranked on victories, and the ranking boxes name the places.
+    ' The pool is ranked on victories, and the ranking boxes name the places.
     <Fact>
     Public Sub Pool_ranking_orders_by_victories()
         NewCategory("30", "3")
@@ -134,7 +134,7 @@ Public Class SheetTests
         End Using
     End Sub
 
-    ' Job 5 under judo rules: pool bouts played on the scoreboard (two waza-ari) leave their
+    ' Under judo rules: pool bouts played on the scoreboard (two waza-ari) leave their
     ' short points in the cells, so CLASS shows the points column and ranks on it.
     <Fact>
     Public Sub Judo_pool_points_show_after_CLASS()
@@ -173,7 +173,7 @@ Public Class SheetTests
         Assert.Equal("1003", Met0auxDoublés("1223"))
     End Sub
 
-    ' Job 5, table of pools: each pool of the code has its own draw slots, and a pool sheet
+    ' Table of pools: each pool of the code has its own draw slots, and a pool sheet
     ' keeps its pool in its own slot, which the table of pools reads back.
     <Fact>
     Public Sub Pools_of_a_table_read_their_draw_and_keep_their_ranking()
@@ -203,7 +203,7 @@ Public Class SheetTests
         Assert.Equal({"ROUX", "1", "SOREL"}, {gTab(266), gTab(272), gTab(350)})
     End Sub
 
-    ' Job 6: the final ranking of a pool table sheet goes to slots 1500 on when it closes.
+    ' The final ranking of a pool table sheet goes to slots 1500 on when it closes.
     <Fact>
     Public Sub Final_ranking_written_to_slots_1500()
         Dim Fich = NewCategory("50", "3")
@@ -235,7 +235,7 @@ Public Class SheetTests
         Assert.Equal("C", renvoieIntru("D", "C", "D"))
     End Sub
 
-    ' Job 7, F9: the magnifier copies the screen around the pointer; in a corner of the screen
+    ' F9: the magnifier copies the screen around the pointer; in a corner of the screen
     ' the area stays inside it, so the picture shows the screen rather than staying blank.
     <Fact>
     Public Sub Magnifier_in_a_corner_shows_the_screen()

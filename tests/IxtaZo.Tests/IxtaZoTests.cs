@@ -46,7 +46,7 @@ namespace IxtaZo.Tests
 
         private static Control Case(Form f, int n) => Ctrl(f, "TextBox" + n);
 
-        // Job 1: the table code picks the bracket.
+        // The table code picks the bracket.
         [Theory]
         [InlineData("643", typeof(Form64DRF))]
         [InlineData("644", typeof(Form64SRF))]
@@ -60,7 +60,7 @@ namespace IxtaZo.Tests
             }
         }
 
-        // Job 2: a line changed in the file shows at the next tick.
+        // A line changed in the file shows at the next tick.
         [Fact]
         public void Le_tableau_suit_le_fichier()
         {
@@ -77,7 +77,7 @@ namespace IxtaZo.Tests
             }
         }
 
-        // Job 3: the button swaps the main bracket and the repechage part, and back.
+        // The button swaps the main bracket and the repechage part, and back.
         [Theory]
         [InlineData("643")]
         [InlineData("644")]
@@ -95,7 +95,7 @@ namespace IxtaZo.Tests
             }
         }
 
-        // Job 4: a numbered language file replaces the table, the old one is kept aside.
+        // A numbered language file replaces the table, the old one is kept aside.
         [Fact]
         public void ChangeLangue_charge_un_fichier_de_langue()
         {
@@ -121,7 +121,7 @@ namespace IxtaZo.Tests
             Assert.Same(ModLangDortaTro.TabLangFrançais, tab);
         }
 
-        // Job 4: the table goes out as numbered lines, to Other.chl in the language folder and to
+        // The table goes out as numbered lines, to Other.chl in the language folder and to
         // the chosen file.
         [Fact]
         public void LangOut_exporte_la_table_en_lignes_numérotées()
