@@ -4,7 +4,6 @@ using System.Diagnostics;
 using System.Drawing;
 using System.Globalization;
 using System.Resources;
-using System.Runtime.CompilerServices;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
@@ -50,8 +49,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("Clé", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("Clé", resourceCulture);
             }
         }
 
@@ -59,8 +57,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("Clé2", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("Clé2", resourceCulture);
             }
         }
 
@@ -68,8 +65,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("Clé3", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("Clé3", resourceCulture);
             }
         }
 
@@ -77,8 +73,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("ListeEN", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("ListeEN", resourceCulture);
             }
         }
 
@@ -86,8 +81,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("ListeFR", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("ListeFR", resourceCulture);
             }
         }
 
@@ -95,8 +89,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("Oeil2", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("Oeil2", resourceCulture);
             }
         }
 
@@ -104,8 +97,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("Oeil3", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("Oeil3", resourceCulture);
             }
         }
 
@@ -113,8 +105,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("Règle1", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("Règle1", resourceCulture);
             }
         }
 
@@ -122,8 +113,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("Règle128_1", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("Règle128_1", resourceCulture);
             }
         }
 
@@ -131,8 +121,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("Trad2", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("Trad2", resourceCulture);
             }
         }
 
@@ -140,8 +129,7 @@ namespace IxtaZo.My.Resources
         {
             get
             {
-                object obj = RuntimeHelpers.GetObjectValue(ResourceManager.GetObject("Trad21", resourceCulture));
-                return (Bitmap) obj;
+                return (Bitmap)ResourceManager.GetObject("Trad21", resourceCulture);
             }
         }
     }
