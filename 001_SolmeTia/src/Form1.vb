@@ -104,8 +104,8 @@ Public Class Form1
         ' initial one.
         MessageErreur = MessageRunError
 
-        ' Each tick rechecks only the backup location; if it is gone, the cycle stops and the
-        ' controls are reset as Stop does.
+        ' Each tick rechecks only the backup location; if it is gone, or the copy fails, the cycle
+        ' stops and the controls are reset as Stop does.
         If My.Computer.FileSystem.DirectoryExists(CheminClé) = False Then
             Timer1.Stop()
             ButGO.Text = "Go!"
@@ -113,8 +113,16 @@ Public Class Form1
             Label6.Visible = False
             MsgBox(MessageErreur)
         Else
-            CopyDirectory(CheminComputer, CheminClé)
-            LabLastBackup.Text = "Last backup: " + My.Computer.Clock.LocalTime.ToLocalTime.ToString
+            Try
+                CopyDirectory(CheminComputer, CheminClé)
+                LabLastBackup.Text = "Last backup: " + My.Computer.Clock.LocalTime.ToLocalTime.ToString
+            Catch ex As System.IO.IOException
+                Timer1.Stop()
+                ButGO.Text = "Go!"
+                ProgressBar1.Visible = False
+                Label6.Visible = False
+                MsgBox(MessageErreur)
+            End Try
         End If
     End Sub
 
