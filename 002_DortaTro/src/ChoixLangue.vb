@@ -28,8 +28,9 @@ Public Class ChoixLangue
                         My.Computer.Registry.SetValue(MonRegistre, "DortaTroLang1fr2enOuCulture", NomSansExt, Microsoft.Win32.RegistryValueKind.String)
                         RadioAutreLang.Text = NomSansExt
                     Else
-                        ' Only the radio button changes here. SetLang is not called in this
-                        ' branch.
+                        ' English is set, saved and its radio button checked here.
+                        SetLang(eLang.En)
+                        My.Computer.Registry.SetValue(MonRegistre, "DortaTroLang1fr2enOuCulture", "2", Microsoft.Win32.RegistryValueKind.String)
                         RadioEnglish.Checked = True
                     End If
                 End If
@@ -78,8 +79,8 @@ Public Class ChoixLangue
         ' French is loaded first as the default, before the saved choice is read.
         SetLang(eLang.Fr)
         My.Computer.Registry.SetValue(MonRegistre, "\PathDesLangues", PathDesLangues, Microsoft.Win32.RegistryValueKind.String)
-        ' Returns "NoFich" when the value is missing. Any value other than "1" or "2", including a
-        ' saved file name, falls to English below.
+        ' Returns "NoFich" when the value is missing. Any other value is tried as a saved file
+        ' name, and falls to English below when it cannot be loaded.
         Dim FichLang As String = My.Computer.Registry.GetValue(MonRegistre, "DortaTroLang1fr2enOuCulture", "NoFich")
         Select Case FichLang
             Case "1"
@@ -91,9 +92,15 @@ Public Class ChoixLangue
                 SetLang(eLang.En)
                 RefreshLangue()
             Case Else
-                RadioEnglish.Checked = True
-                SetLang(eLang.En)
-                RefreshLangue()
+                If ChargiFichierLangNomCultureDonnéEnParam(FichLang) Then
+                    RefreshLangue()
+                    RadioAutreLang.Checked = True
+                    RadioAutreLang.Text = FichLang
+                Else
+                    RadioEnglish.Checked = True
+                    SetLang(eLang.En)
+                    RefreshLangue()
+                End If
         End Select
         Button1.Focus()
         ' Taken after the language is set, so it is the upper bound of the table now in use.
