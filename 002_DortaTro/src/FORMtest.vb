@@ -39,18 +39,18 @@ Partial Public Class FORMtest
         NomDuVainqueur = TextVainqueur.Text
         NomDuPerdant = TextPerdant.Text
 
-        ' Matches the winner name back to a side to pick which total goes with it. On a draw the
+        ' Compares the totals again to pick which total goes with the winner. On a draw the
         ' red total goes in PointsDuVainqueur and the white one in PointsDuPerdant.
-        Select Case NomDuVainqueur
-            Case TextNomBlanc.Text
+        Select Case True
+            Case Val(TextTotalNomBlanc.Text) > Val(TextTotalNomRouge.Text)
                 PointsDuVainqueur = TextTotalNomBlanc.Text
 
                 PointsDuPerdant = TextTotalNomRouge.Text
-            Case TextNomRouge.Text
+            Case Val(TextTotalNomBlanc.Text) < Val(TextTotalNomRouge.Text)
                 PointsDuVainqueur = TextTotalNomRouge.Text
 
                 PointsDuPerdant = TextTotalNomBlanc.Text
-            Case "EGALITE"
+            Case Val(TextTotalNomBlanc.Text) = Val(TextTotalNomRouge.Text)
                 PointsDuVainqueur = TextTotalNomRouge.Text
 
                 PointsDuPerdant = TextTotalNomBlanc.Text
