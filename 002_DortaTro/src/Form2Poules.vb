@@ -387,6 +387,7 @@ Public Class Form2Poules
 
         Form.CrystalReportViewer1.ReportSource = myReport
         Form.ShowDialog()
+        Form.Dispose()
         Cursor.Current = Cursors.Default
 
         ' The report is disposed only after the viewer dialog closes.
@@ -496,10 +497,10 @@ Public Class Form2Poules
                     Case 2
                         ButPoule2.BackColor = Color.Orange
                 End Select
-                ' Both buttons get their draw tooltip back here, not only button strButN. The
+                ' Only button strButN gets its draw tooltip back here. The
                 ' caller then sets the results tooltip of the button it is processing.
-                MestoolTip.SetToolTip(ButPoule1, strToolTipstiragePouleN(1))
-                MestoolTip.SetToolTip(ButPoule2, strToolTipstiragePouleN(2))
+                If intButN = 1 Then MestoolTip.SetToolTip(ButPoule1, strToolTipstiragePouleN(1))
+                If intButN = 2 Then MestoolTip.SetToolTip(ButPoule2, strToolTipstiragePouleN(2))
         End Select
     End Sub
 
@@ -544,6 +545,7 @@ Public Class Form2Poules
                 FrmEncoursImp.Form6spécial_Load(sender, e)
                 FrmEncoursImp.PictureBox1_Click(sender, e)
             Case Else
+                boolImpMultiPoules = False
                 Exit Sub
         End Select
         FrmEncoursImp.close()
