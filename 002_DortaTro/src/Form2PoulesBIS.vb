@@ -432,6 +432,7 @@ Public Class Form2PoulesBIS
         Place_Les_Noms_Des_Poules(Rep)
         Ecr.CrystalReportViewer1.ReportSource = Rep
         Ecr.ShowDialog()
+        Ecr.Dispose()
         Cursor.Current = Cursors.Default
         Rep.Dispose()
     End Sub
@@ -557,13 +558,13 @@ Public Class Form2PoulesBIS
                 Select Case Num
                     Case 1
                         Me.ButPoule1.BackColor = Color.Orange
+                        MestoolTip.SetToolTip(Me.ButPoule1, strToolTipstiragePouleN(1))
                     Case 2
                         Me.ButPoule2.BackColor = Color.Orange
+                        MestoolTip.SetToolTip(Me.ButPoule2, strToolTipstiragePouleN(2))
                 End Select
-                ' In the orange case both buttons get their drawn tooltip back. A results tooltip
+                ' In the orange case the button gets its drawn tooltip back. A results tooltip
                 ' set later for the same button overrides it.
-                MestoolTip.SetToolTip(Me.ButPoule1, strToolTipstiragePouleN(1))
-                MestoolTip.SetToolTip(Me.ButPoule2, strToolTipstiragePouleN(2))
         End Select
     End Sub
 
@@ -620,6 +621,7 @@ Public Class Form2PoulesBIS
                 FrmEncoursImp.Form6spécial_Load(sender, e)
                 FrmEncoursImp.PictureBox1_Click(sender, e)
             Case Else
+                boolImpMultiPoules = False
                 Exit Sub
         End Select
 
