@@ -321,6 +321,7 @@ Partial Public Class Form2x3
        Form2x3ForReport2x3.ShowDialog()
        System.Windows.Forms.Cursor.Current = Cursors.Default
        RapportPoules.Dispose()
+       Form2x3ForReport2x3.Dispose()
    End Sub
 
 
@@ -383,9 +384,9 @@ Partial Public Class Form2x3
            ' and TextBox73..75.
            TabDécisionPouleDe3(n, 0) = gTab(266 + n) ' On calcule son ScoreSP avec ses adversaires comme la vérité absolue qui ne peut être changée 
            TabDécisionPouleDe3(n, 1) = gTab(266 + 66 + n)
-           ' Each fighter owns five consecutive gTab slots starting at 302: 302..306 for n=0,
-           ' 307..311 for n=1, 312..316 for n=2.
-           TabDécisionPouleDe3(n, 2) = NbDeFullIpponDansGTabDeXàY(302 + n * 5, 302 + n * 5 + 4)
+           ' Each fighter's two result boxes are the first two of five gTab slots starting at 302:
+           ' 302..303 for n=0, 307..308 for n=1, 312..313 for n=2.
+           TabDécisionPouleDe3(n, 2) = NbDeFullIpponDansGTabDeXàY(302 + n * 5, 302 + n * 5 + 1)
            TabDécisionPouleDe3(n, 3) = gTab(266 + 72 + n)
        Next
 
@@ -423,18 +424,21 @@ Partial Public Class Form2x3
 
        ' Column 2 counts how many of the fighter's two result boxes contain "FI". The second test
        ' adds 1 to what the first one set.
+       TabDécisionPouleDe3Bis(0, 2) = "0"
        If InStr(TextBox137.Text, "FI") Then TabDécisionPouleDe3Bis(0, 2) = "1"
        If InStr(TextBox138.Text, "FI") Then TabDécisionPouleDe3Bis(0, 2) = Str(Val(TabDécisionPouleDe3Bis(0, 2)) + 1)
        TabDécisionPouleDe3Bis(0, 3) = TextBox173.Text
 
        TabDécisionPouleDe3Bis(1, 0) = TextBox102.Text
        TabDécisionPouleDe3Bis(1, 1) = TextBox168.Text
+       TabDécisionPouleDe3Bis(1, 2) = "0"
        If InStr(TextBox142.Text, "FI") Then TabDécisionPouleDe3Bis(1, 2) = "1"
        If InStr(TextBox143.Text, "FI") Then TabDécisionPouleDe3Bis(1, 2) = Str(Val(TabDécisionPouleDe3Bis(1, 2)) + 1)
        TabDécisionPouleDe3Bis(1, 3) = TextBox174.Text
 
        TabDécisionPouleDe3Bis(2, 0) = TextBox103.Text
        TabDécisionPouleDe3Bis(2, 1) = TextBox169.Text
+       TabDécisionPouleDe3Bis(2, 2) = "0"
        If InStr(TextBox147.Text, "FI") Then TabDécisionPouleDe3Bis(2, 2) = "1"
        If InStr(TextBox148.Text, "FI") Then TabDécisionPouleDe3Bis(2, 2) = Str(Val(TabDécisionPouleDe3Bis(2, 2)) + 1)
        TabDécisionPouleDe3Bis(2, 3) = TextBox175.Text
