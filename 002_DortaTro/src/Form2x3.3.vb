@@ -191,7 +191,6 @@ Partial Public Class Form2x3
         TabCtrls(107) = TextBox107
         TabCtrls(108) = TextBox108
 
-        TabCtrls(110) = TextBox100
         TabCtrls(112) = TextBox112
         TabCtrls(113) = TextBox113
 
