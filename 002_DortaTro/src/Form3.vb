@@ -203,6 +203,7 @@ Public Class Form3
         ' displayed.
         System.Windows.Forms.Cursor.Current = Cursors.Default
         Report3.Dispose()
+        frm.Dispose()
 
     End Sub
 
@@ -447,7 +448,9 @@ Public Class Form3
             NomDuX = RenvoieCtrl(i, Me).Text
             Select Case PlaceCar
                 Case "0"
-                    RenvoieCtrl(84 + i, Me).Text = "nc"
+                    If Trim(RenvoieCtrl(84 + i, Me).Text) = "" Then
+                        RenvoieCtrl(84 + i, Me).Text = "nc"
+                    End If
                 Case "1"
                     TextBox85.Text = SortieDePoule(NomDuX)
                 Case "2"
