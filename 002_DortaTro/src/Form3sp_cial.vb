@@ -302,6 +302,7 @@ Partial Public Class Form3spécial
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         End If
         RPTr3.Dispose()
+        Repport3.Dispose()
     End Sub
 
     Private Sub Form3spécial_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -484,9 +485,9 @@ Partial Public Class Form3spécial
         Next Cpt
 
         SauvePanel()
-        ' Array.Clear counts cells in row-major order, so only the first three cells of row 0 are
-        ' cleared here.
-        Call Array.Clear(TabDécisionPouleDe3, 0, 3)
+        ' Array.Clear counts cells in row-major order, so every cell of every row is cleared
+        ' here.
+        Call Array.Clear(TabDécisionPouleDe3, 0, TabDécisionPouleDe3.Length)
 
         TabDécisionPouleDe3(0, 0) = TextBox1.Text
         TabDécisionPouleDe3(0, 1) = TextBox67.Text
@@ -537,7 +538,7 @@ Partial Public Class Form3spécial
                 Case "0"
                     ' Slot 84 + Cpt is TextBox85 to TextBox87 chosen by competitor row, not by
                     ' rank.
-                    RenvoieCtrl(84 + Cpt, Me).Text = "nc"
+                    If Trim$(RenvoieCtrl(84 + Cpt, Me).Text) = "" Then RenvoieCtrl(84 + Cpt, Me).Text = "nc"
                 Case "1"
                     TextBox85.Text = SortieDePoule(Cjt)
                 Case "2"
