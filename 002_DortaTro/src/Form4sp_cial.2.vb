@@ -156,9 +156,9 @@ Partial Public Class Form4spécial
 
         'Pour réagir au Tri final Décroissant multicolonnes dans "TabDécisionPouleDe4"
         SauvePanel()
-        ' On this 2-D array a count of 4 covers the first four cells in row-major order, that is
-        ' row 0 only.
-        Array.Clear(TabDécisionPouleDe4, 0, 4)
+        ' On this 2-D array the full Length covers every cell in row-major order, that is all
+        ' rows.
+        Array.Clear(TabDécisionPouleDe4, 0, TabDécisionPouleDe4.Length)
 
         ' Each row holds name, victories, count of score boxes containing "FI", and sets total.
         ' This is the order the sort and tie-break below work on.
@@ -183,10 +183,10 @@ Partial Public Class Form4spécial
             TabDécisionPouleDe4(1, 2) = "1"
         End If
         If InStr(TextBox43.Text, "FI") <> 0 Then
-            TabDécisionPouleDe4(1, 2) = Str(Val(TabDécisionPouleDe4(0, 2)) + 1)
+            TabDécisionPouleDe4(1, 2) = Str(Val(TabDécisionPouleDe4(1, 2)) + 1)
         End If
         If InStr(TextBox44.Text, "FI") <> 0 Then
-            TabDécisionPouleDe4(1, 2) = Str(Val(TabDécisionPouleDe4(0, 2)) + 1)
+            TabDécisionPouleDe4(1, 2) = Str(Val(TabDécisionPouleDe4(1, 2)) + 1)
         End If
         TabDécisionPouleDe4(1, 3) = TextBox74.Text
 
@@ -196,10 +196,10 @@ Partial Public Class Form4spécial
             TabDécisionPouleDe4(2, 2) = "1"
         End If
         If InStr(TextBox48.Text, "FI") <> 0 Then
-            TabDécisionPouleDe4(2, 2) = Str(Val(TabDécisionPouleDe4(0, 2)) + 1)
+            TabDécisionPouleDe4(2, 2) = Str(Val(TabDécisionPouleDe4(2, 2)) + 1)
         End If
         If InStr(TextBox49.Text, "FI") <> 0 Then
-            TabDécisionPouleDe4(2, 2) = Str(Val(TabDécisionPouleDe4(0, 2)) + 1)
+            TabDécisionPouleDe4(2, 2) = Str(Val(TabDécisionPouleDe4(2, 2)) + 1)
         End If
         TabDécisionPouleDe4(2, 3) = TextBox75.Text
 
@@ -209,10 +209,10 @@ Partial Public Class Form4spécial
             TabDécisionPouleDe4(3, 2) = "1"
         End If
         If InStr(TextBox53.Text, "FI") <> 0 Then
-            TabDécisionPouleDe4(3, 2) = Str(Val(TabDécisionPouleDe4(0, 2)) + 1)
+            TabDécisionPouleDe4(3, 2) = Str(Val(TabDécisionPouleDe4(3, 2)) + 1)
         End If
         If InStr(TextBox54.Text, "FI") <> 0 Then
-            TabDécisionPouleDe4(3, 2) = Str(Val(TabDécisionPouleDe4(0, 2)) + 1)
+            TabDécisionPouleDe4(3, 2) = Str(Val(TabDécisionPouleDe4(3, 2)) + 1)
         End If
         TabDécisionPouleDe4(3, 3) = TextBox76.Text
 
@@ -235,8 +235,8 @@ Partial Public Class Form4spécial
         strPlace = strPlace & Trim(TextBox81.Text)
         TextBox82.Text = chPlaceDuNom(TabDécisionPouleDe4, TextBox4.Text)
         strPlace = strPlace & Trim(TextBox82.Text)
-        ' After Met0auxDoublés a "0" at position i writes "nc" into control 84 + i, that is boxes
-        ' 85 to 88 for i from 1 to 4.
+        ' After Met0auxDoublés a "0" at position i writes "nc" into control 84 + i when it is still
+        ' empty, that is boxes 85 to 88 for i from 1 to 4.
         strPlace = Met0auxDoublés(strPlace)
         ' Cleared first so that any place no player reaches ends as "nc" in the loop below.
         TextBox85.Text = ""
@@ -249,7 +249,7 @@ Partial Public Class Form4spécial
             strCtrlName = RenvoieCtrl(i, Me).Text
             Select Case strNoJoueur
                 Case "0"
-                    RenvoieCtrl(84 + i, Me).Text = "nc"
+                    If Trim(RenvoieCtrl(84 + i, Me).Text) = "" Then RenvoieCtrl(84 + i, Me).Text = "nc"
                 Case "1"
                     TextBox85.Text = SortieDePoule(strCtrlName)
                 Case "2"
