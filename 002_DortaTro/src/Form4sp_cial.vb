@@ -298,6 +298,7 @@ Partial Public Class Form4spécial
         End If
 
         Rept.Dispose()
+        Frm.Dispose()
 
     End Sub
 
