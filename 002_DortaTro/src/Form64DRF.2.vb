@@ -727,12 +727,13 @@ Partial Public Class Form64DRF
         End If
         '''''''''''''''AFFICHE 6EME DU TABLEAU FINAL S'IL A ETE COMPLETE (FINALE.6eme.deuxième
         If Trim(Tab64DRFresults(80, 0)) <> "" Then
-            ' Same rule as row 79, shown in boxes 195 and 196 with the "6-" label. Cur is declared
-            ' once and not reset, so it still holds whatever the row 79 block left in it.
+            ' Same rule as row 79, shown in boxes 195 and 196 with the "6-" label. Cur is cleared
+            ' first, so nothing the row 79 block left in it is shown here.
             Tmp1 = Tab64DRFresults(80, 0)
             Tmp2 = Tab64DRFresults(80, 1)
             Tmp3 = Tab64DRFresults(80, 2)
             TmpCat = Tmp3
+            Cur = ""
             If TmpCat = Tmp1 Then
                 Cur = Tmp2
             ElseIf TmpCat = Tmp2 Then
