@@ -450,13 +450,15 @@ Partial Public Class Form64RI
             ' F9 shows the magnifier with ShowDialog. That call blocks until the magnifier is
             ' closed, so Dispose only runs after the user dismisses it.
             Case Keys.F9
-                If FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
+                    frmloupe = Nothing
                 Else
                     frmloupe.Close()
                     frmloupe.Dispose()
+                    frmloupe = Nothing
                 End If
         End Select
         ' The match is against Keys.Alt exactly. Alt combined with Shift or Ctrl gives a different
