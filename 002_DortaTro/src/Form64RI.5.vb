@@ -439,11 +439,12 @@ Partial Public Class Form64RI
         ' Communes 1/3 sans ou avec repêchage
         If Trim(Tab64RIresults(124, 0)) <> "" Then
             ' This applies the same rule as row 123, for row 124, and fills TextBox195 and
-            ' TextBox196. TextGagnant is not reset between the two blocks.
+            ' TextBox196. TextGagnant is emptied when column 2 matches neither entrant.
             Ri1 = Tab64RIresults(124, 0) : Ri2 = Tab64RIresults(124, 1) : Ri3 = Tab64RIresults(124, 2)
             Select Case Ri3
                 Case Ri1 : TextGagnant = Ri2
                 Case Ri2 : TextGagnant = Ri1
+                Case Else : TextGagnant = ""
             End Select
             TextBox195.Text = Ri3 : TextBox196.Text = TextGagnant : Labelc5d.Text = "6-"
         End If
