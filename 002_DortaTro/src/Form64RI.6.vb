@@ -740,7 +740,7 @@ Partial Public Class Form64RI
 ' The draw and decision paths meet here, so the panel is saved and the result stored either way.
 FinRencBronze2:
         SauvePanel()
-        RangeDonDansTab64RIresults(81)
+        RangeDonDansTab64RIresults(125)
     End Sub
 #End Region
 
