@@ -533,6 +533,7 @@ Partial Public Class Form64SRF
             cv2a = Tab64SRFresults(36 + 36, 1)
             cv3a = Tab64SRFresults(36 + 36, 2)
             cs = cv3a
+            csd = ""
             Select Case cs
                 Case cv1a
                     csd = cv2a
