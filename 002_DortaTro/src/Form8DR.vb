@@ -207,6 +207,7 @@ Public Class Form8DR
             System.Windows.Forms.Cursor.Current = Cursors.Default
             ' Disposed only after the modal viewer has closed.
             Rpt.Dispose()
+            FrmReport.Dispose()
         End If
     End Sub
 
@@ -384,9 +385,13 @@ Public Class Form8DR
                 Case Blanc
                     Autre = Rouge
             End Select
-            TextBox33.Text = Vainq
-            TextBox34.Text = Autre
-            Labelc3d.Text = "4-"
+            If Vainq = "Hikiwake" Then
+                Labelc3d.Text = "3-"
+            Else
+                TextBox33.Text = Vainq
+                TextBox34.Text = Autre
+                Labelc3d.Text = "4-"
+            End If
         End If
 
         ' Same for match 13 in row 12: fifth and sixth places, with "5-" becoming "6-".
@@ -402,9 +407,13 @@ Public Class Form8DR
                 Case Blanc
                     Autre = Rouge
             End Select
-            TextBox35.Text = Vainq
-            TextBox36.Text = Autre
-            Labelc5d.Text = "6-"
+            If Vainq = "Hikiwake" Then
+                Labelc5d.Text = "5-"
+            Else
+                TextBox35.Text = Vainq
+                TextBox36.Text = Autre
+                Labelc5d.Text = "6-"
+            End If
         End If
 
         If Recharge Then Me.Show() : Me.WindowState = FormWindowState.Normal : Me.WindowState = FormWindowState.Maximized
