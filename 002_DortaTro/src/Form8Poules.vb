@@ -145,7 +145,7 @@ Public Class Form8Poules
 
       'S'il n'y a que pour match
       If Trim(arrayNumInTab(7)) = "" Then
-         FixeEtatButN(1, NumDeBouton, Trim(arrayNumInTab(0)))
+         FixeEtatButN(0, NumDeBouton, Trim(arrayNumInTab(0)))
          Return strRetour
       Else
          strRetour = "1 - " & arrayNumInTab(7)
@@ -199,8 +199,8 @@ Public Class Form8Poules
       int_Conted = 0
 
       ' Case 0 is tested before Case intTaillePoule, so a pool whose size field reads 0 shows
-      ' green. Ret_str_Tips never passes less than 1, so a pool from there turns orange and turns
-      ' red only once the count of filled results equals the pool size.
+      ' green. Ret_str_Tips passes 0 when no result is filled, so such a pool shows green; otherwise
+      ' it turns orange and turns red only once the count of filled results equals the pool size.
       Select Case intNBRés
          Case 0
             Select Case intButN
@@ -686,6 +686,7 @@ Public Class Form8Poules
       Form1.ShowDialog()
       Cursor.Current = System.Windows.Forms.Cursors.Default
       Rep.Dispose()
+      Form1.Dispose()
    End Sub
    Private Sub RemplitRésults(ByVal Rep As Object)
       ' Item numbers follow Tab8x5report: the fighters of match N go to its columns 0 and 1, the
@@ -846,12 +847,12 @@ Public Class Form8Poules
 
       If Trim(gTab(409)) <> "" Then
          Temp = Split(gTab(409), "@")
-         MetChDansItem(Temp(1), 100, Rep)
-         MetChDansItem(Temp(2), 101, Rep)
-         MetChDansItem(Temp(3), 102, Rep)
-         MetChDansItem(Temp(4), 103, Rep)
-         MetChDansItem(Temp(5), 104, Rep)
-         MetChDansItem(Temp(6), 131, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(1)), 100, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(2)), 101, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(3)), 102, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(4)), 103, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(5)), 104, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(6)), 131, Rep)
          MetChDansItem(Temp(7), 37, Rep)
          MetChDansItem(Temp(8), 36, Rep)
          MetChDansItem(Temp(9), 38, Rep)
@@ -877,12 +878,12 @@ Public Class Form8Poules
 
       If Trim(gTab(410)) <> "" Then
          Temp = Split(gTab(410), "@")
-         MetChDansItem(Temp(1), 105, Rep)
-         MetChDansItem(Temp(2), 106, Rep)
-         MetChDansItem(Temp(3), 107, Rep)
-         MetChDansItem(Temp(4), 108, Rep)
-         MetChDansItem(Temp(5), 109, Rep)
-         MetChDansItem(Temp(6), 130, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(1)), 105, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(2)), 106, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(3)), 107, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(4)), 108, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(5)), 109, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(6)), 130, Rep)
          MetChDansItem(Temp(7), 42, Rep)
          MetChDansItem(Temp(8), 41, Rep)
          MetChDansItem(Temp(9), 43, Rep)
@@ -908,12 +909,12 @@ Public Class Form8Poules
 
       If Trim(gTab(411)) <> "" Then
          Temp = Split(gTab(411), "@")
-         MetChDansItem(Temp(1), 110, Rep)
-         MetChDansItem(Temp(2), 111, Rep)
-         MetChDansItem(Temp(3), 112, Rep)
-         MetChDansItem(Temp(4), 113, Rep)
-         MetChDansItem(Temp(5), 114, Rep)
-         MetChDansItem(Temp(6), 129, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(1)), 110, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(2)), 111, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(3)), 112, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(4)), 113, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(5)), 114, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(6)), 129, Rep)
          MetChDansItem(Temp(7), 47, Rep)
          MetChDansItem(Temp(8), 46, Rep)
          MetChDansItem(Temp(9), 48, Rep)
@@ -939,12 +940,12 @@ Public Class Form8Poules
 
       If Trim(gTab(412)) <> "" Then
          Temp = Split(gTab(412), "@")
-         MetChDansItem(Temp(1), 115, Rep)
-         MetChDansItem(Temp(2), 116, Rep)
-         MetChDansItem(Temp(3), 117, Rep)
-         MetChDansItem(Temp(4), 118, Rep)
-         MetChDansItem(Temp(5), 119, Rep)
-         MetChDansItem(Temp(6), 128, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(1)), 115, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(2)), 116, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(3)), 117, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(4)), 118, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(5)), 119, Rep)
+         MetChDansItem(strInvTiretChiffre(Temp(6)), 128, Rep)
          MetChDansItem(Temp(7), 52, Rep)
          MetChDansItem(Temp(8), 51, Rep)
          MetChDansItem(Temp(9), 53, Rep)
