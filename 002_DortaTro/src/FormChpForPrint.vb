@@ -20,6 +20,7 @@ Public Class FormChpForPrint
             tbLignes = IO.File.ReadAllLines(NomDuCHP)
         Catch ex As Exception
             MsgBox(Err.Description)
+            Return 0
         End Try
 
         For i = 10 To 73
@@ -111,6 +112,9 @@ Public Class FormChpForPrint
 
         ' With nothing checked, the folder choice is offered again instead of printing.
         If CheckedListBox1.CheckedItems.Count = 0 Then
+            CheckedListBox1.Items.Clear()
+            idxTab = -1
+            tabDeFichAvecPath = Nothing
             FormChpForPrint_Load(sender, e)
             Exit Sub
         End If
