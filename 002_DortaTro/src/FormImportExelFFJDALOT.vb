@@ -28,7 +28,7 @@ Public Class FormImportExelFFJDALOT
         Label1.Text = TabLangCur(293)
 
         ImporteSansExcel()
-        ListBox1.SelectedIndex = 0
+        If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
         ListBox1.BringToFront()
     End Sub
     ''' <summary>
@@ -42,6 +42,7 @@ Public Class FormImportExelFFJDALOT
 
         Dim ListSheets() As String, sheet As Object
         Dim intIC As Integer
+        Dim boolOuvert As Boolean = False
         Try
             Dim boolXLSX As Boolean
             boolXLSX = True
@@ -56,6 +57,7 @@ Public Class FormImportExelFFJDALOT
             Else
                 XlConnect.Open("provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & Path_dossier_source & "';Extended Properties=Excel 8.0;", "", "", -1)
             End If
+            boolOuvert = True
             intIC = -1
             Dim cat As New ADOX.Catalog
             'CREATION du catalog with the connectionstring
@@ -74,7 +76,7 @@ Public Class FormImportExelFFJDALOT
         End Try
 
         ListBox1.DataSource = ListSheets
-        XlConnect.Close()
+        If boolOuvert Then XlConnect.Close()
     End Sub
     ''' <summary>
     ''' Reads the chosen sheet, finds its columns by header text and builds ListeChoisieIMPORT
@@ -120,7 +122,7 @@ Public Class FormImportExelFFJDALOT
                 Case Else
                     MsgBox(Err.Description)
             End Select
-
+            Exit Sub
         End Try
 
         Dim derCOl As Integer = ds.Tables(0).Columns.Count - 1
@@ -406,13 +408,13 @@ LBLVuPays:
                 End If
                 Select Case Mid(strPoint, 1, 1)
                     Case "-", "+"
-                        aq = Trim(ds.Tables(0).Rows(profj).Item(i7).ToString) & strPoint
+                        aq = If(boolPourImporterSEXE, Trim(ds.Tables(0).Rows(profj).Item(i7).ToString), "") & strPoint
                     Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9"
-                        aq = Trim(ds.Tables(0).Rows(profj).Item(i7).ToString) & "+" & strPoint
+                        aq = If(boolPourImporterSEXE, Trim(ds.Tables(0).Rows(profj).Item(i7).ToString), "") & "+" & strPoint
                     Case "M", "F", "W", "D"
                         aq = strPoint
                     Case Else
-                        aq = Trim(ds.Tables(0).Rows(profj).Item(i7).ToString) & strPoint
+                        aq = If(boolPourImporterSEXE, Trim(ds.Tables(0).Rows(profj).Item(i7).ToString), "") & strPoint
                 End Select
                 ' The "$" ends the category. Later code takes the text before the first "$" as the
                 ' category name.
