@@ -33,6 +33,7 @@ Partial Public Class FormMatchFighting1024
                     ctlImmobRIP.Dispose()
                     LabIppon2PTSREDPart3.Text = IncrémentationSansContrôleBouton(LabIppon2PTSREDPart3.Text)
                     LabPTSRED.Text = IncrémentationSansContrôleBouton(LabPTSRED.Text)
+                    LabPTSRED.Text = IncrémentationSansContrôleBouton(LabPTSRED.Text)
                     ContrôlePoints()
             End Select
             ' A left click clears both hold-down chronos, even when the value is neither WA nor
@@ -321,16 +322,18 @@ Partial Public Class FormMatchFighting1024
         Dim EstVisible As Boolean = True
         ResultFight = LabResult.Text
         LabBannièreWinner.Visible = False
-        FrmTicket = New FormTicketFight
         ResultTemp = LabResult.Text
         ' Clicks alternate. When the flag is True, a new FormTicketFight is shown and the flag is
         ' cleared. When it is False, the ticket is closed and disposed and the flag is set.
         Select Case FrmTicketBascule
             Case False
-                FrmTicket.Close()
+                If FrmTicket IsNot Nothing Then
+                    FrmTicket.Close()
+                    FrmTicket.Dispose()
+                End If
                 FrmTicketBascule = True
-                FormTicketFight.Dispose()
             Case EstVisible
+                FrmTicket = New FormTicketFight
                 FrmTicket.Show()
                 FrmTicketBascule = False
         End Select
