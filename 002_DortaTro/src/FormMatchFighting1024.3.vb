@@ -176,7 +176,7 @@ Partial Public Class FormMatchFighting1024
         T = Split(ModInit.chTicketTestRetB, "$")
 
         'Chrono Main Display
-        T(7) = Mid(ModInit.chTicketTestRetB, Len(ModInit.chTicketTestRetB) - 3, 3)
+        T(7) = str_MSS_TempsEcoulé()
 
         'Résult Finale du combat
         T(11) = Me.LabResult.Text
