@@ -50,8 +50,10 @@ Partial Public Class FormMatchFighting1024
         ' Load adds each Elapsed handler exactly once. Adding it a second time would make every
         ' tick count twice.
         AddHandler MainTimer.Elapsed, AddressOf OnTimedEventMain
-        ' The Elapsed event of a System.Timers.Timer runs on a thread-pool thread every 1000 ms.
+        ' The Elapsed event of a System.Timers.Timer runs every 1000 ms, marshalled onto the form's
+        ' UI thread through SynchronizingObject.
         ' It stays disabled so nothing counts until a chrono is started.
+        MainTimer.SynchronizingObject = Me
         MainTimer.Interval = 1000
         MainTimer.Enabled = False
 
@@ -60,6 +62,7 @@ Partial Public Class FormMatchFighting1024
         LabChronoImmobRED.ForeColor = System.Drawing.SystemColors.GrayText
         LabChronoImmobRED.Text = "00"
         AddHandler ImmobRougeTimer.Elapsed, AddressOf OnTimedEventRouge
+        ImmobRougeTimer.SynchronizingObject = Me
         ImmobRougeTimer.Interval = 1000
         ImmobRougeTimer.Enabled = False
         MedicRedTimer.EndInit()
@@ -71,6 +74,7 @@ Partial Public Class FormMatchFighting1024
         LabChronoImmobBLUE.ForeColor = System.Drawing.SystemColors.GrayText
         LabChronoImmobBLUE.Text = "00"
         AddHandler ImmobBlueTimer.Elapsed, AddressOf OnTimedEventBlue
+        ImmobBlueTimer.SynchronizingObject = Me
         ImmobBlueTimer.Interval = 1000
         ImmobBlueTimer.Enabled = False
         MedicBlueTimer.EndInit()
@@ -80,6 +84,7 @@ Partial Public Class FormMatchFighting1024
         LabChronoMedBLUE.ForeColor = System.Drawing.SystemColors.GrayText
         LabChronoMedBLUE.Text = chTempsMEDICAL
         AddHandler MedicBlueTimer.Elapsed, AddressOf OnTimedEventMedicBlue
+        MedicBlueTimer.SynchronizingObject = Me
         MedicBlueTimer.Interval = 1000
         MedicBlueTimer.Enabled = False
 
@@ -88,12 +93,14 @@ Partial Public Class FormMatchFighting1024
         LabChronoMedRED.ForeColor = System.Drawing.SystemColors.GrayText
         LabChronoMedRED.Text = chTempsMEDICAL
         AddHandler MedicRedTimer.Elapsed, AddressOf OnTimedEventMedicRed
+        MedicRedTimer.SynchronizingObject = Me
         MedicRedTimer.Interval = 1000
         MedicRedTimer.Enabled = False
 
         'Déclaration ChronoDéfile affichage texteFinales
         AddHandler TexteDéfileTexteFinales.Elapsed, AddressOf OnTexteDéfileTexteFinales
         ' The final text scrolls every 500 ms. It only runs when LabFinale has text (see below).
+        TexteDéfileTexteFinales.SynchronizingObject = Me
         TexteDéfileTexteFinales.Interval = 500
         TexteDéfileTexteFinales.Enabled = False
 
