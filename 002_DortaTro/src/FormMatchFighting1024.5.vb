@@ -606,7 +606,7 @@ Partial Public Class FormMatchFighting1024
         LabChronoMedRED.ForeColor = coulChronoRougeStoppé
         LabChronoMedRED.BackColor = coulInActifTémoinRED
         LabChronoMedRED.Text = intSStoMSSch(ModOptions.FightTempsMédical)
-        LabChronoMedBLUE.ForeColor = coulChronoRougeStoppé
+        LabChronoMedBLUE.ForeColor = coulChronoBleuStoppé
         LabChronoMedBLUE.BackColor = coulChronoBleuStoppé
         LabChronoMedBLUE.Text = intSStoMSSch(ModOptions.FightTempsMédical)
 
