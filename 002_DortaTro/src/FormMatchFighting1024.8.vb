@@ -58,25 +58,26 @@ Partial Public Class FormMatchFighting1024
     End Sub
 
     Private Sub LabClear_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LabClear.MouseDown
-        Dim DLGClearTaz As New DialogTaz
-        ' The banner is hidden before the button is checked. A restore therefore starts without
+        ' The banner is hidden before a confirmed clear or a restore. A restore therefore starts without
         ' it, and ContrôlePoints shows it again only if the restored score calls for it.
-        LabBannièreWinner.Visible = False
-        TexteDéfileTexteFinales.Enabled = False
-        LabFinale.Visible = False
 
         Select Case sender.MouseButtons
             Case Windows.Forms.MouseButtons.Left
                 If sender.name = "LabClear" Then
-                    'Chargement du dialogue de confirmation
-                    DLGClearTaz.ShowDialog()
-                    ' The dialog's DialogResult is compared as a MsgBoxResult. Cancel is 2 in both
-                    ' enumerations, so the test holds.
-                    Dim retourDlgTaz As MsgBoxResult = DLGClearTaz.DialogResult
-                    If retourDlgTaz = MsgBoxResult.Cancel Then
-                        Exit Sub
-                    End If
+                    Using DLGClearTaz As New DialogTaz
+                        'Chargement du dialogue de confirmation
+                        DLGClearTaz.ShowDialog()
+                        ' The dialog's DialogResult is compared as a MsgBoxResult. Cancel is 2 in both
+                        ' enumerations, so the test holds.
+                        Dim retourDlgTaz As MsgBoxResult = DLGClearTaz.DialogResult
+                        If retourDlgTaz = MsgBoxResult.Cancel Then
+                            Exit Sub
+                        End If
+                    End Using
                 End If
+                LabBannièreWinner.Visible = False
+                TexteDéfileTexteFinales.Enabled = False
+                LabFinale.Visible = False
 
                 '18/02/2007 : Sauvegarde l'état actuel du match
                 Dim tabH() As String
@@ -92,6 +93,9 @@ Partial Public Class FormMatchFighting1024
                 '15/03/2008 : Sauvegarde avant clear
                 SauveAvantClear()
             Case Windows.Forms.MouseButtons.Right
+                LabBannièreWinner.Visible = False
+                TexteDéfileTexteFinales.Enabled = False
+                LabFinale.Visible = False
                 RestaureAprèsClear() 'Restauration de la situation avant "clear"
         End Select
     End Sub
