@@ -77,7 +77,7 @@ Partial Public Class FormMatchFightingBIS
         If sender.MouseButtons = Windows.Forms.MouseButtons.Left Then
             If InStr(1, "XHMF", finDeStr) <> 0 And LabPTSBLUE.Text = "14" Then
                 SauveAvantClear()
-                Enlève_Pts_R_Team()
+                Enlève_Pts_B_Team()
                 LabResult.Text = "0F / 0" + finDeStr
                 LabPTSRED.Text = "0"
                 LabPTSBLUE.Text = "0"
