@@ -264,17 +264,17 @@ Partial Public Class FormMatchFightingBIS
         btnCliqué = True
         ResultFight = LabResult.Text
         LabBannièreWinner.Visible = False
-        ' A new FormTicketFight is created on every click, including the click that closes.
-        FrmTicket = New FormTicketFight
+        ' A new FormTicketFight is created only on the click that shows it.
         ' Set before Show so the record window can read it when it opens.
         ResultTemp = LabResult.Text  'utilisé dans frmticketfight
         Select Case FrmTicketBascule
             Case False
-                FrmTicket.Close()
+                If FrmTicket IsNot Nothing Then FrmTicket.Close()
                 FrmTicketBascule = True
                 FormTicketFight.Dispose()
 
             Case btnCliqué
+                FrmTicket = New FormTicketFight
                 FrmTicket.Show()
                 FrmTicketBascule = False
         End Select
