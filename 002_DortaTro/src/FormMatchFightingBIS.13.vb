@@ -81,6 +81,7 @@ Partial Public Class FormMatchFightingBIS
             LabChronoMAIN.Text = intSStoMSSch(FightTempsCombat)
             ChronoMainStoppé = True
             LabChronoMAIN.ForeColor = coulFond
+            RemoveHandler MainTimer.Elapsed, AddressOf Me.OnTimedEventMain
             AddHandler MainTimer.Elapsed, AddressOf Me.OnTimedEventMain 'ajout liste abonnés
             MainTimer.Interval = 1000 'interval 1 sec (temps exprimé en millisecondes : 1000 = 1 seconde !)
             MainTimer.Enabled = False 'ne rien faire dès que 1 sec écoulée
@@ -143,7 +144,7 @@ Partial Public Class FormMatchFightingBIS
             Case "R"
                 Return Color.Red
             Case "B"
-                Return Color.Blue
+                Return Color.RoyalBlue
             Case "G"
                 Return Color.DarkGray
             Case "Y"
