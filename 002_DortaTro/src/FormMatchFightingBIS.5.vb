@@ -50,7 +50,6 @@ Partial Public Class FormMatchFightingBIS
         LabChronoMAIN.BackColor = Color.Gray
     End Sub
     Private Sub EffaceTIMEonMain()
-        LabChronoMAIN.Text = ImmobIp
         LabChronoMAIN.BackColor = Color.Black
         LabChronoMAIN.ForeColor = coulFond
     End Sub
