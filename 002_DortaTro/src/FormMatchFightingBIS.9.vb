@@ -365,9 +365,9 @@ Partial Public Class FormMatchFightingBIS
                         ' ending the left side gives Blue the win.
                         chScoreGauche = ScoreGauche(LabResult.Text)
                         chScoreDroit = ScoreDroite(LabResult.Text)
-                        chTypScore = Mid(chScoreDroit, Len(chScoreDroit), 1)
+                        chTypScore = Microsoft.VisualBasic.Right(chScoreDroit, 1)
                         Dim chTypRed As String
-                        chTypRed = Mid(chScoreGauche, Len(chScoreGauche), 1)
+                        chTypRed = Microsoft.VisualBasic.Right(chScoreGauche, 1)
                         Select Case True
 
                             Case "D" = chTypScore
