@@ -57,7 +57,8 @@ Partial Public Class FormMatchNewaza1024
         ' LabResult is reset before this test, so it is cleared even when nothing is saved. With
         ' every value at zero, tabPts keeps the previous snapshot and Clear is not called.
         If LabPTSRED.Text = "0" And LabPTSBLUE.Text = "0" And
-        LabIndicNBAVBlue.Text = "0" And LabIndicNBAVRed.Text = "0" Then Exit Sub
+        LabIndicNBAVBlue.Text = "0" And LabIndicNBAVRed.Text = "0" And
+        Val(LabShidoBluePanel.Text) = 0 And Val(LabShidoRedPanel.Text) = 0 Then Exit Sub
 
         tabPts(0) = LabPTSRED.Text
         tabPts(1) = LabPTSBLUE.Text
@@ -173,6 +174,7 @@ Partial Public Class FormMatchNewaza1024
             Case System.Windows.Forms.MouseButtons.Left
                 DiagActTaz.ShowDialog()
                 mbReponse = DiagActTaz.DialogResult
+                DiagActTaz.Dispose()
                 ' Cancel leaves the board as it was and takes no snapshot.
                 If mbReponse = MsgBoxResult.Cancel Then Exit Sub
                 SauveAvantClear()
