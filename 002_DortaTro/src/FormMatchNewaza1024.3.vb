@@ -153,7 +153,7 @@ Partial Public Class FormMatchNewaza1024
         ' current size. Each call takes 70% again, so two calls give 49% (40 -> 28 -> 19.6).
         If Len(LabPTSRED.Text) >= 3 Or ResX <= 1024 Then LabPTSRED.Font = New Font("Microsoft Sans Serif", f, FontStyle.Regular, GraphicsUnit.Point, 0) _
         Else LabPTSRED.Font = New Font("Microsoft Sans Serif", saveTailleFontPTS, FontStyle.Regular, GraphicsUnit.Point, 0)
-        If Len(LabPTSBLUE.Text) >= 3 Or ResX <= 1024 Then LabPTSBLUE.Font = New Font("Microsoft Sans Serif", f, FontStyle.Regular, GraphicsUnit.Point, 0) _
+        If Len(LabPTSBLUE.Text) >= 3 Or ResX <= 1024 Then LabPTSBLUE.Font = New Font("Microsoft Sans Serif", g, FontStyle.Regular, GraphicsUnit.Point, 0) _
         Else LabPTSBLUE.Font = New Font("Microsoft Sans Serif", saveTailleFontPTS, FontStyle.Regular, GraphicsUnit.Point, 0)
     End Sub
 
