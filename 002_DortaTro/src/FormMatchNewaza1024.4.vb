@@ -38,6 +38,7 @@ Partial Public Class FormMatchNewaza1024
         ' Each tick takes one unit off the displayed time and writes it back, so the label text is
         ' the only store of the remaining time.
         i = chMSStoSSint(LabChronoMAIN.Text) - 1
+        If i < 0 Then i = 0
         LabChronoMAIN.Text = intSStoMSSch(i)
         ' The end of bout is handled only when the count lands exactly on 0.
         If i = 0 Then
