@@ -74,7 +74,7 @@ Public Class FormMinuterie
             ProgressBar1.Step = 1
             ProgressBar1.Minimum = 0
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MessageBoxIcon.Error)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -152,7 +152,7 @@ Public Class FormMinuterie
 
 
     Private Sub ButtonPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPlus.Click
-        intTempsSec += 30 : Label1.Text = ConvTpsIntSecToMinSecStr(intTempsSec)
+        intTempsSec += 30 : Label1.Text = ConvTpsIntSecToMinSecStr(convertMMSStoIntSec(Label1.Text) + 30)
     End Sub
 
     Private Sub ButtonDémarrer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDémarrer.Click
@@ -160,6 +160,6 @@ Public Class FormMinuterie
     End Sub
 
     Private Sub ButtonMoins_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMoins.Click
-        intTempsSec -= 30 : Label1.Text = ConvTpsIntSecToMinSecStr(intTempsSec)
+        intTempsSec = Max(0, intTempsSec - 30) : Label1.Text = ConvTpsIntSecToMinSecStr(Max(0, convertMMSStoIntSec(Label1.Text) - 30))
     End Sub
 End Class
