@@ -168,7 +168,7 @@ Public Class FormOptionsFight
             Case RadioButton5.Checked
                 FightTempsCombat = 300
             Case RadioButton6.Checked 'Choix personnalisé
-                If IsNumeric(Trim(TextBox1.Text)) Then
+                If IsNumeric(Trim(TextBox1.Text)) AndAlso Math.Abs(CDbl(Trim(TextBox1.Text))) < Integer.MaxValue Then
                     value = CInt(Trim(TextBox1.Text))
                 Else
                     value = 0
@@ -194,7 +194,7 @@ Public Class FormOptionsFight
             Case RadioButton8.Checked
                 FightTempsMédical = 300
             Case RadioButton9.Checked 'Choix personnalisé
-                If IsNumeric(Trim(TextBox2.Text)) Then
+                If IsNumeric(Trim(TextBox2.Text)) AndAlso Math.Abs(CDbl(Trim(TextBox2.Text))) < Integer.MaxValue Then
                     value = CInt(Trim(TextBox2.Text))
                 Else
                     value = 0
