@@ -239,8 +239,8 @@ Public Class FormOptionsJUDO
             TextBox4.Enabled = False
         End If
 
-        ' Both branches overwrite the three boxes with 20, 10 and 10, so the times loaded above do
-        ' not stay on screen.
+        ' Both branches fill the three boxes with 20, 10 and 10; the times loaded above are put
+        ' back into the boxes just after.
         TpsVal = My.Computer.Registry.GetValue(MonRegistre, "JudoRule2013", "N")
         If TpsVal = "O" Then
             CheckBox_2013.Checked = True
@@ -251,6 +251,9 @@ Public Class FormOptionsJUDO
             boolJudoNouvRegle2013 = False
             Immob2013_Désactivé()
         End If
+        TextBox2.Text = Val(JudoTempsImmobIP)
+        TextBox3.Text = Val(JudoTempsImmobWA)
+        TextBox4.Text = Val(JudoTempsImmobYK)
         ' The flag ends up True whatever the stored JudoRule2013 says. The stored value only
         ' drives the checkbox and the hold-down controls.
         boolJudoNouvRegle2013 = True
@@ -322,10 +325,10 @@ Public Class FormOptionsJUDO
         End If
 
         ' This runs after the JudoRule2013 block, so when IP is 20 and WA is 10 it selects
-        ' RadioButton20 and disables the boxes whatever that block did. VB converts the strings to
-        ' numbers for the comparison.
+        ' RadioButton25 when YK is 15, else RadioButton20, and disables the boxes whatever that
+        ' block did. VB converts the strings to numbers for the comparison.
         If JudoTempsImmobIP = "20" And JudoTempsImmobWA = "10" Then
-            RadioButton20.Checked = True
+            If JudoTempsImmobYK = 15 Then RadioButton25.Checked = True Else RadioButton20.Checked = True
             RadioButton9.Checked = False
             TextBox2.Enabled = False
             TextBox3.Enabled = False
