@@ -105,7 +105,7 @@ Public Class FormOptionsNewaza
         NewazaTpsMédic = CInt(Val(TextBoxMédic.Text))
         My.Computer.Registry.SetValue(MonRegistre, "NewazaTpsMédic", TextBoxMédic.Text, Microsoft.Win32.RegistryValueKind.String)
         If TextBoxValIppon.Text = "0" Then TextBoxValIppon.Text = "30"
-        NewazaValDuIppon = 50
+        NewazaValDuIppon = CInt(Val(TextBoxValIppon.Text))
         My.Computer.Registry.SetValue(MonRegistre, "NewazaValDuIppon", TextBoxValIppon.Text, Microsoft.Win32.RegistryValueKind.String)
 
         My.Computer.Registry.SetValue(MonRegistre, "NewazaTpsCombat", CStr(NewazaTpsCombat), Microsoft.Win32.RegistryValueKind.String)
