@@ -28,7 +28,7 @@ Public Class FormPathsExport
 
         ' The default "NoPath" means no folder is stored yet; the user's Temp folder is used
         ' instead and is not written back.
-        chkey = My.Computer.Registry.GetValue(MonRegistre, "DerPath", "NoPath")
+        chkey = If(My.Computer.Registry.GetValue(MonRegistre, "DerPath", "NoPath"), "NoPath")
         If Trim(chkey) <> "NoPath" Then
             strPathDesSortiesChp = chkey
         Else : strPathDesSortiesChp = My.Computer.FileSystem.SpecialDirectories.Temp
@@ -36,7 +36,7 @@ Public Class FormPathsExport
         End If
         TextBox1.Text = strPathDesSortiesChp
 
-        chkey = My.Computer.Registry.GetValue(MonRegistre, "DerPathPDF", "NoPathPDF")
+        chkey = If(My.Computer.Registry.GetValue(MonRegistre, "DerPathPDF", "NoPathPDF"), "NoPathPDF")
         If Trim(chkey) <> "NoPathPDF" Then
             strPathForPDF = chkey
         Else : strPathForPDF = My.Computer.FileSystem.SpecialDirectories.Temp
