@@ -108,6 +108,11 @@ Public Class FormRequête
     End Sub
 
     Private Sub TextBoxCat_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxCat.LostFocus
+        If Me.IsHandleCreated AndAlso Not Me.IsDisposed Then Me.BeginInvoke(New MethodInvoker(AddressOf FocusOKSaufTitre))
+    End Sub
+
+    Private Sub FocusOKSaufTitre()
+        If Me.IsDisposed OrElse Me.TextBoxTitre.Focused Then Return
         Me.ButtonOK.Focus()
     End Sub
 
