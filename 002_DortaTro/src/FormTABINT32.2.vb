@@ -217,10 +217,11 @@ Partial Public Class FormTABINT32
 
         For i = 1 To 32 Step 2
 
-            ' Only the odd rows 1 to 31 get names here, and only columns 0 and 1 are overwritten.
-            ' Columns 2 and 3 keep the values loaded from ChargegTabresults.
-            TABINT32Rresults(i, 0) = RenvoieCtrlTEXT(i, Me).Text
-            TABINT32Rresults(i, 1) = RenvoieCtrlTEXT(i + 1, Me).Text
+            ' Boxes i and i+1 are bout (i+1)/2, so they go to its row (i-1)/2, the row that
+            ' RangeDonDansTABINT32Rresults uses. Only columns 0 and 1 are overwritten; columns 2
+            ' and 3 keep the values loaded from ChargegTabresults.
+            TABINT32Rresults((i - 1) \ 2, 0) = RenvoieCtrlTEXT(i, Me).Text
+            TABINT32Rresults((i - 1) \ 2, 1) = RenvoieCtrlTEXT(i + 1, Me).Text
 
         Next
 
@@ -260,7 +261,7 @@ Partial Public Class FormTABINT32
 
     Private Sub RangeDonDansTABINT32Rresults(ByVal NoMatch As Integer)
 
-        ' This writes row NoMatch-1, which is not the same row that Load uses for this pair.
+        ' Bout NoMatch has row NoMatch-1, as the boards read it back from gTab.
         TABINT32Rresults(NoMatch - 1, 0) = NomduRouge
         TABINT32Rresults(NoMatch - 1, 1) = NomDuBlanc
 
