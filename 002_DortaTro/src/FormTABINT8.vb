@@ -131,8 +131,8 @@ Public Class FormTABINT8
         Next
 
         For Ct = 1 To 8 Step 2
-            TABINT8Rresults(Ct, 0) = RenvoieCtrlTEXT(Ct, Me).Text
-            TABINT8Rresults(Ct, 1) = RenvoieCtrlTEXT(Ct + 1, Me).Text
+            TABINT8Rresults((Ct - 1) \ 2, 0) = RenvoieCtrlTEXT(Ct, Me).Text
+            TABINT8Rresults((Ct - 1) \ 2, 1) = RenvoieCtrlTEXT(Ct + 1, Me).Text
         Next
 
         PosXPrint = TextBox64.Left + TextBox64.Width
