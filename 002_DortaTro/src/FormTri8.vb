@@ -129,7 +129,7 @@ Public Class FormTri8
 
     Private Sub TextBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox1.MouseDown, TextBox2.MouseDown, TextBox3.MouseDown, TextBox4.MouseDown, TextBox5.MouseDown, TextBox6.MouseDown, TextBox7.MouseDown, TextBox8.MouseDown
         Dim Txt As String = sender.text()
-        sender.backcolor = Color.Aqua
+        If Trim(Txt) <> "" Then sender.backcolor = Color.Aqua
         Dim tabT() As String = Split(sender.text(), "-")
         For i As Integer = 1 To TailleTab
             Dim c As Control = RenvoieCtrlTEXT(i, Me)
