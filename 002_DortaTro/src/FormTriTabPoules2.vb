@@ -170,7 +170,7 @@ Public Class FormTriTabPoules2
             CtrlTEXT = ModInit.RenvoieCtrlTEXT(i, Me)
             leText = CtrlTEXT.Text
             tabText2 = Split(leText, "-")
-            If UBound(tabText2) > 0 Then If tabText2(1) = tabText1(1) Then CtrlTEXT.BackColor = Color.Aqua
+            If UBound(tabText2) > 0 AndAlso UBound(tabText1) > 0 Then If tabText2(1) = tabText1(1) Then CtrlTEXT.BackColor = Color.Aqua
         Next i
 
     End Sub
