@@ -37,19 +37,19 @@ Public Class Form_Team
 
         ' Sauvegarde des catégories des équipes dans la base de registre
 
-        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_1", TextBox1.Text, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_1", Team_cat_1, Microsoft.Win32.RegistryValueKind.String)
 
-        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_2", TextBox2.Text, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_2", Team_cat_2, Microsoft.Win32.RegistryValueKind.String)
 
-        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_3", TextBox3.Text, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_3", Team_cat_3, Microsoft.Win32.RegistryValueKind.String)
 
-        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_4", TextBox4.Text, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_4", Team_cat_4, Microsoft.Win32.RegistryValueKind.String)
 
-        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_5", TextBox5.Text, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_5", Team_cat_5, Microsoft.Win32.RegistryValueKind.String)
 
-        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_6", TextBox6.Text, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_6", Team_cat_6, Microsoft.Win32.RegistryValueKind.String)
 
-        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_7", TextBox7.Text, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.SetValue(MonRegistre, "Team_cat_7", Team_cat_7, Microsoft.Win32.RegistryValueKind.String)
 
         ' The form has no control box, so this button is its visible way to close.
         Me.Close()
