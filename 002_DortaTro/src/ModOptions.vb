@@ -342,8 +342,8 @@ Module ModOptions
         Dim i, j, LgMaxNomC As Integer
         Dim PoulesV, PoulesP, PointObtenuPar1RencNomsTriés, PointObtenuPar1RencNomsPasTriés As String
         Dim Pts As String
-        Dim TabOrdRGCMil(63, 1) As String
-        Dim TabOrdNomV(63) As String
+        Dim TabOrdRGCMil(127, 1) As String
+        Dim TabOrdNomV(127) As String
         Dim TabOrdNomP(63) As String
         Dim Rép As FormRGC
         Dim idxRencontre As Integer
@@ -515,8 +515,8 @@ Module ModOptions
         Dim i, j, LgMaxNomC As Integer
         Dim PoulesV, PoulesP, PointObtenuPar1RencNomsTriés, PointObtenuPar1RencNomsPasTriés As String
         Dim Pts As String
-        Dim TabOrdRGCMil(63, 1) As String
-        Dim TabOrdNomV(63) As String
+        Dim TabOrdRGCMil(127, 1) As String
+        Dim TabOrdNomV(127) As String
         Dim TabOrdNomP(63) As String
         Dim Rép As FormRGC
         Dim CtrlLabRGC As Windows.Forms.Control
@@ -725,7 +725,7 @@ Module ModOptions
         Dim i, j, IdxTabNoms As Integer
         Dim rep As CrystalDecisions.CrystalReports.Engine.ReportDocument
         Dim chtemp As String
-        Dim tbZones(63) As String
+        Dim tbZones(127) As String
         Dim tab() As Object
         Dim arr() As System.Drawing.Color
         IdxTabNoms = 1
@@ -799,6 +799,7 @@ Module ModOptions
         ' Dispose only after ShowDialog returns, since the viewer reads rep while the dialog is
         ' open.
         rep.Dispose()
+        frmNew.Dispose()
     End Sub
 
     ''' <summary>
@@ -1334,6 +1335,8 @@ Module ModOptions
                         ChRAzRGC2 = Trim(Moduletestparam.gTab(i))
                         NomPerd = Trim(Moduletestparam.gTab(i + 4))
                         sousPts = Trim(Moduletestparam.gTab(i + 5))
+                    Else
+                        Continue For
                     End If
                 End If
 
@@ -1407,7 +1410,7 @@ Module ModOptions
         Next i
 
         If IsRGC(Poule) Then
-            For i = 0 To UBound(TbRencontres)
+            For i = 0 To nbRenc - 1
                 Rencontre = Split(TbRencontres(i), "@")
                 If UBound(Rencontre) >= 3 Then
                     Nom1 = Rencontre(0)
