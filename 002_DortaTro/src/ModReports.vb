@@ -3,13 +3,11 @@ Module ModReports
     Public report As Object 'Rapport
     ''' <summary>
     ''' These are the sheet codes that Affiche passes as a Byte and that AffichetReport and
-    ''' GetReportObject match. Tab64RI and Tab64DRF both carry 0, so a Select on 0 runs whichever of
-    ''' the two Cases is listed first; in AffichetReport that is always Tab64RI. No code 3 is
-    ''' defined.
+    ''' GetReportObject match. Each sheet has its own code; Tab64DRF carries 3.
     ''' </summary>
     Public Enum TypeTab 'code des tableaux de feuilles de rapports
         Tab64RI = 0
-        Tab64DRF = 0
+        Tab64DRF = 3
         Tab64DR = 1
         Tab64SRF = 2
         Tab32DR = 4
@@ -31,7 +29,7 @@ Module ModReports
         Tab2 = 20
     End Enum
     'TABLEAUX DES NUMEROS DES ZONES "VAINQUEURS SUIVANTS" ET "Noscores"
-    Public WinSuivTab64RI() As Integer = {178, 177, 102, 103, 104, 105, 106, 107, 108, 109, 110, 111, 112, 113, 114, 115, 116, 117, 118, _
+    Public WinSuivTab64RI() As Integer = {176, 177, 102, 103, 104, 105, 106, 107, 108, 109, 110, 111, 112, 113, 114, 115, 116, 117, 118, _
                                           119, 120, 121, 122, 123, 124, 125, 126, 127, 128, 129, 130, 131}
     ''' <summary>
     ''' Each layout has three tables that work together, as here with WinSuivTab64RI above. Entrées
@@ -61,7 +59,7 @@ Module ModReports
                                            85, 86, 87, 88, 89, 90, 91, 92, 93, 94, 95, 96, 97, 98, 99, 100, 101, 102, 103, 104, 105, 106, _
                                            107, 108, 109, 110, 111, 112, 113, 114, 115, 116, 117, 118, 119, 120, 121, 122, 123, 124}
     Public WinSuivTab64DR() As Integer = {64, 65, 66, 67, 68, 69, 70, 71, 72, 73, 74, 75, 76, 77, 78, 79, 80, 81, 82, 83, 84, 85, 86, 87, _
-                                          88, 89, 91, 91, 92, 93, 94, 95}
+                                          88, 89, 90, 91, 92, 93, 94, 95}
     Public NoScoreTab64DR() As Integer = {127, 128, 129, 130, 131, 132, 133, 134, 135, 136, 137, 138, 139, 140, 141, 142, 143, 144, 145, _
                                           146, 147, 148, 149, 150, 151, 152, 153, 154, 155, 156, 157, 158}
     Public EntréesTab64DR() As Integer = {0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24, 25, 26, _
@@ -156,6 +154,15 @@ Module ModReports
                 WinSuiv = WinSuivTab64SRF
                 NoScore = NoScoreTab64SRF
                 Entrées = EntréesTab64SRF
+                GetReportObject(report, TypTb, Entrées, WinSuiv, NoScore)
+
+            Case TypeTab.Tab64DRF
+                report = New Report64DRF
+                EffaceDonnéesDsReport(report)
+                TextesTradReport64DRF(report, "1-", "2-", "3-", "3-", "5-", "5-")
+                WinSuiv = WinSuivTab64DRF
+                NoScore = NoScoreTab64DRF
+                Entrées = EntréesTab64DRF
                 GetReportObject(report, TypTb, Entrées, WinSuiv, NoScore)
 
             Case TypeTab.Tab64DR
@@ -303,6 +310,7 @@ Module ModReports
         ' ShowDialog blocks until the viewer is closed. The viewer uses the report until then, so
         ' it is disposed only afterwards.
         frmReport.ShowDialog() 'Affichage 
+        frmReport.Dispose()
         Cursor.Current = Cursors.Default
         report.Dispose()
     End Sub
@@ -319,9 +327,9 @@ Module ModReports
         Select Case Typtb 'Déterminer si la feuille affichée est sur une ou deux lignes par saisie
 
             ' ChCas is True for layouts whose winner zone gets the full name after the
-            ' 10-character copy. Tab64DRF is covered through its shared code 0. Tab64DR, Tab32DR,
+            ' 10-character copy. Tab64DR, Tab32DR,
             ' Tab32SR and Tab32RI keep only the 10-character copy.
-            Case TypeTab.Tab64RI, TypeTab.Tab64SRF, TypeTab.Tab32DRF, TypeTab.Tab16DRF, TypeTab.Tab16RI, TypeTab.Tab16DR, TypeTab.Tab16SR, _
+            Case TypeTab.Tab64RI, TypeTab.Tab64DRF, TypeTab.Tab64SRF, TypeTab.Tab32DRF, TypeTab.Tab16DRF, TypeTab.Tab16RI, TypeTab.Tab16DR, TypeTab.Tab16SR, _
                  TypeTab.Tab8DRF, TypeTab.Tab8DR
                 ChCas = True
 
@@ -524,7 +532,7 @@ Module ModReports
                 If TypeOf (CType(X.ReportDefinition.ReportObjects(TabReport(LigReport, ColReport)), CrystalDecisions.CrystalReports.Engine.ReportObject)) Is CrystalDecisions.CrystalReports.Engine.TextObject Then
                     objText = CType(CType(X.ReportDefinition.ReportObjects(TabReport(LigReport, ColReport)), CrystalDecisions.CrystalReports.Engine.ReportObject), CrystalDecisions.CrystalReports.Engine.TextObject)
                 Else
-                    objText.Text = ""
+                    Continue For
                 End If
                 ' With Spécial set, columns 0 to 2 of some rows get at most 10 characters. Which
                 ' rows depends on the number of rows in TabReport.
@@ -617,7 +625,7 @@ Module ModReports
     End Sub
 
     ''' <summary>
-    ''' Maps a slot number to a TbForm cell: odd 5 reads TbForm(3, 0) and even 6 reads TbForm(3, 1).
+    ''' Maps a slot number to a TbForm cell: odd 5 reads TbForm(2, 0) and even 6 reads TbForm(2, 1).
     ''' Num must convert with CInt, otherwise it throws. Case Else is reached only for negative odd
     ''' numbers, for which Mod returns -1.
     ''' </summary>
@@ -625,9 +633,9 @@ Module ModReports
         Dim NosForm As Integer = CInt(Num)
         Select Case NosForm Mod 2
             Case 0
-                NumToTextForReport32 = TbForm(NosForm / 2, 1)
+                NumToTextForReport32 = TbForm(NosForm / 2 - 1, 1)
             Case 1
-                NumToTextForReport32 = TbForm((NosForm + 1) / 2, 0)
+                NumToTextForReport32 = TbForm((NosForm - 1) / 2, 0)
             Case Else
                 NumToTextForReport32 = TbForm(NosForm - 1, 0)
         End Select
@@ -1197,7 +1205,7 @@ Module ModReports
                     Case TypTabR84
                         AffichetReport(14)
                     Case TypTabR81
-                        AffichetReport(12)
+                        AffichetReport(13)
                     ' A set TypTabR86 flag shows nothing. The same holds for TypTabR166,
                     ' TypTabR326 and TypTabR646 below.
                     Case TypTabR86
@@ -1207,7 +1215,7 @@ Module ModReports
                     Case Else
                         EraseTypTabDefault()
                         TypTabR81 = True
-                        AffichetReport(12)
+                        AffichetReport(13)
                         gTab(3) = "81"
                 End Select
 
@@ -1261,14 +1269,14 @@ Module ModReports
                         AffichetReport(2)
 
                     Case TypTabR643
-                        AffichetReport(0)
+                        AffichetReport(3)
 
                     Case TypTabR646
 
                     Case Else
                         EraseTypTabDefault()
                         TypTabR643 = True
-                        AffichetReport(1)
+                        AffichetReport(3)
                         gTab(3) = "643" 'Choisir la premiere feuille de rapport par défaut
                 End Select
 
@@ -1557,6 +1565,7 @@ Module ModReports
                 ModSorties.PathSlash = ModSorties.PathSlash & System.IO.Path.GetFileNameWithoutExtension(CHP(1)) & ".pdf"
                 Report.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, ModSorties.PathSlash)
         End Select
+        If Report IsNot Nothing Then Report.Dispose()
 
 
     End Sub
