@@ -138,7 +138,7 @@ Module ModSorties
                                              {338, 344, 345, 554},
                                              {366, 369, 370, 555},
                                              {436, 442, 443, 556},
-                                             {464, 467, 349, 558},
+                                             {464, 467, 468, 557},
                                              {340, 347, 349, 558},
                                              {387, 390, 392, 559},
                                              {438, 445, 447, 560},
@@ -166,7 +166,7 @@ Module ModSorties
                                               {104, 105, 241, 243},
                                               {106, 107, 166, 244},
                                               {108, 109, 167, 245},
-                                              {110, 111, 168, 248},
+                                              {110, 111, 168, 246},
                                               {112, 113, 169, 247},
                                               {114, 115, 170, 248},
                                               {116, 117, 171, 249},
@@ -935,7 +935,7 @@ Module ModSorties
                 MetChDansItem(CHP(339), 118, x)
                 MetChDansItem(CHP(340), 119, x)
                 MetChDansItem(CHP(341), 120, x)
-                MetChDansItem(CHP(343), 121, x)
+                MetChDansItem(CHP(342), 121, x)
                 MetChDansItem(CHP(343), 122, x)
 
             Case "164" ''16 Round Suisse
@@ -964,7 +964,7 @@ Module ModSorties
                 MetChDansItem(CHP(339), 50, x)
                 MetChDansItem(CHP(340), 51, x)
                 MetChDansItem(CHP(341), 52, x)
-                MetChDansItem(CHP(343), 53, x)
+                MetChDansItem(CHP(342), 53, x)
                 MetChDansItem(CHP(343), 54, x)
 
             Case "86"
@@ -1474,6 +1474,11 @@ Module ModSorties
 
         End Select
 
+        If x IsNot Nothing Then
+            x.Close()
+            x.Dispose()
+        End If
+
 
     End Sub
 
@@ -1530,9 +1535,9 @@ Module ModSorties
                 NLignesVides = NLignesVides + 1
             End If
         Next i
-        ' Reached only when none of the 64 slots is blank; the result is then 64 whatever
-        ' NLignesVides holds.
-        Return 64
+        ' Reached only when none of the 64 slots is blank; the result is then 64 less the
+        ' dash lines counted.
+        Return 64 - NLignesVides
     End Function
 
 
