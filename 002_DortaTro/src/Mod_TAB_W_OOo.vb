@@ -693,7 +693,7 @@ Partial Module Mod_TAB_W_OOo
     ''' </summary>
     Private Function Renvoie_Name_à_partir_de_sId(ByVal sId As String) As String
         For Each shp As Word.Shape In MonDoc.Shapes
-            If TypeOf shp Is Microsoft.Office.Interop.Word.TextFrame Then
+            If shp.Type = Microsoft.Office.Core.MsoShapeType.msoTextBox Then
                 If str_Seulement_Caractères_Simples(shp.TextFrame.TextRange.Text) = Trim(sId) Then
                     Return str_Seulement_Caractères_Simples(shp.Name)
                 End If

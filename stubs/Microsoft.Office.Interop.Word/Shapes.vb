@@ -1,6 +1,6 @@
 ' Stand-in for Word's Shapes, Shape, TextFrame, Range and InlineShapes
-' (Microsoft.Office.Interop.Word): a document's text boxes; each is a Shape and also a TextFrame
-' (the code tests "TypeOf shape Is TextFrame" to find them), whose TextRange.Text holds its text.
+' (Microsoft.Office.Interop.Word): a document's text boxes; each is a Shape of type msoTextBox
+' and also its own TextFrame, whose TextRange.Text holds its text.
 Imports System.Runtime.InteropServices
 
 Namespace Microsoft.Office.Interop.Word
@@ -41,6 +41,7 @@ Namespace Microsoft.Office.Interop.Word
     Public Interface Shape
         Property Name As String
         ReadOnly Property TextFrame As TextFrame
+        ReadOnly Property Type As Global.Microsoft.Office.Core.MsoShapeType
     End Interface
 
     Public Interface TextFrame
@@ -106,11 +107,28 @@ Namespace Microsoft.Office.Interop.Word
             End Get
         End Property
 
+        ''' <summary>Every shape of a document here is a text box.</summary>
+        Public ReadOnly Property Type As Global.Microsoft.Office.Core.MsoShapeType Implements Shape.Type
+            Get
+                Return Global.Microsoft.Office.Core.MsoShapeType.msoTextBox
+            End Get
+        End Property
+
         Public ReadOnly Property TextRange As Range Implements TextFrame.TextRange
             Get
                 Return New Range(Me)
             End Get
         End Property
     End Class
+
+End Namespace
+
+' Stand-in for the shape type of the Office core library (Microsoft.Office.Core), which Word's
+' Shape.Type returns.
+Namespace Microsoft.Office.Core
+
+    Public Enum MsoShapeType
+        msoTextBox = 17
+    End Enum
 
 End Namespace
