@@ -37,6 +37,7 @@ Module ModuleOOo
             Select Case TypTb
                 Case 128
                     'Type tableau = écriture dictée
+                    Exit Sub
                 Case 64
                     If Not My.Computer.FileSystem.FileExists(strFichierModele & "\DocTab64.odt") Then
                         MsgBox(ModLangages.TabLangCur(224) & strFichierModele & "\DocTab64.odt")
@@ -77,6 +78,7 @@ Module ModuleOOo
         ' Hidden so the user does not watch each frame being filled.
         Doc.getCurrentController.getFrame.getContainerWindow.setVisible(False)
 
+        Try
         compt = 0
         ' Starts at -1 so the first recorded frame goes to index 0.
         numFrame = -1
@@ -107,7 +109,9 @@ Module ModuleOOo
         Call Process(Doc, tbw, TypTb)
 
 
+        Finally
         Doc.getCurrentController.getFrame.getContainerWindow.setVisible(True)
+        End Try
 
     End Sub
 
