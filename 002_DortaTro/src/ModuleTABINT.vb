@@ -187,6 +187,7 @@ Partial Module ModuleTABINT
                 Case 64
                     If My.Computer.FileSystem.FileExists(st & "\DocTab64.doc") = False Then
                         MsgBox(TabLangCur(224) & st & "\DocTab64.doc")
+                        CType(AppWord, Word._Application).Quit(Word.WdSaveOptions.wdDoNotSaveChanges)
                         Exit Sub
                     End If
                     MonDoc = AppWord.Documents.Add(Template:=st & "\DocTab64.doc", _
@@ -195,18 +196,21 @@ Partial Module ModuleTABINT
                 Case 32
                     If My.Computer.FileSystem.FileExists(st & "\DocTab32.doc") = False Then
                         MsgBox(TabLangCur(224) & st & "\DocTab32.doc")
+                        CType(AppWord, Word._Application).Quit(Word.WdSaveOptions.wdDoNotSaveChanges)
                         Exit Sub
                     End If
                     MonDoc = AppWord.Documents.Add(st & "\DocTab32.doc", False, , False)
                 Case 16
                     If My.Computer.FileSystem.FileExists(st & "\DocTab16.doc") = False Then
                         MsgBox(TabLangCur(224) & st & "\DocTab16.doc")
+                        CType(AppWord, Word._Application).Quit(Word.WdSaveOptions.wdDoNotSaveChanges)
                         Exit Sub
                     End If
                     MonDoc = AppWord.Documents.Add(st & "\DocTab16.doc", False, , False)
                 Case 8
                     If My.Computer.FileSystem.FileExists(st & "\DocTab8.doc") = False Then
                         MsgBox(TabLangCur(224) & st & "\DocTab8.doc")
+                        CType(AppWord, Word._Application).Quit(Word.WdSaveOptions.wdDoNotSaveChanges)
                         Exit Sub
                     End If
                     MonDoc = AppWord.Documents.Add(st & "\DocTab8.doc", False, , False)
@@ -214,6 +218,7 @@ Partial Module ModuleTABINT
             MonDoc.Activate()
         Catch ex As Exception
             MsgBox(ex.Message)
+            CType(AppWord, Word._Application).Quit(Word.WdSaveOptions.wdDoNotSaveChanges)
             Exit Sub
         End Try
 
@@ -344,7 +349,7 @@ Partial Module ModuleTABINT
     Private Sub chargeTabCorrespondance()
         Dim idx As Integer = -1
         For Each shp As Word.Shape In MonDoc.Shapes
-            If TypeOf shp Is Word.TextFrame Then
+            If shp.TextFrame.HasText <> 0 Then
                 Dim st As String = shp.TextFrame.TextRange.Text.ToString
                 If Mid(st, 1, 2) = "id" Then
                     idx = idx + 1
@@ -540,17 +545,15 @@ Recommence:
 
         'Competiteur ou SANS NOM ?
         If def1 And def2 Then
-            ' For the 128 forms, FormAppel sees the names and the SePrépare names with their
-            ' extension appended. The bare names are restored afterwards, while the SePrépare
-            ' names keep the extension.
+            ' For the 128 forms, FormAppel sees the names (which already carry their extension)
+            ' and the SePrépare names with their extension appended. The names are restored
+            ' afterwards, while the SePrépare names keep the extension.
             Select Case frm.name
                 Case "FormTABINT128", "FormTABINT128A", "FormTABINT128B"
                     Dim SauvR, SauvB As String
                     Dim frmmatch As FormAppel
                     SauvR = NomduRouge
                     SauvB = NomDuBlanc
-                    NomDuBlanc = NomDuBlanc & "-" & str_Récupère_EXT_Dans_ENREG_frmName_strNom(frm.name, NomDuBlanc)
-                    NomduRouge = NomduRouge & "-" & str_Récupère_EXT_Dans_ENREG_frmName_strNom(frm.name, NomduRouge)
                     Dim SauvRBis, SauvBBis As String
                     SauvRBis = SePrépareRouge & "-" & str_Récupère_EXT_Dans_ENREG_frmName_strNom(frm.name, SePrépareRouge)
                     SauvBBis = SePrépareBlanc & "-" & str_Récupère_EXT_Dans_ENREG_frmName_strNom(frm.name, SePrépareBlanc)
@@ -655,10 +658,17 @@ Recommence:
             PointsDuPerdant = "xxxxx"
         End If
 
-        ' str_Nam_SansEXT cuts at the first "-". The dash placeholder is itself made of "-", so a
-        ' winner set to it becomes an empty string here. Any real name containing a hyphen is also
-        ' shortened at the hyphen.
-        NomDuVainqueur = str_Nam_SansEXT(NomDuVainqueur)
+        ' str_Nam_SansEXT cuts at the first "-". The dash placeholder is therefore kept as it is,
+        ' and a winner matching one of the two names is taken from that competitor's box.
+        Select Case NomDuVainqueur
+            Case "- - - - - - - - - - - - - - - - -"
+            Case NomduRouge
+                NomDuVainqueur = txtRouge.Text
+            Case NomDuBlanc
+                NomDuVainqueur = txtBlanc.Text
+            Case Else
+                NomDuVainqueur = str_Nam_SansEXT(NomDuVainqueur)
+        End Select
         NomDuPerdant = str_Nam_SansEXT(NomDuPerdant)
 
 

@@ -5,8 +5,22 @@ Imports System.Runtime.InteropServices
 
 Namespace Microsoft.Office.Interop.Word
 
+    ''' <summary>The interface that holds Quit, which the code reaches by a cast to _Application.</summary>
+    Public Interface _Application
+        Sub Quit(Optional ByRef SaveChanges As Object = Nothing, Optional ByRef OriginalFormat As Object = Nothing,
+                 Optional ByRef RouteDocument As Object = Nothing)
+    End Interface
+
+    Public Enum WdSaveOptions
+        wdDoNotSaveChanges = 0
+        wdSaveChanges = -1
+        wdPromptToSaveChanges = -2
+    End Enum
+
     <ProgId("Word.Application")>
     Public Class Application
+        Implements _Application
+
         Private ReadOnly _documents As Documents
         Private _visible As Boolean
 
@@ -31,7 +45,8 @@ Namespace Microsoft.Office.Interop.Word
         End Property
 
         ''' <summary>Closes the documents without saving them, as Word does on Quit with no prompt.</summary>
-        Public Sub Quit()
+        Public Sub Quit(Optional ByRef SaveChanges As Object = Nothing, Optional ByRef OriginalFormat As Object = Nothing,
+                        Optional ByRef RouteDocument As Object = Nothing) Implements _Application.Quit
             _documents.Fermer()
         End Sub
     End Class

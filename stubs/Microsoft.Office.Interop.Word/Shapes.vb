@@ -46,6 +46,8 @@ Namespace Microsoft.Office.Interop.Word
 
     Public Interface TextFrame
         ReadOnly Property TextRange As Range
+        ''' <summary>-1 (msoTrue) when the frame holds text, else 0.</summary>
+        ReadOnly Property HasText As Integer
     End Interface
 
     Public Class Range
@@ -117,6 +119,12 @@ Namespace Microsoft.Office.Interop.Word
         Public ReadOnly Property TextRange As Range Implements TextFrame.TextRange
             Get
                 Return New Range(Me)
+            End Get
+        End Property
+
+        Public ReadOnly Property HasText As Integer Implements TextFrame.HasText
+            Get
+                Return If(String.IsNullOrEmpty(Texte), 0, -1)
             End Get
         End Property
     End Class
