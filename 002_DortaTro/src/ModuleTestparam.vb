@@ -73,10 +73,16 @@ Module Moduletestparam
     End Sub
     Public Function GetCommandLineArgs() As String()
         Dim Parametres As String
-        ' Splitting on every single space means two spaces in a row give an empty element, and a
-        ' path containing spaces arrives in several pieces.
+        ' Arguments are taken as the system parses them, so a quoted path containing spaces stays
+        ' whole; with no argument the split below gives one empty element.
         Parametres = Command()
         Dim StrSplit As String = " "
+        Dim Args() As String = Environment.GetCommandLineArgs()
+        If UBound(Args) > 0 Then
+            Dim Rés(UBound(Args) - 1) As String
+            Array.Copy(Args, 1, Rés, 0, Rés.Length)
+            Return Rés
+        End If
         Return Parametres.Split(StrSplit.ToCharArray)
     End Function
 
@@ -135,7 +141,7 @@ Module Moduletestparam
         On Error GoTo L0
         gTab = System.IO.File.ReadAllLines(nmF, System.Text.Encoding.UTF8)
         'copie de la ligne d'origine
-        gTabOrigine = gTab
+        gTabOrigine = CType(gTab.Clone(), String())
         ' A shorter file is padded up to index 1902 so that fixed slots such as MATCHESfin are in
         ' range; the added slots are Nothing.
         If UBound(gTab) < gTabfin Then ReDim Preserve gTab(1902)
@@ -309,12 +315,13 @@ L0:
             Catch ex As Exception
                 SauveDansSafe() : Exit Sub
             End Try
+            Try
             For i = 0 To UBound(gTab)
                 If OuvertEnRéseau Then
                     ' On a network file, each slot keeps the longer of its loaded text and its
                     ' current text, so a slot that got shorter since loading is written back as it
                     ' was loaded.
-                    If Not Len(gTabOrigine(i)) > Len(gTab(i)) Then
+                    If i > UBound(gTabOrigine) OrElse Not Len(gTabOrigine(i)) > Len(gTab(i)) Then
                         fich.WriteLine(gTab(i))
                     Else
                         fich.WriteLine(gTabOrigine(i))
@@ -325,7 +332,9 @@ L0:
 
             Next
             fich.Flush()
-            fich.Close()
+            Finally
+                fich.Close()
+            End Try
         Else
             SauveDansSafe()
         End If
