@@ -269,6 +269,7 @@ Partial Public Class Form1
         ' shown only after the first window has been dismissed.
         frm.ShowDialog()
         frm.Close()
+        frm.Dispose()
         '''''''''''''''''''''''''' Fin rapport 1 ''''''''''''''''''
         MetChDansItem(Titre, 0, rept2)
         ' Field 0 gets the same Titre and field 1 the same dateCompét in both reports. Only the
@@ -495,6 +496,7 @@ Partial Public Class Form1
         frm2.CrystalReportViewer1.ReportSource = rept2
         frm2.ShowDialog()
         frm2.Close()
+        frm2.Dispose()
 
     End Sub
     '============================================================
