@@ -377,6 +377,7 @@ Partial Public Class Form1
         ' after the first page is dismissed.
         Frm.ShowDialog()
         Frm.Close()
+        Frm.Dispose()
 
         ' idx carries over from the first page and equals 65 here when the array reaches that far.
         ' The second page reads entries 65 to 129 into the same slot numbers as the first, offset
@@ -727,5 +728,6 @@ Partial Public Class Form1
         Frm.CrystalReportViewer1.ReportSource = rept4
         Frm.ShowDialog()
         Frm.Close()
+        Frm.Dispose()
     End Sub
 End Class
