@@ -49,7 +49,7 @@ Partial Public Class Form1
         cleRéférence = "HKEY_CURRENT_USER\Software\VB and VBA Program Settings\DortaTro\UseChoice"
         dernierPath = My.Computer.Registry.GetValue(cleRéférence, "DerFichier", "NoFich")
         Dim CheminDeDépart As String = My.Computer.FileSystem.SpecialDirectories.Temp 'démarrage dans le dossier Temp par défaut
-        If Trim(dernierPath) <> "\" Then CheminDeDépart = dernierPath
+        If Trim(dernierPath) <> "\" AndAlso Trim(dernierPath) <> "NoFich" AndAlso Trim(dernierPath) <> "" Then CheminDeDépart = dernierPath
 
         Dim FolderBrowserDialog1 As New FolderBrowserDialog
         FolderBrowserDialog1.SelectedPath = CheminDeDépart
@@ -72,8 +72,8 @@ Partial Public Class Form1
             For Each strFICHIER In TabDesChps
 
                 Extens = System.IO.Path.GetExtension(strFICHIER)
-                ' The comparison is case-sensitive, so ".CHP" files are ignored.
-                If Extens = ".chp" Then
+                ' The comparison ignores case, so ".CHP" files are included.
+                If String.Equals(Extens, ".chp", StringComparison.OrdinalIgnoreCase) Then
 
                     ReDim Preserve strTabDesPathDesChp(idxChp) 'constitution de la table de noms des Chps
                     strTabDesPathDesChp(idxChp) = strFICHIER
