@@ -393,7 +393,7 @@ Module ModLangages
                                       "¼ table C", _
                                       "¼ table D", _
                                       " competitors - Double repechage system", _
-                                      "competitors - Full repechage system", _
+                                      " competitors - Full repechage system", _
                                       "Enter the public name of the category", _
                                       "The file", _
                                       " Already exist. Delete?", _
@@ -462,7 +462,7 @@ Module ModLangages
                                       "Double-click on selection Please", _
                                       "Excel is absent!", _
                                       "Check selections Please", _
-                                      "+ PARTS", _
+                                      " + PARTS", _
                                       "Help", _
                                       "Lock on", _
                                       "&Unlocking sort and initialization", _
@@ -496,7 +496,7 @@ Module ModLangages
                                       "RED", _
                                       "BLUE", _
                                       " + IPPON", _
-                                      "HIKIWAKE", _
+                                      " HIKIWAKE ", _
                                       "Obtained by", _
                                       "Competition type", _
                                       "Judges's number", _
@@ -578,7 +578,7 @@ Module ModLangages
                                       "Nobody", _
                                       "Do you want to save the file in progress?", _
                                       "Confirm deleting of", _
-                                      "Elements of the list please!", _
+                                      " Elements of the list please!", _
                                       "Deleting canceled!", _
                                       "Search", _
                                       " on the network?", _
