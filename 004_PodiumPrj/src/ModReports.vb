@@ -93,7 +93,7 @@ Module ModReports
                                                              117, 118, 119, 120, 121, 122, 123, 124}
     Public WinSuivTab64DR() As Integer = New Integer() {64, 65, 66, 67, 68, 69, 70, 71, 72, 73, 74, 75, _
                                                  76, 77, 78, 79, 80, 81, 82, 83, 84, 85, 86, 87, _
-                                                 88, 89, 91, 91, 92, 93, 94, 95}
+                                                 88, 89, 90, 91, 92, 93, 94, 95}
     Public NoScoreTab64DR() As Integer = New Integer() {127, 128, 129, 130, 131, 132, 133, 134, 135, 136, 137, _
                                                  138, 139, 140, 141, 142, 143, 144, 145, 146, 147, 148, _
                                                  149, 150, 151, 152, 153, 154, 155, 156, 157, 158}
@@ -295,6 +295,7 @@ Module ModReports
         form.ShowDialog()
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        form.Dispose()
         report.Dispose()
     End Sub
 
@@ -528,7 +529,7 @@ Module ModReports
                     If TypeOf (.ReportDefinition.ReportObjects.Item(TabReport(Nline, Col))) Is CrystalDecisions.CrystalReports.Engine.TextObject Then
                         lblab = .ReportDefinition.ReportObjects.Item(TabReport(Nline, Col))
                     Else
-                        lblab.Text = ""
+                        Continue For
                     End If
 
                     ' When Spécial is False, every cell is copied whole. When it is True, some
@@ -649,13 +650,13 @@ Module ModReports
 
         Dim nNum As Integer
         ' CInt raises InvalidCastException on a non-numeric Num. Odd numbers read column 0 and
-        ' even ones column 1: "25" gives TbForm(13, 0), and "24" gives TbForm(12, 1).
+        ' even ones column 1: "25" gives TbForm(12, 0), and "24" gives TbForm(11, 1).
         nNum = CInt(Num)
         Select Case (nNum Mod 2)
             Case 0
-                NumToTextForReport32 = TbForm(CInt(nNum / 2), 1)
+                NumToTextForReport32 = TbForm(CInt(nNum / 2) - 1, 1)
             Case 1
-                NumToTextForReport32 = TbForm(CInt((nNum + 1) / 2), 0)
+                NumToTextForReport32 = TbForm(CInt((nNum - 1) / 2), 0)
             ' Reached only by negative odd numbers, where VB Mod keeps the dividend's sign and
             ' gives -1.
             Case Else
@@ -1430,6 +1431,7 @@ Module ModReports
 
         ' One copy, not collated; start and end page 0 print every page.
         report.PrintToPrinter(1, False, 0, 0) 'Imprime catégories
+        report.Dispose()
     End Sub
 
 End Module
