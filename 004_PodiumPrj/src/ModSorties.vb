@@ -212,7 +212,7 @@ Module ModSorties
         {338, 344, 345, 554},
         {366, 369, 370, 555},
         {436, 442, 443, 556},
-        {464, 467, 349, 558},
+        {464, 467, 468, 557},
         {340, 347, 349, 558},
         {387, 390, 392, 559},
         {438, 445, 447, 560},
@@ -246,7 +246,7 @@ Module ModSorties
         {104, 105, 241, 243},
         {106, 107, 166, 244},
         {108, 109, 167, 245},
-        {110, 111, 168, 248},
+        {110, 111, 168, 246},
         {112, 113, 169, 247},
         {114, 115, 170, 248},
         {116, 117, 171, 249},
@@ -498,7 +498,7 @@ Module ModSorties
         {315, 316, 322, 303},
         {317, 320, 327, 304},
         {328, 318, 319, 305},
-        {321, 325, 329, 308},
+        {321, 325, 329, 306},
         {322, 326, 330, 307},
         {327, 323, 335, 308},
         {319, 332, 331, 310},
@@ -1059,7 +1059,7 @@ Module ModSorties
                 MetChDansItem(CHP(PANEL128deb + 73), 118, Rep)
                 MetChDansItem(CHP(PANEL128deb + 74), 119, Rep)
                 MetChDansItem(CHP(PANEL128deb + 75), 120, Rep)
-                MetChDansItem(CHP(PANEL128deb + 77), 121, Rep)
+                MetChDansItem(CHP(PANEL128deb + 76), 121, Rep)
                 MetChDansItem(CHP(PANEL128deb + 77), 122, Rep)
                 j = 0
                 ' Panel slots 266 to 281 go to rows 0 to 7, after the results.
@@ -1087,7 +1087,7 @@ Module ModSorties
                 MetChDansItem(CHP(PANEL128deb + 73), 50, Rep)
                 MetChDansItem(CHP(PANEL128deb + 74), 51, Rep)
                 MetChDansItem(CHP(PANEL128deb + 75), 52, Rep)
-                MetChDansItem(CHP(PANEL128deb + 77), 53, Rep)
+                MetChDansItem(CHP(PANEL128deb + 76), 53, Rep)
                 MetChDansItem(CHP(PANEL128deb + 77), 54, Rep)
                 j = 0
                 ' Panel slots 266 to 281 go to rows 0 to 7, after the results.
@@ -1556,6 +1556,10 @@ Module ModSorties
                 '------------------------------------------------------------------------------------
                 Rep.ExportToDisk(ExportFormatType.PortableDocFormat, PathSlash)
         End Select
+        If Rep IsNot Nothing Then
+            Rep.Close()
+            Rep.Dispose()
+        End If
 
     End Sub
 

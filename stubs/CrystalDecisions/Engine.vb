@@ -202,6 +202,10 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Return res
         End Function
 
+        ''' <summary>Ends the report's use; the texts kept in memory go with Dispose.</summary>
+        Public Sub Close()
+        End Sub
+
         Public Sub ExportToDisk(ByVal formatType As ExportFormatType, ByVal fileName As String)
             If formatType <> ExportFormatType.PortableDocFormat Then Throw New NotSupportedException("Export format " & formatType.ToString() & " is not supported")
             File.WriteAllBytes(fileName, PdfWriter.Write(Lines()))
