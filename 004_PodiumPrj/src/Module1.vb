@@ -238,6 +238,7 @@ Module Module1
                 If ToFI < LeNoDesFI_Max Then
                     Return False
                 End If
+                LeNoDesFI_Max = ToFI
             Next resCrut
 
         Else
