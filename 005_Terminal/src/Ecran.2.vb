@@ -34,13 +34,13 @@ Partial Public Class Ecran
     Private Sub AfficheTable(ByVal sender As Object, ByVal Table() As String)
         ' Table must hold at least 10 elements (indices 0 to 9). Anything past index 9 is not
         ' shown.
-        sender.text = (Table(0) & vbCr & vbCr & "- - - - - - - - - - - - - - - - - - - - - - - - - - - - - -" &
+        sender.text = (Table(0) & vbCr & vbCr & "- - - - - - - - - - - - - - - - - - - - - - - - - - - - - -" & vbCr &
                               Table(1) & vbCr &
                                Table(2) & vbCr &
-                               Table(3) & vbCr & "- - - - - - - - - - - - - - - - - - - - - - - - - - - - - -" &
+                               Table(3) & vbCr & "- - - - - - - - - - - - - - - - - - - - - - - - - - - - - -" & vbCr &
                                Table(4) & vbCr &
                                Table(5) & vbCr &
-                               Table(6) & vbCr & "- - - - - - - - - - - - - - - - - - - - - - - - - - - - - -" &
+                               Table(6) & vbCr & "- - - - - - - - - - - - - - - - - - - - - - - - - - - - - -" & vbCr &
                                Table(7) & vbCr &
                                Table(8) & vbCr &
                                Table(9))
