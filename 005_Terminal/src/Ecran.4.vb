@@ -381,10 +381,10 @@ Partial Public Class Ecran
             LabReady3.Left = LabCat3.Left
             LabReady3.Font = New Font("Verdana", 12, FontStyle.Bold Or FontStyle.Italic)
             LabReadyNR3.Visible = True
-            LabReadyNR3.Top = LabReady3.Top + TailleLabels
+            LabReadyNR3.Top = LabReady3.Top + TailleLabels - 4
             LabReadyNR3.Left = LabCat3.Left
             LabReadyNB3.Visible = True
-            LabReadyNB3.Top = LabReadyNR3.Top + TailleLabels - 4
+            LabReadyNB3.Top = LabReadyNR3.Top + TailleLabels
             LabReadyNB3.Left = LabCat3.Left
             LabNext3.Visible = True
             LabNext3.Top = LabReadyNB3.Top + TailleLabels + TaquetAvantCall
