@@ -31,11 +31,11 @@ Partial Public Class Form64RI
     'Met au moins une fois le label au milieu
     Dim PxDif As Single
     ' PxDif is half the width difference. With a label 100 wide and the icon 40, PxDif is 30, so
-    ' the icon's left edge sits 30 px left of the label's. Option Strict Off lets the fractional
+    ' the icon's left edge sits 30 px right of the label's. Option Strict Off lets the fractional
     ' result go into the integer Left, so a half pixel (an odd difference) is rounded by VB's
     ' conversion.
     PxDif = (Label123m.Width - PictPrintIcon.Width) / 2
-    PictPrintIcon.Left = Label123m.Left - PxDif
+    PictPrintIcon.Left = Label123m.Left + PxDif
 
     ' The network button is only ever made visible here, never hidden. When not opened for adding
     ' it keeps its designer setting.
