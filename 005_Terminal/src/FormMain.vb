@@ -720,12 +720,34 @@ Public Class FormMain
 
         'Créé le tableau du fichier prp
         Dim TabEnClair() As Object
-        Dim TabFich() As Object = ChargeTabDepuisFich(NameFich)
+        Dim TabFich() As Object
+        Try
+            TabFich = ChargeTabDepuisFich(NameFich)
+        Catch ex As System.IO.IOException
+            ' The file is still held open by its writer; it is read again on a later tick.
+            Exit Sub
+        End Try
+
+        If TabFich Is Nothing OrElse UBound(TabFich) < 6 Then
+            ' An empty file has only just been created by its writer (no lock under Mono); it is
+            ' read again on a later tick.
+            If TabFich IsNot Nothing AndAlso UBound(TabFich) < 0 AndAlso System.IO.File.GetLastWriteTime(NameFich) > Now.AddSeconds(-5) Then Exit Sub
+            If System.IO.File.Exists(NameFich) Then
+                System.IO.File.Delete(NameFich)
+            End If
+            Exit Sub
+        End If
 
         ' The first line holds the category and the mat number separated by "$", for example
-        ' "Cadets$3" gives Catégorie "Cadets" and Terminal 3; a line without "$" makes index 1
-        ' fail.
+        ' "Cadets$3" gives Catégorie "Cadets" and Terminal 3; a file whose line has no "$" is
+        ' deleted without being shown.
         TabEnClair = Split(CStr(TabFich(0)), "$")
+        If UBound(TabEnClair) < 1 OrElse Not IsNumeric(TabEnClair(1)) Then
+            If System.IO.File.Exists(NameFich) Then
+                System.IO.File.Delete(NameFich)
+            End If
+            Exit Sub
+        End If
         'ICI On récupère le n° du tapis. (1 à 8 selon le type de compas). Il est écrit dans prp avant la catégorie.
 
 
