@@ -45,6 +45,7 @@ Partial Public Class FormTABINT16
             kl = PictPrintIcon.Height
             AjusteAffichage(Me)
 
+            RemoveHandler Timer1.Tick, AddressOf MyTimerEvent
             AddHandler Timer1.Tick, AddressOf MyTimerEvent
 
             ' Ticks every 10 seconds.
