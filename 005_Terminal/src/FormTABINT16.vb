@@ -183,7 +183,7 @@ Partial Public Class FormTABINT16
         TbDestDuDblClic(8, 0) = 9
         TbDestDuDblClic(8, 1) = 21
         TbDestDuDblClic(9, 0) = 10
-        TbDestDuDblClic(9, 1) = 31
+        TbDestDuDblClic(9, 1) = 21
 
         TbDestDuDblClic(10, 0) = 11
         TbDestDuDblClic(10, 1) = 22
