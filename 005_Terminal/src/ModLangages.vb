@@ -399,7 +399,7 @@ Module ModLangages
 "It is not probably a standard data source. Check if a header's field includes the string 'NAME '", _
 "Name", _
 "64 max reached!", _
-"Pays", _
+"Country", _
 "Grade", _
 "First name", _
 "Club", _
@@ -535,12 +535,12 @@ Module ModLangages
 "The file 'chp' is saved on the desktop with the name:", _
 "Search the network…", _
 "Combatant Red", _
-"Combattant Bleu", _
+"Combatant Blue", _
 "Combatant White", _
 "Nobody", _
 "Do you want to save the file in progress?", _
 "Confirm deleting of ", _
-"Elements of the list please!", _
+" elements of the list please!", _
 "Deleting canceled!", _
 "Search ", _
 " on the network?", _
