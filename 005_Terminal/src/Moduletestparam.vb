@@ -161,9 +161,14 @@ Module Moduletestparam
         stSeparateur = " "
         ' Command() returns only the arguments, without the program name.
         stParam = Command()
-        ' Splits on every single space, so double spaces give empty entries and a quoted path
-        ' containing spaces is cut into pieces.
-        stTab = stParam.Split(stSeparateur.ToCharArray)
+        ' Splits on every single space, so double spaces give empty entries; a quoted path
+        ' containing spaces stays one entry, without its quotes.
+        Dim parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(New StringReader(stParam))
+        parser.SetDelimiters(stSeparateur)
+        parser.HasFieldsEnclosedInQuotes = True
+        stTab = parser.ReadFields()
+        parser.Close()
+        If stTab Is Nothing Then stTab = stParam.Split(stSeparateur.ToCharArray)
         Return stTab
     End Function
     Function CherchFich(ByVal ficdir As String) As String 'recherche du fichier <int
@@ -192,7 +197,7 @@ Module Moduletestparam
         If Trim(DefaultDir) = "" Or DefaultDir = "NoFich" Then
             openFileDialog1.InitialDirectory = "c:\"
         Else
-            openFileDialog1.InitialDirectory = Path.GetFullPath(DefaultDir)
+            openFileDialog1.InitialDirectory = Path.GetDirectoryName(Path.GetFullPath(DefaultDir))
         End If
         openFileDialog1.Filter = "dbf files (*.dbf)|*.dbf|xls files (*.xls)|*.xls" 'MODA[30]
         openFileDialog1.FilterIndex = 2 'MODA[30]
@@ -207,12 +212,13 @@ Module Moduletestparam
     End Function
     Function ExtFich(ByVal Nm As String) As String 'MODA[38]
         Dim I As Integer
-        ' Stops at the first dot: "a.b.chp" gives "b.chp", "a." gives "" and a name without a dot
-        ' gives "cancel".
-        For I = 1 To Len(Nm)
+        ' Stops at the last dot of the name: "a.b.chp" gives "chp", "a." gives "" and a name
+        ' without a dot gives "cancel".
+        For I = Len(Nm) To 1 Step -1
             If Mid(Nm, I, 1) = "." Then
                 Return Mid(Nm, I + 1, Len(Nm) - I)
             End If
+            If Mid(Nm, I, 1) = "\" Then Exit For
         Next
         Return "cancel"
     End Function
@@ -221,7 +227,7 @@ Module Moduletestparam
         ' Every position constant assumes at least 1903 lines. ReadAllLines gives an array with
         ' exactly the file's line count.
         gTab = System.IO.File.ReadAllLines(nmF, System.Text.Encoding.UTF8)
-        gTabOrigine = gTab
+        gTabOrigine = CType(gTab.Clone(), String())
         Exit Sub
 L0:
         ' On failure gTab and gTabOrigine keep their previous contents. The message shows the
@@ -480,9 +486,9 @@ L0:
     End Sub
     Public Function SansExt(ByVal ch As String) As String 'retournse la chaine sans le point et l'extension<int
         Dim P As Integer
-        ' Cuts at the first dot, so "f.v2.chp" gives "f". A name without a dot comes back
+        ' Cuts at the last dot, so "f.v2.chp" gives "f.v2". A name without a dot comes back
         ' unchanged.
-        P = InStr(1, ch, ".")
+        P = InStrRev(ch, ".")
         If P <> 0 Then
             Return Mid(ch, 1, P - 1)
         Else : Return ch
