@@ -314,6 +314,8 @@ Handles ListeTapis1.MouseUp
         frm2rept1.CrystalReportViewer1.ReportSource = rep1sh
         frm2rept1.ShowDialog()
         frm2rept1.Dispose()
+        rep1sh.Close()
+        rep1sh.Dispose()
 
     End Sub
 
