@@ -43,16 +43,17 @@ Public Class FormRepart2
         Dim strItem As String = ListeTapis1.Items(ListeTapis1.SelectedIndex)
 
         ' The time is read from two characters after the first colon to the end of the item.
-        ' Dividing by 2 and storing the result in an Integer rounds halves to even, so 45 minutes
-        ' gives 22 and 15 gives 8.
-        intTemps = strRetourneTpsDeChEnIntMinutes(Mid(strItem, InStr(strItem, ":") + 2, Len(strItem))) / 2
+        ' The first half is the integer half and the second half takes the remainder, so 45 minutes
+        ' gives 22 and 23.
+        Dim intTotal As Integer = strRetourneTpsDeChEnIntMinutes(Mid(strItem, InStr(strItem, ":") + 2, Len(strItem)))
+        intTemps = intTotal \ 2
 
         strNAtnous = ChangeTempsDansStrCH1avecIntTps(strItem, intTemps)
 
-        ' Both halves carry the same time. The first replaces the selected entry and the second is
-        ' added at the end of the same list.
+        ' The two halves add up to the original time. The first replaces the selected entry and
+        ' the second is added at the end of the same list.
         ListeTapis1.Items(ListeTapis1.SelectedIndex) = "(1) " + strNAtnous
-        ListeTapis1.Items.Add("(2) " + ChangeTempsDansStrCH1avecIntTps(strItem, intTemps))
+        ListeTapis1.Items.Add("(2) " + ChangeTempsDansStrCH1avecIntTps(strItem, intTotal - intTemps))
 
         RecalcTapisXint()
     End Sub
@@ -66,14 +67,15 @@ Public Class FormRepart2
 
         Dim strItem As String = ListeTapis2.Items(ListeTapis2.SelectedIndex)
 
-        ' The time is read after the first colon and halved; storing the result in an Integer
-        ' rounds halves to even, so 45 gives 22.
-        intTemps = strRetourneTpsDeChEnIntMinutes(Mid(strItem, InStr(strItem, ":") + 2, Len(strItem))) / 2
+        ' The time is read after the first colon and halved; the second half takes the remainder,
+        ' so 45 gives 22 and 23.
+        Dim intTotal As Integer = strRetourneTpsDeChEnIntMinutes(Mid(strItem, InStr(strItem, ":") + 2, Len(strItem)))
+        intTemps = intTotal \ 2
 
         strNAtnous = ChangeTempsDansStrCH1avecIntTps(strItem, intTemps)
 
         ListeTapis2.Items(ListeTapis2.SelectedIndex) = "(1) " + strNAtnous
-        ListeTapis2.Items.Add("(2) " + ChangeTempsDansStrCH1avecIntTps(strItem, intTemps))
+        ListeTapis2.Items.Add("(2) " + ChangeTempsDansStrCH1avecIntTps(strItem, intTotal - intTemps))
 
         RecalcTapisXint()
     End Sub
