@@ -44,15 +44,15 @@ Public Class FormRepart3
         Dim strCh As String, intMin As Integer, StrCh1 As String
         If ListeTapis1.SelectedIndex = -1 Then Exit Sub
         strCh = CStr(ListeTapis1.Items.Item(ListeTapis1.SelectedIndex))
-        ' Mid starts two characters after the first ":", so the time must follow ": ". Each half
-        ' gets the same value. CInt rounds .5 to the nearest even number, so 45 minutes gives 22
-        ' for each part.
+        ' Mid starts two characters after the first ":", so the time must follow ": ". CInt rounds
+        ' .5 to the nearest even number, so 45 minutes gives 22 for the first part and the
+        ' remaining 23 for the second.
         intMin = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strCh, InStr(strCh, ":") + 2, Len(strCh))) / 2)
         StrCh1 = ChangeTempsDansStrCH1avecIntTps(strCh, intMin)
         ' The selected entry becomes part "(1)" in place. Part "(2)" is appended at the end of the
         ' list, not next to it.
         ListeTapis1.Items.Item(ListeTapis1.SelectedIndex) = "(1) " & StrCh1
-        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh, intMin))
+        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh, CInt(strRetourneTpsDeChEnIntMinutes(Mid(strCh, InStr(strCh, ":") + 2, Len(strCh)))) - intMin))
         RecalcTapisXint()
     End Sub
 
@@ -64,7 +64,7 @@ Public Class FormRepart3
         intMin = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strCh, InStr(strCh, ":") + 2, Len(strCh))) / 2)
         StrCh1 = ChangeTempsDansStrCH1avecIntTps(strCh, intMin)
         ListeTapis2.Items.Item(ListeTapis2.SelectedIndex) = "(1) " & StrCh1
-        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh, intMin))
+        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh, CInt(strRetourneTpsDeChEnIntMinutes(Mid(strCh, InStr(strCh, ":") + 2, Len(strCh)))) - intMin))
         RecalcTapisXint()
     End Sub
 
@@ -76,7 +76,7 @@ Public Class FormRepart3
         intMin = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strCh, InStr(strCh, ":") + 2, Len(strCh))) / 2)
         StrCh1 = ChangeTempsDansStrCH1avecIntTps(strCh, intMin)
         ListeTapis3.Items.Item(ListeTapis3.SelectedIndex) = "(1) " & StrCh1
-        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh, intMin))
+        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh, CInt(strRetourneTpsDeChEnIntMinutes(Mid(strCh, InStr(strCh, ":") + 2, Len(strCh)))) - intMin))
         RecalcTapisXint()
     End Sub
 
@@ -441,13 +441,13 @@ Public Class FormRepart3
 
         ' In VB, a String compared with Nothing is also equal to "". So a save whose first slot is
         ' Nothing or empty leaves that mat empty.
-        If UBound(TabSave1) > -1 And Not (TabSave1(0) = Nothing) Then
+        If UBound(TabSave1) > -1 AndAlso Not (TabSave1(0) = Nothing) Then
             ListeTapis1.Items.AddRange(TabSave1)
         End If
-        If UBound(TabSave2) > -1 And Not (TabSave2(0) = Nothing) Then
+        If UBound(TabSave2) > -1 AndAlso Not (TabSave2(0) = Nothing) Then
             ListeTapis2.Items.AddRange(TabSave2)
         End If
-        If UBound(TabSave3) > -1 And Not (TabSave3(0) = Nothing) Then
+        If UBound(TabSave3) > -1 AndAlso Not (TabSave3(0) = Nothing) Then
             ListeTapis3.Items.AddRange(TabSave3)
         End If
 
@@ -503,21 +503,21 @@ Public Class FormRepart3
         ListeTapis3.Refresh()
 
         'RECALCUL DES 3 TAPIS
-        ReDim TabTapis1(0)
-        ' ReDim to one slot and then Preserve means an empty list still leaves one element holding
-        ' Nothing. UBound is therefore 0, never -1, in both the total loops and ButtonOK_Click.
+        ReDim TabTapis1(-1)
+        ' ReDim to no slot and then Preserve means an empty list leaves an empty array. UBound is
+        ' then -1, so the total loops and ButtonOK_Click skip it.
         For i = 0 To ListeTapis1.Items.Count - 1
             ReDim Preserve TabTapis1(i)
             TabTapis1(i) = ListeTapis1.Items(i).ToString
         Next
 
-        ReDim TabTapis2(0)
+        ReDim TabTapis2(-1)
         For i = 0 To ListeTapis2.Items.Count - 1
             ReDim Preserve TabTapis2(i)
             TabTapis2(i) = ListeTapis2.Items(i).ToString
         Next
 
-        ReDim TabTapis3(0)
+        ReDim TabTapis3(-1)
         For i = 0 To ListeTapis3.Items.Count - 1
             ReDim Preserve TabTapis3(i)
             TabTapis3(i) = ListeTapis3.Items(i).ToString
@@ -632,6 +632,8 @@ Public Class FormRepart3
         MyForm2a.ShowDialog()
         'DESTRUCTION DE LA FORM2 EN FERMANT
         MyForm2a.Dispose()
+        Rept3toOpen.Close()
+        Rept3toOpen.Dispose()
     End Sub
 
     Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
