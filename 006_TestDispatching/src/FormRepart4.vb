@@ -73,16 +73,17 @@ Public Class FormRepart4
         'On récupère la valeur du temps du DernierIntervalle dans la ListTapis1, en golden minutes soit 1/20ème de seconde
         strInfoTapisCourant = ListeTapis1.Items(ListeTapis1.SelectedIndex)
         ' The time is the text after ": " (InStr + 2 skips the colon and the space). With no
-        ' colon, InStr gives 0 and reading starts at the second character. CInt rounds halves to
-        ' even and both halves get the same value, so an odd time does not split exactly: 45 gives
-        ' 22 + 22 = 44, and 47 gives 24 + 24 = 48.
-        intCOURANTDeUnIntervalleDuTapis = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strInfoTapisCourant, InStr(strInfoTapisCourant, ":") + 2, Len(strInfoTapisCourant))) / 2)
-        strNOUveauTexteDeLINfodeTapisCOURant = ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis)
+        ' colon, InStr gives 0 and reading starts at the second character. The first half is the
+        ' time divided by two rounded down and the second half the rest, so 45 gives 22 + 23 and
+        ' the total is kept.
+        intCOURANTDeUnIntervalleDuTapis = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strInfoTapisCourant, InStr(strInfoTapisCourant, ":") + 2, Len(strInfoTapisCourant))))
+        strNOUveauTexteDeLINfodeTapisCOURant = ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis \ 2)
         ' The selected entry is replaced in place by the first half.
         ListeTapis1.Items(ListeTapis1.SelectedIndex) = "(1) " & strNOUveauTexteDeLINfodeTapisCOURant
         ' The second half is appended at the end of the list, not next to the first. It is built
-        ' again from the original text, so it matches the first half apart from the prefix.
-        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis))
+        ' again from the original text, so it matches the first half apart from the prefix and,
+        ' for an odd time, one unit.
+        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis - intCOURANTDeUnIntervalleDuTapis \ 2))
         ' This rebuilds TabTapis1 and the heading totals and clears the selection.
         RecalcTapisXint()
     End Sub
@@ -92,12 +93,12 @@ Public Class FormRepart4
         If ListeTapis2.SelectedIndex < 0 Then Exit Sub
         'On récupère la valeur du temps du DernierIntervalle dans la ListTapis2, en golden minutes soit 1/20ème de seconde
         strInfoTapisCourant = ListeTapis2.Items(ListeTapis2.SelectedIndex)
-        ' Same split as mat 1: after ": ", halved with CInt, so odd times gain or lose one unit.
-        intCOURANTDeUnIntervalleDuTapis = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strInfoTapisCourant, InStr(strInfoTapisCourant, ":") + 2, Len(strInfoTapisCourant))) / 2)
-        strNOUveauTexteDeLINfodeTapisCOURant = ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis)
+        ' Same split as mat 1: after ": ", halved, the second half taking any odd unit.
+        intCOURANTDeUnIntervalleDuTapis = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strInfoTapisCourant, InStr(strInfoTapisCourant, ":") + 2, Len(strInfoTapisCourant))))
+        strNOUveauTexteDeLINfodeTapisCOURant = ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis \ 2)
         ListeTapis2.Items(ListeTapis2.SelectedIndex) = "(1) " & strNOUveauTexteDeLINfodeTapisCOURant
         ' The second half goes to the end of ListeTapis2.
-        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis))
+        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis - intCOURANTDeUnIntervalleDuTapis \ 2))
         RecalcTapisXint()
     End Sub
     Private Sub ListeTapis3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListeTapis3.DoubleClick
@@ -106,12 +107,12 @@ Public Class FormRepart4
         If ListeTapis3.SelectedIndex < 0 Then Exit Sub
         'On récupère la valeur du temps du DernierIntervalle dans la ListTapis3, en golden minutes soit 1/20ème de seconde
         strInfoTapisCourant = ListeTapis3.Items(ListeTapis3.SelectedIndex)
-        ' Same split as mat 1: after ": ", halved with CInt, so odd times gain or lose one unit.
-        intCOURANTDeUnIntervalleDuTapis = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strInfoTapisCourant, InStr(strInfoTapisCourant, ":") + 2, Len(strInfoTapisCourant))) / 2)
-        strNOUveauTexteDeLINfodeTapisCOURant = ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis)
+        ' Same split as mat 1: after ": ", halved, the second half taking any odd unit.
+        intCOURANTDeUnIntervalleDuTapis = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strInfoTapisCourant, InStr(strInfoTapisCourant, ":") + 2, Len(strInfoTapisCourant))))
+        strNOUveauTexteDeLINfodeTapisCOURant = ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis \ 2)
         ListeTapis3.Items(ListeTapis3.SelectedIndex) = "(1) " & strNOUveauTexteDeLINfodeTapisCOURant
         ' The second half goes to the end of ListeTapis3.
-        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis))
+        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis - intCOURANTDeUnIntervalleDuTapis \ 2))
         RecalcTapisXint()
     End Sub
     Private Sub ListeTapis4_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListeTapis4.DoubleClick
@@ -120,12 +121,12 @@ Public Class FormRepart4
         If ListeTapis4.SelectedIndex < 0 Then Exit Sub
         'On récupère la valeur du temps du DernierIntervalle dans la ListTapis4, en golden minutes soit 1/20ème de seconde
         strInfoTapisCourant = ListeTapis4.Items(ListeTapis4.SelectedIndex)
-        ' Same split as mat 1: after ": ", halved with CInt, so odd times gain or lose one unit.
-        intCOURANTDeUnIntervalleDuTapis = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strInfoTapisCourant, InStr(strInfoTapisCourant, ":") + 2, Len(strInfoTapisCourant))) / 2)
-        strNOUveauTexteDeLINfodeTapisCOURant = ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis)
+        ' Same split as mat 1: after ": ", halved, the second half taking any odd unit.
+        intCOURANTDeUnIntervalleDuTapis = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strInfoTapisCourant, InStr(strInfoTapisCourant, ":") + 2, Len(strInfoTapisCourant))))
+        strNOUveauTexteDeLINfodeTapisCOURant = ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis \ 2)
         ListeTapis4.Items(ListeTapis4.SelectedIndex) = "(1) " & strNOUveauTexteDeLINfodeTapisCOURant
         ' The second half goes to the end of ListeTapis4.
-        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis))
+        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strInfoTapisCourant, intCOURANTDeUnIntervalleDuTapis - intCOURANTDeUnIntervalleDuTapis \ 2))
         RecalcTapisXint()
     End Sub
     Private Sub ListeTapis1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListeTapis1.MouseUp
@@ -219,7 +220,7 @@ Public Class FormRepart4
                         MyNoDropCursor.Dispose()
                     End If
                     ' Recalcul intertapis tijdens DandD
-                    RecalcTapisXint()
+                    If returnEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -381,7 +382,7 @@ Public Class FormRepart4
                         MyNoDropCursor.Dispose()
                     End If
                     ' Recalcul intertapis tijdens DandD
-                    RecalcTapisXint()
+                    If returnEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -532,7 +533,7 @@ Public Class FormRepart4
                         MyNoDropCursor.Dispose()
                     End If
                     ' Recalcul intertapis tijdens DandD
-                    RecalcTapisXint()
+                    If returnEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -684,7 +685,7 @@ Public Class FormRepart4
                         MyNoDropCursor.Dispose()
                     End If
                     ' Recalcul intertapis tijdens DandD
-                    RecalcTapisXint()
+                    If returnEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -852,16 +853,16 @@ Public Class FormRepart4
         ListeTapis4.Items.Clear()
         ' On réinitialise la Tapis1
         ' Si on est déjà passé 1 fois dans le Form2 lors de cette réunion
-        If UBound(TabSave1) > -1 And TabSave1(0) <> Nothing Then ListeTapis1.Items.AddRange(TabSave1)
+        If UBound(TabSave1) > -1 AndAlso TabSave1(0) <> Nothing Then ListeTapis1.Items.AddRange(TabSave1)
         ' On réinitialise la Tapis2
         ' Si on est déjà passé 1 fois dans le Form2 lors de cette réunion
-        If UBound(TabSave2) > -1 And TabSave2(0) <> Nothing Then ListeTapis2.Items.AddRange(TabSave2)
+        If UBound(TabSave2) > -1 AndAlso TabSave2(0) <> Nothing Then ListeTapis2.Items.AddRange(TabSave2)
         ' On réinitialise la Tapis3
         ' Si on est déjà passé 1 fois dans le Form2 lors de cette réunion
-        If UBound(TabSave3) > -1 And TabSave3(0) <> Nothing Then ListeTapis3.Items.AddRange(TabSave3)
+        If UBound(TabSave3) > -1 AndAlso TabSave3(0) <> Nothing Then ListeTapis3.Items.AddRange(TabSave3)
         ' On réinitialise la Tapis4
         ' Si on est déjà passé 1 fois dans le Form2 lors de cette réunion
-        If UBound(TabSave4) > -1 And TabSave4(0) <> Nothing Then ListeTapis4.Items.AddRange(TabSave4)
+        If UBound(TabSave4) > -1 AndAlso TabSave4(0) <> Nothing Then ListeTapis4.Items.AddRange(TabSave4)
         Label1.Text = strTapx & "1 " & "= " & strTempsTotalDeTab(TabSave1)
         Label2.Text = strTapx & "2 " & "= " & strTempsTotalDeTab(TabSave2)
         Label3.Text = strTapx & "3 " & "= " & strTempsTotalDeTab(TabSave3)
@@ -904,7 +905,7 @@ Public Class FormRepart4
     ''' This rebuilds TabTapis1 to TabTapis4 from the list items, rewrites each heading with its
     ''' total and clears every selection. It is the one place in this form that brings the arrays
     ''' back in step with the lists, so any change to list items must be followed by a call.
-    ''' Headings are rewritten with the fixed digits 1 to 4 after strTapx.
+    ''' Each heading keeps the digit it already shows after strTapx, so a heading swap is kept.
     ''' </summary>
     Private Sub RecalcTapisXint()
         ' Recalcul ints generaux en gdes Minutes apres Drag and Drop
@@ -951,25 +952,25 @@ Public Class FormRepart4
         For intCounter = 0 To UBound(TabTapis1, 1)
             intSommeDeCeTap = intSommeDeCeTap + strRetourneTpsDeTableauChEnIntMinutes(TabTapis1(intCounter))
         Next
-        Label1.Text = strTapx & "1 " & "= " & strTpsShortMinToHm(intSommeDeCeTap)
+        Label1.Text = strTapx & Mid(Label1.Text, InStr(Label1.Text, "=") - 2, 1) & " " & "= " & strTpsShortMinToHm(intSommeDeCeTap)
         ' Recalcul du temps total de tapis 2 (TabTapis2)
         intSommeDeCeTap = 0
         For intCounter = 0 To UBound(TabTapis2, 1)
             intSommeDeCeTap = intSommeDeCeTap + strRetourneTpsDeTableauChEnIntMinutes(TabTapis2(intCounter))
         Next
-        Label2.Text = strTapx & "2 " & "= " & strTpsShortMinToHm(intSommeDeCeTap)
+        Label2.Text = strTapx & Mid(Label2.Text, InStr(Label2.Text, "=") - 2, 1) & " " & "= " & strTpsShortMinToHm(intSommeDeCeTap)
         ' Recalcul du temps total de tapis 3 (TabTapis3)
         intSommeDeCeTap = 0
         For intCounter = 0 To UBound(TabTapis3, 1)
             intSommeDeCeTap = intSommeDeCeTap + strRetourneTpsDeTableauChEnIntMinutes(TabTapis3(intCounter))
         Next
-        Label3.Text = strTapx & "3 " & "= " & strTpsShortMinToHm(intSommeDeCeTap)
+        Label3.Text = strTapx & Mid(Label3.Text, InStr(Label3.Text, "=") - 2, 1) & " " & "= " & strTpsShortMinToHm(intSommeDeCeTap)
         ' Recalcul du temps total de tapis 4 (TabTapis4)
         intSommeDeCeTap = 0
         For intCounter = 0 To UBound(TabTapis4, 1)
             intSommeDeCeTap = intSommeDeCeTap + strRetourneTpsDeTableauChEnIntMinutes(TabTapis4(intCounter))
         Next
-        Label4.Text = strTapx & "4 " & "= " & strTpsShortMinToHm(intSommeDeCeTap)
+        Label4.Text = strTapx & Mid(Label4.Text, InStr(Label4.Text, "=") - 2, 1) & " " & "= " & strTpsShortMinToHm(intSommeDeCeTap)
         ' Déselection des listes de tapis
         ListeTapis1.SelectedIndex = -1
         ListeTapis2.SelectedIndex = -1
@@ -1137,6 +1138,7 @@ Public Class FormRepart4
         ' ShowDialog blocks until the preview closes; only then is the form disposed.
         MyForm.ShowDialog()
         MyForm.Dispose()
+        MyRep.Dispose()
     End Sub
     Private Sub ButtonHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
         Dim MyHelpForm As New FormAide
