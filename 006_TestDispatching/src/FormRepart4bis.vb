@@ -166,9 +166,9 @@ Public Class FormRepart4bis
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
 
-                    ' This runs after every drag, cancelled or not, so the TabTapis arrays and
-                    ' heading totals are resynced with the lists.
-                    RecalcTapisXint()
+                    ' A move has already resynced the TabTapis arrays and heading totals above;
+                    ' any other drag result, cancelled or not, resyncs them here.
+                    If returnEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -271,7 +271,7 @@ Public Class FormRepart4bis
                     End If
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    RecalcTapisXint()
+                    If returnEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -364,7 +364,7 @@ Public Class FormRepart4bis
                     End If
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    RecalcTapisXint()
+                    If returnEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -457,7 +457,7 @@ Public Class FormRepart4bis
                     End If
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    RecalcTapisXint()
+                    If returnEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -575,16 +575,16 @@ Public Class FormRepart4bis
         ListeTapis4.Items.Clear()
         ' VB treats Nothing as "" when comparing Strings, so a first element that is empty or
         ' Nothing leaves the list empty.
-        If UBound(TabSave1) > -1 And TabSave1(0) <> Nothing Then
+        If UBound(TabSave1) > -1 AndAlso TabSave1(0) <> Nothing Then
             ListeTapis1.Items.AddRange(TabSave1)
         End If
-        If UBound(TabSave2) > -1 And TabSave2(0) <> Nothing Then
+        If UBound(TabSave2) > -1 AndAlso TabSave2(0) <> Nothing Then
             ListeTapis2.Items.AddRange(TabSave2)
         End If
-        If UBound(TabSave3) > -1 And TabSave3(0) <> Nothing Then
+        If UBound(TabSave3) > -1 AndAlso TabSave3(0) <> Nothing Then
             ListeTapis3.Items.AddRange(TabSave3)
         End If
-        If UBound(TabSave4) > -1 And TabSave4(0) <> Nothing Then
+        If UBound(TabSave4) > -1 AndAlso TabSave4(0) <> Nothing Then
             ListeTapis4.Items.AddRange(TabSave4)
         End If
         ' These totals are computed straight from the saved arrays.
