@@ -59,22 +59,23 @@ Public Class FormRepart5
         Dim intDemiTps As Integer
         Dim strNouvelle As String
 
-        ' An item must be selected. With none selected, SelectedIndex is -1 and the indexer
-        ' throws.
+        ' An item must be selected. With none selected, SelectedIndex is -1 and nothing is
+        ' split.
+        If ListeTapis1.SelectedIndex < 0 Then Return
         Dim strLigne As String = ListeTapis1.Items(ListeTapis1.SelectedIndex)
 
         ' Reads the time from the text after the first colon, skipping the one character that
-        ' follows it. Assigning the half to an Integer rounds half to even, so the two halves can
-        ' differ from the whole: 45 gives 22 and 22, and 15 gives 8 and 8.
+        ' follows it. Assigning the half to an Integer rounds half to even, so the second half
+        ' takes what remains of the whole: 45 gives 22 and 23, and 15 gives 8 and 7.
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) / 2
 
-        ' Both halves are built from the original line, so they carry the same time.
+        ' Both halves are built from the original line; the second carries the remaining time.
         strNouvelle = ChangeTempsDansStrCH1avecIntTps(strLigne, intDemiTps)
 
         ListeTapis1.Items(ListeTapis1.SelectedIndex) = "(1) " & strNouvelle
 
         ' The second half is appended at the end of the list, not placed next to the first half.
-        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, intDemiTps))
+        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) - intDemiTps))
 
         RecalcTapisXint()
 
@@ -88,6 +89,7 @@ Public Class FormRepart5
         Dim intDemiTps As Integer
         Dim strNouvelle As String
 
+        If ListeTapis2.SelectedIndex < 0 Then Return
         Dim strLigne As String = ListeTapis2.Items(ListeTapis2.SelectedIndex)
 
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) / 2
@@ -96,7 +98,7 @@ Public Class FormRepart5
 
         ListeTapis2.Items(ListeTapis2.SelectedIndex) = "(1) " & strNouvelle
 
-        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, intDemiTps))
+        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) - intDemiTps))
 
         RecalcTapisXint()
 
@@ -109,6 +111,7 @@ Public Class FormRepart5
         Dim intDemiTps As Integer
         Dim strNouvelle As String
 
+        If ListeTapis3.SelectedIndex < 0 Then Return
         Dim strLigne As String = ListeTapis3.Items(ListeTapis3.SelectedIndex)
 
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) / 2
@@ -117,7 +120,7 @@ Public Class FormRepart5
 
         ListeTapis3.Items(ListeTapis3.SelectedIndex) = "(1) " & strNouvelle
 
-        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, intDemiTps))
+        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) - intDemiTps))
 
         RecalcTapisXint()
 
@@ -130,6 +133,7 @@ Public Class FormRepart5
         Dim intDemiTps As Integer
         Dim strNouvelle As String
 
+        If ListeTapis4.SelectedIndex < 0 Then Return
         Dim strLigne As String = ListeTapis4.Items(ListeTapis4.SelectedIndex)
 
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) / 2
@@ -138,7 +142,7 @@ Public Class FormRepart5
 
         ListeTapis4.Items(ListeTapis4.SelectedIndex) = "(1) " & strNouvelle
 
-        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, intDemiTps))
+        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) - intDemiTps))
 
         RecalcTapisXint()
 
@@ -151,6 +155,7 @@ Public Class FormRepart5
         Dim intDemiTps As Integer
         Dim strNouvelle As String
 
+        If ListeTapis5.SelectedIndex < 0 Then Return
         Dim strLigne As String = ListeTapis5.Items(ListeTapis5.SelectedIndex)
 
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) / 2
@@ -159,7 +164,7 @@ Public Class FormRepart5
 
         ListeTapis5.Items(ListeTapis5.SelectedIndex) = "(1) " & strNouvelle
 
-        ListeTapis5.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, intDemiTps))
+        ListeTapis5.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strLigne, strRetourneTpsDeChEnIntMinutes(Mid(strLigne, InStr(strLigne, ":") + 2, Len(strLigne))) - intDemiTps))
 
         RecalcTapisXint()
 
@@ -1037,23 +1042,23 @@ Public Class FormRepart5
         ListeTapis5.Items.Clear()
 
         ' A save that has no elements, or whose first element is empty, leaves that mat empty.
-        If UBound(TabSave1) > -1 And TabSave1(0) <> vbNullString Then
+        If UBound(TabSave1) > -1 AndAlso TabSave1(0) <> vbNullString Then
             ListeTapis1.Items.AddRange(TabSave1)
         End If
 
-        If UBound(TabSave2) > -1 And TabSave2(0) <> vbNullString Then
+        If UBound(TabSave2) > -1 AndAlso TabSave2(0) <> vbNullString Then
             ListeTapis2.Items.AddRange(TabSave2)
         End If
 
-        If UBound(TabSave3) > -1 And TabSave3(0) <> vbNullString Then
+        If UBound(TabSave3) > -1 AndAlso TabSave3(0) <> vbNullString Then
             ListeTapis3.Items.AddRange(TabSave3)
         End If
 
-        If UBound(TabSave4) > -1 And TabSave4(0) <> vbNullString Then
+        If UBound(TabSave4) > -1 AndAlso TabSave4(0) <> vbNullString Then
             ListeTapis4.Items.AddRange(TabSave4)
         End If
 
-        If UBound(TabSave5) > -1 And TabSave5(0) <> vbNullString Then
+        If UBound(TabSave5) > -1 AndAlso TabSave5(0) <> vbNullString Then
             ListeTapis5.Items.AddRange(TabSave5)
         End If
 
@@ -1368,6 +1373,8 @@ Public Class FormRepart5
         Visu.ShowDialog()
 
         Visu.Dispose()
+        monReportdoc.Close()
+        monReportdoc.Dispose()
 
     End Sub
 
