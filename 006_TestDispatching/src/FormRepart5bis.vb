@@ -1172,6 +1172,8 @@ Public Class FormRepart5bis
         ' ShowDialog does not dispose the form on close, hence the explicit Dispose.
         ForAffichP3.ShowDialog()
         ForAffichP3.Dispose()
+        mycrystalreport.Close()
+        mycrystalreport.Dispose()
     End Sub
 
     Private Sub ButtonHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHelp.Click
