@@ -1080,37 +1080,37 @@ Partial Public Class FormRepart6bis
         ListeTapis6.Items.Clear()
 
         'Remet les tapis de départ
-        If UBound(TabSave1) > -1 And TabSave1(0) <> Nothing Then
+        If UBound(TabSave1) > -1 AndAlso TabSave1(0) <> Nothing Then
 
             ListeTapis1.Items.AddRange(TabSave1)
 
         End If
 
-        If UBound(TabSave2) > -1 And TabSave2(0) <> Nothing Then
+        If UBound(TabSave2) > -1 AndAlso TabSave2(0) <> Nothing Then
 
             ListeTapis2.Items.AddRange(TabSave2)
 
         End If
 
-        If UBound(TabSave3) > -1 And TabSave3(0) <> Nothing Then
+        If UBound(TabSave3) > -1 AndAlso TabSave3(0) <> Nothing Then
 
             ListeTapis3.Items.AddRange(TabSave3)
 
         End If
 
-        If UBound(TabSave4) > -1 And TabSave4(0) <> Nothing Then
+        If UBound(TabSave4) > -1 AndAlso TabSave4(0) <> Nothing Then
 
             ListeTapis4.Items.AddRange(TabSave4)
 
         End If
 
-        If UBound(TabSave5) > -1 And TabSave5(0) <> Nothing Then
+        If UBound(TabSave5) > -1 AndAlso TabSave5(0) <> Nothing Then
 
             ListeTapis5.Items.AddRange(TabSave5)
 
         End If
 
-        If UBound(TabSave6) > -1 And TabSave6(0) <> Nothing Then
+        If UBound(TabSave6) > -1 AndAlso TabSave6(0) <> Nothing Then
 
             ListeTapis6.Items.AddRange(TabSave6)
 
@@ -1561,6 +1561,8 @@ Partial Public Class FormRepart6bis
         AffichSueuax.CrystalReportViewer1.ReportSource = RepartM6bis
         AffichSueuax.ShowDialog()
         AffichSueuax.Dispose()
+        RepartM6bis.Close()
+        RepartM6bis.Dispose()
 
     End Sub
 #End Region
