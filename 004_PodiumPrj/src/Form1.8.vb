@@ -70,7 +70,7 @@ Partial Public Class Form1
     Private Function ChpsDuDossier(ByVal Dossier As String) As String()
         Dim Liste As New List(Of String)
         For Each strFICHIER In IO.Directory.GetFiles(Dossier)
-            If System.IO.Path.GetExtension(strFICHIER) = ".chp" AndAlso File.ReadAllLines(strFICHIER).Length > 1901 Then Liste.Add(strFICHIER)
+            If String.Equals(System.IO.Path.GetExtension(strFICHIER), ".chp", StringComparison.OrdinalIgnoreCase) AndAlso File.ReadAllLines(strFICHIER).Length > 1901 Then Liste.Add(strFICHIER)
         Next
         Return Liste.ToArray()
     End Function
