@@ -20,7 +20,7 @@ Public Class Form1
         ' Only files directly in the source folder are copied; subfolders are not visited.
         For Each file As System.IO.FileInfo In source.GetFiles()
             ' The following line of code make copies of only files with the .chp extension (no extension ".chp" = no copy)
-            If My.Computer.FileSystem.GetFileInfo(file.Name).Extension = ".chp" Then
+            If String.Equals(My.Computer.FileSystem.GetFileInfo(file.Name).Extension, ".chp", StringComparison.OrdinalIgnoreCase) Then
                 ' Overwriting lets each pass replace the previous copy.
                 file.CopyTo(System.IO.Path.Combine(destination.FullName, file.Name), True)
             End If
