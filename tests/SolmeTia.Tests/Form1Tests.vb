@@ -96,4 +96,32 @@ Public Class Form1Tests
             Assert.False(f.ProgressBar1.Visible)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Timer_stops_when_the_source_folder_is_gone()
+        Dim src = NewDir(), dst = NewDir()
+        File.WriteAllText(Path.Combine(src, "cat.chp"), "1")
+        Using f As New SolmeTia.Form1
+            Invoke(f, "Form1_Load")
+            SetField(f, "CheminComputer", src)
+            SetField(f, "CheminClé", dst)
+            f.ButGO.Text = "Stop"
+            f.Timer1.Start()
+            Directory.Delete(src, True)
+            Dim tick = f.GetType().GetMethod("MyTimerEvent", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dialogs.Shown.Clear()
+            Dialogs.AnswerDialogs(Sub() tick.Invoke(f, {f.Timer1, EventArgs.Empty}))
+            Assert.False(f.Timer1.Enabled)
+            Assert.Equal("Go!", f.ButGO.Text)
+            Assert.Contains(Dialogs.Shown, Function(t) t.Contains("unable to access"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CopyDirectory_copies_chp_files_whose_extension_is_in_capitals()
+        Dim src = NewDir(), dst = NewDir()
+        File.WriteAllText(Path.Combine(src, "Juniors.CHP"), "1")
+        SolmeTia.Form1.CopyDirectory(src, dst)
+        Assert.True(File.Exists(Path.Combine(dst, "Juniors.CHP")))
+    End Sub
 End Class
