@@ -129,7 +129,8 @@ Public Class Form1Tests
         Using f = Podiums(d, docs)
             Dim liste = File.ReadAllLines(Path.Combine(docs, "PrintPodiumFile.txt"))
             Assert.Contains("1 : A1", liste)
-            Assert.DoesNotContain(liste, Function(l) l.Contains("Juniors") Or l.Contains("Court"))
+            Assert.Contains("1 : A2", liste)
+            Assert.DoesNotContain(liste, Function(l) l.Contains("Court"))
         End Using
     End Sub
 
@@ -236,6 +237,28 @@ Public Class Form1Tests
         Assert.Contains("(Cadets -60kg)", pdf)
         Assert.Contains("MARTIN Luc", File.ReadAllText(Path.Combine(d, "Minimes -46kg.pdf"), Text.Encoding.GetEncoding(28591)))
         Assert.Contains(Dialogs.Shown, Function(s) s.Contains("Cadets -60kg.pdf") And s.Contains("Minimes -46kg.pdf"))
+    End Sub
+
+    ' Each panel and result slot holds its own number: the result read from slot n comes out in the PDF.
+    <Theory>
+    <InlineData("641", 1216)>
+    <InlineData("643", 820)>
+    <InlineData("325", 932)>
+    <InlineData("165", 342)>
+    <InlineData("164", 342)>
+    Public Sub ButtonSortiePDF_puts_each_result_on_the_sheet(typ As String, slot As Integer)
+        Dim d = NewDir()
+        Dim p = Chp(d, "Cat" & typ, typ, Noms(1))
+        Dim L = File.ReadAllLines(p)
+        For i = 266 To 1600 : L(i) = "<" & i & ">" : Next
+        File.WriteAllLines(p, L)
+        Module1.strPathDesChp = d
+        Using f As New Form1
+            Invoke(f, "Form1_Load")
+            AvecDialogues(Sub() Invoke(f, "ButtonSortiePDF_Click"))
+        End Using
+        Dim pdf = File.ReadAllText(Path.Combine(d, "Cat" & typ & ".pdf"), Text.Encoding.GetEncoding(28591))
+        Assert.Contains("<" & slot & ">", pdf)
     End Sub
 
     <Fact>
