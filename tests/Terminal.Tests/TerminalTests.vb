@@ -66,6 +66,29 @@ Public Class TerminalTests
         End Using
     End Sub
 
+    'A call file without "$" or with too few lines is dropped, so the next one still lands; an empty one just created waits for its writer
+    <Fact>
+    Public Sub CallRoom_drops_a_malformed_prp_file_and_goes_on()
+        Dim d = NewDir()
+        Using f As New Terminal.FormMain
+            SetField(f, "DossierMaitre", d)
+            Dim frm = CType(Field(f, "frm"), Terminal.FormFensatia)
+            File.WriteAllLines(Path.Combine(d, "a.prp"), {"Cadets -66kg", "", "DUPONT Jean-Lyon", "MARTIN Paul-Nice", "", "DURAND Luc-Paris", "PETIT Marc-Metz", "", "", ""})
+            Invoke(f, "Timer1_Tick", f, EventArgs.Empty)
+            Assert.False(File.Exists(Path.Combine(d, "a.prp")))
+            File.WriteAllLines(Path.Combine(d, "b.prp"), {"Minimes$1", "", "A B-X"})
+            Invoke(f, "Timer1_Tick", f, EventArgs.Empty)
+            Assert.False(File.Exists(Path.Combine(d, "b.prp")))
+            File.WriteAllText(Path.Combine(d, "c.prp"), "")
+            Invoke(f, "Timer1_Tick", f, EventArgs.Empty)
+            Assert.True(File.Exists(Path.Combine(d, "c.prp")))
+            File.WriteAllLines(Path.Combine(d, "c.prp"), {"Juniors$8", "", "I J-X", "K L-Y", "", "M N-Z", "O P-W", "", "", ""})
+            Invoke(f, "Timer1_Tick", f, EventArgs.Empty)
+            Assert.Equal("Juniors", frm.Lab_Cat_8.Text)
+            Assert.Empty(Directory.GetFiles(d, "*.prp"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Repechage_double_click_moves_the_name_on()
         Using f As New Terminal.Form64RIrep
