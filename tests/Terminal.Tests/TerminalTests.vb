@@ -185,6 +185,21 @@ Public Class TerminalTests
         Assert.Equal("-", t(1501))
     End Sub
 
+    'Alt+F and the network button run the sheet's Load again: the file is still followed once a tick
+    <Fact>
+    Public Sub TABINT16_Load_run_again_follows_the_file_once_a_tick()
+        Dim d = NewDir()
+        Ouvre(NewChp(d, "166", 16))
+        Using f As New Terminal.FormTABINT16
+            f.Show()
+            Invoke(f, "FormTABINT16_Load", f, EventArgs.Empty)
+            Invoke(f, "FormTABINT16_Load", f, EventArgs.Empty)
+            Dim t = CType(f.GetType().GetProperty("Timer1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Timer)
+            Dim champ = If(GetType(Timer).GetField("Tick", BindingFlags.NonPublic Or BindingFlags.Instance), GetType(Timer).GetField("onTimer", BindingFlags.NonPublic Or BindingFlags.Instance))
+            Assert.Equal(1, CType(champ.GetValue(t), EventHandler).GetInvocationList().Length)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Repechage_opens_enabled_goes_back_and_the_sheet_is_written_on_close()
         Dim d = NewDir()
