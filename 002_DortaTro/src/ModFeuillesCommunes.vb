@@ -153,7 +153,7 @@ Module ModFeuillesCommunes
         For k = 1 To NbCombattants
             Dim Pl As Integer = CInt(Val(Mid(strPlace, k, 1)))
             If Pl = 0 Then
-                RenvoieCtrl(84 + k, Frm).Text = "nc"
+                If Trim(RenvoieCtrl(84 + k, Frm).Text) = "" Then RenvoieCtrl(84 + k, Frm).Text = "nc"
             Else
                 RenvoieCtrl(84 + Pl, Frm).Text = SortieDePoule(RenvoieCtrl(k, Frm).Text)
             End If
