@@ -273,6 +273,7 @@ Module ModFeuillesCommunes
             Dim FrmRept As New Form2
             FrmRept.CrystalReportViewer1.ReportSource = Rept
             FrmRept.ShowDialog()
+            FrmRept.Dispose()
             Cursor.Current = Cursors.Default
         End If
         Rept.Dispose()
