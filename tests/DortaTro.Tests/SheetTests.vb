@@ -235,6 +235,98 @@ Public Class SheetTests
         Assert.Equal("C", renvoieIntru("D", "C", "D"))
     End Sub
 
+    ' Plays the bouts given as (winner, loser) through the pool's own bout table (name boxes,
+    ' victory boxes, points boxes); a bout not given stays unplayed.
+    Private Shared Sub JoueBouts(f As Form, Table As String, Noms() As String, Points As String, ParamArray Bouts As Integer()())
+        Dim Tb = CType(f.GetType().GetField(Table, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Integer(,))
+        EffaceCTRLTEXTES(f)
+        For k = 1 To Noms.Length
+            SetBox(f, k, Noms(k - 1))
+        Next
+        For i = 0 To UBound(Tb, 1)
+            For Each b In Bouts
+                For c = 0 To 1
+                    If Tb(i, c) = b(0) And Tb(i, 1 - c) = b(1) Then
+                        SetBox(f, Tb(i, 2 + c), "1") : SetBox(f, Tb(i, 3 - c), "0")
+                        SetBox(f, Tb(i, 4 + c), If(b.Length > 2, "10FI", Points)) : SetBox(f, Tb(i, 5 - c), "0")
+                    End If
+                Next
+            Next
+        Next
+    End Sub
+
+    ' Two level at the top share no place; the one placed last keeps his name in the ranking
+    ' box of his place, though a competitor of that number is unranked.
+    <Fact>
+    Public Sub Unranked_competitors_leave_the_placed_names_in_the_ranking()
+        NewCategory("30", "3")
+        Using f As New Form3
+            JoueBouts(f, "Poule3AvanceText", {"DUPONT", "ESTEVE", "FABRE"}, "10", {2, 1}, {3, 1})
+            Click(f, "LabCalc_Click", "LabCalc")
+            Assert.Equal({"nc", "nc", "DUPONT"}, {Box(f, 85), Box(f, 86), Box(f, 87)})
+        End Using
+        Using f As New Form3spécial
+            JoueBouts(f, "Poule3AvanceText", {"DUPONT", "ESTEVE", "FABRE"}, "10", {2, 1}, {3, 1})
+            Click(f, "LabCalc_Click", "LabCalc")
+            Assert.Equal({"nc", "nc", "DUPONT"}, {Box(f, 85), Box(f, 86), Box(f, 87)})
+        End Using
+        NewCategory("40", "3")
+        Using f As New Form4spécial
+            JoueBouts(f, "Poule4AvanceText", {"DUPONT", "ESTEVE", "FABRE", "GIRARD"}, "10", {2, 1}, {3, 1}, {4, 1}, {2, 3}, {4, 3})
+            Click(f, "LabCalc_Click", "LabCalc")
+            Assert.Equal({"nc", "nc", "FABRE", "DUPONT"}, {Box(f, 85), Box(f, 86), Box(f, 87), Box(f, 88)})
+        End Using
+        NewCategory("50", "3")
+        Using f As New Form5spécial
+            JoueBouts(f, "Poule5AvanceText", {"DUPONT", "ESTEVE", "FABRE", "GIRARD", "HENRI"}, "10", {2, 1}, {3, 1}, {4, 1}, {5, 1}, {2, 3}, {2, 4}, {5, 3}, {5, 4}, {3, 4})
+            Click(f, "LabCalc_Click", "LabCalc")
+            Assert.Equal({"nc", "nc", "FABRE", "GIRARD", "DUPONT"}, {Box(f, 85), Box(f, 86), Box(f, 87), Box(f, 88), Box(f, 89)})
+        End Using
+    End Sub
+
+    ' Level on victories, the one with more full ippons goes first: each full ippon of a
+    ' competitor counts for him.
+    <Fact>
+    Public Sub Full_ippons_of_each_competitor_break_the_tie()
+        NewCategory("40", "3")
+        Using f As New Form4spécial
+            ' ESTEVE wins two bouts by full ippon, GIRARD one; their own bout is not played.
+            JoueBouts(f, "Poule4AvanceText", {"DUPONT", "ESTEVE", "FABRE", "GIRARD"}, "10", {2, 1, 0}, {2, 3, 0}, {4, 3, 0}, {4, 1}, {3, 1})
+            Click(f, "LabCalc_Click", "LabCalc")
+            Assert.Equal({"ESTEVE", "GIRARD", "FABRE", "DUPONT"}, {Box(f, 85), Box(f, 86), Box(f, 87), Box(f, 88)})
+        End Using
+    End Sub
+
+    ' 2x3, ranking of the third pool: a podium box holding a name with "FI" counts as no
+    ' full ippon of the competitor beside it, so the two level stay level.
+    <Fact>
+    Public Sub Full_ippons_of_the_2x3_pool_count_only_the_result_boxes()
+        NewCategory("62", "3")
+        Using f As New Form2x3
+            EffaceCTRLTEXTES(f)
+            SetBox(f, 1, "IBERT") : SetBox(f, 2, "JOLY") : SetBox(f, 3, "KLEIN")
+            ' JOLY and KLEIN beat IBERT; their own bout is not played.
+            SetBox(f, 12, "1") : SetBox(f, 7, "0") : SetBox(f, 42, "10") : SetBox(f, 37, "0")
+            SetBox(f, 17, "1") : SetBox(f, 8, "0") : SetBox(f, 47, "10") : SetBox(f, 38, "0")
+            SetBox(f, 44, "FIORI")
+            Click(f, "LabCalc_Click", "LabCalc")
+            Click(f, "LabCalc_Click", "LabCalc")
+            Assert.Equal({"3", "1", "1"}, {Box(f, 79), Box(f, 80), Box(f, 81)})
+        End Using
+    End Sub
+
+    ' Printing the pools one by one passes a pool of no known size and leaves print mode.
+    <Fact>
+    Public Sub Printing_pools_one_by_one_ends_print_mode_on_an_unknown_pool()
+        NewCategory("", "3")
+        For Each f As Form In {New Form2Poules, New Form2PoulesBIS}
+            Using f
+                f.GetType().GetMethod("ImpMultiPoules", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty, "0", "1"})
+                Assert.False(boolImpMultiPoules)
+            End Using
+        Next
+    End Sub
+
     ' F9: the magnifier copies the screen around the pointer; in a corner of the screen
     ' the area stays inside it, so the picture shows the screen rather than staying blank.
     <Fact>
