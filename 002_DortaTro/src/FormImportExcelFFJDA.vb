@@ -21,6 +21,7 @@ Public Class FormImportExcelFFJDA
             Exit Sub
         End If
         Dim tb As String()
+        Dim boolOuvert As Boolean = False
 
         ' ****************************************************
         'Lire les tables dans XlConnect : onglets de la base
@@ -32,6 +33,7 @@ Public Class FormImportExcelFFJDA
             Else
                 XlConnect.Open("provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & Path_dossier_source & ";" & "Extended Properties=Excel 8.0;")
             End If
+            boolOuvert = True
 
             Dim compteur As Integer = -1
             Dim cat1 As New ADOX.Catalog
@@ -53,7 +55,7 @@ Public Class FormImportExcelFFJDA
         ' tb stays Nothing when the open failed or no table name matched, which leaves the list
         ' empty.
         ListBox1.DataSource = tb
-        XlConnect.Close()
+        If boolOuvert Then XlConnect.Close()
     End Sub
 
     Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
@@ -364,9 +366,9 @@ Public Class FormImportExcelFFJDA
 
                     zero = Mid(InFormat, 1, 1)
                     If zero = "-" OrElse zero = "+" Then
-                        Catego = Trim(ds.Tables(0).Rows(j)(ColumnSexeNumber).ToString) & InFormat
+                        Catego = If(SexePresentOK, Trim(ds.Tables(0).Rows(j)(ColumnSexeNumber).ToString), "") & InFormat
                     ElseIf zero = "0" OrElse zero = "1" OrElse zero = "2" OrElse zero = "3" OrElse zero = "4" OrElse zero = "5" OrElse zero = "6" OrElse zero = "7" OrElse zero = "8" OrElse zero = "9" Then
-                        Catego = Trim(ds.Tables(0).Rows(j)(ColumnSexeNumber).ToString) & "+" & InFormat
+                        Catego = If(SexePresentOK, Trim(ds.Tables(0).Rows(j)(ColumnSexeNumber).ToString), "") & "+" & InFormat
                     ElseIf zero = "M" OrElse zero = "F" OrElse zero = "W" OrElse zero = "D" Then
                         Catego = InFormat
                     End If
