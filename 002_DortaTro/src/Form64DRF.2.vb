@@ -717,12 +717,17 @@ Partial Public Class Form64DRF
                 Cur = Tmp1
             End If
             '---correction
-            TextBox193.Text = Tmp3
-            ' The column 2 name goes to the upper box and the other competitor to the lower one.
-            TextBox194.Text = Cur
-            ' The "4-" label is set only once this bout has a result; otherwise it keeps whatever
-            ' text it already had.
-            Labelc3d.Text = "4-"
+            ' A draw keeps both boxes as they are and the label "3-", as the bout itself does.
+            If Tmp3 = "Hikiwake" Then
+                Labelc3d.Text = "3-"
+            Else
+                TextBox193.Text = Tmp3
+                ' The column 2 name goes to the upper box and the other competitor to the lower one.
+                TextBox194.Text = Cur
+                ' The "4-" label is set only once this bout has a result; otherwise it keeps whatever
+                ' text it already had.
+                Labelc3d.Text = "4-"
+            End If
 
         End If
         '''''''''''''''AFFICHE 6EME DU TABLEAU FINAL S'IL A ETE COMPLETE (FINALE.6eme.deuxième
@@ -740,9 +745,13 @@ Partial Public Class Form64DRF
                 Cur = Tmp1
             End If
             '---correction
-            TextBox195.Text = Tmp3
-            TextBox196.Text = Cur
-            Labelc5d.Text = "6-"
+            If Tmp3 = "Hikiwake" Then
+                Labelc5d.Text = "5-"
+            Else
+                TextBox195.Text = Tmp3
+                TextBox196.Text = Cur
+                Labelc5d.Text = "6-"
+            End If
 
         End If
         ' Height is an Integer, so the Double from / 2 is rounded to even under Option Strict Off:
