@@ -521,9 +521,14 @@ Partial Public Class Form64SRF
                 Case cv2a
                     csd = cv1a
             End Select
-            TextBox193.Text = cv3a
-            TextBox194.Text = csd
-            Labelc3d.Text = "4-"
+            ' A draw keeps both boxes as they are and the label "3-", as the bout itself does.
+            If cv3a = "Hikiwake" Then
+                Labelc3d.Text = "3-"
+            Else
+                TextBox193.Text = cv3a
+                TextBox194.Text = csd
+                Labelc3d.Text = "4-"
+            End If
         End If
 
         If Trim(Tab64SRFresults(36 + 36, 0)) <> "" Then
@@ -540,9 +545,13 @@ Partial Public Class Form64SRF
                 Case cv2a
                     csd = cv1a
             End Select
-            TextBox195.Text = cv3a
-            TextBox196.Text = csd
-            Labelc5d.Text = "6-"
+            If cv3a = "Hikiwake" Then
+                Labelc5d.Text = "5-"
+            Else
+                TextBox195.Text = cv3a
+                TextBox196.Text = csd
+                Labelc5d.Text = "6-"
+            End If
         End If
 
         '----------------------
