@@ -434,7 +434,12 @@ Partial Public Class Form64RI
                 Case Ri1 : TextGagnant = Ri2
                 Case Ri2 : TextGagnant = Ri1
             End Select
-            TextBox193.Text = Ri3 : TextBox194.Text = TextGagnant : Labelc3d.Text = "4-"
+            ' A draw keeps both boxes as they are and the mark "3-", as the bout itself does.
+            If Ri3 = "Hikiwake" Then
+                Labelc3d.Text = "3-"
+            Else
+                TextBox193.Text = Ri3 : TextBox194.Text = TextGagnant : Labelc3d.Text = "4-"
+            End If
         End If
         ' Communes 1/3 sans ou avec repêchage
         If Trim(Tab64RIresults(124, 0)) <> "" Then
@@ -446,7 +451,11 @@ Partial Public Class Form64RI
                 Case Ri2 : TextGagnant = Ri1
                 Case Else : TextGagnant = ""
             End Select
-            TextBox195.Text = Ri3 : TextBox196.Text = TextGagnant : Labelc5d.Text = "6-"
+            If Ri3 = "Hikiwake" Then
+                Labelc5d.Text = "5-"
+            Else
+                TextBox195.Text = Ri3 : TextBox196.Text = TextGagnant : Labelc5d.Text = "6-"
+            End If
         End If
 
         Pict_loupe.Width = PictPrintIcon.Image.Width
