@@ -5,8 +5,8 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class Form64RI
     Inherits System.Windows.Forms.Form
     Private Sub Pict_loupe_Click(sender As Object, e As EventArgs) Handles Pict_loupe.Click
-        ' Testing the backing field does not create the default FormLoupe instance.
-        If My.Forms.m_FormLoupe Is Nothing Then
+        ' The magnifier variable is tested, not the default FormLoupe instance.
+        If ModInit.frmloupe Is Nothing OrElse ModInit.frmloupe.IsDisposed Then
             ModInit.frmloupe = New FormLoupe
             ModInit.frmloupe.ShowDialog()
             ' ShowDialog blocks until closed, and closing a modal form does not dispose it.
