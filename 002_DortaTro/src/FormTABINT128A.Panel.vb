@@ -305,7 +305,7 @@ Partial Public Class FormTABINT128A
             Case Keys.Escape
                 ButtonTABPRINCIPAL_Click(sender, e)
             Case Keys.F9
-                If FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
