@@ -408,7 +408,7 @@ Partial Public Class Form64SRF
                 ' same way as any other close.
                 Me.Close()
             Case Windows.Forms.Keys.F9
-                If FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
@@ -433,7 +433,7 @@ Partial Public Class Form64SRF
     End Sub
 
     Private Sub Pict_loupe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pict_loupe.Click
-        If FormLoupe Is Nothing Then
+        If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
             frmloupe = New FormLoupe
             frmloupe.ShowDialog()
             frmloupe.Dispose()
