@@ -34,7 +34,7 @@ Partial Public Class FormTABINT64
                 Me.Close()
             Case Else
                 If e.KeyCode = Keys.F9 Then
-                    If FormLoupe Is Nothing Then
+                    If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                         frmloupe = New FormLoupe
                         frmloupe.ShowDialog()
                         frmloupe.Dispose()
