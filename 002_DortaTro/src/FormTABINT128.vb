@@ -21,7 +21,7 @@ Public Class FormTABINT128
             Case Keys.Escape
                 Close()
             Case Keys.F9
-                If FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
