@@ -242,7 +242,7 @@ Module ModFeuillesCommunes
             Case Keys.Escape
                 Frm.Close()
             Case Keys.F9
-                If My.Forms.m_FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
