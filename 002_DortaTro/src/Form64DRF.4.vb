@@ -380,7 +380,7 @@ Partial Public Class Form64DRF
             Case Keys.F9 ' loupe
                 ' ShowDialog blocks until the magnifier closes, so Dispose runs only after that.
                 ' If it is already open, F9 closes it instead.
-                If My.Forms.FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
@@ -414,7 +414,7 @@ Partial Public Class Form64DRF
     Private Sub Pict_loupe_Click(sender As Object, e As System.EventArgs) Handles Pict_loupe.Click
 
         ' Same toggle as F9.
-        If My.Forms.FormLoupe Is Nothing Then
+        If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
             frmloupe = New FormLoupe
             frmloupe.ShowDialog()
             frmloupe.Dispose()
