@@ -709,7 +709,7 @@ Public Class Form8DR
 
         Select Case e.KeyCode
             Case Keys.F9 'Loupe pour grand résolution
-                If FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe()
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
