@@ -261,7 +261,7 @@ Public Class Form8Poules
          Case Keys.Escape
             Me.Close()
          Case Keys.F9
-            If FormLoupe Is Nothing Then
+            If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                frmloupe = New FormLoupe()
                frmloupe.ShowDialog()
                frmloupe.Dispose()
