@@ -139,4 +139,97 @@ Public Class SheetFaultTests
             Assert.Equal(Perdant, gTab(462))
         End Using
     End Sub
+
+    ' 7: on the full repechage sheet, bout 125 (5th place) is kept under its own number, and
+    ' bout 81's result stays as it was.
+    <Fact>
+    Public Sub Bout_125_of_Form64RI_is_kept_under_its_own_number()
+        boolJudoNouvRegle = True : Scoreboard_Judo_Clavier = True
+        Using f = Catégorie(64, "641"), s As New Form64RI
+            s.Show()
+            Dim Rep = CType(s.GetType().GetField("frmRep", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(s), Form)
+            Rep.Controls.Find("TextBox66", True)(0).Text = "ROUGE"
+            Rep.Controls.Find("TextBox71", True)(0).Text = "BLANC"
+            Dim Avant = Tab64RIresults(80, 2)
+            Dim t = Tableau(FormMatchJUDO1024.Rouge)
+            t.Start()
+            Invoke(s, "Label125m_Click", "Label125m")
+            t.Stop()
+            Assert.Equal({"ROUGE", "BLANC", "ROUGE"}, {Tab64RIresults(124, 0), Tab64RIresults(124, 1), Tab64RIresults(124, 2)})
+            Assert.Equal(Avant, Tab64RIresults(80, 2))
+        End Using
+    End Sub
+
+    ' 8: F9 on the full repechage sheet opens the magnifier, also once its default instance
+    ' exists and after the magnifier picture has been used.
+    <Fact>
+    Public Sub F9_opens_the_magnifier_of_Form64RI()
+        Dim Loupes = 0
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each m In Application.OpenForms.OfType(Of FormLoupe)().Where(Function(l) l.Visible).ToList()
+                                   Loupes += 1
+                                   m.Close()
+                               Next
+                           End Sub
+        frmloupe = Nothing
+        Dim Défaut = DortaTro.My.MyProject.Forms.FormLoupe
+        t.Start()
+        Try
+            Using s As New Form64RI
+                Dim F9 = s.GetType().GetMethod("Form64RI_KeyUp", BindingFlags.NonPublic Or BindingFlags.Instance)
+                F9.Invoke(s, {s, New KeyEventArgs(Keys.F9)})
+                Invoke(s, "Pict_loupe_Click", "Pict_loupe")
+                F9.Invoke(s, {s, New KeyEventArgs(Keys.F9)})
+            End Using
+        Finally
+            t.Stop()
+            DortaTro.My.MyProject.Forms.FormLoupe = Nothing
+        End Try
+        Assert.Equal(3, Loupes)
+    End Sub
+
+    ' 9: a drawn placement bout leaves both its names and the shared place ("3-", "5-") when
+    ' the sheet is opened again: on the 8 sheet and on the double repechage sheet.
+    <Fact>
+    Public Sub A_drawn_placement_bout_keeps_its_names_when_the_sheet_opens_again()
+        Using f = Catégorie(8, "84")
+            For Each r In {11, 12}
+                gTab(298 + 2 * (r - 11)) = "ROUGE" & r : gTab(299 + 2 * (r - 11)) = "BLANC" & r
+                gTab(801 + 4 * r) = "ROUGE" & r : gTab(802 + 4 * r) = "BLANC" & r : gTab(803 + 4 * r) = "Hikiwake"
+            Next
+            Using s As New Form8DR
+                Invoke(s, "Form8DR_Load")
+                Assert.Equal({"ROUGE11", "BLANC11", "3-", "ROUGE12", "BLANC12", "5-"}, {Box(s, 33), Box(s, 34), s.Labelc3d.Text, Box(s, 35), Box(s, 36), s.Labelc5d.Text})
+            End Using
+        End Using
+        Using f = Catégorie(33, "643")
+            gTab(801 + 4 * 79) = "A" : gTab(802 + 4 * 79) = "B" : gTab(803 + 4 * 79) = "A"
+            gTab(460) = "ROUGE" : gTab(461) = "BLANC"
+            gTab(801 + 4 * 80) = "ROUGE" : gTab(802 + 4 * 80) = "BLANC" : gTab(803 + 4 * 80) = "Hikiwake"
+            Using s As New Form64DRF
+                Invoke(s, "Form64DRF_Load")
+                Assert.Equal({"A", "B", "ROUGE", "BLANC", "5-"}, {Box(s, 193), Box(s, 194), Box(s, 195), Box(s, 196), s.Labelc5d.Text})
+            End Using
+        End Using
+    End Sub
+
+    ' 10: the batch FFJDA import: a cancelled file choice leaves the sheet list empty, and a sheet
+    ' with no sex column keys its categories by the weight alone.
+    <Fact>
+    Public Sub FFJDA_batch_import_without_a_file_or_a_sex_column()
+        SetLang(1)
+        NamF = "cancel"
+        Using f As New FormImportExelFFJDALOT
+            Invoke(f, "FormImportExelLOT_Load")
+            Assert.Equal(0, f.ListBox1.Items.Count)
+        End Using
+        NamF = OutputTests.Classeur("Liste FFJDA", {"Nom", "Prénom", "Catégorie", "Club"}, {"CONTI", "Luca", "-60", "JC Nice"},
+                                    {"DIAZ", "Ana", "-52", "JC Pau"}, {"AUBERT", "Jean", "-60", "JC Lyon"})
+        Using f As New FormImportExelFFJDALOT
+            Invoke(f, "FormImportExelLOT_Load")
+            f.GetType().GetMethod("MetCatégoriesDansListBox1_bis", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+            Assert.Equal({"-52 Nb= 1", "-60 Nb= 2"}, f.CheckedListBox1.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
+        End Using
+    End Sub
 End Class
