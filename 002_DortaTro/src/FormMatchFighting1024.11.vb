@@ -70,6 +70,7 @@ Partial Public Class FormMatchFighting1024
                     ctlImmobBIP.Dispose()
                     LabIppon2PTSBLUEPart3.Text = IncrémentationSansContrôleBouton(LabIppon2PTSBLUEPart3.Text)
                     LabPTSBLUE.Text = IncrémentationSansContrôleBouton(LabPTSBLUE.Text)
+                    LabPTSBLUE.Text = IncrémentationSansContrôleBouton(LabPTSBLUE.Text)
                     ContrôlePoints()
             End Select
             EffaceChronoImmobRouge()
