@@ -179,9 +179,8 @@ Partial Public Class FormMatchFightingBIS
         ' written below.
         ligneinGtab = Split(chTicketTestRetB, "$")
 
-        ' Takes the three characters that end one before the last one. With a length of 20, that
-        ' is characters 17 to 19.
-        ligneinGtab(7) = Mid(chTicketTestRetB, Len(chTicketTestRetB) - 3, 3)
+        ' The duration is the time elapsed on the main chrono, e.g. "253" for 2:53.
+        ligneinGtab(7) = str_MSS_TempsEcoulé()
 
         ligneinGtab(11) = LabResult.Text
         ' Field 4 falls back first to the name of the file in gTab(1), then to NomCat, and only
