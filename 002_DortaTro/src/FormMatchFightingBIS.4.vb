@@ -92,6 +92,7 @@ Partial Public Class FormMatchFightingBIS
         ' Each timer ticks once per second and starts disabled. The matching Stoppé flag is set to
         ' True so that it agrees with the disabled timer.
         AddHandler MainTimer.Elapsed, New ElapsedEventHandler(AddressOf OnTimedEventMain)
+        MainTimer.SynchronizingObject = Me
         MainTimer.Interval = 1000
         MainTimer.Enabled = False
 
@@ -100,6 +101,7 @@ Partial Public Class FormMatchFightingBIS
         LabChronoImmobRED.Text = "00"
 
         AddHandler ImmobRougeTimer.Elapsed, New ElapsedEventHandler(AddressOf OnTimedEventRouge)
+        ImmobRougeTimer.SynchronizingObject = Me
         ImmobRougeTimer.Interval = 1000
         ImmobRougeTimer.Enabled = False
 
@@ -108,6 +110,7 @@ Partial Public Class FormMatchFightingBIS
         LabChronoImmobBLUE.Text = "00"
 
         AddHandler ImmobBlueTimer.Elapsed, New ElapsedEventHandler(AddressOf OnTimedEventBlue)
+        ImmobBlueTimer.SynchronizingObject = Me
         ImmobBlueTimer.Interval = 1000
         ImmobBlueTimer.Enabled = False
 
@@ -116,6 +119,7 @@ Partial Public Class FormMatchFightingBIS
         LabChronoMedBLUE.Text = chTempsMEDICAL
 
         AddHandler MedicBlueTimer.Elapsed, New ElapsedEventHandler(AddressOf OnTimedEventMedicBlue)
+        MedicBlueTimer.SynchronizingObject = Me
         MedicBlueTimer.Interval = 1000
         MedicBlueTimer.Enabled = False
 
@@ -124,12 +128,14 @@ Partial Public Class FormMatchFightingBIS
         LabChronoMedRED.Text = chTempsMEDICAL
 
         AddHandler MedicRedTimer.Elapsed, New ElapsedEventHandler(AddressOf OnTimedEventMedicRed)
+        MedicRedTimer.SynchronizingObject = Me
         MedicRedTimer.Interval = 1000
         MedicRedTimer.Enabled = False
 
         AddHandler TexteDéfileTexteFinales.Elapsed, New ElapsedEventHandler(AddressOf OnTexteDéfileTexteFinales)
         ' The finals banner scrolls on a 500 ms tick. It is only enabled when AfficheFinale has
         ' text.
+        TexteDéfileTexteFinales.SynchronizingObject = Me
         TexteDéfileTexteFinales.Interval = 500
         TexteDéfileTexteFinales.Enabled = False
 
