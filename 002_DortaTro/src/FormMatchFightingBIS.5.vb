@@ -774,7 +774,7 @@ Partial Public Class FormMatchFightingBIS
         LabChronoMedRED.Text = intSStoMSSch(FightTempsMédical)
 
 
-        LabChronoMedBLUE.ForeColor = coulChronoRougeStoppé
+        LabChronoMedBLUE.ForeColor = coulChronoBleuStoppé
         LabChronoMedBLUE.BackColor = coulChronoBleuStoppé
 
         LabChronoMedBLUE.Text = intSStoMSSch(FightTempsMédical)
