@@ -457,7 +457,6 @@ Partial Public Class FormMatchFighting1024
     End Sub
 
     Private Sub EffaceTIMEonMain()
-        LabChronoMAIN.Text = ImmobIp
         LabChronoMAIN.BackColor = System.Drawing.Color.Black
         LabChronoMAIN.ForeColor = System.Drawing.SystemColors.Control
     End Sub
