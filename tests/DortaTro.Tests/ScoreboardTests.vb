@@ -240,4 +240,35 @@ Public Class ScoreboardTests
         b_Equipe = False
     End Sub
 
+    ' The ticket keeps the time the main chrono ran as the bout's duration ("105" for 1:05).
+    <Fact>
+    Public Sub FightingTicketKeepsTheBoutDuration()
+        For Each Num As String In {"15", "16"}
+            NouveauBout(Num)
+            FightTempsCombat = 180 : FightTempsMédical = 120 : b_Equipe = False
+            Dim F As Form = If(Num = "15", CType(New FormMatchFighting1024, Form), New FormMatchFightingBIS)
+            F.Show()
+            F.Controls.Find("LabChronoMAIN", True)(0).Text = "1:55"
+            F.Close()
+            Dim Ligne As String = gTab(1600 + CInt(Num))
+            Assert.Equal("105", Split(Ligne.Substring(Ligne.IndexOf("Fighting$")), "$")(7))
+        Next
+    End Sub
+
+    ' A second click on the result closes the ticket that the first click showed, on both boards.
+    <Fact>
+    Public Sub FightingSecondResultClickClosesTheShownTicket()
+        NouveauBout("17")
+        FightTempsCombat = 180 : FightTempsMédical = 120 : b_Equipe = False
+        For Each F As Form In {New FormMatchFighting1024, New FormMatchFightingBIS}
+            F.Show()
+            Clic(F, "LabResult")
+            Dim Montré As FormTicketFight = FrmTicket
+            Assert.True(Montré.Visible)
+            Clic(F, "LabResult")
+            Assert.True(Montré.IsDisposed)
+            F.Close()
+        Next
+    End Sub
+
 End Class
