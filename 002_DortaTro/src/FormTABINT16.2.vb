@@ -167,10 +167,11 @@ Partial Public Class FormTABINT16
                 LanceMatchRINo(i, Me, Me, TABINT16AvanceText)
             End If
         Next
-        ' Rows 1, 3, ... 15 of the results table take the two names of each first-round pair.
+        ' Rows 0 to 7 of the results table (bouts 1 to 8) take the two names of each first-round
+        ' pair.
         For j = 1 To 16 Step 2
-            TABINT16Rresults(j, 0) = RenvoieCtrlTEXT(j, Me).Text
-            TABINT16Rresults(j, 1) = RenvoieCtrlTEXT(j + 1, Me).Text
+            TABINT16Rresults((j - 1) \ 2, 0) = RenvoieCtrlTEXT(j, Me).Text
+            TABINT16Rresults((j - 1) \ 2, 1) = RenvoieCtrlTEXT(j + 1, Me).Text
         Next
         '''' MET LE BOUTON IMPR A DROITE ET LE BOUTON RESEAU
 
