@@ -140,8 +140,8 @@ Partial Public Class FormTABINT64
         Next
         '***********************************************************
         For NoM = 1 To 64 Step 2
-            TABINT64Rresults(NoM, 0) = ModInit.RenvoieCtrlTEXT(NoM, Me).Text
-            TABINT64Rresults(NoM, 1) = ModInit.RenvoieCtrlTEXT(NoM + 1, Me).Text
+            TABINT64Rresults((NoM - 1) \ 2, 0) = ModInit.RenvoieCtrlTEXT(NoM, Me).Text
+            TABINT64Rresults((NoM - 1) \ 2, 1) = ModInit.RenvoieCtrlTEXT(NoM + 1, Me).Text
         Next
         '   ------------------------------------------------------------------------
         'v2.7.4 du 28092009 *********************Ajustement selon TextBox288.Left disponible
