@@ -201,10 +201,10 @@ Partial Public Class FormTABINT128A
         Next i
 
         ' This runs after the placeholder fill, so an empty slot is stored as the dash string. The
-        ' pair i, i + 1 goes in row i.
+        ' pair i, i + 1 is bout (i + 1) / 2 and goes in its row (i - 1) / 2.
         For i = 1 To 64 Step 2
-            TABINT128Rresults(i, 0) = RenvoieCtrlTEXT(i, Me).Text
-            TABINT128Rresults(i, 1) = RenvoieCtrlTEXT(i + 1, Me).Text
+            TABINT128Rresults((i - 1) \ 2, 0) = RenvoieCtrlTEXT(i, Me).Text
+            TABINT128Rresults((i - 1) \ 2, 1) = RenvoieCtrlTEXT(i + 1, Me).Text
         Next i
 
         w = TextBox288.Left + TextBox288.Width
