@@ -65,10 +65,10 @@ Partial Public Class FormTABINT128B
         Next nbre
 
         For nbre = 1 To 64 Step 2
-            ' Pairs go to rows 65, 67 ... 127, one pair per row. Slot 1 goes to column 0 and slot
-            ' 2 to column 1. Even rows in that range are not written here.
-            TABINT128Rresults(nbre + 64, 0) = RenvoieCtrlTEXT(nbre, Me).Text
-            TABINT128Rresults(nbre + 64, 1) = RenvoieCtrlTEXT(nbre + 1, Me).Text
+            ' Pairs are bouts 33 to 64 and go to their rows 32 to 63, one pair per row. Slot 1
+            ' goes to column 0 and slot 2 to column 1.
+            TABINT128Rresults(32 + (nbre - 1) \ 2, 0) = RenvoieCtrlTEXT(nbre, Me).Text
+            TABINT128Rresults(32 + (nbre - 1) \ 2, 1) = RenvoieCtrlTEXT(nbre + 1, Me).Text
         Next nbre
 
         cnt = TextBox288.Left + TextBox288.Width
