@@ -52,4 +52,73 @@ Public Class JudoBoardTests
         F.Close()
     End Sub
 
+    Private Shared Function Privé(ByVal F As Object, ByVal Nom As String) As Object
+        Dim T As Type = F.GetType()
+        Dim Fl = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+        Dim Champ = T.GetField("_" & Nom, Fl)
+        If Champ IsNot Nothing Then Return Champ.GetValue(F)
+        Return T.GetProperty(Nom, Fl).GetValue(F)
+    End Function
+
+    Private Shared Sub Appelle(ByVal F As Object, ByVal Nom As String, ParamArray Args() As Object)
+        F.GetType().GetMethod(Nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(F, Args)
+    End Sub
+
+    Private Function NouveauBoardNewaza() As FormMatchNewaza1024
+        SetLang(2)
+        Array.Clear(gTab, 0, gTab.Length)
+        NomduRouge = "ROUGE-FRA" : NomDuBlanc = "BLEU-BEL" : NumMatch = "8"
+        TypTabDePoules = False : MatchAnnulé = False : AfficheFinale = ""
+        NewazaTpsCombat = 360 : NewazaTpsMédic = 120 : b_Equipe = False : b_Equipe_NW = False
+        Dim F As New FormMatchNewaza1024
+        F.Show()
+        Return F
+    End Function
+
+    ' Ne-waza: the main clock started again once it shows zero stops at zero and ends the bout.
+    <Fact>
+    Public Sub NewazaClockStartedAtZeroStopsAtZero()
+        Dim F As FormMatchNewaza1024 = NouveauBoardNewaza()
+        Dim Chrono As Label = CType(Privé(F, "LabChronoMAIN"), Label)
+        Dim Minuteur As Timer = CType(Privé(F, "TimerMain"), Timer)
+        Chrono.Text = intSStoMSSch(0)
+        Minuteur.Enabled = True
+        Appelle(F, "TimerMain_Tick", Nothing, EventArgs.Empty)
+        Assert.Equal(intSStoMSSch(0), Chrono.Text)
+        Assert.False(Minuteur.Enabled)
+        F.Close()
+    End Sub
+
+    ' Ne-waza: a clear with only a shido on the board takes the shido away.
+    <Fact>
+    Public Sub NewazaClearTakesShidosAway()
+        Dim F As FormMatchNewaza1024 = NouveauBoardNewaza()
+        Dim Panneau As Label = CType(Privé(F, "LabShidoBluePanel"), Label)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Panneau, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)})
+        Assert.Equal("1", Panneau.Text)
+        Appelle(F, "SauveAvantClear")
+        Assert.Equal("Shido", Panneau.Text)
+        F.Close()
+    End Sub
+
+    ' Judo options reopened and confirmed keep the stored hold-down times: custom ones, and the
+    ' 20/10/15 preset.
+    <Theory>
+    <InlineData(25, 10, 15)>
+    <InlineData(20, 10, 15)>
+    Public Sub JudoOptionsKeepStoredHoldDownTimes(ByVal IP As Integer, ByVal WA As Integer, ByVal YK As Integer)
+        SetLang(1)
+        Microsoft.Win32.Registry.SetValue(MonRegistre, "JudoTpsImmobIP", CStr(IP))
+        Microsoft.Win32.Registry.SetValue(MonRegistre, "JudoTpsImmobWA", CStr(WA))
+        Microsoft.Win32.Registry.SetValue(MonRegistre, "JudoRule2013", "N")
+        JudoTempsImmobYK = YK : TpsAD = 0
+        Using D As New FormOptionsJUDO
+            D.Show()
+            Appelle(D, "ButtonOK_Click", D, EventArgs.Empty)
+        End Using
+        Assert.Equal({IP, WA, YK}, {JudoTempsImmobIP, JudoTempsImmobWA, JudoTempsImmobYK})
+        Assert.Equal(Tps25AD, TpsAD)
+        Assert.Equal(CStr(YK), Microsoft.Win32.Registry.GetValue(MonRegistre, "JudoTpsImmobYK", ""))
+    End Sub
+
 End Class
