@@ -164,7 +164,7 @@ Public Class FormTriTabPoules2
         Dim tabText2() As String
 
         leText = CType(sender, Object).text
-        CType(sender, Object).backcolor = Color.Aqua
+        If Trim(leText) <> "" Then CType(sender, Object).backcolor = Color.Aqua
         tabText1 = Split(CType(sender, Object).text, "-")
         For i = 1 To TailleTab
             CtrlTEXT = ModInit.RenvoieCtrlTEXT(i, Me)
