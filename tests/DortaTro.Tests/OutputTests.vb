@@ -339,4 +339,63 @@ Public Class OutputTests
             Assert.Equal(TabLangCur(312), f.Label1.Text)
         End Using
     End Sub
+    ' The champion area of the finished 16 sheet (code 165) shows each of its fields once:
+    ' CHP(342) goes to its own box.
+    <Fact>
+    Public Sub Finished_16_sheet_shows_every_field_of_its_champion_area()
+        SetLang(eLang.En)
+        Dim Noms16 = Noms8.Concat(Noms8.Select(Function(n) "B" & n)).ToArray()
+        Dim Fich = Chp(NewDir(), "M-73", "165", Noms16)
+        Dim Tb = File.ReadAllLines(Fich)
+        Tb(342) = "FIELD342" : Tb(343) = "FIELD343"
+        ModSorties.int_Rep_IMP_0_Or_PDF_1 = 1
+        ModSorties.strPathForPDF = NewDir()
+        ModSorties.SortiesCats(Tb, Tb(3), Tb(2), Tb(0), Tb(4), Fich)
+        Dim Txt = PdfText(ModSorties.PathSlash)
+        Assert.Contains("FIELD342", Txt)
+        Assert.Contains("FIELD343", Txt)
+    End Sub
+
+    ' A full catalogue of 64 lines, two of them dash lines, holds 62 competitors.
+    <Fact>
+    Public Sub Full_catalogue_does_not_count_its_dash_lines()
+        Dim Tb(1902) As String
+        For i = 10 To 73 : Tb(i) = "NOM" & i & "-FRA" : Next
+        Tb(20) = "- - - - - - - - - - - - - - - - -" : Tb(40) = Tb(20)
+        Assert.Equal(62, ModSorties.intNconcurrents(Tb))
+    End Sub
+
+    ' Saving a category opened on the network: a file that was shorter than 1903 lines is
+    ' written whole, and a slot shortened since loading goes back as it was loaded.
+    <Fact>
+    Public Sub Network_save_writes_the_whole_file_and_keeps_the_loaded_slot()
+        Dim Fich = Chp(NewDir(), "M-81", "84", Noms8)
+        Dim Court = Path.Combine(NewDir(), "court.chp")
+        File.WriteAllLines(Court, File.ReadAllLines(Fich).Take(1000), Encoding.UTF8)
+        OuvertEnRéseau = True : ServerDéfaillant = False
+        Try
+            For Each f In {Fich, Court}
+                Moduletestparam.MetFichDansgTab(f)
+                gPthFichCat = f
+                gTab(10) = "DUPONT"
+                gTab(1500) = "RESULT"
+                Moduletestparam.SavegTabDnsFich()
+                Dim Lu = File.ReadAllLines(f)
+                Assert.Equal(1903, Lu.Length)
+                Assert.Equal({Noms8(0), "RESULT"}, {Lu(10), Lu(1500)})
+            Next
+        Finally
+            OuvertEnRéseau = False
+        End Try
+    End Sub
+    ' The grade-championship points of a table of pools before any final-table bout is
+    ' recorded: each competitor has 0.
+    <Fact>
+    Public Sub Final_table_points_before_any_bout_are_zero()
+        ReDim Moduletestparam.gTab(1902)
+        For i = 0 To 2 : Moduletestparam.gTab(74 + i) = Noms8(i) : Next
+        Moduletestparam.nConcurrents = 3
+        Dim T = ModOptions.TabDesPtsRGCDuTabFinalTabDePoules()
+        Assert.Equal({Noms8(0), "0", Noms8(2), "0"}, {T(0, 0), T(0, 1), T(2, 0), T(2, 1)})
+    End Sub
 End Class
