@@ -60,11 +60,11 @@ Public Class FormRepart5bis
         ' The / operator yields a Double, and assigning it to an Integer rounds half to even: 30
         ' min gives 15, 35 gives 18, 45 gives 22.
         demiTempsDeCeCh0 = strRetourneTpsDeChEnIntMinutes(TpsVal) / 2
-        ' Both halves are built from the unchanged original text, so they carry the same time and
-        ' differ only by the "(1) " or "(2) " prefix.
+        ' Both halves are built from the unchanged original text; the second carries what remains
+        ' of the time, so the two add up to it.
         Ch1 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
         ListeTapis1.Items.Item(ListeTapis1.SelectedIndex) = "(1) " & Ch1
-        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
+        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, strRetourneTpsDeChEnIntMinutes(TpsVal) - demiTempsDeCeCh0)
         ' The second half goes to the end of the list, not next to the first.
         ListeTapis1.Items.Add("(2) " & Ch2)
         RecalcTapisXint()
@@ -82,7 +82,7 @@ Public Class FormRepart5bis
         demiTempsDeCeCh0 = strRetourneTpsDeChEnIntMinutes(TpsVal) / 2
         Ch1 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
         ListeTapis2.Items.Item(ListeTapis2.SelectedIndex) = "(1) " & Ch1
-        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
+        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, strRetourneTpsDeChEnIntMinutes(TpsVal) - demiTempsDeCeCh0)
         ListeTapis2.Items.Add("(2) " & Ch2)
         RecalcTapisXint()
     End Sub
@@ -98,7 +98,7 @@ Public Class FormRepart5bis
         demiTempsDeCeCh0 = strRetourneTpsDeChEnIntMinutes(TpsVal) / 2
         Ch1 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
         ListeTapis3.Items.Item(ListeTapis3.SelectedIndex) = "(1) " & Ch1
-        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
+        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, strRetourneTpsDeChEnIntMinutes(TpsVal) - demiTempsDeCeCh0)
         ListeTapis3.Items.Add("(2) " & Ch2)
         RecalcTapisXint()
     End Sub
@@ -115,7 +115,7 @@ Public Class FormRepart5bis
         demiTempsDeCeCh0 = strRetourneTpsDeChEnIntMinutes(TpsVal) / 2
         Ch1 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
         ListeTapis4.Items.Item(ListeTapis4.SelectedIndex) = "(1) " & Ch1
-        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
+        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, strRetourneTpsDeChEnIntMinutes(TpsVal) - demiTempsDeCeCh0)
         ListeTapis4.Items.Add("(2) " & Ch2)
         RecalcTapisXint()
     End Sub
@@ -131,7 +131,7 @@ Public Class FormRepart5bis
         demiTempsDeCeCh0 = strRetourneTpsDeChEnIntMinutes(TpsVal) / 2
         Ch1 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
         ListeTapis5.Items.Item(ListeTapis5.SelectedIndex) = "(1) " & Ch1
-        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, demiTempsDeCeCh0)
+        Ch2 = ChangeTempsDansStrCH1avecIntTps(TpsDeCe0, strRetourneTpsDeChEnIntMinutes(TpsVal) - demiTempsDeCeCh0)
         ListeTapis5.Items.Add("(2) " & Ch2)
         RecalcTapisXint()
     End Sub
