@@ -72,9 +72,9 @@ Public Class FormRepart6
         strLaNouvCh = ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps)
         ' The selected entry is replaced in place by its first half, tagged "(1) ". The second
         ' half, tagged "(2) ", is appended at the end of the same list, not placed next to the
-        ' first. Both halves are built from the original text with the same rounded time.
+        ' first. Both halves are built from the original text; the second takes the rest of the time.
         ListeTapis1.Items.Item(ListeTapis1.SelectedIndex) = "(1) " & strLaNouvCh
-        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps))
+        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) - intDemiTps))
         RecalcTapisXint()
     End Sub
     ''' <summary>
@@ -89,7 +89,7 @@ Public Class FormRepart6
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) / 2
         strLaNouvCh = ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps)
         ListeTapis2.Items.Item(ListeTapis2.SelectedIndex) = "(1) " & strLaNouvCh
-        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps))
+        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) - intDemiTps))
         RecalcTapisXint()
     End Sub
     ''' <summary>
@@ -104,7 +104,7 @@ Public Class FormRepart6
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) / 2
         strLaNouvCh = ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps)
         ListeTapis3.Items.Item(ListeTapis3.SelectedIndex) = "(1) " & strLaNouvCh
-        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps))
+        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) - intDemiTps))
         RecalcTapisXint()
     End Sub
     ''' <summary>
@@ -119,7 +119,7 @@ Public Class FormRepart6
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) / 2
         strLaNouvCh = ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps)
         ListeTapis4.Items.Item(ListeTapis4.SelectedIndex) = "(1) " & strLaNouvCh
-        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps))
+        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) - intDemiTps))
         RecalcTapisXint()
     End Sub
     ''' <summary>
@@ -134,7 +134,7 @@ Public Class FormRepart6
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) / 2
         strLaNouvCh = ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps)
         ListeTapis5.Items.Item(ListeTapis5.SelectedIndex) = "(1) " & strLaNouvCh
-        ListeTapis5.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps))
+        ListeTapis5.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) - intDemiTps))
         RecalcTapisXint()
     End Sub
     ''' <summary>
@@ -149,7 +149,7 @@ Public Class FormRepart6
         intDemiTps = strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) / 2
         strLaNouvCh = ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps)
         ListeTapis6.Items.Item(ListeTapis6.SelectedIndex) = "(1) " & strLaNouvCh
-        ListeTapis6.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, intDemiTps))
+        ListeTapis6.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strSelItem, strRetourneTpsDeChEnIntMinutes(Mid(strSelItem, InStr(strSelItem, ":") + 2, Len(strSelItem))) - intDemiTps))
         RecalcTapisXint()
     End Sub
     Private Sub ListeTapis1_MouseUp(ByVal sender As Object, _
