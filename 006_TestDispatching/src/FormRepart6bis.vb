@@ -78,7 +78,7 @@ Partial Public Class FormRepart6bis
         ListeTapis1.Items(ListeTapis1.SelectedIndex) = "(1) " & strCH1decoupee
 
 
-        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh1TROUVEE, intDureeDecoupee))
+        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh1TROUVEE, strRetourneTpsDeChEnIntMinutes(Mid(strCh1TROUVEE, (InStr(strCh1TROUVEE, ":") + 2), Len(strCh1TROUVEE))) - intDureeDecoupee))
 
         ' Rebuilds TabTapis1..6 and the totals, and clears every selection.
         RecalcTapisXint()
@@ -105,7 +105,7 @@ Partial Public Class FormRepart6bis
 
         ListeTapis2.Items(ListeTapis2.SelectedIndex) = "(1) " & strCH2decoupee
 
-        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh2Trouvee, intDureeDecoupee))
+        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh2Trouvee, strRetourneTpsDeChEnIntMinutes(Mid(strCh2Trouvee, (InStr(strCh2Trouvee, ":") + 2), Len(strCh2Trouvee))) - intDureeDecoupee))
 
         RecalcTapisXint()
 
@@ -130,7 +130,7 @@ Partial Public Class FormRepart6bis
 
         ListeTapis3.Items(ListeTapis3.SelectedIndex) = "(1) " & strCH3decoupee
 
-        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh3Trouvee, intDureeDecoupee))
+        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh3Trouvee, strRetourneTpsDeChEnIntMinutes(Mid(strCh3Trouvee, (InStr(strCh3Trouvee, ":") + 2), Len(strCh3Trouvee))) - intDureeDecoupee))
 
         RecalcTapisXint()
 
@@ -154,7 +154,7 @@ Partial Public Class FormRepart6bis
 
         ListeTapis4.Items(ListeTapis4.SelectedIndex) = "(1) " & strCH4decoupee
 
-        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh4Trouvee, intDureeDecoupee))
+        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh4Trouvee, strRetourneTpsDeChEnIntMinutes(Mid(strCh4Trouvee, (InStr(strCh4Trouvee, ":") + 2), Len(strCh4Trouvee))) - intDureeDecoupee))
 
         RecalcTapisXint()
 
@@ -179,7 +179,7 @@ Partial Public Class FormRepart6bis
 
         ListeTapis5.Items(ListeTapis5.SelectedIndex) = "(1) " & strCH5decoupee
 
-        ListeTapis5.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh5Trouvee, intDureeDecoupee))
+        ListeTapis5.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh5Trouvee, strRetourneTpsDeChEnIntMinutes(Mid(strCh5Trouvee, (InStr(strCh5Trouvee, ":") + 2), Len(strCh5Trouvee))) - intDureeDecoupee))
 
         RecalcTapisXint()
 
@@ -204,7 +204,7 @@ Partial Public Class FormRepart6bis
 
         ListeTapis6.Items(ListeTapis6.SelectedIndex) = "(1) " & strCH6decoupee
 
-        ListeTapis6.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh6Trouvee, intDureeDecoupee))
+        ListeTapis6.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strCh6Trouvee, strRetourneTpsDeChEnIntMinutes(Mid(strCh6Trouvee, (InStr(strCh6Trouvee, ":") + 2), Len(strCh6Trouvee))) - intDureeDecoupee))
 
         RecalcTapisXint()
 
