@@ -80,14 +80,14 @@ Public Class FormRepart8
         chaine = ListeTapis1.Items(ListeTapis1.SelectedIndex)
         ' The time is read from two characters after the first ":". Without a ":", InStr gives 0
         ' and reading starts at the second character. Dividing by 2 gives a Double that is rounded
-        ' to even on assignment: 7 gives 4 (from 3.5), 5 gives 2 (from 2.5), 6 gives 3. Both new
-        ' entries are built with this same rounded value.
+        ' to even on assignment: 7 gives 4 (from 3.5), 5 gives 2 (from 2.5), 6 gives 3. The second
+        ' new entry takes the rest of the time, so the two add up to it.
         intTempsPris = strRetourneTpsDeChEnIntMinutes(Mid(chaine, InStr(chaine, ":") + 2, Len(chaine))) / 2
         'Enleve temps de l'item double cliqué
         strTempsEnleve = ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris)
         ListeTapis1.Items(ListeTapis1.SelectedIndex) = "(1) " & strTempsEnleve
         'Ajout 2ème item
-        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris))
+        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, strRetourneTpsDeChEnIntMinutes(Mid(chaine, InStr(chaine, ":") + 2, Len(chaine))) - intTempsPris))
         ' This rebuilds TabTapis1..8 and every label total from the lists.
         RecalcTapisXint()
     End Sub
@@ -107,7 +107,7 @@ Public Class FormRepart8
         strTempsEnleve = ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris)
         ListeTapis2.Items(ListeTapis2.SelectedIndex) = "(1) " & strTempsEnleve
         'Ajout 2ème item
-        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris))
+        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, strRetourneTpsDeChEnIntMinutes(Mid(chaine, InStr(chaine, ":") + 2, Len(chaine))) - intTempsPris))
         RecalcTapisXint()
     End Sub
 
@@ -125,7 +125,7 @@ Public Class FormRepart8
         strTempsEnleve = ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris)
         ListeTapis3.Items(ListeTapis3.SelectedIndex) = "(1) " & strTempsEnleve
         'Ajout 2ème item
-        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris))
+        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, strRetourneTpsDeChEnIntMinutes(Mid(chaine, InStr(chaine, ":") + 2, Len(chaine))) - intTempsPris))
         RecalcTapisXint()
     End Sub
 
@@ -143,7 +143,7 @@ Public Class FormRepart8
         strTempsEnleve = ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris)
         ListeTapis4.Items(ListeTapis4.SelectedIndex) = "(1) " & strTempsEnleve
         'Ajout 2ème item
-        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris))
+        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, strRetourneTpsDeChEnIntMinutes(Mid(chaine, InStr(chaine, ":") + 2, Len(chaine))) - intTempsPris))
         RecalcTapisXint()
     End Sub
 
@@ -161,7 +161,7 @@ Public Class FormRepart8
         strTempsEnleve = ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris)
         ListeTapis5.Items(ListeTapis5.SelectedIndex) = "(1) " & strTempsEnleve
         'Ajout 2ème item
-        ListeTapis5.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris))
+        ListeTapis5.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, strRetourneTpsDeChEnIntMinutes(Mid(chaine, InStr(chaine, ":") + 2, Len(chaine))) - intTempsPris))
         RecalcTapisXint()
     End Sub
 
@@ -179,7 +179,7 @@ Public Class FormRepart8
         strTempsEnleve = ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris)
         ListeTapis6.Items(ListeTapis6.SelectedIndex) = "(1) " & strTempsEnleve
         'Ajout 2ème item
-        ListeTapis6.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris))
+        ListeTapis6.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, strRetourneTpsDeChEnIntMinutes(Mid(chaine, InStr(chaine, ":") + 2, Len(chaine))) - intTempsPris))
         RecalcTapisXint()
     End Sub
 
@@ -197,7 +197,7 @@ Public Class FormRepart8
         strTempsEnleve = ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris)
         ListeTapis7.Items(ListeTapis7.SelectedIndex) = "(1) " & strTempsEnleve
         'Ajout 2ème item
-        ListeTapis7.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris))
+        ListeTapis7.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, strRetourneTpsDeChEnIntMinutes(Mid(chaine, InStr(chaine, ":") + 2, Len(chaine))) - intTempsPris))
         RecalcTapisXint()
     End Sub
 
@@ -215,7 +215,7 @@ Public Class FormRepart8
         strTempsEnleve = ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris)
         ListeTapis8.Items(ListeTapis8.SelectedIndex) = "(1) " & strTempsEnleve
         'Ajout 2ème item
-        ListeTapis8.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, intTempsPris))
+        ListeTapis8.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(chaine, strRetourneTpsDeChEnIntMinutes(Mid(chaine, InStr(chaine, ":") + 2, Len(chaine))) - intTempsPris))
         RecalcTapisXint()
     End Sub
 
