@@ -37,16 +37,16 @@ Public Class FormRepart4bis
         If ListeTapis1.SelectedIndex = -1 Then Exit Sub
         strTextItem = ListeTapis1.Items(ListeTapis1.SelectedIndex)
         ' "/" yields a Double and CInt rounds halves to even. 30 minutes gives 15 and 15, but 25
-        ' gives 12.5, rounded to 12, so the two parts total 24; 27 gives 13.5, rounded to 14, so
-        ' they total 28. The time is read from two characters past the first colon; with no colon
-        ' InStr returns 0 and parsing starts at the second character.
+        ' gives 12.5, rounded to 12, and the second part takes the 13 that remain; 27 gives 13.5,
+        ' rounded to 14, and the second part 13. The time is read from two characters past the
+        ' first colon; with no colon InStr returns 0 and parsing starts at the second character.
         IntTpsItem = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strTextItem, InStr(strTextItem, ":") + 2, Len(strTextItem))) / 2)
         strItemModifié = ChangeTempsDansStrCH1avecIntTps(strTextItem, IntTpsItem)
         ' Both halves are built from the original text. The selected entry gets "(1) " in place
         ' and the "(2) " half is appended at the end of the same list, not next to it. Splitting a
         ' half again stacks the prefixes, as in "(1) (1) ".
         ListeTapis1.Items(ListeTapis1.SelectedIndex) = "(1) " & strItemModifié
-        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strTextItem, IntTpsItem))
+        ListeTapis1.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strTextItem, CInt(strRetourneTpsDeChEnIntMinutes(Mid(strTextItem, InStr(strTextItem, ":") + 2, Len(strTextItem)))) - IntTpsItem))
         ' Every selection is cleared here, so a further split needs a fresh selection.
         RecalcTapisXint()
     End Sub
@@ -61,7 +61,7 @@ Public Class FormRepart4bis
         IntTpsItem = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strTextItem, InStr(strTextItem, ":") + 2, Len(strTextItem))) / 2)
         strItemModifié = ChangeTempsDansStrCH1avecIntTps(strTextItem, IntTpsItem)
         ListeTapis2.Items(ListeTapis2.SelectedIndex) = "(1) " & strItemModifié
-        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strTextItem, IntTpsItem))
+        ListeTapis2.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strTextItem, CInt(strRetourneTpsDeChEnIntMinutes(Mid(strTextItem, InStr(strTextItem, ":") + 2, Len(strTextItem)))) - IntTpsItem))
         RecalcTapisXint()
     End Sub
 
@@ -75,7 +75,7 @@ Public Class FormRepart4bis
         IntTpsItem = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strTextItem, InStr(strTextItem, ":") + 2, Len(strTextItem))) / 2)
         strItemModifié = ChangeTempsDansStrCH1avecIntTps(strTextItem, IntTpsItem)
         ListeTapis3.Items(ListeTapis3.SelectedIndex) = "(1) " & strItemModifié
-        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strTextItem, IntTpsItem))
+        ListeTapis3.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strTextItem, CInt(strRetourneTpsDeChEnIntMinutes(Mid(strTextItem, InStr(strTextItem, ":") + 2, Len(strTextItem)))) - IntTpsItem))
 
         RecalcTapisXint()
     End Sub
@@ -90,7 +90,7 @@ Public Class FormRepart4bis
         IntTpsItem = CInt(strRetourneTpsDeChEnIntMinutes(Mid(strTextItem, InStr(strTextItem, ":") + 2, Len(strTextItem))) / 2)
         strItemModifié = ChangeTempsDansStrCH1avecIntTps(strTextItem, IntTpsItem)
         ListeTapis4.Items(ListeTapis4.SelectedIndex) = "(1) " & strItemModifié
-        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strTextItem, IntTpsItem))
+        ListeTapis4.Items.Add("(2) " & ChangeTempsDansStrCH1avecIntTps(strTextItem, CInt(strRetourneTpsDeChEnIntMinutes(Mid(strTextItem, InStr(strTextItem, ":") + 2, Len(strTextItem)))) - IntTpsItem))
         RecalcTapisXint()
     End Sub
 
