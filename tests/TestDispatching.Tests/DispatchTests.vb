@@ -117,6 +117,57 @@ Public Class DispatchTests
             End Sub)
     End Sub
 
+    ' B (55 min) lies on mat 2 of every screen from 2 mats on: its two halves keep the mat total.
+    <Theory>
+    <InlineData("2", False)>
+    <InlineData("3", False)>
+    <InlineData("4", False)>
+    <InlineData("4", True)>
+    <InlineData("5", False)>
+    <InlineData("5", True)>
+    <InlineData("6", False)>
+    <InlineData("6", True)>
+    <InlineData("8", False)>
+    Public Sub Job3_Splitting_an_odd_time_keeps_the_mat_total(nb As String, salle As Boolean)
+        Répartit(Of Form)(nb, salle,
+            Sub(f)
+                Dim l2 = Liste(f, 2), avant = EnTête(f, 2).Text
+                l2.SelectedIndex = Array.IndexOf(Entrées(l2), "B : 0h 55 min.")
+                Appelle(f, "ListeTapis2_DoubleClick", l2, EventArgs.Empty)
+                Dim moitiés = Entrées(l2).Where(Function(x) x.StartsWith("(")).ToArray()
+                Assert.Equal(2, moitiés.Length)
+                Assert.Equal(55, intSommeDeCeTap(moitiés))
+                Assert.Equal(avant, EnTête(f, 2).Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job3_Double_click_with_nothing_selected_splits_nothing()
+        Répartit(Of FormRepart5)("5", False,
+            Sub(f)
+                Dim l1 = Liste(f, 1)
+                l1.SelectedIndex = -1
+                Appelle(f, "ListeTapis1_DoubleClick", l1, EventArgs.Empty)
+                Assert.Equal({"A : 1h 12 min."}, Entrées(l1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job4_A_heading_swap_outlives_a_split_and_reaches_the_report()
+        Dim texte As String = Nothing
+        Répartit(Of FormRepart4)("4", False,
+            Sub(f)
+                Appelle(f, "Label1_Click", EnTête(f, 1), EventArgs.Empty)
+                Appelle(f, "Label1_Click", EnTête(f, 3), EventArgs.Empty)
+                Liste(f, 2).SelectedIndex = 0
+                Appelle(f, "ListeTapis2_DoubleClick", Liste(f, 2), EventArgs.Empty)
+                Assert.Equal("Tapis 3 = 1h 12 min.", EnTête(f, 1).Text)
+                Assert.Equal("Tapis 1 = 0h 30 min.", EnTête(f, 3).Text)
+                SurModal(Of Form2)(Sub() f.ButtonOK.PerformClick(), Sub(p) texte = p.CrystalReportViewer1.Controls(0).Text)
+            End Sub)
+        Assert.Contains("Tapis / Mat   3   1h 12 min.", texte.Split({vbCrLf, vbLf}, StringSplitOptions.None))
+    End Sub
+
     <Fact>
     Public Sub Job4_Clicks_on_two_headings_swap_their_numbers_and_right_clicks_on_two_mats_swap_their_contents()
         Répartit(Of FormRepart3)("3", False,
