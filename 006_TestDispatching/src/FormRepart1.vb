@@ -227,7 +227,7 @@ Handles ListeTapis1.MouseUp
     Private Sub ButtonRéinit_Click(sender As Object, e As EventArgs) Handles ButtonRéinit.Click
         Me.ListeTapis1.Items.Clear()   ' efface les éléments de la gauche
         'Réintégration de la liste de départ:
-        If UBound(TabSave1) > -1 And TabSave1(0) <> Nothing Then
+        If UBound(TabSave1) > -1 AndAlso TabSave1(0) <> Nothing Then
             Me.ListeTapis1.Items.AddRange(TabSave1)
         End If
         Me.Label1.Text = strTapx & "1 = " & strTempsTotalDeTab(TabSave1)
