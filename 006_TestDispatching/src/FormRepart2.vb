@@ -128,6 +128,7 @@ Public Class FormRepart2
 
                     End Select
 
+                    RecalcTapisXint()
                     If indexOfItemUnderMouseToDrag > 0 Then
                         ListeTapis1.SelectedIndex = indexOfItemUnderMouseToDrag - 1
                     Else
@@ -138,7 +139,7 @@ Public Class FormRepart2
                 End If
                 If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
                 If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                RecalcTapisXint()
+                If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
             End Try
         End If
     End Sub
@@ -232,6 +233,7 @@ Public Class FormRepart2
 
                     End Select
 
+                    RecalcTapisXint()
                     If indexOfItemUnderMouseToDrag > 0 Then
                         ListeTapis2.SelectedIndex = indexOfItemUnderMouseToDrag - 1
                     Else
@@ -242,7 +244,7 @@ Public Class FormRepart2
                 End If
                 If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
                 If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                RecalcTapisXint()
+                If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
             End Try
         End If
     End Sub
@@ -346,10 +348,10 @@ Public Class FormRepart2
         ListeTapis1.Items.Clear()
         ListeTapis2.Items.Clear()
         ' A save whose first slot is Nothing leaves its list empty.
-        If UBound(TabSave1) > -1 And Not (TabSave1(0) = Nothing) Then
+        If UBound(TabSave1) > -1 AndAlso Not (TabSave1(0) = Nothing) Then
             ListeTapis1.Items.AddRange(TabSave1)
         End If
-        If UBound(TabSave2) > -1 And Not (TabSave2(0) = Nothing) Then
+        If UBound(TabSave2) > -1 AndAlso Not (TabSave2(0) = Nothing) Then
             ListeTapis2.Items.AddRange(TabSave2)
         End If
         ' The heading totals are taken from the saved arrays, not from the lists.
@@ -415,7 +417,7 @@ Public Class FormRepart2
         For i = 0 To UBound(TabTempBis)
             intTps = intTps + strRetourneTpsDeTableauChEnIntMinutes(TabTempBis(i))
         Next i
-        Label1.Text = strTapx + "1 = " + strTpsShortMinToHm(intTps)
+        Label1.Text = strTapx + Mid(Label1.Text, InStr(Label1.Text, "=") - 2, 1) + " = " + strTpsShortMinToHm(intTps)
 
         ' Calcul du temps du tapis 2
         intTps = 0
@@ -426,7 +428,7 @@ Public Class FormRepart2
         For i = 0 To UBound(TabTemp)
             intTps = intTps + strRetourneTpsDeTableauChEnIntMinutes(TabTemp(i))
         Next i
-        Label2.Text = strTapx + "2 = " + strTpsShortMinToHm(intTps)
+        Label2.Text = strTapx + Mid(Label2.Text, InStr(Label2.Text, "=") - 2, 1) + " = " + strTpsShortMinToHm(intTps)
 
         ' Selection is cleared after every change, so a double-click split needs a fresh
         ' selection.
