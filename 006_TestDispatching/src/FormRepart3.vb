@@ -123,6 +123,7 @@ Public Class FormRepart3
                             ListeTapis1.Items.RemoveAt(indexOfItemUnderMouseToDrag)
                         End If
 
+                        RecalcTapisXint()
                         If indexOfItemUnderMouseToDrag > 0 Then 'Select the previous item in the List.
                             ListeTapis1.SelectedIndex = indexOfItemUnderMouseToDrag - 1
                         ElseIf ListeTapis1.Items.Count > 0 Then 'Selects the first item.
@@ -132,10 +133,9 @@ Public Class FormRepart3
                     'Dispose of the cursors since they are no longer needed.
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    ' This runs after every drag, whether dropped or cancelled. It rebuilds
-                    ' TabTapis1..3 and the totals from the lists and clears every selection,
-                    ' including the one just set above.
-                    RecalcTapisXint()
+                    ' A move has already rebuilt TabTapis1..3 and the totals above, before its
+                    ' selection; any other drag result, cancelled or not, rebuilds them here.
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -229,6 +229,7 @@ Public Class FormRepart3
                             ListeTapis2.Items.RemoveAt(indexOfItemUnderMouseToDrag)
                         End If
 
+                        RecalcTapisXint()
                         If indexOfItemUnderMouseToDrag > 0 Then 'Select the previous item in the List.
                             ListeTapis2.SelectedIndex = indexOfItemUnderMouseToDrag - 1
                         ElseIf ListeTapis2.Items.Count > 0 Then 'Selects the first item.
@@ -238,7 +239,7 @@ Public Class FormRepart3
                     'Dispose of the cursors since they are no longer needed.
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -321,6 +322,7 @@ Public Class FormRepart3
                             ListeTapis3.Items.RemoveAt(indexOfItemUnderMouseToDrag)
                         End If
 
+                        RecalcTapisXint()
                         If indexOfItemUnderMouseToDrag > 0 Then 'Select the previous item in the List.
                             ListeTapis3.SelectedIndex = indexOfItemUnderMouseToDrag - 1
                         ElseIf ListeTapis3.Items.Count > 0 Then 'Selects the first item.
@@ -330,7 +332,7 @@ Public Class FormRepart3
                     'Dispose of the cursors since they are no longer needed.
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -528,19 +530,19 @@ Public Class FormRepart3
             intX = intX + strRetourneTpsDeTableauChEnIntMinutes(TabTapis1(i))
         Next
         ' CShort raises OverflowException once a mat total passes 32767 minutes.
-        Label1.Text = strTapx & "1 = " & (strTpsShortMinToHm(CShort(intX)))
+        Label1.Text = strTapx & Mid(Label1.Text, InStr(Label1.Text, "=") - 2, 1) & " = " & (strTpsShortMinToHm(CShort(intX)))
 
         intX = 0
         For i = 0 To UBound(TabTapis2)
             intX = intX + strRetourneTpsDeTableauChEnIntMinutes(TabTapis2(i))
         Next
-        Label2.Text = strTapx & "2 = " & (strTpsShortMinToHm(CShort(intX)))
+        Label2.Text = strTapx & Mid(Label2.Text, InStr(Label2.Text, "=") - 2, 1) & " = " & (strTpsShortMinToHm(CShort(intX)))
 
         intX = 0
         For i = 0 To UBound(TabTapis3)
             intX = intX + strRetourneTpsDeTableauChEnIntMinutes(TabTapis3(i))
         Next
-        Label3.Text = strTapx & "3 = " & (strTpsShortMinToHm(CShort(intX)))
+        Label3.Text = strTapx & Mid(Label3.Text, InStr(Label3.Text, "=") - 2, 1) & " = " & (strTpsShortMinToHm(CShort(intX)))
 
         ' Décochage;
         ListeTapis1.SelectedIndex = -1
