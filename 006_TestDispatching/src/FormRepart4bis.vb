@@ -679,28 +679,28 @@ Public Class FormRepart4bis
         Next
         ' ButtonOK reads back the character two positions before the "=" in this text, so the "N =
         ' " layout has to stay.
-        Label1.Text = strTapx & "1 = " & strTpsShortMinToHm(IntTempsTotal)
+        Label1.Text = strTapx & Mid(Label1.Text, InStr(Label1.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(IntTempsTotal)
 
         'calcul du temps total Tapis2
         IntTempsTotal = 0
         For i = 0 To UBound(TabTapis2)
             IntTempsTotal = IntTempsTotal + strRetourneTpsDeTableauChEnIntMinutes(TabTapis2(i))
         Next
-        Label2.Text = strTapx & "2 = " & strTpsShortMinToHm(IntTempsTotal)
+        Label2.Text = strTapx & Mid(Label2.Text, InStr(Label2.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(IntTempsTotal)
 
         'calcul du temps total Tapis3
         IntTempsTotal = 0
         For i = 0 To UBound(TabTapis3)
             IntTempsTotal = IntTempsTotal + strRetourneTpsDeTableauChEnIntMinutes(TabTapis3(i))
         Next
-        Label3.Text = strTapx & "3 = " & strTpsShortMinToHm(IntTempsTotal)
+        Label3.Text = strTapx & Mid(Label3.Text, InStr(Label3.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(IntTempsTotal)
 
         'calcul du temps total Tapis4
         IntTempsTotal = 0
         For i = 0 To UBound(TabTapis4)
             IntTempsTotal = IntTempsTotal + strRetourneTpsDeTableauChEnIntMinutes(TabTapis4(i))
         Next
-        Label4.Text = strTapx & "4 = " & strTpsShortMinToHm(IntTempsTotal)
+        Label4.Text = strTapx & Mid(Label4.Text, InStr(Label4.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(IntTempsTotal)
 
         'déselectionner tous les items d'un clic droit
         ListeTapis1.SelectedIndex = -1
