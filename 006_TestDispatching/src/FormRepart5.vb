@@ -247,9 +247,9 @@ Public Class FormRepart5
                         MyNoDropCursor.Dispose()
                     End If
 
-                    ' Runs after every drag attempt, including cancelled ones, so headings and
-                    ' arrays always match the lists afterwards. It also clears every selection.
-                    RecalcTapisXint()
+                    ' A move has already resynced headings and arrays above; any other drag result,
+                    ' cancelled or not, resyncs them here, so they always match the lists.
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
 
                 End Try
 
@@ -415,7 +415,7 @@ Public Class FormRepart5
                         MyNoDropCursor.Dispose()
                     End If
 
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
 
                 End Try
 
@@ -563,7 +563,7 @@ Public Class FormRepart5
                         MyNoDropCursor.Dispose()
                     End If
 
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
 
                 End Try
 
@@ -713,7 +713,7 @@ Public Class FormRepart5
                         MyNoDropCursor.Dispose()
                     End If
 
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
 
                 End Try
 
@@ -862,7 +862,7 @@ Public Class FormRepart5
                         MyNoDropCursor.Dispose()
                     End If
 
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
 
                 End Try
 
@@ -1118,8 +1118,8 @@ Public Class FormRepart5
     End Sub
     ''' <summary>
     ''' Rebuilds TabTapis1 to TabTapis5 from the five lists and rewrites each heading as strTapx,
-    ''' the mat number and its total. Every split and drop calls it, so the arrays, headings and
-    ''' lists agree afterwards.
+    ''' the mat digit it already shows and its total, so a heading swap is kept. Every split and
+    ''' drop calls it, so the arrays, headings and lists agree afterwards.
     ''' </summary>
     Private Sub RecalcTapisXint()
 
@@ -1186,7 +1186,7 @@ Public Class FormRepart5
             intTpsTapisEnCours = intTpsTapisEnCours + strRetourneTpsDeTableauChEnIntMinutes(TabTapis1(i))
         Next i
 
-        Label1.Text = strTapx & "1 = " & strTpsShortMinToHm(intTpsTapisEnCours)
+        Label1.Text = strTapx & Mid(Label1.Text, InStr(Label1.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intTpsTapisEnCours)
 
         '***************************
         intTpsTapisEnCours = 0
@@ -1195,7 +1195,7 @@ Public Class FormRepart5
             intTpsTapisEnCours = intTpsTapisEnCours + strRetourneTpsDeTableauChEnIntMinutes(TabTapis2(i))
         Next i
 
-        Label2.Text = strTapx & "2 = " & strTpsShortMinToHm(intTpsTapisEnCours)
+        Label2.Text = strTapx & Mid(Label2.Text, InStr(Label2.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intTpsTapisEnCours)
 
         '***************************
         intTpsTapisEnCours = 0
@@ -1204,7 +1204,7 @@ Public Class FormRepart5
             intTpsTapisEnCours = intTpsTapisEnCours + strRetourneTpsDeTableauChEnIntMinutes(TabTapis3(i))
         Next i
 
-        Label3.Text = strTapx & "3 = " & strTpsShortMinToHm(intTpsTapisEnCours)
+        Label3.Text = strTapx & Mid(Label3.Text, InStr(Label3.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intTpsTapisEnCours)
 
         '***************************
         intTpsTapisEnCours = 0
@@ -1213,7 +1213,7 @@ Public Class FormRepart5
             intTpsTapisEnCours = intTpsTapisEnCours + strRetourneTpsDeTableauChEnIntMinutes(TabTapis4(i))
         Next i
 
-        Label4.Text = strTapx & "4 = " & strTpsShortMinToHm(intTpsTapisEnCours)
+        Label4.Text = strTapx & Mid(Label4.Text, InStr(Label4.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intTpsTapisEnCours)
 
         '***************************
         intTpsTapisEnCours = 0
@@ -1222,7 +1222,7 @@ Public Class FormRepart5
             intTpsTapisEnCours = intTpsTapisEnCours + strRetourneTpsDeTableauChEnIntMinutes(TabTapis5(i))
         Next i
 
-        Label5.Text = strTapx & "5 = " & strTpsShortMinToHm(intTpsTapisEnCours)
+        Label5.Text = strTapx & Mid(Label5.Text, InStr(Label5.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intTpsTapisEnCours)
 
         ' Every list ends with no selection, so any selection a caller wants must be set after
         ' this call.
