@@ -220,9 +220,9 @@ Public Class FormRepart5bis
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
 
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    ' Runs whether or not anything moved. It also clears the selection in every
-                    ' list, including the one just set above.
-                    RecalcTapisXint()
+                    ' A move has already recalculated above, before its selection; any other drag
+                    ' result recalculates here.
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -372,7 +372,7 @@ Public Class FormRepart5bis
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
 
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -511,7 +511,7 @@ Public Class FormRepart5bis
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
 
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -650,7 +650,7 @@ Public Class FormRepart5bis
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
 
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -788,7 +788,7 @@ Public Class FormRepart5bis
                     If Not (MyNormalCursor Is Nothing) Then MyNormalCursor.Dispose()
 
                     If Not (MyNoDropCursor Is Nothing) Then MyNoDropCursor.Dispose()
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -925,11 +925,11 @@ Public Class FormRepart5bis
         ListeTapis5.Items.Clear()
         ' The first-slot check skips a saved array whose first slot is empty, so an empty mat
         ' shows no blank line.
-        If UBound(TabSave1, 1) > -1 And TabSave1(0) <> vbNullString Then ListeTapis1.Items.AddRange(TabSave1)
-        If UBound(TabSave2, 1) > -1 And TabSave2(0) <> vbNullString Then ListeTapis2.Items.AddRange(TabSave2)
-        If UBound(TabSave3, 1) > -1 And TabSave3(0) <> vbNullString Then ListeTapis3.Items.AddRange(TabSave3)
-        If UBound(TabSave4, 1) > -1 And TabSave4(0) <> vbNullString Then ListeTapis4.Items.AddRange(TabSave4)
-        If UBound(TabSave5, 1) > -1 And TabSave5(0) <> vbNullString Then ListeTapis5.Items.AddRange(TabSave5)
+        If UBound(TabSave1, 1) > -1 AndAlso TabSave1(0) <> vbNullString Then ListeTapis1.Items.AddRange(TabSave1)
+        If UBound(TabSave2, 1) > -1 AndAlso TabSave2(0) <> vbNullString Then ListeTapis2.Items.AddRange(TabSave2)
+        If UBound(TabSave3, 1) > -1 AndAlso TabSave3(0) <> vbNullString Then ListeTapis3.Items.AddRange(TabSave3)
+        If UBound(TabSave4, 1) > -1 AndAlso TabSave4(0) <> vbNullString Then ListeTapis4.Items.AddRange(TabSave4)
+        If UBound(TabSave5, 1) > -1 AndAlso TabSave5(0) <> vbNullString Then ListeTapis5.Items.AddRange(TabSave5)
         ' Labels are rebuilt from the saved arrays. TabTapis1..5 are not touched here and follow
         ' the lists at the next RecalcTapisXint.
         Label1.Text = strTapx & "1 = " & strTempsTotalDeTab(TabSave1)
@@ -1031,27 +1031,27 @@ Public Class FormRepart5bis
         For Indice = 0 To UBound(TabTapis1, 1)
             TpsDeTapis = TpsDeTapis + strRetourneTpsDeTableauChEnIntMinutes(TabTapis1(Indice))
         Next
-        Label1.Text = strTapx & "1 = " & strTpsShortMinToHm(TpsDeTapis)
+        Label1.Text = strTapx & Mid(Label1.Text, InStr(Label1.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(TpsDeTapis)
         TpsDeTapis = 0
         For Indice = 0 To UBound(TabTapis2, 1)
             TpsDeTapis = TpsDeTapis + strRetourneTpsDeTableauChEnIntMinutes(TabTapis2(Indice))
         Next
-        Label2.Text = strTapx & "2 = " & strTpsShortMinToHm(TpsDeTapis)
+        Label2.Text = strTapx & Mid(Label2.Text, InStr(Label2.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(TpsDeTapis)
         TpsDeTapis = 0
         For Indice = 0 To UBound(TabTapis3, 1)
             TpsDeTapis = TpsDeTapis + strRetourneTpsDeTableauChEnIntMinutes(TabTapis3(Indice))
         Next
-        Label3.Text = strTapx & "3 = " & strTpsShortMinToHm(TpsDeTapis)
+        Label3.Text = strTapx & Mid(Label3.Text, InStr(Label3.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(TpsDeTapis)
         TpsDeTapis = 0
         For Indice = 0 To UBound(TabTapis4, 1)
             TpsDeTapis = TpsDeTapis + strRetourneTpsDeTableauChEnIntMinutes(TabTapis4(Indice))
         Next
-        Label4.Text = strTapx & "4 = " & strTpsShortMinToHm(TpsDeTapis)
+        Label4.Text = strTapx & Mid(Label4.Text, InStr(Label4.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(TpsDeTapis)
         TpsDeTapis = 0
         For Indice = 0 To UBound(TabTapis5, 1)
             TpsDeTapis = TpsDeTapis + strRetourneTpsDeTableauChEnIntMinutes(TabTapis5(Indice))
         Next
-        Label5.Text = strTapx & "5 = " & strTpsShortMinToHm(TpsDeTapis)
+        Label5.Text = strTapx & Mid(Label5.Text, InStr(Label5.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(TpsDeTapis)
         ' Clearing here also undoes any selection the caller set just before.
         ListeTapis1.SelectedIndex = -1
         ListeTapis2.SelectedIndex = -1
