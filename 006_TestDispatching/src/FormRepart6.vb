@@ -208,6 +208,10 @@ Public Class FormRepart6
                         Else
                             ListeTapis1.Items.RemoveAt(indexOfItemUnderMouseToDrag)
                         End If
+                        ' RecalcTapisXint must run again after RemoveAt. The target's DragDrop
+                        ' recalculated while the dragged entry was still in both lists, so until
+                        ' this runs the TabTapis arrays and the header totals count that entry twice.
+                        RecalcTapisXint()
                         If indexOfItemUnderMouseToDrag > 0 Then
                             ListeTapis1.SelectedIndex = indexOfItemUnderMouseToDrag - 1
                         Else
@@ -222,10 +226,9 @@ Public Class FormRepart6
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    ' RecalcTapisXint must run again after RemoveAt. The target's DragDrop
-                    ' recalculated while the dragged entry was still in both lists, so until this
-                    ' runs the TabTapis arrays and the header totals count that entry twice.
-                    RecalcTapisXint()
+                    ' A move has already recalculated after RemoveAt above; any other drag result
+                    ' recalculates here.
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -337,9 +340,9 @@ Public Class FormRepart6
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    ' Runs after RemoveAt so the arrays and totals stop counting the dragged entry
-                    ' twice.
-                    RecalcTapisXint()
+                    ' A move has already recalculated after RemoveAt above; any other drag result
+                    ' recalculates here.
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -440,7 +443,7 @@ Public Class FormRepart6
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -539,7 +542,7 @@ Public Class FormRepart6
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -638,7 +641,7 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis4.DragOver
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -736,7 +739,7 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis5.DragOver
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -867,22 +870,22 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis6.DragOver
         ListeTapis6.Items.Clear()
         ' A save whose first slot is Nothing leaves that list empty. Its header is still rewritten
         ' from strTempsTotalDeTab below.
-        If UBound((TabSave1), 1) > -1 And TabSave1(0) <> Nothing Then
+        If UBound((TabSave1), 1) > -1 AndAlso TabSave1(0) <> Nothing Then
             ListeTapis1.Items.AddRange(TabSave1)
         End If
-        If UBound((TabSave2), 1) > -1 And TabSave2(0) <> Nothing Then
+        If UBound((TabSave2), 1) > -1 AndAlso TabSave2(0) <> Nothing Then
             ListeTapis2.Items.AddRange(TabSave2)
         End If
-        If UBound((TabSave3), 1) > -1 And TabSave3(0) <> Nothing Then
+        If UBound((TabSave3), 1) > -1 AndAlso TabSave3(0) <> Nothing Then
             ListeTapis3.Items.AddRange(TabSave3)
         End If
-        If UBound((TabSave4), 1) > -1 And TabSave4(0) <> Nothing Then
+        If UBound((TabSave4), 1) > -1 AndAlso TabSave4(0) <> Nothing Then
             ListeTapis4.Items.AddRange(TabSave4)
         End If
-        If UBound((TabSave5), 1) > -1 And TabSave5(0) <> Nothing Then
+        If UBound((TabSave5), 1) > -1 AndAlso TabSave5(0) <> Nothing Then
             ListeTapis5.Items.AddRange(TabSave5)
         End If
-        If UBound((TabSave6), 1) > -1 And TabSave6(0) <> Nothing Then
+        If UBound((TabSave6), 1) > -1 AndAlso TabSave6(0) <> Nothing Then
             ListeTapis6.Items.AddRange(TabSave6)
         End If
         Label1.Text = strTapx & "1 = " & strTempsTotalDeTab(TabSave1)
@@ -982,32 +985,32 @@ ByVal e As System.Windows.Forms.DragEventArgs) Handles ListeTapis6.DragOver
         For ix = 0 To UBound((TabTapis1), 1)
             intsomme = intsomme + strRetourneTpsDeTableauChEnIntMinutes(TabTapis1(ix))
         Next ix
-        Label1.Text = strTapx & "1 = " & strTpsShortMinToHm(intsomme)
+        Label1.Text = strTapx & Mid(Label1.Text, InStr(Label1.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intsomme)
         intsomme = 0
         For ix = 0 To UBound((TabTapis2), 1)
             intsomme = intsomme + strRetourneTpsDeTableauChEnIntMinutes(TabTapis2(ix))
         Next ix
-        Label2.Text = strTapx & "2 = " & strTpsShortMinToHm(intsomme)
+        Label2.Text = strTapx & Mid(Label2.Text, InStr(Label2.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intsomme)
         intsomme = 0
         For ix = 0 To UBound((TabTapis3), 1)
             intsomme = intsomme + strRetourneTpsDeTableauChEnIntMinutes(TabTapis3(ix))
         Next ix
-        Label3.Text = strTapx & "3 = " & strTpsShortMinToHm(intsomme)
+        Label3.Text = strTapx & Mid(Label3.Text, InStr(Label3.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intsomme)
         intsomme = 0
         For ix = 0 To UBound((TabTapis4), 1)
             intsomme = intsomme + strRetourneTpsDeTableauChEnIntMinutes(TabTapis4(ix))
         Next ix
-        Label4.Text = strTapx & "4 = " & strTpsShortMinToHm(intsomme)
+        Label4.Text = strTapx & Mid(Label4.Text, InStr(Label4.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intsomme)
         intsomme = 0
         For ix = 0 To UBound((TabTapis5), 1)
             intsomme = intsomme + strRetourneTpsDeTableauChEnIntMinutes(TabTapis5(ix))
         Next ix
-        Label5.Text = strTapx & "5 = " & strTpsShortMinToHm(intsomme)
+        Label5.Text = strTapx & Mid(Label5.Text, InStr(Label5.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intsomme)
         intsomme = 0
         For ix = 0 To UBound((TabTapis6), 1)
             intsomme = intsomme + strRetourneTpsDeTableauChEnIntMinutes(TabTapis6(ix))
         Next ix
-        Label6.Text = strTapx & "6 = " & strTpsShortMinToHm(intsomme)
+        Label6.Text = strTapx & Mid(Label6.Text, InStr(Label6.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(intsomme)
         ' Every selection is cleared after each recalculation, including after a split or a drop.
         ListeTapis1.SelectedIndex = -1
         ListeTapis2.SelectedIndex = -1
