@@ -276,6 +276,7 @@ Partial Public Class FormRepart6bis
 
                     End Select
 
+                    RecalcTapisXint()
                     ' Selects the item before the removed one, or the first item if the removed
                     ' one was at the top. Nothing is selected when the list is now empty.
                     If Me.indexOfItemUnderMouseToDrag > 0 Then
@@ -287,9 +288,9 @@ Partial Public Class FormRepart6bis
                     End If
                 End If
                 ' Cursors are disposed after every drag, whether or not the drop was accepted, and
-                ' are loaded again on the next one. The RecalcTapisXint call below is the one that
-                ' reflects the removal; the target's DragDrop recalculated before the original was
-                ' removed.
+                ' are loaded again on the next one. A move has already recalculated after the
+                ' removal above (the target's DragDrop recalculated before the original was
+                ' removed); the RecalcTapisXint call below serves any other drag result.
                 If Not Me.MyNormalCursor Is Nothing Then
                     'Nettoie les curseurs de draq and drop personnalisés 
                     Me.MyNormalCursor.Dispose()
@@ -299,7 +300,7 @@ Partial Public Class FormRepart6bis
                     Me.MyNoDropCursor.Dispose()
                 End If
                 'Met à jour les temps des différentes escouades
-                RecalcTapisXint()
+                If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
             End Try
         End If
     End Sub
@@ -415,6 +416,7 @@ Partial Public Class FormRepart6bis
                             Me.ListeTapis2.Items.RemoveAt(Me.indexOfItemUnderMouseToDrag)
 
                     End Select
+                    RecalcTapisXint()
                     If Me.indexOfItemUnderMouseToDrag > 0 Then
                         'Sélectionne l'élément précédant l'élément retiré
                         Me.ListeTapis2.SelectedIndex = Me.indexOfItemUnderMouseToDrag - 1
@@ -432,7 +434,7 @@ Partial Public Class FormRepart6bis
                     Me.MyNoDropCursor.Dispose()
                 End If
                 'Met à jour les temps des différentes escouades
-                RecalcTapisXint()
+                If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
             End Try
         End If
     End Sub
@@ -532,6 +534,7 @@ Partial Public Class FormRepart6bis
                             Me.ListeTapis3.Items.RemoveAt(Me.indexOfItemUnderMouseToDrag)
 
                     End Select
+                    RecalcTapisXint()
                     If Me.indexOfItemUnderMouseToDrag > 0 Then
                         'Sélectionne l'élément précédant l'élément retiré
                         Me.ListeTapis3.SelectedIndex = Me.indexOfItemUnderMouseToDrag - 1
@@ -550,7 +553,7 @@ Partial Public Class FormRepart6bis
                 End If
 
                 'Met à jour les temps des différentes escouades
-                RecalcTapisXint()
+                If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
             End Try
         End If
     End Sub
@@ -650,6 +653,7 @@ Partial Public Class FormRepart6bis
                             Me.ListeTapis4.Items.RemoveAt(Me.indexOfItemUnderMouseToDrag)
 
                     End Select
+                    RecalcTapisXint()
                     If Me.indexOfItemUnderMouseToDrag > 0 Then
                         'Sélectionne l'élément précédant l'élément retiré
                         Me.ListeTapis4.SelectedIndex = Me.indexOfItemUnderMouseToDrag - 1
@@ -667,7 +671,7 @@ Partial Public Class FormRepart6bis
                     Me.MyNoDropCursor.Dispose()
                 End If
                 'Met à jour les temps des différentes escouades
-                RecalcTapisXint()
+                If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
             End Try
         End If
     End Sub
@@ -767,6 +771,7 @@ Partial Public Class FormRepart6bis
                             'Removes the selected item from the collection  
                             Me.ListeTapis5.Items.RemoveAt(Me.indexOfItemUnderMouseToDrag)
                     End Select
+                    RecalcTapisXint()
                     If Me.indexOfItemUnderMouseToDrag > 0 Then
                         'Sélectionne l'élément précédant l'élément retiré
                         Me.ListeTapis5.SelectedIndex = Me.indexOfItemUnderMouseToDrag - 1
@@ -784,7 +789,7 @@ Partial Public Class FormRepart6bis
                     Me.MyNoDropCursor.Dispose()
                 End If
                 'Met à jour les temps des différentes escouades
-                RecalcTapisXint()
+                If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
             End Try
         End If
     End Sub
@@ -882,6 +887,7 @@ Partial Public Class FormRepart6bis
                             'Removes the selected item from the collection  
                             Me.ListeTapis6.Items.RemoveAt(Me.indexOfItemUnderMouseToDrag)
                     End Select
+                    RecalcTapisXint()
                     If Me.indexOfItemUnderMouseToDrag > 0 Then
                         'Sélectionne l'élément précédant l'élément retiré
                         Me.ListeTapis6.SelectedIndex = Me.indexOfItemUnderMouseToDrag - 1
@@ -899,7 +905,7 @@ Partial Public Class FormRepart6bis
                     Me.MyNoDropCursor.Dispose()
                 End If
                 'Met à jour les temps des différentes escouades
-                RecalcTapisXint()
+                If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
             End Try
         End If
     End Sub
@@ -1254,7 +1260,7 @@ Partial Public Class FormRepart6bis
 
         Next
 
-        Label1.Text = strTapx & "1 = " & strTpsShortMinToHm(m)
+        Label1.Text = strTapx & Mid(Label1.Text, InStr(Label1.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(m)
         '---------------------------
         'Recalcule le temps du tapis2
         m = 0
@@ -1265,7 +1271,7 @@ Partial Public Class FormRepart6bis
 
         Next
 
-        Label2.Text = strTapx & "2 = " & strTpsShortMinToHm(m)
+        Label2.Text = strTapx & Mid(Label2.Text, InStr(Label2.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(m)
 
         '---------------------------
 
@@ -1277,7 +1283,7 @@ Partial Public Class FormRepart6bis
 
         Next
 
-        Label3.Text = strTapx & "3 = " & strTpsShortMinToHm(m)
+        Label3.Text = strTapx & Mid(Label3.Text, InStr(Label3.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(m)
 
         '---------------------------
 
@@ -1289,7 +1295,7 @@ Partial Public Class FormRepart6bis
 
         Next
 
-        Label4.Text = strTapx & "4 = " & strTpsShortMinToHm(m)
+        Label4.Text = strTapx & Mid(Label4.Text, InStr(Label4.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(m)
 
         '---------------------------
 
@@ -1301,7 +1307,7 @@ Partial Public Class FormRepart6bis
 
         Next
 
-        Label5.Text = strTapx & "5 = " & strTpsShortMinToHm(m)
+        Label5.Text = strTapx & Mid(Label5.Text, InStr(Label5.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(m)
 
         '---------------------------
 
@@ -1313,7 +1319,7 @@ Partial Public Class FormRepart6bis
 
         Next
 
-        Label6.Text = strTapx & "6 = " & strTpsShortMinToHm(m)
+        Label6.Text = strTapx & Mid(Label6.Text, InStr(Label6.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(m)
 
         ' Every list loses its selection here, so a split needs the squad to be selected again.
         ListeTapis1.SelectedIndex = -1
