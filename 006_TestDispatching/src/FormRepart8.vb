@@ -304,9 +304,9 @@ Public Class FormRepart8
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    ' This runs for every ended drag, including a cancelled one or a drop into
-                    ' another mat, so all eight labels follow the moved item.
-                    RecalcTapisXint()
+                    ' A move has already recalculated above, before its selection; any other ended
+                    ' drag, a cancelled one included, recalculates here.
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -435,7 +435,7 @@ Public Class FormRepart8
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -556,7 +556,7 @@ Public Class FormRepart8
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -674,7 +674,7 @@ Public Class FormRepart8
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -793,7 +793,7 @@ Public Class FormRepart8
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -913,7 +913,7 @@ Public Class FormRepart8
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -1031,7 +1031,7 @@ Public Class FormRepart8
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -1150,7 +1150,7 @@ Public Class FormRepart8
                     If Not (MyNoDropCursor Is Nothing) Then
                         MyNoDropCursor.Dispose()
                     End If
-                    RecalcTapisXint()
+                    If dropEffect <> DragDropEffects.Move Then RecalcTapisXint()
                 End Try
             End If
         End If
@@ -1487,51 +1487,51 @@ Public Class FormRepart8
         For Cpt = 0 To UBound(TabTapis1)
             CpttTps = CpttTps + strRetourneTpsDeTableauChEnIntMinutes(TabTapis1(Cpt))
         Next
-        Label1.Text = strTapx & "1 = " & strTpsShortMinToHm(CpttTps)
+        Label1.Text = strTapx & Mid(Label1.Text, InStr(Label1.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(CpttTps)
 
         CpttTps = 0
         For Cpt = 0 To UBound(TabTapis2)
             CpttTps = CpttTps + strRetourneTpsDeTableauChEnIntMinutes(TabTapis2(Cpt))
         Next
-        Label2.Text = strTapx & "2 = " & strTpsShortMinToHm(CpttTps)
+        Label2.Text = strTapx & Mid(Label2.Text, InStr(Label2.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(CpttTps)
 
         CpttTps = 0
         For Cpt = 0 To UBound(TabTapis3)
             CpttTps = CpttTps + strRetourneTpsDeTableauChEnIntMinutes(TabTapis3(Cpt))
         Next
-        Label3.Text = strTapx & "3 = " & strTpsShortMinToHm(CpttTps)
+        Label3.Text = strTapx & Mid(Label3.Text, InStr(Label3.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(CpttTps)
 
         CpttTps = 0
         For Cpt = 0 To UBound(TabTapis4)
             CpttTps = CpttTps + strRetourneTpsDeTableauChEnIntMinutes(TabTapis4(Cpt))
         Next
-        Label4.Text = strTapx & "4 = " & strTpsShortMinToHm(CpttTps)
+        Label4.Text = strTapx & Mid(Label4.Text, InStr(Label4.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(CpttTps)
 
         CpttTps = 0
         For Cpt = 0 To UBound(TabTapis5)
             CpttTps = CpttTps + strRetourneTpsDeTableauChEnIntMinutes(TabTapis5(Cpt))
         Next
-        Label5.Text = strTapx & "5 = " & strTpsShortMinToHm(CpttTps)
+        Label5.Text = strTapx & Mid(Label5.Text, InStr(Label5.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(CpttTps)
 
         CpttTps = 0
         For Cpt = 0 To UBound(TabTapis6)
             CpttTps = CpttTps + strRetourneTpsDeTableauChEnIntMinutes(TabTapis6(Cpt))
         Next
-        Label6.Text = strTapx & "6 = " & strTpsShortMinToHm(CpttTps)
+        Label6.Text = strTapx & Mid(Label6.Text, InStr(Label6.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(CpttTps)
 
         CpttTps = 0
         For Cpt = 0 To UBound(TabTapis7)
             CpttTps = CpttTps + strRetourneTpsDeTableauChEnIntMinutes(TabTapis7(Cpt))
         Next
-        Label7.Text = strTapx & "7 = " & strTpsShortMinToHm(CpttTps)
+        Label7.Text = strTapx & Mid(Label7.Text, InStr(Label7.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(CpttTps)
 
         CpttTps = 0
         For Cpt = 0 To UBound(TabTapis8)
             CpttTps = CpttTps + strRetourneTpsDeTableauChEnIntMinutes(TabTapis8(Cpt))
         Next
-        Label8.Text = strTapx & "8 = " & strTpsShortMinToHm(CpttTps)
-        ' Every call ends with no item selected in any list, including any selection MouseMove set
-        ' just before.
+        Label8.Text = strTapx & Mid(Label8.Text, InStr(Label8.Text, "=") - 2, 1) & " = " & strTpsShortMinToHm(CpttTps)
+        ' Every call ends with no item selected in any list, so a selection must be set after
+        ' it.
         ListeTapis1.SelectedIndex = -1
         ListeTapis2.SelectedIndex = -1
         ListeTapis3.SelectedIndex = -1
