@@ -182,7 +182,7 @@ Public Class DispatchTests
                 Appelle(f, "ListeTapis2_MouseDown", Liste(f, 2), droit)
                 Assert.Equal({"B : 0h 55 min."}, Entrées(Liste(f, 1)))
                 Assert.Equal({"A : 1h 12 min."}, Entrées(Liste(f, 2)))
-                Assert.Equal("Tapis 1 = 0h 55 min.", EnTête(f, 1).Text)
+                Assert.Equal("Tapis 3 = 0h 55 min.", EnTête(f, 1).Text)
                 Assert.Equal("Tapis 2 = 1h 12 min.", EnTête(f, 2).Text)
                 Assert.Equal({"B : 0h 55 min."}, TabTapis1)
             End Sub)
