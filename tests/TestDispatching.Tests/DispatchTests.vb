@@ -72,7 +72,7 @@ Public Class DispatchTests
     <InlineData(GetType(FormRepart6), "6", False)>
     <InlineData(GetType(FormRepart6bis), "6", True)>
     <InlineData(GetType(FormRepart8), "8", False)>
-    Public Sub Job1_Dispatch_puts_every_category_on_one_mat_with_its_total_in_the_heading(écran As Type, nb As String, salle As Boolean)
+    Public Sub Dispatch_puts_every_category_on_one_mat_with_its_total_in_the_heading(écran As Type, nb As String, salle As Boolean)
         Dim vu As Form = Nothing
         Répartit(Of Form)(nb, salle,
             Sub(f)
@@ -89,7 +89,7 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
-    Public Sub Job2_Drag_onto_another_mat_inserts_the_entry_there_and_its_total_follows()
+    Public Sub Drag_onto_another_mat_inserts_the_entry_there_and_its_total_follows()
         Répartit(Of FormRepart2)("2", False,
             Sub(f)
                 Dim l1 = Liste(f, 1), l2 = Liste(f, 2)
@@ -106,7 +106,7 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
-    Public Sub Job3_Double_click_splits_a_category_in_two_halves()
+    Public Sub Double_click_splits_a_category_in_two_halves()
         Répartit(Of FormRepart2)("2", False,
             Sub(f)
                 Dim l1 = Liste(f, 1)
@@ -128,7 +128,7 @@ Public Class DispatchTests
     <InlineData("6", False)>
     <InlineData("6", True)>
     <InlineData("8", False)>
-    Public Sub Job3_Splitting_an_odd_time_keeps_the_mat_total(nb As String, salle As Boolean)
+    Public Sub Splitting_an_odd_time_keeps_the_mat_total(nb As String, salle As Boolean)
         Répartit(Of Form)(nb, salle,
             Sub(f)
                 Dim l2 = Liste(f, 2), avant = EnTête(f, 2).Text
@@ -142,7 +142,7 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
-    Public Sub Job3_Double_click_with_nothing_selected_splits_nothing()
+    Public Sub Double_click_with_nothing_selected_splits_nothing()
         Répartit(Of FormRepart5)("5", False,
             Sub(f)
                 Dim l1 = Liste(f, 1)
@@ -153,7 +153,7 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
-    Public Sub Job4_A_heading_swap_outlives_a_split_and_reaches_the_report()
+    Public Sub A_heading_swap_outlives_a_split_and_reaches_the_report()
         Dim texte As String = Nothing
         Répartit(Of FormRepart4)("4", False,
             Sub(f)
@@ -169,7 +169,7 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
-    Public Sub Job4_Clicks_on_two_headings_swap_their_numbers_and_right_clicks_on_two_mats_swap_their_contents()
+    Public Sub Clicks_on_two_headings_swap_their_numbers_and_right_clicks_on_two_mats_swap_their_contents()
         Répartit(Of FormRepart3)("3", False,
             Sub(f)
                 Appelle(f, "Label1_Click", EnTête(f, 1), EventArgs.Empty)
@@ -189,7 +189,7 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
-    Public Sub Job5_Reset_puts_the_dispatch_back()
+    Public Sub Reset_puts_the_dispatch_back()
         Répartit(Of FormRepart2)("2", False,
             Sub(f)
                 Liste(f, 2).SelectedIndex = 0
@@ -212,7 +212,7 @@ Public Class DispatchTests
     <InlineData("6", False)>
     <InlineData("6", True)>
     <InlineData("8", False)>
-    Public Sub Job6_Print_preview_shows_title_mats_totals_and_categories(nb As String, salle As Boolean)
+    Public Sub Print_preview_shows_title_mats_totals_and_categories(nb As String, salle As Boolean)
         Dim texte As String = Nothing, enTêtes As New List(Of String)
         Répartit(Of Form)(nb, salle,
             Sub(f)
@@ -233,7 +233,7 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
-    Public Sub Job7_Help_About_and_Back()
+    Public Sub Help_About_and_Back()
         Using f As New Form1
             f.Show()
             f.ComboBoxLangue.SelectedItem = "EN"
