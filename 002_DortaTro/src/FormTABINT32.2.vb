@@ -67,7 +67,7 @@ Partial Public Class FormTABINT32
                 If e.KeyCode = Keys.F9 Then
 
                     ' F9 opens the magnifier modally, and the dialog is disposed once it closes.
-                    If My.Forms.m_FormLoupe Is Nothing Then
+                    If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
 
                         frmloupe = New FormLoupe
                         frmloupe.ShowDialog()
