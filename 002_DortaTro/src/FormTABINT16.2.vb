@@ -80,7 +80,7 @@ Partial Public Class FormTABINT16
             Case Keys.Escape
                 Me.Close()
             Case Keys.F9
-                If My.Forms.FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     'Si aucun formulaire n'est affiche, en creer un nouveau
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
