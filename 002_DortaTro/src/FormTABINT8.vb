@@ -42,7 +42,7 @@ Public Class FormTABINT8
         End If
 
         If key = Keys.F9 Then
-            If My.Forms.m_FormLoupe Is Nothing Then
+            If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                 frmloupe = New FormLoupe
                 frmloupe.ShowDialog()
                 frmloupe.Dispose()
