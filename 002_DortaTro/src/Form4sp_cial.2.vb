@@ -463,7 +463,7 @@ Partial Public Class Form4spécial
                 Me.Close()
             Case Keys.F9
                 'FormLoupe
-                If My.Forms.m_FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe()
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
