@@ -599,7 +599,7 @@ Public Class Form3
             Case Keys.Escape
                 Me.Close()
             Case Keys.F9
-                If My.Forms.m_FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
