@@ -666,8 +666,8 @@ Partial Public Class Form3spécial
             Case Keys.Escape
                 Me.Close()
             Case Keys.F9
-                ' F9 opens the loupe modally when m_FormLoupe is Nothing, and otherwise closes it.
-                If My.Forms.m_FormLoupe Is Nothing Then
+                ' F9 opens the loupe modally when none is open, and otherwise closes it.
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
