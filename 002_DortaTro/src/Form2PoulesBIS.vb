@@ -193,7 +193,7 @@ Public Class Form2PoulesBIS
             Case Keys.Escape
                 Me.Close()
             Case Keys.F9
-                If My.Forms.m_FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     'afficher ici
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
@@ -484,7 +484,7 @@ Public Class Form2PoulesBIS
         If boolEgalVIDE Then Return ""                     'Rien dans la poule
         If Trim(Tabresults.GetValue(7)) = "" Then
             'Pas de valeur dans le premier résultat : aucun match n'a encore été joué dans cette poule
-            FixeEtatButN(1, NumDeBouton, Trim(Tabresults.GetValue(0)))
+            FixeEtatButN(0, NumDeBouton, Trim(Tabresults.GetValue(0)))
             Return tmpStr
         Else
             'Constitue la composition de la poule
