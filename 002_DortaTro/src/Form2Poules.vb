@@ -155,7 +155,7 @@ Public Class Form2Poules
             Case Keys.Escape
                 Me.Close()
             Case Keys.F9
-                If FormLoupe Is Nothing Then
+                If frmloupe Is Nothing OrElse frmloupe.IsDisposed Then
                     frmloupe = New FormLoupe
                     frmloupe.ShowDialog()
                     frmloupe.Dispose()
@@ -428,10 +428,10 @@ Public Class Form2Poules
         ' If fields 14, 28, 42, 56, 70 and 84 are all blank, no result counts as entered: the
         ' colour is left alone and the caller keeps the draw tooltip.
         If Trim(Tab(14) & Tab(28) & Tab(42) & Tab(56) & Tab(70) & Tab(84)) = "" Then Return ""
-        ' A blank 1st place still reports a count of 1. strtooltip is unset here, so the caller
+        ' A blank 1st place reports a count of 0. strtooltip is unset here, so the caller
         ' gets an empty string after Trim and keeps the draw tooltip.
         If Trim((Tab(7))) = "" Then
-            FixeEtatButN(1, NumDeBouton, Trim(Tab(0)))
+            FixeEtatButN(0, NumDeBouton, Trim(Tab(0)))
             Return strtooltip
         End If
         strtooltip = "1 - " & Tab(7)
