@@ -1003,7 +1003,7 @@ Public Class Form8Poules
          Case "4" : FrmEncoursImp = New Form4spécial() : FrmEncoursImp.Hide() : FrmEncoursImp.Form4spécial_Load(sender, e) : FrmEncoursImp.PictureBox1_Click(sender, e)
          Case "5" : FrmEncoursImp = New Form5spécial() : FrmEncoursImp.Hide() : FrmEncoursImp.Form5spécial_Load(sender, e) : FrmEncoursImp.PictureBox1_Click(sender, e)
          Case "6" : FrmEncoursImp = New Form6spécial() : FrmEncoursImp.Hide() : FrmEncoursImp.Form6spécial_Load(sender, e) : FrmEncoursImp.PictureBox1_Click(sender, e)
-         Case Else : Exit Sub
+         Case Else : boolImpMultiPoules = False : Exit Sub
       End Select
       FrmEncoursImp.close()
 
