@@ -37,9 +37,9 @@ Partial Public Class Form64RI
         ' Cache d'abord tout ce qui ne doit pas apparaître, de façon à ne pas être choqué par les mouvements des boutons
         PosLeft = (Label123m.Width - PictPrintIcon.Width) / 2
         ' With Label123m 100 wide at Left 200 and an icon 40 wide, PosLeft is 30 and the icon is
-        ' placed at Left 170. Single arithmetic keeps a half pixel until the value is assigned to
+        ' placed at Left 230. Single arithmetic keeps a half pixel until the value is assigned to
         ' Left.
-        PosLeft2 = Label123m.Left - PosLeft
+        PosLeft2 = Label123m.Left + PosLeft
         PictPrintIcon.Left = PosLeft2
 
         ' ButRéseau is only ever made visible here, never hidden, so outside network mode it keeps
