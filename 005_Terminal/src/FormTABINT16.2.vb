@@ -92,11 +92,10 @@ Partial Public Class FormTABINT16
                 If Trim(Ctrl1.Text) = "" Then Ctrl1.Text = "- - - - - - - - - - - - - - - - -"
                 If Trim(Ctrl2.Text) = "" Then Ctrl2.Text = "- - - - - - - - - - - - - - - - -"
             Next i
-            ' Only the odd rows 1, 3 … 15 are written; each holds the two entrants of one
-            ' first-round match.
+            ' Rows 0 to 7 (bouts 1 to 8) each take the two entrants of one first-round match.
             For i = 1 To 16 Step +2
-                TABINT16Rresults(i, 0) = RenvoieCtrlTEXT(i, Me).Text
-                TABINT16Rresults(i, 1) = RenvoieCtrlTEXT(i + 1, Me).Text
+                TABINT16Rresults((i - 1) \ 2, 0) = RenvoieCtrlTEXT(i, Me).Text
+                TABINT16Rresults((i - 1) \ 2, 1) = RenvoieCtrlTEXT(i + 1, Me).Text
             Next
             ' Right-aligns the icon and the button with the right edge of TextBox96. For example,
             ' Left 500, Width 120 and icon width 40 give a left edge of 580.
