@@ -74,9 +74,9 @@ Partial Public Class FormTABINT64
         'recopie du gtab dans le TABINT64Rresults mis
         For i = 1 To 64 Step 2
 
-            ' Only odd rows are filled: column 0 holds slot i and column 1 holds slot i+1.
-            TABINT64Rresults(i, 0) = RenvoieCtrlTEXT(i, Me).Text
-            TABINT64Rresults(i, 1) = RenvoieCtrlTEXT(i + 1, Me).Text
+            ' Row (i-1)\2 (bout (i+1)/2): column 0 holds slot i and column 1 holds slot i+1.
+            TABINT64Rresults((i - 1) \ 2, 0) = RenvoieCtrlTEXT(i, Me).Text
+            TABINT64Rresults((i - 1) \ 2, 1) = RenvoieCtrlTEXT(i + 1, Me).Text
         Next
 
         'formatage du bouton pour imprimer
