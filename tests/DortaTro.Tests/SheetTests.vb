@@ -65,6 +65,17 @@ Public Class SheetTests
         End Using
     End Sub
 
+    ' On the team sheet of 16 (166), box 10 moves into box 21, its bout's winner box, as box 9
+    ' does.
+    <Fact>
+    Public Sub Double_click_on_box_10_of_the_16_team_sheet_fills_box_21()
+        Using f As New FormTABINT16
+            SetBox(f, 10, "BRUN")
+            Click(f, "TextBox1_DoubleClick", "TextBox10")
+            Assert.Equal("BRUN", Box(f, 21))
+        End Using
+    End Sub
+
     ' A bout between two competitors opens the call screen and the scoreboard; what the
     ' scoreboard decides comes back into the winner and score boxes.
     <Fact>
