@@ -76,11 +76,9 @@ namespace IxtaZo
         /// <summary>
         /// English table, indexed in parallel with the French one. The two must keep the same
         /// length and order. The English texts are not always word-for-word matches of the French
-        /// text at the same position, and some positions differ in leading spaces. For example, one
-        /// entry reads "competitors - Full repechage system" with no leading space where the
-        /// matching French entry has one, so the appended text runs together with the number before
-        /// it. Some entries stay in French ("Pays", "Full Repêchage system") or mix the two
-        /// languages; they still fill their slot. Like the French table, it keeps repeated texts
+        /// text at the same position, but they keep its leading and trailing spaces. Some entries
+        /// stay in French ("Full Repêchage system") or mix the two languages; they still fill their
+        /// slot. Like the French table, it keeps repeated texts
         /// and empty strings as separate slots, and it ends with two empty entries. The "&amp;" in
         /// "&amp;Unlocking sort and initialization" is again a Windows Forms menu mnemonic, and "6
         /// min = 360" is the same seconds example as in French. When a text is added at the end of
@@ -94,21 +92,21 @@ namespace IxtaZo
             " Single repechage system", " Double repechage system", " Full repechage system", "Category:", "Category", " competitors - Double repechage system", "MAIN", "WA", "WB", "WC",
             "WD", "1st", "Page 1/2", "Repechage ¼ of table A", "Repechage ¼ of table B", "Repechage ¼ of table C", "Repechage ¼ of table D", "Finalist of the ½ table C/D", "Finalist of the ½ table A/B",
             "3rd", "CLASSIFICATION", "2nd", "5th", "Page 2/2", "WINNER", "¼ table A", "¼ table B", "¼ table C", "¼ table D", " competitors - Double repechage system",
-            "competitors - Full repechage system", "Enter the public name of the category", "The file", " Already exist. Delete?", "File", " created!", "File's creation cancelled!", "No directory",
+            " competitors - Full repechage system", "Enter the public name of the category", "The file", " Already exist. Delete?", "File", " created!", "File's creation cancelled!", "No directory",
             " existing on c:", "None drive 'c:' on this computer", " is not in this directory", "Enter a title for this event", "Full Repêchage system", "Standard sheet",
             " competitors - Double repechage system", " competitors - Full repechage system", "Event's title", " competitors - Single repechage system", " competitors - Full repechage system",
             " competitors - Standard sheet", "See Test", "Last recorded Sort", "See Saved", " competitors - Double repechage system", "Repechage 1/2 table A", "Repechage 1/2 table B",
             " competitors - Single repechage system", " competitors - Standard sheet", " competitors - Double repechage system", "Name – area - club", "Pause", "Matches order:", "Table final", "Optional",
             " contestants", "IJF rules", "FFJDA 2008 rules", "Break before next match", "Create a Category's name in the File menu first.", "Import Excel file", "Importation from Excel",
-            "It is not probably a standard data source. Check if a header's field includes the string 'NAME '", "Name", "128 max reached!", "Pays", "Grade", "First name", "Club", "League", "Area",
+            "It is not probably a standard data source. Check if a header's field includes the string 'NAME '", "Name", "128 max reached!", "Country", "Grade", "First name", "Club", "League", "Area",
             "Place", "The fields's headers have to include in their string the sought-after sub-string for example:", "If the  field's header is 'The Name of the fighter' and 'Name' searched",
             "the research succeeds and the content of the field is imported.", "The research of the fields's headers is made in the following way:",
             "The presence of a field's header that include the chain 'Name' is OBLIGATORY", "Five other fields's headers are sought-after but FACULTATIVE:", "- 'Forename'",
-            "- 'Country' or 'Zone' or 'L1':", "- 'Place' ou 'RK' or 'PI'", "- 'League' or 'L2'", "- 'Club' or 'L3'", "- 'Rank' or 'L4'", "Medical timer White", "WHITE", "", "", "Excel is absent!", "", "+ PARTS",
+            "- 'Country' or 'Zone' or 'L1':", "- 'Place' ou 'RK' or 'PI'", "- 'League' or 'L2'", "- 'Club' or 'L3'", "- 'Rank' or 'L4'", "Medical timer White", "WHITE", "", "", "Excel is absent!", "", " + PARTS",
             "Help", "Lock on", "&Unlocking sort and initialization", "Table", "--- Repechage ---", "Wait...", "Classification: click on 'CLASS'", "Names's transfer by Double-Click", "Score display",
             "Integer", "Decimal", "Clear", "Quit", "Medical", "Forfeit", "Hansokumake direct", "Decision", "Inverse display", "Show winner", "Match number", "Timer Osaekomi Red",
             "Timer Osaekomi Blue", "Main timer", "Medical timer Red", "Medical timer Blue", "Double-click for edit the name", "Only match form-sheet", "Penalty",
-            "Now it is necessary to give a file name to the category", "Specify the type of table PLEASE", "RED", "BLUE", " + IPPON", "HIKIWAKE", "Obtained by", "Competition type",
+            "Now it is necessary to give a file name to the category", "Specify the type of table PLEASE", "RED", "BLUE", " + IPPON", " HIKIWAKE ", "Obtained by", "Competition type",
             "Judges's number", "In the event of equality", "Blues starts first", "Reds starts first", "Extreme notes", "Take away", "Preserved", "Number of series", "Series",
             "Reds with the right-hand side of the Mat referee", "On the right", "On the left", "Combat duration", "minute", "minutes", "seconds", "Other (in seconds) ex. 6 min = 360", "1   mn 30 sec",
             "Blue judogi", "Red belt", "Osaekomi duration", "About DortaTro", "DortaTro is has software created by Jean Martin", "Called", "Get ready", "--- FINAL ---", "--- SEMIFINAL ---",
@@ -120,7 +118,7 @@ namespace IxtaZo
             "Problem of connection with the file ", "Medical time", "Too many competitors!", "0 competitor !", "Abandon", "Attire", "Decisive advantage", "This file is not a valid .chp's file. Continue?", "Other",
             "Load another language", "release", "French built-in", "English built-in", "Connexion problem with the network.", "The file 'prp' is saved on the desktop with the name:",
             "The file 'chp' is saved on the desktop with the name:", "Search the network…", "Fighter Red", "Fighter Blue", "Combatant White", "Nobody", "Do you want to save the file in progress?",
-            "Confirm deleting of", "Elements of the list please!", "Deleting canceled!", "Search", " on the network?", "Grade-Championship Relation", "Header of report", "Foot page of report", " matches",
+            "Confirm deleting of", " elements of the list please!", "Deleting canceled!", "Search", " on the network?", "Grade-Championship Relation", "Header of report", "Foot page of report", " matches",
             " tab of", " direct elimination", " then tab", " total =", " table of", "Ranking priorities:", "1 - Number of victories", "2 - The number of Full Ippon (Fighting)",
             "3 - The number of points", "4 - Between two combatants, the winner of their encounter.", "Sound", "No sound", " with 1st and 2nd of each pool", " with winner of each pool",
             "Validate", "Cancel and exit", "Table of pools", "Draw options", "Distribution", "Competitors of the same origin are automatically positioned away from each other, optional Seeded-priority prevails",
