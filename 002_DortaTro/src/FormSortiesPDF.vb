@@ -137,8 +137,8 @@ Public Class FormSortiesPDF
 
         Dim RepDépart As String = My.Computer.FileSystem.SpecialDirectories.Temp
 
-        ' Temp is kept only when the stored value is "\".
-        If Trim(StrReg) <> "\" Then RepDépart = StrReg
+        ' Temp is kept when the stored value is "\", the default "NoFich" or empty.
+        If Trim(StrReg) <> "\" AndAlso Trim(StrReg) <> "NoFich" AndAlso Trim(StrReg) <> "" Then RepDépart = StrReg
 
         Dim FolderBrowserDialog1 As New FolderBrowserDialog
 
