@@ -127,12 +127,13 @@ Module Moduletestparam
 
     End Function
     ''' <summary>
-    ''' Returns the text after the first dot, not the last: "a.b.chp" gives "b.chp". A name without
+    ''' Returns the text after the last dot of the name: "a.b.chp" gives "chp". A name without
     ''' a dot gives "cancel".
     ''' </summary>
     Public Function ExtFich(Nm As String) As String
-        For Pos As Int32 = 1 To Len(Nm)
+        For Pos As Int32 = Len(Nm) To 1 Step -1
             If Mid$(Nm, Pos, 1) = "." Then Return Mid$(Nm, Pos + 1, Len(Nm) - Pos)
+            If Mid$(Nm, Pos, 1) = "\" Then Exit For
         Next
         Return "cancel"
     End Function
@@ -376,8 +377,8 @@ L0:
     End Sub
     Public Function SansExt(ch As String) As String
         Dim psn As Integer
-        ' Cuts at the first dot: "cat.v2.chp" gives "cat".
-        psn = InStr(1, ch, ".")
+        ' Cuts at the last dot: "cat.v2.chp" gives "cat.v2".
+        psn = InStrRev(ch, ".")
         If psn Then Return (Mid$(ch, 1, psn - 1)) Else Return ch
     End Function
     Public Function SansPath(chtp As String) As String
