@@ -784,9 +784,9 @@ Module ModSorties
                 i += 1
             End If
         Next
-        ' Reached only when none of the 64 slots is blank. The result is then 64 however many
-        ' placeholders were seen.
-        intNconcurrents = 64
+        ' Reached only when none of the 64 slots is blank. The result is then 64 less the
+        ' placeholders seen.
+        intNconcurrents = 64 - i
     End Function
 
     ''' <summary>
