@@ -18,7 +18,7 @@ Module ModReports
     Public NomCat, Title As String, nConcurrents As Integer, gPthFichCat As String
     Public Enum TypeTab
         Tab64RI = 0
-        Tab64DRF = 0
+        Tab64DRF = 3
         Tab64DR = 1
         Tab64SRF = 2
         Tab32DR = 4
@@ -48,7 +48,7 @@ Module ModReports
     ''' can renumber its objects, and then every number used for that layout here must be checked
     ''' again, for instance with AfficheNoItems.
     ''' </summary>
-    Public WinSuivTab64RI() As Integer = New Integer() {178, 177, _
+    Public WinSuivTab64RI() As Integer = New Integer() {176, 177, _
                                                 102, 103, 104, 105, 106, 107, 108, 109, 110, 111, 112, 113, 114, 115, _
                                                 116, 117, 118, 119, 120, 121, 122, 123, 124, 125, 126, 127, 128, 129, 130, 131}
     Public NoScoreTab64RI() As Integer = New Integer() {178, 179, 180, 181, 182, 183, 184, 185, 186, 187, 188, 189, 190, 191, 192, 193, 194, 195, 196, 197, 198, 199, 200, 201, 202, 203, 204, 205, 206, 207, 208, 209}
@@ -62,7 +62,7 @@ Module ModReports
                                                  192, 193, 194, 195}
 
     Public NoScoreTab64DRF() As Integer = New Integer() {242, 243, 244, 245, 246, 247, 248, 249, _
-                                                 250, 251, 252, 253, 254, 255, 256, 257, 257, 259, _
+                                                 250, 251, 252, 253, 254, 255, 256, 257, 258, 259, _
                                                  260, 261, 262, 263, 264, 265, 266, 267, 268, 269, _
                                                  270, 271, 272, 273}
 
@@ -164,10 +164,10 @@ Module ModReports
     Function SansExt(ByVal ch As String) As String
         ' ======================================================================
         Dim n As Integer
-        ' Cuts at the first dot, not the last. "a.b.cat" gives "a", a name starting with a dot
-        ' gives "", and a name with no dot comes back whole. InStr returns 0 when no dot is found,
-        ' which the If reads as False.
-        n = InStr(1, ch, ".")
+        ' Cuts at the last dot. "a.b.cat" gives "a.b", a name whose only dot is the first
+        ' character gives "", and a name with no dot comes back whole. InStrRev returns 0 when no
+        ' dot is found, which the If reads as False.
+        n = InStrRev(ch, ".")
         If n Then
             SansExt = Mid(ch, 1, n - 1)
         Else
@@ -203,6 +203,11 @@ Module ModReports
                 EffaceDonnéesDsReport(report)
                 TextesTradReport64SRF(report, "1-", "2-", "3-", "3-", "5-", "5-")
                 GetReportObject(report, TypTb, EntréesTab64SRF, WinSuivTab64SRF, NoScoreTab64SRF)
+            Case TypeTab.Tab64DRF
+                report = New Report64DRF()
+                EffaceDonnéesDsReport(report)
+                TextesTradReport64DRF(report, "1-", "2-", "3-", "3-", "5-", "5-")
+                GetReportObject(report, TypTb, EntréesTab64DRF, WinSuivTab64DRF, NoScoreTab64DRF)
             Case TypeTab.Tab64DR
                 report = New Report64DR()
                 EffaceDonnéesDsReport(report)
