@@ -382,12 +382,12 @@ namespace IxtaZo
         }
 
         /// <summary>
-        /// Cuts at the first dot, so "cat.v2.txt" gives "cat". A name without a dot is returned as
+        /// Cuts at the last dot, so "cat.v2.txt" gives "cat.v2". A name without a dot is returned as
         /// it is.
         /// </summary>
         public static string SansExt(string ch)
         {
-            int posPoint = Strings.InStr(1, ch, ".", CompareMethod.Binary);
+            int posPoint = Strings.InStrRev(ch, ".", -1, CompareMethod.Binary);
             string result;
             if (posPoint != 0)
             {
