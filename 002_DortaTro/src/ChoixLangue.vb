@@ -78,7 +78,7 @@ Public Class ChoixLangue
         End If
         ' French is loaded first as the default, before the saved choice is read.
         SetLang(eLang.Fr)
-        My.Computer.Registry.SetValue(MonRegistre, "\PathDesLangues", PathDesLangues, Microsoft.Win32.RegistryValueKind.String)
+        My.Computer.Registry.SetValue(MonRegistre, "PathDesLangues", PathDesLangues, Microsoft.Win32.RegistryValueKind.String)
         ' Returns "NoFich" when the value is missing. Any other value is tried as a saved file
         ' name, and falls to English below when it cannot be loaded.
         Dim FichLang As String = My.Computer.Registry.GetValue(MonRegistre, "DortaTroLang1fr2enOuCulture", "NoFich")
