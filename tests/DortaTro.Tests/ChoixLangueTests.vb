@@ -45,21 +45,28 @@ Public Class ChoixLangueTests
                      End Sub)
     End Sub
 
-    ' A language file chosen before is loaded again when the screen opens.
+    ' A language file chosen before is loaded again when the screen opens, from the folder the
+    ' screen starts in, not from the folder saved by an earlier start.
     <Fact>
     Public Sub Saved_language_file_is_restored_at_start()
         AvecRegistre(Sub()
                          Dim d = Path.Combine(Path.GetTempPath(), "dortatro_lang_" & Guid.NewGuid().ToString("N"))
                          Directory.CreateDirectory(d)
                          File.WriteAllLines(Path.Combine(d, "Deutsch.chl"), {"DortaTro Athleten", "Datei"})
-                         Registry.SetValue(MonRegistre, "PathDesLangues", d)
+                         Registry.SetValue(MonRegistre, "PathDesLangues", Path.Combine(d, "ancien"))
                          Registry.SetValue(MonRegistre, "DortaTroLang1fr2enOuCulture", "Deutsch")
-                         Using c As New ChoixLangue
-                             Invoke(c, "ChoixLangue_Load")
-                             Assert.True(c.RadioAutreLang.Checked)
-                             Assert.Equal("Deutsch", c.RadioAutreLang.Text)
-                             Assert.Equal("Datei", TabLangCur(1))
-                         End Using
+                         Dim Avant = Environment.CurrentDirectory
+                         Environment.CurrentDirectory = d
+                         Try
+                             Using c As New ChoixLangue
+                                 Invoke(c, "ChoixLangue_Load")
+                                 Assert.True(c.RadioAutreLang.Checked)
+                                 Assert.Equal("Deutsch", c.RadioAutreLang.Text)
+                                 Assert.Equal("Datei", TabLangCur(1))
+                             End Using
+                         Finally
+                             Environment.CurrentDirectory = Avant
+                         End Try
                      End Sub)
     End Sub
 
