@@ -356,6 +356,19 @@ Public Class OutputTests
         Assert.Contains("FIELD343", Txt)
     End Sub
 
+    ' The finished 32 sheet (code 325) shows the score of bout 33 (CHP(932)) in its own box.
+    <Fact>
+    Public Sub Finished_32_sheet_shows_the_score_of_bout_33_in_its_own_box()
+        SetLang(eLang.En)
+        Dim Fich = Chp(NewDir(), "M-90", "325", Noms8)
+        Dim Tb = File.ReadAllLines(Fich)
+        Tb(932) = "SCORE932"
+        ModSorties.int_Rep_IMP_0_Or_PDF_1 = 1
+        ModSorties.strPathForPDF = NewDir()
+        ModSorties.SortiesCats(Tb, Tb(3), Tb(2), Tb(0), Tb(4), Fich)
+        Assert.Contains("SCORE932", PdfText(ModSorties.PathSlash))
+    End Sub
+
     ' A full catalogue of 64 lines, two of them dash lines, holds 62 competitors.
     <Fact>
     Public Sub Full_catalogue_does_not_count_its_dash_lines()
