@@ -437,7 +437,7 @@ Module ModLangages
                                       "It is not probably a standard data source. Check if a header's field includes the string 'NAME '", _
                                       "Name", _
                                       "128 max reached!", _
-                                      "Pays", _
+                                      "Country", _
                                       "Grade", _
                                       "First name", _
                                       "Club", _
