@@ -160,10 +160,11 @@ Public Class SheetFaultTests
         End Using
     End Sub
 
-    ' 8: F9 on the full repechage sheet opens the magnifier, also once its default instance
-    ' exists and after the magnifier picture has been used.
+    ' 8: F9 opens the magnifier on the full repechage sheet (also after the magnifier picture
+    ' has been used), the team sheet of 16 and the table of two pools, also once its default
+    ' instance exists.
     <Fact>
-    Public Sub F9_opens_the_magnifier_of_Form64RI()
+    Public Sub F9_opens_the_magnifier_of_the_sheets()
         Dim Loupes = 0
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -182,29 +183,6 @@ Public Class SheetFaultTests
                 Invoke(s, "Pict_loupe_Click", "Pict_loupe")
                 F9.Invoke(s, {s, New KeyEventArgs(Keys.F9)})
             End Using
-        Finally
-            t.Stop()
-            DortaTro.My.MyProject.Forms.FormLoupe = Nothing
-        End Try
-        Assert.Equal(3, Loupes)
-    End Sub
-
-    ' 8b: F9 opens the magnifier on the team sheet of 16 and on the table of two pools, also
-    ' once its default instance exists.
-    <Fact>
-    Public Sub F9_opens_the_magnifier_of_the_16_team_sheet_and_the_two_pools_table()
-        Dim Loupes = 0
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each m In Application.OpenForms.OfType(Of FormLoupe)().Where(Function(l) l.Visible).ToList()
-                                   Loupes += 1
-                                   m.Close()
-                               Next
-                           End Sub
-        frmloupe = Nothing
-        Dim Défaut = DortaTro.My.MyProject.Forms.FormLoupe
-        t.Start()
-        Try
             For Each s As Form In {New FormTABINT16, New Form2Poules}
                 Using s
                     s.GetType().GetMethod(s.Name & "_KeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s, {s, New KeyEventArgs(Keys.F9)})
@@ -214,7 +192,7 @@ Public Class SheetFaultTests
             t.Stop()
             DortaTro.My.MyProject.Forms.FormLoupe = Nothing
         End Try
-        Assert.Equal(2, Loupes)
+        Assert.Equal(5, Loupes)
     End Sub
 
     ' 9: a drawn placement bout leaves both its names and the shared place ("3-", "5-") when

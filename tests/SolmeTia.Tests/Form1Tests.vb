@@ -77,42 +77,28 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Timer_copies_again_and_stops_when_backup_folder_is_gone()
+    Public Sub Timer_copies_again_and_stops_when_a_folder_is_gone()
         Dim src = NewDir(), dst = NewDir()
         File.WriteAllText(Path.Combine(src, "cat.chp"), "1")
         Using f As New SolmeTia.Form1
             Invoke(f, "Form1_Load")
             SetField(f, "CheminComputer", src)
             SetField(f, "CheminClé", dst)
-            f.ButGO.Text = "Stop"
-            f.Timer1.Start()
             Dim tick = f.GetType().GetMethod("MyTimerEvent", BindingFlags.NonPublic Or BindingFlags.Instance)
-            tick.Invoke(f, {f.Timer1, EventArgs.Empty})
-            Assert.True(File.Exists(Path.Combine(dst, "cat.chp")))
-            Directory.Delete(dst, True)
-            Dialogs.AnswerDialogs(Sub() tick.Invoke(f, {f.Timer1, EventArgs.Empty}))
-            Assert.False(f.Timer1.Enabled)
-            Assert.Equal("Go!", f.ButGO.Text)
-            Assert.False(f.ProgressBar1.Visible)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Timer_stops_when_the_source_folder_is_gone()
-        Dim src = NewDir(), dst = NewDir()
-        File.WriteAllText(Path.Combine(src, "cat.chp"), "1")
-        Using f As New SolmeTia.Form1
-            Invoke(f, "Form1_Load")
-            SetField(f, "CheminComputer", src)
-            SetField(f, "CheminClé", dst)
-            f.ButGO.Text = "Stop"
-            f.Timer1.Start()
-            Directory.Delete(src, True)
-            Dim tick = f.GetType().GetMethod("MyTimerEvent", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dialogs.Shown.Clear()
-            Dialogs.AnswerDialogs(Sub() tick.Invoke(f, {f.Timer1, EventArgs.Empty}))
-            Assert.False(f.Timer1.Enabled)
-            Assert.Equal("Go!", f.ButGO.Text)
+            ' The backup folder, then the source folder, is gone at a tick.
+            For Each gone In {dst, src}
+                f.ButGO.Text = "Stop"
+                f.Timer1.Start()
+                tick.Invoke(f, {f.Timer1, EventArgs.Empty})
+                Assert.True(File.Exists(Path.Combine(dst, "cat.chp")))
+                Directory.Delete(gone, True)
+                Dialogs.Shown.Clear()
+                Dialogs.AnswerDialogs(Sub() tick.Invoke(f, {f.Timer1, EventArgs.Empty}))
+                Assert.False(f.Timer1.Enabled)
+                Assert.Equal("Go!", f.ButGO.Text)
+                Assert.False(f.ProgressBar1.Visible)
+                Directory.CreateDirectory(dst)
+            Next
             Assert.Contains(Dialogs.Shown, Function(t) t.Contains("unable to access"))
         End Using
     End Sub
