@@ -497,8 +497,8 @@ Public Class Form2Poules
                     Case 2
                         ButPoule2.BackColor = Color.Orange
                 End Select
-                ' Only button strButN gets its draw tooltip back here. The
-                ' caller then sets the results tooltip of the button it is processing.
+                ' Only button strButN gets its draw tooltip back here. The caller then sets the
+                ' results tooltip of the button it is processing.
                 If intButN = 1 Then MestoolTip.SetToolTip(ButPoule1, strToolTipstiragePouleN(1))
                 If intButN = 2 Then MestoolTip.SetToolTip(ButPoule2, strToolTipstiragePouleN(2))
         End Select

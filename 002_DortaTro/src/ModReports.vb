@@ -327,8 +327,7 @@ Module ModReports
         Select Case Typtb 'Déterminer si la feuille affichée est sur une ou deux lignes par saisie
 
             ' ChCas is True for layouts whose winner zone gets the full name after the
-            ' 10-character copy. Tab64DR, Tab32DR,
-            ' Tab32SR and Tab32RI keep only the 10-character copy.
+            ' 10-character copy. Tab64DR, Tab32DR, Tab32SR and Tab32RI keep only the 10-character copy.
             Case TypeTab.Tab64RI, TypeTab.Tab64DRF, TypeTab.Tab64SRF, TypeTab.Tab32DRF, TypeTab.Tab16DRF, TypeTab.Tab16RI, TypeTab.Tab16DR, TypeTab.Tab16SR, _
                  TypeTab.Tab8DRF, TypeTab.Tab8DR
                 ChCas = True
