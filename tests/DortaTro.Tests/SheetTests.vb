@@ -350,4 +350,31 @@ Public Class SheetTests
         End Using
     End Sub
 
+    ' The results rows of the direct-elimination sheets of 8 and 32: bout n keeps names, winner
+    ' and score in row n - 1, from slot 801 + 4 * (n - 1) of the file, whether its names come from
+    ' the sheet's Load or from a result. Bout 2 (boxes 3 and 4) is won by N3; the rows of bout 1
+    ' and bout 4 keep their own pairs.
+    <Fact>
+    Public Sub Sheets_of_8_and_32_keep_each_bout_in_its_own_results_row()
+        For Each Nb In {8, 32}
+            Dim Fich = NewCategory(CStr(Nb), "1")
+            For i = 1 To Nb
+                gTab(73 + i) = "N" & i & "-FRA"
+            Next
+            nConcurrents = Nb
+            File.WriteAllLines(Fich, gTab)
+            RemoteActif = False
+            Dim f As Form = If(Nb = 8, CType(New FormTABINT8, Form), New FormTABINT32)
+            f.Show()
+            NomduRouge = "N3" : NomDuBlanc = "N4" : NomDuVainqueur = "N3"
+            PointsDuVainqueur = "10" : PointsDuPerdant = "0"
+            f.GetType().GetMethod("RangeDonDansTABINT" & Nb & "Rresults", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {2})
+            f.Close()
+            Dim L = File.ReadAllLines(Fich)
+            Assert.Equal({"N1", "N2"}, L.Skip(801).Take(2).ToArray())
+            Assert.Equal({"N3", "N4", "N3", "10 / 0"}, L.Skip(805).Take(4).ToArray())
+            Assert.Equal({"N7", "N8", ""}, L.Skip(813).Take(3).ToArray())
+        Next
+    End Sub
+
 End Class
