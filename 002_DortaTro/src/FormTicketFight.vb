@@ -88,19 +88,19 @@ Public Class FormTicketFight
         tbchTest = Split(chTicketTestRetB, "$")
         UB = UBound(tbchTest)
 
-        If UB >= 1 Then Me.LabelTitre.Text = tbchTest(3)
-        If UB >= 2 Then Me.LabelCatégorie.Text = tbchTest(4)
+        If UB >= 3 Then Me.LabelTitre.Text = tbchTest(3)
+        If UB >= 4 Then Me.LabelCatégorie.Text = tbchTest(4)
         ' The time is accepted with or without a colon: "14:30" and "1430" both show "14:30".
-        If UB >= 3 Then Me.LabelHeure.Text = Mid(strSansDeuxPoints(tbchTest(5)), 1, 2) + ":" + Mid(strSansDeuxPoints(tbchTest(5)), 3, 2)
-        strAn = Mid(tbchTest(6), 1, 4)
-        strMois = Mid(tbchTest(6), 5, 2)
-        strJour = Mid(tbchTest(6), 7, 2)
-        strHeure = Mid(tbchTest(6), 9, 2)
-        strMin = Mid(tbchTest(6), 11, 2)
+        If UB >= 5 Then Me.LabelHeure.Text = Mid(strSansDeuxPoints(tbchTest(5)), 1, 2) + ":" + Mid(strSansDeuxPoints(tbchTest(5)), 3, 2)
+        If UB >= 6 Then strAn = Mid(tbchTest(6), 1, 4)
+        If UB >= 6 Then strMois = Mid(tbchTest(6), 5, 2)
+        If UB >= 6 Then strJour = Mid(tbchTest(6), 7, 2)
+        If UB >= 6 Then strHeure = Mid(tbchTest(6), 9, 2)
+        If UB >= 6 Then strMin = Mid(tbchTest(6), 11, 2)
 
         Dim strLngCult As String
 
-        If UB >= 4 Then
+        If UB >= 6 Then
             strLngCult = NomCult
             ' "FR" shows day/month/year; any other culture shows month/day/year.
             If strLngCult = "FR" Then
@@ -111,8 +111,8 @@ Public Class FormTicketFight
         End If
 
         ' A 3-character duration such as "253" shows as "2:53".
-        If UB >= 5 Then Me.LabelDurée.Text = Mid(tbchTest(7), 1, 1) + ":" + Mid(tbchTest(7), 2, 2)
-        If UB >= 6 Then
+        If UB >= 7 Then Me.LabelDurée.Text = Mid(tbchTest(7), 1, 1) + ":" + Mid(tbchTest(7), 2, 2)
+        If UB >= 8 Then
             'Conversion des secondes en minutes et secondes totales
             strNbMin = Int(Val(tbchTest(8) / 60))
             strNbSec = Val(tbchTest(8) Mod 60)
@@ -120,12 +120,12 @@ Public Class FormTicketFight
             Me.LabelTpsCombat.Text = strNbMin + ":" + strNbSec
         End If
 
-        If UB >= 7 Then Me.LabelNomR.Text = tbchTest(9)
-        If UB >= 8 Then Me.LabelNomB.Text = tbchTest(10)
+        If UB >= 9 Then Me.LabelNomR.Text = tbchTest(9)
+        If UB >= 10 Then Me.LabelNomB.Text = tbchTest(10)
 
-        Me.LabelResult.Text = tbchTest(11)  'Donne le résultat sous la forme 24 / 36 par exemple
+        If UB >= 11 Then Me.LabelResult.Text = tbchTest(11)  'Donne le résultat sous la forme 24 / 36 par exemple
 
-        SépareEvénementsRetB(tbchTest(12), chTicketTestR, chTicketTestB)  'Donne les 2 chaînes à afficher respectivement dans R et B
+        If UB >= 12 Then SépareEvénementsRetB(tbchTest(12), chTicketTestR, chTicketTestB)  'Donne les 2 chaînes à afficher respectivement dans R et B
 
         Dim tbStr() As String
 

@@ -226,6 +226,18 @@ Public Class ScoreboardTests
         F.Close()
     End Sub
 
+    ' A stored ticket cut short after its time opens with the fields it holds and its timeline.
+    <Fact>
+    Public Sub ShortTicketOpensWithTheFieldsItHolds()
+        NouveauBout("18")
+        chTicketTestRetB = "Fighting$1$2$Finale$M-66$1430"
+        Using T As New FormTicketFight
+            T.Show()
+            Assert.Equal({"Finale", "M-66", "14:30"}, {T.LabelTitre.Text, T.LabelCatégorie.Text, T.LabelHeure.Text})
+            Assert.NotNull(T.PictureBox1.Image)
+        End Using
+    End Sub
+
     ' Team match (EU board): the bouts won by each team are counted from the bout buttons.
     <Fact>
     Public Sub TeamBoutsCountVictoriesPerTeam()
