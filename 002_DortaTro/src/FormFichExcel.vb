@@ -141,7 +141,7 @@ Verif_excel:
                 With xlApp.ActiveSheet
                     Date_Open = .Cells(DateOpen_Ligne, assoc_lign).value
                 End With
-                Date_Open = Trim(UCase(Date_Open))
+                Date_Open = SansPrénom(Trim(Date_Open))
                 If (ChercheCh(Date_Open, TabLangCur(104)) Or ChercheCh(Date_Open, "Name") Or ChercheCh(Date_Open, "Nom")) Then ' si contient ça c'est la ligne des titres
                     Nom_LigneSuivant = True
                     Nomprenomtrouv = True
@@ -364,6 +364,7 @@ Verif_excel:
             Else
                 GradeActuel = ""
             End If
+            If Not Clubtrouv Then Assoc = "" ' club pas dans le fichier
 
 
             If Gradetrouv Then

@@ -124,7 +124,7 @@ Public Class FormImportExcelFFJDA
         ' first matching column becomes the name column.
         For i = 0 To Math.Min(10, ColonneVinde)
             NomCol = ds.Tables(0).Columns(i).ColumnName
-            NomCol = Trim(UCase(NomCol))
+            NomCol = SansPrénom(Trim(NomCol))
             If ChercheCh(NomCol, TabLangCur(104)) Or ChercheCh(NomCol, "Name") Or ChercheCh(NomCol, "Nom") Then
                 ClefTrouvée = True
                 SixRéglages = True
@@ -142,7 +142,7 @@ Public Class FormImportExcelFFJDA
                 ds.Tables(0).Rows(0).Delete()
                 ds.Tables(0).AcceptChanges()
                 For i = 0 To Math.Min(10, ColonneVinde)
-                    NomCol = Trim(ds.Tables(0).Rows(0).Item(i).ToString)  ' Pour récup le contenu de la cel
+                    NomCol = SansPrénom(Trim(ds.Tables(0).Rows(0).Item(i).ToString))  ' Pour récup le contenu de la cel
                     If ChercheCh(NomCol, TabLangCur(104)) Or ChercheCh(NomCol, "Name") Or ChercheCh(NomCol, "Nom") Then
                         ClefTrouvée = True
                         FeuilArret = True
@@ -180,12 +180,15 @@ Public Class FormImportExcelFFJDA
 
                 End If
 
-                ' A repeated header text makes the rename throw. The doubled name is tried
-                ' instead, so a second blank past column 25 becomes "XXXX".
+                ' A repeated header text makes the rename throw. The name is doubled until it is
+                ' free, so a second blank past column 25 becomes "XXXX" and a third "XXXXXXXX".
                 Try
                     ds.Tables(0).Columns(i).ColumnName = saGradeI
                 Catch ex As Exception
-                    ds.Tables(0).Columns(i).ColumnName = saGradeI & saGradeI
+                    Do While ds.Tables(0).Columns.Contains(saGradeI)
+                        saGradeI = saGradeI & saGradeI
+                    Loop
+                    ds.Tables(0).Columns(i).ColumnName = saGradeI
                 End Try
             Next i
             ' The row used as the header is removed so it is not imported as a competitor.
@@ -420,6 +423,8 @@ Public Class FormImportExcelFFJDA
 
             j = j + 1
         Loop
+        ' No row read (the first has no name or no category): there is no category to list.
+        If CompteurImport = 0 Then Exit Sub
         ' fin de l'imprt excel et début inversmement si l'excel
         ' Puisque dans les meilleurs excel il y a des ligne sans noms entre celles avec noms,
         ' il faut les supprimer ! ATTENTION

@@ -161,7 +161,7 @@ Public Class FormImportExelFFJDALOT
 
         For j = 0 To derCOl
             NomDonné = ds.Tables(0).Columns(j).ColumnName
-            NomDonné = Trim(UCase(NomDonné))
+            NomDonné = SansPrénom(Trim(NomDonné))
 
             If ChercheCh(NomDonné, TabLangCur(104)) Or ChercheCh(NomDonné, "Name") Or ChercheCh(NomDonné, "Nom") Then
                 boolHDR_OK = True
@@ -183,7 +183,7 @@ LBLsuiteC:
                 ds.Tables(0).Rows(0).Delete()
                 ds.Tables(0).AcceptChanges()
                 For j = 0 To derCOl
-                    NomDonné = Trim(ds.Tables(0).Rows(0).Item(j).ToString)
+                    NomDonné = SansPrénom(Trim(ds.Tables(0).Rows(0).Item(j).ToString))
 
                     If ChercheCh(NomDonné, TabLangCur(104)) Or ChercheCh(NomDonné, "Name") Or ChercheCh(NomDonné, "Nom") Then
                         boolHDR_OK_bis = True
@@ -215,9 +215,12 @@ LBLsuiteCC:
                 Try
                     ds.Tables(0).Columns(j).ColumnName = NomDonné
                 Catch ex As Exception
-                    ' A duplicate column name throws, so the name is doubled instead; for example,
-                    ' "XX" becomes "XXXX".
-                    ds.Tables(0).Columns(j).ColumnName = NomDonné & NomDonné
+                    ' A duplicate column name throws, so the name is doubled until it is free; for
+                    ' example, "XX" becomes "XXXX", then "XXXXXXXX".
+                    Do While ds.Tables(0).Columns.Contains(NomDonné)
+                        NomDonné = NomDonné & NomDonné
+                    Loop
+                    ds.Tables(0).Columns(j).ColumnName = NomDonné
                 End Try
             Next
             ' The row used as the header is removed so it is not imported as a competitor.
@@ -442,6 +445,8 @@ LBLVuPays:
 
         Loop
 ino:
+        ' No row read (the first has no name or no category): there is no category to list.
+        If j_Liste = 0 Then Exit Sub
         ' Every entry starts with its category key and "$", so sorting makes entries of one
         ' category adjacent. The counting loop below depends on that.
         Array.Sort(ListeChoisieIMPORT) ' on trie la liste by name asc
@@ -728,7 +733,7 @@ LBLAnnule:
         Dim champ As String = ""
         Dim Brin() As String, TbCat() As String, StrCatégorie As String
 
-        For i = 10 To 63
+        For i = 10 To 73
             If Len(Trim(TH(i))) = 0 Then Exit For
         Next
         nConcurrents = i - 10

@@ -97,10 +97,10 @@ Public Class FormImportPCLOT
 
             For ColChmp = 1 To nTp
                 VilleOuClub = CType(xlApp.ActiveSheet.Cells(Region, ColChmp).value, String)
-                VilleOuClub = Trim(VB.UCase(VilleOuClub))
+                VilleOuClub = SansPrénom(Trim(VilleOuClub))
                 ' Matching is a case-insensitive substring test, and the grid is scanned row by
                 ' row, leftmost cell first, so the first cell containing "NOM" wins. A "Prénom"
-                ' header also contains "NOM".
+                ' header also contains "NOM": it is tested without it.
                 If ChercheCh(VilleOuClub, TabLangCur(104)) Or _
                     ChercheCh(VilleOuClub, "Name") Or ChercheCh(VilleOuClub, "Nom") Then
                     bVilleOuClub = True
@@ -614,8 +614,8 @@ Trouv7:
 
         ReDim TabBigCaisse(0)
 
-        ' Counts entrants up to the first blank in slots 10 to 63. With no blank the count is 54.
-        For i = 10 To 63
+        ' Counts entrants up to the first blank in slots 10 to 73. With no blank the count is 64.
+        For i = 10 To 73
             If Len(Trim(TH(i))) = 0 Then
                 Exit For
             End If
@@ -725,7 +725,8 @@ Trouv7:
         '                sinon
         ' de TH en TabEXTnonVides
 
-        ColNblancse = UBound(TabBigCaisse)
+        ' With no group of several, slot 0 is still empty and the single ones start there.
+        ColNblancse = If(TabBigCaisse(0) Is Nothing, -1, UBound(TabBigCaisse))
 
         For i = 0 To UBound(TabTypEXT)
 

@@ -42,6 +42,18 @@ Partial Module ModInit
     End Function
 
     ''' <summary>
+    ''' A header in capitals without its first-name labels, which hold "NOM" and "NAME": the
+    ''' searches of the name column test what is left, so "Prénom" is passed over and "Nom
+    ''' Prénom" is still taken.
+    ''' </summary>
+    Public Function SansPrénom(ByVal Entête As String) As String
+        SansPrénom = UCase(Entête)
+        For Each Libellé As String In {"PRÉNOM", "PRENOM", "FIRST NAME", "FIRSTNAME", "FORENAME"}
+            SansPrénom = Replace(SansPrénom, Libellé, "")
+        Next
+    End Function
+
+    ''' <summary>
     ''' True for the workbooks of Excel 2007 and later (.xlsx, .xlsm, .xlsb): the ACE provider
     ''' reads them, Jet the older .xls.
     ''' </summary>

@@ -90,21 +90,26 @@ Public Class OutputTests
         Assert.Contains("10-0", Txt)
     End Sub
 
-    ' The import through Excel (FormFichExcel) reads the names of the chosen sheet.
+    ' The import through Excel (FormFichExcel) reads the names of the chosen sheet; a first-name
+    ' column before the names, or something in column 10 without a club column, changes nothing.
     <Fact>
     Public Sub Excel_import_reads_the_names_of_the_sheet()
         SetLang(eLang.Fr)
-        Dim Fich = Classeur("Inscrits", {"Nom", "Prénom", "Pays", "Club"}, {"DUPONT", "Jean", "FRA", "Club A"}, {"SATO", "Ken", "JPN", "Club C"})
-        Using f As New FormFichExcel
-            xlApp = CreateObject("Excel.Application")
-            xlBook = xlApp.Workbooks.Open(Fich)
-            f.ListBox1.Items.Add("Inscrits")
-            f.ListBox1.SelectedIndex = 0
-            ImportRéussi = False
-            Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtOK_Click"))
-        End Using
-        Assert.True(ImportRéussi)
+        Dim Importe = Sub(Fich As String)
+                          Using f As New FormFichExcel
+                              xlApp = CreateObject("Excel.Application")
+                              xlBook = xlApp.Workbooks.Open(Fich)
+                              f.ListBox1.Items.Add("Inscrits")
+                              f.ListBox1.SelectedIndex = 0
+                              ImportRéussi = False
+                              Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtOK_Click"))
+                          End Using
+                          Assert.True(ImportRéussi)
+                      End Sub
+        Importe(Classeur("Inscrits", {"Nom", "Prénom", "Pays", "Club"}, {"DUPONT", "Jean", "FRA", "Club A"}, {"SATO", "Ken", "JPN", "Club C"}))
         Assert.Equal({"DUPONT Jean-FRA-Club A", "SATO Ken-JPN-Club C", ""}, ListeChoisie.Take(3).ToArray())
+        Importe(Classeur("Inscrits", {"Prénom", "Nom", "Pays"}, {"Jean", "DUPONT", "FRA", "", "", "", "", "", "", "Note"}))
+        Assert.Equal({"DUPONT Jean-FRA", ""}, ListeChoisie.Take(2).ToArray())
     End Sub
 
     ' A sheet without a name column: the import says so and stops.
@@ -126,28 +131,33 @@ Public Class OutputTests
     End Sub
 
     ' The batch import through Excel (FormImportPCLOT) writes one category file per code,
-    ' with its header and the draw made.
+    ' with its header and the draw made: the spread draw places all eight of M81, of eight leagues.
     <Fact>
     Public Sub Batch_import_writes_one_category_file_per_code()
         SetLang(eLang.Fr)
         Dim Fich = Classeur("Lot", {"Nom", "Prénom", "Code", "Ligue", "Club"},
                             {"DUPONT", "Jean", "M66", "IDF", "Club A"}, {"MARTIN", "Paul", "M66", "WAL", "Club B"},
                             {"SATO", "Ken", "M66", "TOK", "Club C"}, {"ROSSI", "Luca", "M73", "LAZ", "Club E"},
-                            {"SILVA", "Joao", "M73", "SP", "Club F"})
+                            {"SILVA", "Joao", "M73", "SP", "Club F"}, {"ABE", "Jo", "M81", "L1", "C1"}, {"BIRO", "Jo", "M81", "L2", "C2"},
+                            {"CANO", "Jo", "M81", "L3", "C3"}, {"DOLE", "Jo", "M81", "L4", "C4"}, {"EDER", "Jo", "M81", "L5", "C5"}, {"FINK", "Jo", "M81", "L6", "C6"},
+                            {"GUY", "Jo", "M81", "L7", "C7"}, {"HUET", "Jo", "M81", "L8", "C8"})
         NamF = Fich
-        LotDossier = NewDir() : LotTitre = "Open Lot" : LotDiscipline = "1" : LotTirage = 2 : LotRepêchage = 3
+        LotDossier = NewDir() : LotTitre = "Open Lot" : LotDiscipline = "1" : LotTirage = 1 : LotRepêchage = 3
         xlApp = CreateObject("Excel.Application")
         Using f As New FormImportPCLOT
             Invoke(f, "FormImportPCLOT_Load")
             f.ListBox1.SelectedIndex = 0
             Invoke(f, "ListBox1_DoubleClick")
-            Assert.Equal({"M66 Nb= 3", "M73 Nb= 2"}, f.CheckedListBox1.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
-            f.CheckedListBox1.SetItemChecked(0, True)
-            f.CheckedListBox1.SetItemChecked(1, True)
+            Assert.Equal({"M66 Nb= 3", "M73 Nb= 2", "M81 Nb= 8"}, f.CheckedListBox1.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
+            For k = 0 To 2
+                f.CheckedListBox1.SetItemChecked(k, True)
+            Next
             TabNomsFichiers_LOT = Nothing
             Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtonOK_Click"))
         End Using
-        Assert.Equal(2, TabNomsFichiers_LOT.Length)
+        Assert.Equal(3, TabNomsFichiers_LOT.Length)
+        Dim M81 = File.ReadAllLines(TabNomsFichiers_LOT(2))
+        Assert.Equal(M81.Skip(10).Take(8).OrderBy(Function(n) n), M81.Skip(74).Take(8).Where(Function(n) Trim(n) <> "").OrderBy(Function(n) n))
         Dim M66 = File.ReadAllLines(TabNomsFichiers_LOT(0))
         ' Slot 2 is the file name without extension (Mono keeps what precedes a "\" in it).
         Assert.Equal({"Open Lot", "30"}, {M66(0), M66(3)})

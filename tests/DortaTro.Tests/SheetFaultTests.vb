@@ -238,4 +238,39 @@ Public Class SheetFaultTests
             Assert.Equal({"-52 Nb= 1", "-60 Nb= 2"}, f.CheckedListBox1.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
         End Using
     End Sub
+
+    ' The FFJDA imports, single and batch: a header row (under a title) with one header three
+    ' times lists its category; a sheet whose first row has no name lists none; first names in
+    ' the first column are put after the names.
+    <Fact>
+    Public Sub FFJDA_imports_of_a_header_three_times_a_first_row_without_name_or_first_names_first()
+        SetLang(1)
+        Dim Liste = Function(l As ListBox) l.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray()
+        Dim Méthode = BindingFlags.NonPublic Or BindingFlags.Instance
+        For Each Cas In {(OutputTests.Classeur("Liste FFJDA", {"Liste"}, {}, {"Nom", "Catégorie", "Club", "Club", "Club"}, {"CONTI", "-60", "JC Nice"}), {"-60 Nb= 1"}),
+                         (OutputTests.Classeur("Liste FFJDA", {"Nom", "Catégorie"}, {"", "-60"}, {"DIAZ", "-52"}), New String() {})}
+            Using f As New FormImportExcelFFJDA
+                GetType(FormImportExcelFFJDA).GetField("Path_dossier_source", Méthode).SetValue(f, Cas.Item1)
+                f.ListBox1.Items.Add("Liste FFJDA")
+                f.ListBox1.SelectedIndex = 0
+                GetType(FormImportExcelFFJDA).GetMethod("MetCatégoriesDansListBox1_bis", Méthode).Invoke(f, Nothing)
+                Assert.Equal(Cas.Item2, Liste(f.ListBox2))
+            End Using
+            NamF = Cas.Item1
+            Using f As New FormImportExelFFJDALOT
+                Invoke(f, "FormImportExelLOT_Load")
+                GetType(FormImportExelFFJDALOT).GetMethod("MetCatégoriesDansListBox1_bis", Méthode).Invoke(f, Nothing)
+                Assert.Equal(Cas.Item2, Liste(f.CheckedListBox1))
+            End Using
+        Next
+        Using f As New FormImportExcelFFJDA
+            GetType(FormImportExcelFFJDA).GetField("Path_dossier_source", Méthode).SetValue(f, OutputTests.Classeur("Liste FFJDA", {"Prénom", "Nom", "Catégorie"}, {"Luca", "CONTI", "-60"}))
+            f.ListBox1.Items.Add("Liste FFJDA")
+            f.ListBox1.SelectedIndex = 0
+            GetType(FormImportExcelFFJDA).GetMethod("MetCatégoriesDansListBox1_bis", Méthode).Invoke(f, Nothing)
+            f.ListBox2.SelectedIndex = 0
+            Invoke(f, "ListBox2_DoubleClick")
+        End Using
+        Assert.Equal("CONTI Luca", ListeChoisie(0))
+    End Sub
 End Class
