@@ -90,25 +90,28 @@ Public Class OutputTests
         Assert.Contains("10-0", Txt)
     End Sub
 
-    ' The import through Excel (FormFichExcel) reads the names of the chosen sheet; a first-name
-    ' column before the names, or something in column 10 without a club column, changes nothing.
+    ' The import through Excel (FormFichExcel) of the chosen sheet, its message boxes answered.
+    Private Shared Sub ImporteExcel(Fich As String, Feuille As String)
+        Using f As New FormFichExcel
+            xlApp = CreateObject("Excel.Application")
+            xlBook = xlApp.Workbooks.Open(Fich)
+            f.ListBox1.Items.Add(Feuille)
+            f.ListBox1.SelectedIndex = 0
+            ImportRéussi = False
+            Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtOK_Click"))
+        End Using
+    End Sub
+
+    ' The import through Excel reads the names of the chosen sheet; a first-name column before
+    ' the names, or something in column 10 without a club column, changes nothing.
     <Fact>
     Public Sub Excel_import_reads_the_names_of_the_sheet()
         SetLang(eLang.Fr)
-        Dim Importe = Sub(Fich As String)
-                          Using f As New FormFichExcel
-                              xlApp = CreateObject("Excel.Application")
-                              xlBook = xlApp.Workbooks.Open(Fich)
-                              f.ListBox1.Items.Add("Inscrits")
-                              f.ListBox1.SelectedIndex = 0
-                              ImportRéussi = False
-                              Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtOK_Click"))
-                          End Using
-                          Assert.True(ImportRéussi)
-                      End Sub
-        Importe(Classeur("Inscrits", {"Nom", "Prénom", "Pays", "Club"}, {"DUPONT", "Jean", "FRA", "Club A"}, {"SATO", "Ken", "JPN", "Club C"}))
+        ImporteExcel(Classeur("Inscrits", {"Nom", "Prénom", "Pays", "Club"}, {"DUPONT", "Jean", "FRA", "Club A"}, {"SATO", "Ken", "JPN", "Club C"}), "Inscrits")
+        Assert.True(ImportRéussi)
         Assert.Equal({"DUPONT Jean-FRA-Club A", "SATO Ken-JPN-Club C", ""}, ListeChoisie.Take(3).ToArray())
-        Importe(Classeur("Inscrits", {"Prénom", "Nom", "Pays"}, {"Jean", "DUPONT", "FRA", "", "", "", "", "", "", "Note"}))
+        ImporteExcel(Classeur("Inscrits", {"Prénom", "Nom", "Pays"}, {"Jean", "DUPONT", "FRA", "", "", "", "", "", "", "Note"}), "Inscrits")
+        Assert.True(ImportRéussi)
         Assert.Equal({"DUPONT Jean-FRA", ""}, ListeChoisie.Take(2).ToArray())
     End Sub
 
@@ -116,16 +119,8 @@ Public Class OutputTests
     <Fact>
     Public Sub Excel_import_of_a_sheet_without_name_column_is_refused()
         SetLang(eLang.Fr)
-        Dim Fich = Classeur("Feuil1", {"Pays", "Club"}, {"FRA", "Club A"})
         Dialogs.Shown.Clear()
-        Using f As New FormFichExcel
-            xlApp = CreateObject("Excel.Application")
-            xlBook = xlApp.Workbooks.Open(Fich)
-            f.ListBox1.Items.Add("Feuil1")
-            f.ListBox1.SelectedIndex = 0
-            ImportRéussi = False
-            Dialogs.AnswerDialogs(Sub() Invoke(f, "ButtOK_Click"))
-        End Using
+        ImporteExcel(Classeur("Feuil1", {"Pays", "Club"}, {"FRA", "Club A"}), "Feuil1")
         Assert.False(ImportRéussi)
         Assert.Contains(Dialogs.Shown, Function(s) s.Contains(TabLangCur(103)))
     End Sub
